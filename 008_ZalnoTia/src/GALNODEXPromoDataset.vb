@@ -1,0 +1,3 @@
+Option Strict Off
+Partial Public Class GALNODEXPromoDataset
+End Class

@@ -1,0 +1,2 @@
+Partial Public Class GarvoZaAJDataset
+End Class
