@@ -17,6 +17,7 @@ Public Class SQLScriptEngine
         Try
             sqlCon.ConnectionString = InConn
             sqlCon.Open()
+            Return True
         Catch DBConnectException As SqlException
             MessageBox.Show("Fail to connect to SQL Server" + vbCrLf + DBConnectException.Number.ToString + " " + _
                 DBConnectException.Message.ToString)

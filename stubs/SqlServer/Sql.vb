@@ -265,7 +265,7 @@ Friend Module Sql
         Dim prev = If(pos > 0, t(pos - 1), Nothing)
         Select Case k.Text.ToUpperInvariant()
             Case "SELECT"
-                If first = "INSERT" OrElse first = "CREATE" OrElse first = "ALTER" Then Return False
+                If first = "INSERT" OrElse first = "CREATE" OrElse first = "ALTER" OrElse first = "WITH" Then Return False
                 Return prev Is Nothing OrElse Not prev.IsWord("UNION", "ALL", "EXCEPT", "INTERSECT")
             Case "INSERT", "UPDATE", "DELETE"
                 Return prev Is Nothing OrElse Not prev.IsWord("ON")
@@ -331,7 +331,7 @@ Friend Module Sql
                 Return "decimal_" & If(a0, "18") & "_" & If(args.Count > 1, args(1), "0")
             Case "char", "varchar", "nchar", "nvarchar", "binary", "varbinary"
                 Return b & "_" & If(a0, "30")
-            Case "date", "datetime2", "smalldatetime", "datetimeoffset" : Return "datetime"
+            Case "datetime2", "smalldatetime", "datetimeoffset" : Return "datetime"
             Case "sysname" : Return "nvarchar_128"
             Case "xml" : Return "ntext"
             Case "timestamp", "rowversion" : Return "varbinary_8"
@@ -474,7 +474,10 @@ Friend Class Translator
                                 Continue While
                             Case "ISNULL" : Put(o, "ifnull")
                             Case "LEFT", "RIGHT" : Put(o, "tsql_" & u.ToLowerInvariant())
-                            Case "SCOPE_IDENTITY" : Put(o, "last_insert_rowid")
+                            Case "SCOPE_IDENTITY"
+                                Put(o, "nullif(last_insert_rowid(), 0)")
+                                i = Match(t, i + 1) + 1
+                                Continue While
                             Case "GETDATE", "SYSDATETIME", "CURRENT_TIMESTAMP" : Put(o, "getdate")
                             Case Else : Put(o, k.Text)
                         End Select
@@ -580,7 +583,7 @@ Friend Class Translator
 
     Private Function ParamSql(p As String) As String
         Select Case p.ToUpperInvariant()
-            Case "@@IDENTITY" : Return "last_insert_rowid()"
+            Case "@@IDENTITY" : Return "nullif(last_insert_rowid(), 0)"
             Case "@@ROWCOUNT" : Return "changes()"
             Case "@@TRANCOUNT" : Return S.TranCount.ToString(Inv)
             Case "@@ERROR" : Return "0"
@@ -641,8 +644,8 @@ Friend Class Translator
         Return Expr(t, 0, t.Count)
     End Function
 
-    ''' <summary>Result column types the select list states (CAST/CONVERT, aggregates of a column), by position.</summary>
-    Public Function SelectHints(t As List(Of Tok)) As List(Of String)
+    ''' <summary>The items [a, z) of a SELECT's list; Nothing when one is * (positions unknown).</summary>
+    Private Function SelectItems(t As List(Of Tok)) As List(Of Integer())
         Dim i = 1
         While i < t.Count AndAlso t(i).IsWord("DISTINCT", "ALL")
             i += 1
@@ -653,18 +656,31 @@ Friend Class Translator
         Dim starts = New List(Of Integer) From {i - 1}
         starts.AddRange(SplitTop(t, i, e, Function(x) x.IsOp(",")))
         starts.Add(e)
-        Dim r As New List(Of String)
+        Dim r As New List(Of Integer())
         For n = 0 To starts.Count - 2
             Dim a = starts(n) + 1, z = starts(n + 1)
-            If a >= z Then Return Nothing
-            If SplitTop(t, a, z, Function(x) x.IsOp("*")).Count > 0 AndAlso z - a <= 3 Then Return Nothing
-            r.Add(ItemType(t, a, z))
+            If a >= z OrElse t(z - 1).IsOp("*") Then Return Nothing
+            r.Add({a, z})
         Next
         Return r
     End Function
 
+    ''' <summary>Result column types the select list states (CAST/CONVERT, aggregates of a column), by position.</summary>
+    Public Function SelectHints(t As List(Of Tok)) As List(Of String)
+        Dim items = SelectItems(t)
+        Return If(items Is Nothing, Nothing, items.Select(Function(x) ItemType(t, x(0), x(1))).ToList())
+    End Function
+
+    ''' <summary>By position, whether a result column is an expression with no alias: SQL Server names it "".</summary>
+    Public Function Unnamed(t As List(Of Tok)) As List(Of Boolean)
+        Dim items = SelectItems(t)
+        If items Is Nothing Then Return Nothing
+        Return items.Select(Function(x) Not t(x(1) - 1).IsIdent OrElse (t(x(0)).IsWord("CASE") AndAlso t(x(1) - 1).IsWord("END"))).ToList()
+    End Function
+
     Private Function ItemType(t As List(Of Tok), a As Integer, z As Integer) As String
         Dim k = t(a)
+        If k.IsWord("CURRENT_TIMESTAMP") Then Return "datetime"
         If k.Kind <> TK.Word OrElse a + 1 >= z OrElse Not t(a + 1).IsOp("(") Then Return Nothing
         Dim c = Match(t, a + 1)
         Select Case k.Text.ToUpperInvariant()
@@ -674,7 +690,8 @@ Friend Class Translator
             Case "CONVERT"
                 Dim commas = SplitTop(t, a + 2, c, Function(x) x.IsOp(","))
                 Return If(commas.Count > 0, TypeOf_(t, a + 2, commas(0)), Nothing)
-            Case "COUNT" : Return "int"
+            Case "COUNT", "YEAR", "MONTH", "DAY", "DATEPART", "DATEDIFF", "LEN", "CHARINDEX" : Return "int"
+            Case "GETDATE", "DATEADD", "SYSDATETIME" : Return "datetime"
             Case "COUNT_BIG" : Return "bigint"
             Case "SUM", "MIN", "MAX", "AVG", "ISNULL", "COALESCE", "ABS", "ROUND"
                 For j = a + 2 To c - 1

@@ -284,6 +284,10 @@ Friend Class TdsReader
         End Get
     End Property
 
+    Public Function Peek() As Integer
+        Return D(Pos)
+    End Function
+
     Public Function U8() As Integer
         Pos += 1
         Return D(Pos - 1)

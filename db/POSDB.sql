@@ -1,0 +1,232 @@
+-- Local database of the POS terminal (003 SyroVo, POSDBConnectionString), run through
+-- JalsaLia.SQLScriptEngine on a connection to master. Tables and columns follow POSDBDataset,
+-- POSTMLSETDataset and their TableAdapters.
+CREATE DATABASE [POSDB]
+GO
+USE [POSDB]
+GO
+CREATE TABLE [dbo].[MST_CURRENCY] (
+    [CURR_CODE] varchar(10) NOT NULL,
+    [CURR_NAME] varchar(30) NULL,
+    [CURR_RATE] decimal(18,4) NOT NULL,
+    CONSTRAINT [PK_MST_CURRENCY] PRIMARY KEY ([CURR_CODE])
+)
+GO
+CREATE TABLE [dbo].[MST_ITEMS] (
+    [ITEM_NO] int NOT NULL,
+    [ITEM_CODE] varchar(15) NOT NULL,
+    [ITEM_NAME] varchar(50) NULL,
+    [ITEM_TYPE_NO] int NOT NULL,
+    [UNIT_PRICE] money NOT NULL,
+    [STD_COST] money NOT NULL,
+    [COLOR_CODE] varchar(10) NULL,
+    [SIZE_CODE] varchar(10) NULL,
+    [ITMGRP_CODE] varchar(10) NULL,
+    [ISACTIVE] bit NOT NULL,
+    [BARCODE1] varchar(20) NULL,
+    [BARCODE2] varchar(20) NULL,
+    [BARCODE3] varchar(20) NULL,
+    [BARCODE4] varchar(20) NULL,
+    [BARCODE5] varchar(20) NULL,
+    [COGS_ACC] varchar(10) NOT NULL,
+    [INV_ACC] varchar(10) NOT NULL,
+    [MEMO] varchar(255) NULL,
+    [ITMGRP_NAME] varchar(20) NULL,
+    [COLOR_NAME] varchar(20) NULL,
+    [SIZE_NAME] varchar(20) NULL,
+    CONSTRAINT [PK_MST_ITEMS] PRIMARY KEY ([ITEM_NO])
+)
+GO
+CREATE TABLE [dbo].[MST_ITEM_TYPE] (
+    [ITEM_TYPE_NO] int NOT NULL,
+    [ITEM_TYPE_NAME] varchar(50) NULL,
+    [IS_SERVICE] bit NOT NULL,
+    CONSTRAINT [PK_MST_ITEM_TYPE] PRIMARY KEY ([ITEM_TYPE_NO])
+)
+GO
+CREATE TABLE [dbo].[MST_ITMCOLOR] (
+    [COLOR_CODE] varchar(10) NOT NULL,
+    [COLOR_NAME] varchar(20) NULL,
+    CONSTRAINT [PK_MST_ITMCOLOR] PRIMARY KEY ([COLOR_CODE])
+)
+GO
+CREATE TABLE [dbo].[MST_ITMGRP] (
+    [ITMGRP_CODE] varchar(10) NOT NULL,
+    [ITMGRP_NAME] varchar(20) NULL,
+    CONSTRAINT [PK_MST_ITMGRP] PRIMARY KEY ([ITMGRP_CODE])
+)
+GO
+CREATE TABLE [dbo].[MST_ITMSIZE] (
+    [SIZE_CODE] varchar(10) NOT NULL,
+    [SIZE_NAME] varchar(20) NULL,
+    CONSTRAINT [PK_MST_ITMSIZE] PRIMARY KEY ([SIZE_CODE])
+)
+GO
+CREATE TABLE [dbo].[MST_POSSET] (
+    [POSSETNO] int NOT NULL,
+    [POSSET_NAME] varchar(50) NOT NULL,
+    [POSSET_VALUE] varchar(50) NULL,
+    CONSTRAINT [PK_MST_POSSET] PRIMARY KEY ([POSSETNO])
+)
+GO
+CREATE TABLE [dbo].[MST_POSUSER] (
+    [POSUSERNO] int NOT NULL,
+    [POSUSER_CODE] varchar(15) NOT NULL,
+    [POSUSER_NAME] varchar(50) NOT NULL,
+    [POSUSER_GRP] int NOT NULL,
+    [POSUSER_PASS] varbinary(max) NOT NULL,
+    CONSTRAINT [PK_MST_POSUSER] PRIMARY KEY ([POSUSERNO])
+)
+GO
+CREATE TABLE [dbo].[MST_TMLSETTING] (
+    [TMLSET_NAME] varchar(50) NOT NULL,
+    [TMLSET_VALUE] varchar(255) NULL,
+    CONSTRAINT [PK_MST_TMLSETTING] PRIMARY KEY ([TMLSET_NAME])
+)
+GO
+CREATE TABLE [dbo].[MST_WAREHOUSE] (
+    [WHNO] int NOT NULL,
+    [WH_NAME] varchar(50) NULL,
+    [WH_ADDR1] varchar(50) NULL,
+    [WH_ADDR2] varchar(50) NULL,
+    [WH_ADDR3] varchar(50) NULL,
+    [WH_ADDR4] varchar(50) NULL,
+    [WH_PHONE] varchar(15) NULL,
+    [WH_FAX] varchar(15) NULL,
+    [CONTACT] varchar(50) NULL,
+    CONSTRAINT [PK_MST_WAREHOUSE] PRIMARY KEY ([WHNO])
+)
+GO
+CREATE TABLE [dbo].[SYS_KEYS] (
+    [KEYNAME] varchar(50) NOT NULL,
+    [LASTNO] int NOT NULL,
+    CONSTRAINT [PK_SYS_KEYS] PRIMARY KEY ([KEYNAME])
+)
+GO
+CREATE TABLE [dbo].[TRN_OPERATION] (
+    [OP_CODE] uniqueidentifier NOT NULL,
+    [TABLENAME] varchar(20) NOT NULL,
+    [TABLEKEY] uniqueidentifier NOT NULL,
+    [OPERATION] smallint NOT NULL,
+    CONSTRAINT [PK_TRN_OPERATION] PRIMARY KEY ([OP_CODE])
+)
+GO
+CREATE TABLE [dbo].[TRN_POS] (
+    [POSNO] uniqueidentifier NOT NULL,
+    [WHNO] int NOT NULL,
+    [RCPNO] int NOT NULL,
+    [TRAN_DATE] datetime NOT NULL,
+    [MEMO] varchar(150) NULL,
+    [SUBTOTAL] money NOT NULL,
+    [ORG_DISCOUNT] decimal(18,2) NOT NULL,
+    [DISCOUNT] decimal(18,2) NOT NULL,
+    [TOTALAMT] money NOT NULL,
+    [CUSTNO] int NULL,
+    [CUSTNAME] varchar(50) NULL,
+    [PAYAMT] money NOT NULL,
+    [CHGAMT] money NOT NULL,
+    [GSTRATE] decimal(18,2) NULL,
+    [GSTAMT] money NULL,
+    [CREATEUSERNO] int NOT NULL,
+    [EDITUSERNO] int NULL,
+    [DELUSERNO] int NULL,
+    [IS_DELETED] bit NOT NULL,
+    CONSTRAINT [PK_TRN_POS] PRIMARY KEY ([POSNO])
+)
+GO
+CREATE TABLE [dbo].[TRN_POSD] (
+    [POSDNO] uniqueidentifier NOT NULL,
+    [POSNO] uniqueidentifier NOT NULL,
+    [ITEMNO] int NOT NULL,
+    [ITEM_CODE] varchar(15) NOT NULL,
+    [ITEM_NAME] varchar(50) NOT NULL,
+    [BARCODE] varchar(20) NULL,
+    [QTY] int NOT NULL,
+    [ORG_PRICE] money NOT NULL,
+    [PRICE] money NOT NULL,
+    [ORG_DISCOUNT] money NOT NULL,
+    [DISCOUNT] decimal(18,2) NOT NULL,
+    [TOTALAMT] money NOT NULL,
+    [TAXAMT] money NULL,
+    [PRMNO] int NULL,
+    [CREATEUSERNO] int NOT NULL,
+    [EDITUSERNO] int NULL,
+    [DELUSERNO] int NULL,
+    [IS_DELETED] bit NOT NULL,
+    CONSTRAINT [PK_TRN_POSD] PRIMARY KEY ([POSDNO])
+)
+GO
+CREATE TABLE [dbo].[TRN_POSPAY] (
+    [PAYNO] uniqueidentifier NOT NULL,
+    [POSNO] uniqueidentifier NOT NULL,
+    [ORG_CURR_AMT] money NOT NULL,
+    [CURR_AMT] money NOT NULL,
+    [CURR_CODE] varchar(10) NOT NULL,
+    [CURR_NAME] varchar(30) NOT NULL,
+    [CURR_RATE] decimal(18,4) NOT NULL,
+    [REFNO] varchar(25) NULL,
+    [MEMO] varchar(150) NULL,
+    [PAYAMT] money NOT NULL,
+    [CREATEUSERNO] int NOT NULL,
+    [EDITUSERNO] int NULL,
+    [DELUSERNO] int NULL,
+    [IS_DELETED] bit NOT NULL,
+    CONSTRAINT [PK_TRN_POSPAY] PRIMARY KEY ([PAYNO])
+)
+GO
+CREATE TABLE [dbo].[TRN_PRMRULES] (
+    [PRMRULENO] int NOT NULL,
+    [PRMNO] int NOT NULL,
+    [FRQTY] int NOT NULL,
+    [TOQTY] int NOT NULL,
+    [DISCOUNT] decimal(18,2) NULL,
+    [PRICE] money NULL,
+    CONSTRAINT [PK_TRN_PRMRULES] PRIMARY KEY ([PRMRULENO])
+)
+GO
+CREATE TABLE [dbo].[TRN_PROMO] (
+    [PRMNO] int NOT NULL,
+    [PRM_CODE] varchar(10) NOT NULL,
+    [PRM_NAME] varchar(30) NOT NULL,
+    [MEMO] varchar(150) NULL,
+    [STARTDATE] datetime NOT NULL,
+    [ENDDATE] datetime NOT NULL,
+    CONSTRAINT [PK_TRN_PROMO] PRIMARY KEY ([PRMNO])
+)
+GO
+CREATE TABLE [dbo].[TRN_PROMOITM] (
+    [PRMITMNO] int NOT NULL,
+    [PRMNO] int NOT NULL,
+    [ITEM_NO] int NOT NULL,
+    [ITEM_CODE] varchar(15) NOT NULL,
+    [ITEM_NAME] varchar(50) NOT NULL,
+    CONSTRAINT [PK_TRN_PROMOITM] PRIMARY KEY ([PRMITMNO])
+)
+GO
+CREATE TABLE [dbo].[TRN_PROMORP] (
+    [PRMRP] int NOT NULL,
+    [PRMRULENO] int NOT NULL,
+    [FRQTY] int NOT NULL,
+    [TOQTY] int NOT NULL,
+    [DISCOUNT] decimal(18,2) NULL,
+    [PRICE] money NULL,
+    CONSTRAINT [PK_TRN_PROMORP] PRIMARY KEY ([PRMRP])
+)
+GO
+-- Terminal settings read at start (the defaults of FmTerminalSettingsDlg); the customer display
+-- and the receipt printer write to plain files.
+INSERT INTO [dbo].[MST_TMLSETTING] ([TMLSET_NAME], [TMLSET_VALUE]) VALUES ('DEFAULT_COMP', 'DEMO1DB')
+INSERT INTO [dbo].[MST_TMLSETTING] ([TMLSET_NAME], [TMLSET_VALUE]) VALUES ('DEFAULT_VIEW_PERIOD', '120')
+INSERT INTO [dbo].[MST_TMLSETTING] ([TMLSET_NAME], [TMLSET_VALUE]) VALUES ('DEFAULT_CURR', 'RM')
+INSERT INTO [dbo].[MST_TMLSETTING] ([TMLSET_NAME], [TMLSET_VALUE]) VALUES ('DISPLAY_PORT', 'display.txt')
+INSERT INTO [dbo].[MST_TMLSETTING] ([TMLSET_NAME], [TMLSET_VALUE]) VALUES ('PRINTER_PORT', 'printer.txt')
+INSERT INTO [dbo].[MST_TMLSETTING] ([TMLSET_NAME], [TMLSET_VALUE]) VALUES ('WELCOMEMSG1', 'Welcome to')
+INSERT INTO [dbo].[MST_TMLSETTING] ([TMLSET_NAME], [TMLSET_VALUE]) VALUES ('WELCOMEMSG2', '     Dralerel Software')
+INSERT INTO [dbo].[MST_TMLSETTING] ([TMLSET_NAME], [TMLSET_VALUE]) VALUES ('RCPHEADER1', 'Welcome to Dralerel Software')
+INSERT INTO [dbo].[MST_TMLSETTING] ([TMLSET_NAME], [TMLSET_VALUE]) VALUES ('RCPHEADER2', '1, Sample Road 1,')
+INSERT INTO [dbo].[MST_TMLSETTING] ([TMLSET_NAME], [TMLSET_VALUE]) VALUES ('RCPHEADER3', 'Example Park, 00000, City')
+INSERT INTO [dbo].[MST_TMLSETTING] ([TMLSET_NAME], [TMLSET_VALUE]) VALUES ('RCPHEADER4', '+600000000000')
+INSERT INTO [dbo].[MST_TMLSETTING] ([TMLSET_NAME], [TMLSET_VALUE]) VALUES ('RCPFOOTER1', 'Thank you !')
+INSERT INTO [dbo].[MST_TMLSETTING] ([TMLSET_NAME], [TMLSET_VALUE]) VALUES ('RCPFOOTER2', 'Please come again')
+INSERT INTO [dbo].[MST_TMLSETTING] ([TMLSET_NAME], [TMLSET_VALUE]) VALUES ('RCPFOOTER3', '')
+GO
