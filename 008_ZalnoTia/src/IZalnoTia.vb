@@ -130,4 +130,7 @@ Public Interface IZalnoTia
     Sub SaveCSReconDataset(ByVal InDataset As CSReconDataSet)
     Function LoadCSReconACCPeriod(ByVal InAccYear As Integer, ByVal InAccMonth As Integer, ByVal InAccCode As String) As CSReconDataSet.TRN_ACCPERIODDataTable
     Function LoadCSReconHistory(ByVal InAccYear As Integer, ByVal InAccMonth As Integer, ByVal InAccCode As String) As CSReconDataSet.TRN_ACCHISTORYDataTable
+    Sub LoadCSGLDataset(ByVal InStartDate As Date, ByVal InEndDate As Date)
+    Function GetCSGLDataset() As CSGLDataset
+    Sub SaveCSGLDataset(ByVal InDataset As CSGLDataset)
 End Interface

@@ -1,0 +1,607 @@
+''' <summary>
+''' Base of the data screens: a toolbar with the record navigator and New, Edit, Delete, Save,
+''' Cancel, Print and Find, and the state of the screen (DBStatus) with the events the screens
+''' handle. The host sets SystemInfo, SystemManager, the rights and then calls CallAfterFormInit;
+''' the screen's Load calls BindDataSource with its master list.
+''' </summary>
+Partial Public Class StdDBForm
+
+    Protected m_KeyInfo As FormKeyInfo
+    Private m_SystemManager As IZalnoTia
+    Private m_BindingSource As BindingSource
+    Private m_DBStatus As FormDBStatus = FormDBStatus.NoData
+    Private m_SkipValidate As Integer
+    Private m_ShowNavigator As Boolean = True
+    Private m_AllowAdd As Boolean = True
+    Private m_AllowEdit As Boolean = True
+    Private m_AllowDel As Boolean = True
+    Private m_AllowPrint As Boolean = True
+    Private m_SearchField As String = ""
+    Private m_SearchValue As Object
+
+    Public Event BeforeNewAndEdit(ByVal Sender As Object, ByVal e As BeforeAfterEditNewEventAgrs)
+    Public Event AfterNewAndEdit(ByVal Sender As Object, ByVal e As BeforeAfterEditNewEventAgrs)
+    Public Event BeforeValidateSave(ByVal sender As Object, ByVal e As EventArgs)
+    Public Event AfterValidateSave(ByVal sender As Object, ByVal e As EventArgs)
+    Public Event BeforesbtnSaveclick(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Public Event tsbtnSaveClick(ByVal sender As Object, ByVal e As EventArgs)
+    Public Event BeforeCtrlEnableSave(ByVal sender As Object, ByVal e As EventArgs)
+    Public Event AfterCtrlEnableSave(ByVal sender As Object, ByVal e As EventArgs)
+    Public Event AftertsbtnSaveclick(ByVal sender As Object, ByVal e As EventArgs)
+    Public Event BeforeDelete(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Public Event BeforesbtnCancelClick(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Public Event tsbtnCancelClick(ByVal sender As Object, ByVal e As EventArgs)
+    Public Event AftertsbtnCancelClick(ByVal sender As Object, ByVal e As EventArgs)
+    Public Event tsbtnPrintClick(ByVal sender As Object, ByVal e As EventArgs)
+    Public Event DBStatusChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Public Event AfterFormInit(ByVal sender As Object, ByVal e As EventArgs)
+    ''' <summary>Raised on the caller before the called screen is shown; CurrentForm is the called screen.</summary>
+    Public Event BeforeCallForm(ByVal CurrentForm As StdDBForm, ByRef InFormKeyInfo As FormKeyInfo, ByRef InDataset As DataSet)
+    ''' <summary>Raised on the caller after the called screen closed, with its key and dataset.</summary>
+    Public Event AfterCallForm(ByVal CurrentForm As StdDBForm, ByRef InFormKeyInfo As FormKeyInfo, ByRef InDataset As DataSet)
+    ''' <summary>Raised on a called screen once it has been positioned on the key it was called with.</summary>
+    Public Event AfterCallFormSearch(ByVal sender As Object, ByVal e As EventArgs)
+
+#Region "Properties"
+    Public Overridable Property KeyInfo() As FormKeyInfo
+        Get
+            Return m_KeyInfo
+        End Get
+        Set(ByVal value As FormKeyInfo)
+            m_KeyInfo = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' The server. Screens override it, set the base first and load their data; the host sets it
+    ''' after SystemInfo and before the screen is shown.
+    ''' </summary>
+    Public Overridable Property SystemManager() As IZalnoTia
+        Get
+            Return m_SystemManager
+        End Get
+        Set(ByVal value As IZalnoTia)
+            m_SystemManager = value
+        End Set
+    End Property
+
+    Public Property SystemInfo() As JalsaLia.CSSystemInfo
+
+    Protected ReadOnly Property BusinessDate() As Date
+        Get
+            Return SystemInfo.BusinessDate
+        End Get
+    End Property
+
+    ''' <summary>The user's rights: an ArrayList of JalsaLia.FormCreateInfoDef, one per screen.</summary>
+    Public Property FormsSecurityInfo() As ArrayList
+
+    Public Property PrintEngine() As Object
+
+    ''' <summary>The screen's live dataset; NeedSave and CallForm's table refresh work on it.</summary>
+    Public Overridable Property Dataset() As DataSet
+
+    Public Overridable ReadOnly Property FirstControl() As Control
+        Get
+            Return Nothing
+        End Get
+    End Property
+
+    Public ReadOnly Property DBStatus() As FormDBStatus
+        Get
+            Return m_DBStatus
+        End Get
+    End Property
+
+    Public Property AllowAdd() As Boolean
+        Get
+            Return m_AllowAdd
+        End Get
+        Set(ByVal value As Boolean)
+            m_AllowAdd = value
+            CheckNvgButtons()
+        End Set
+    End Property
+
+    Public Property AllowEdit() As Boolean
+        Get
+            Return m_AllowEdit
+        End Get
+        Set(ByVal value As Boolean)
+            m_AllowEdit = value
+            CheckNvgButtons()
+        End Set
+    End Property
+
+    Public Property AllowDel() As Boolean
+        Get
+            Return m_AllowDel
+        End Get
+        Set(ByVal value As Boolean)
+            m_AllowDel = value
+            CheckNvgButtons()
+        End Set
+    End Property
+
+    Public Property AllowPrint() As Boolean
+        Get
+            Return m_AllowPrint
+        End Get
+        Set(ByVal value As Boolean)
+            m_AllowPrint = value
+            CheckNvgButtons()
+        End Set
+    End Property
+
+    ''' <summary>False hides the whole toolbar (inquiry screens).</summary>
+    Public Property ShowNavigator() As Boolean
+        Get
+            Return m_ShowNavigator
+        End Get
+        Set(ByVal value As Boolean)
+            m_ShowNavigator = value
+            BindingNavigator1.Visible = value
+        End Set
+    End Property
+
+    ''' <summary>True while a record is added, edited or deleted, or the dataset holds unsaved changes.</summary>
+    Public ReadOnly Property NeedSave() As Boolean
+        Get
+            Return IsEditing() OrElse (Dataset IsNot Nothing AndAlso Dataset.HasChanges())
+        End Get
+    End Property
+#End Region
+
+#Region "Called by the screens"
+    ''' <summary>Hides or shows only the record moving items of the toolbar.</summary>
+    Public Sub SetNavigatorVisible(ByVal InVisible As Boolean)
+        For Each Item As ToolStripItem In New ToolStripItem() {BindingNavigatorMoveFirstItem, BindingNavigatorMovePreviousItem, BindingNavigatorPositionItem, BindingNavigatorCountItem, BindingNavigatorMoveNextItem, BindingNavigatorMoveLastItem, BindingNavigatorSeparator}
+            Item.Visible = InVisible
+        Next
+    End Sub
+
+    ''' <summary>Called by the host once the rights are set; screens override it to change them.</summary>
+    Public Overridable Sub CallAfterFormInit()
+        RaiseEvent AfterFormInit(Me, EventArgs.Empty)
+        CheckNvgButtons()
+    End Sub
+
+    ''' <summary>The screen's input controls follow InValue: True in New and Edit, False otherwise.</summary>
+    Public Overridable Sub DBControlsEnabled(ByVal InValue As Boolean)
+    End Sub
+
+    ''' <summary>Makes InBindingSource the list the toolbar moves through, adds to and deletes from.</summary>
+    Protected Sub BindDataSource(ByVal InBindingSource As BindingSource)
+        If m_BindingSource IsNot Nothing Then
+            RemoveHandler m_BindingSource.ListChanged, AddressOf BindingSource_Changed
+            RemoveHandler m_BindingSource.PositionChanged, AddressOf BindingSource_Changed
+        Else
+            AddHandler BindingNavigator1.RefreshItems, AddressOf BindingSource_Changed
+        End If
+        m_BindingSource = InBindingSource
+        m_SkipValidate += 1
+        Try
+            If m_MonoValidatingKey IsNot Nothing Then KeepValidatingCancel(Me)
+            BindingNavigator1.BindingSource = InBindingSource
+            DBControlsEnabled(False)
+        Finally
+            m_SkipValidate -= 1
+        End Try
+        AddHandler m_BindingSource.ListChanged, AddressOf BindingSource_Changed
+        AddHandler m_BindingSource.PositionChanged, AddressOf BindingSource_Changed
+        SetDBStatus(BrowseStatus())
+    End Sub
+
+    ''' <summary>
+    ''' True when Validating and change handlers are to do nothing: outside New and Edit, and while
+    ''' the base binds, leaves editing or cancels.
+    ''' </summary>
+    Protected Function CheckSkipValidate() As Boolean
+        Return m_SkipValidate > 0 OrElse Not (m_DBStatus = FormDBStatus.NewData OrElse m_DBStatus = FormDBStatus.EDIT)
+    End Function
+
+    Protected Sub SetFormError(ByVal InControl As Control, ByVal InMsg As String)
+        ErrorProvider1.SetError(InControl, InMsg)
+    End Sub
+
+    ''' <summary>
+    ''' False (with the error shown on InControl) when InRequired and the text is empty, or when the
+    ''' text is longer than the MaxLength of the column the control's first binding writes to.
+    ''' </summary>
+    Protected Function ValidateLength(ByVal InControl As Control, ByVal InRequired As Boolean) As Boolean
+        If CheckSkipValidate() Then Return True
+        Dim Text As String = InControl.Text
+        If InRequired AndAlso Text.Trim().Length = 0 Then
+            SetFormError(InControl, "Value required !")
+            Return False
+        End If
+        Dim MaxLength As Integer = BoundMaxLength(InControl)
+        If MaxLength > 0 AndAlso Text.Length > MaxLength Then
+            SetFormError(InControl, "Length exceeds limit [" & MaxLength & "] char(s) !")
+            Return False
+        End If
+        SetFormError(InControl, "")
+        Return True
+    End Function
+
+    ''' <summary>Shows a grid's data error once instead of the grid's own dialog.</summary>
+    Protected Sub HandleGridError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs)
+        e.ThrowException = False
+        If (e.Context And DataGridViewDataErrorContexts.Display) = 0 Then MsgBox(e.Exception.Message)
+    End Sub
+
+    ''' <summary>Repaints the grid so cells computed from the row show the values just written.</summary>
+    Protected Sub RefreshGridCells(ByVal InGrid As DataGridView)
+        InGrid.Invalidate()
+    End Sub
+
+    ''' <summary>Upper-cases typing in the grid column named InColumnName.</summary>
+    Protected Sub ForceUpperGridColumnTextbox(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs, ByVal InColumnName As String)
+        Dim Box As TextBox = TryCast(e.Control, TextBox)
+        If Box Is Nothing Then Return
+        If CType(sender, DataGridView).CurrentCell.OwningColumn.Name = InColumnName Then
+            Box.CharacterCasing = CharacterCasing.Upper
+        Else
+            Box.CharacterCasing = CharacterCasing.Normal
+        End If
+    End Sub
+
+    ''' <summary>Enables the toolbar items for the state, the rights and the list.</summary>
+    Protected Overridable Sub CheckNvgButtons()
+        Dim Editing As Boolean = IsEditing()
+        Dim HasRows As Boolean = m_BindingSource IsNot Nothing AndAlso m_BindingSource.Count > 0
+        tsbtnNew.Enabled = m_BindingSource IsNot Nothing AndAlso Not Editing AndAlso m_AllowAdd
+        tsbtnEdit.Enabled = HasRows AndAlso Not Editing AndAlso m_AllowEdit
+        tsbtnDelete.Enabled = HasRows AndAlso Not Editing AndAlso m_AllowDel
+        tsbtnSave.Enabled = NeedSave
+        tsbtnCancel.Enabled = tsbtnSave.Enabled
+        tsbtnPrint.Enabled = Not Editing AndAlso m_AllowPrint
+        tsbtnFind.Enabled = HasRows AndAlso Not Editing
+        Dim Moving As Boolean = HasRows AndAlso Not Editing
+        BindingNavigatorMoveFirstItem.Enabled = Moving AndAlso m_BindingSource.Position > 0
+        BindingNavigatorMovePreviousItem.Enabled = BindingNavigatorMoveFirstItem.Enabled
+        BindingNavigatorMoveNextItem.Enabled = Moving AndAlso m_BindingSource.Position < m_BindingSource.Count - 1
+        BindingNavigatorMoveLastItem.Enabled = BindingNavigatorMoveNextItem.Enabled
+        BindingNavigatorPositionItem.Enabled = Moving
+    End Sub
+#End Region
+
+#Region "CallForm"
+    ''' <summary>
+    ''' Opens the screen named "Assembly.Class" (any case) modally with this screen's session and
+    ''' the user's rights for it. With InKeyField it is positioned on InKeyField = InKeyValue. Then
+    ''' the table InTableName of this screen's Dataset is refreshed in place from the called
+    ''' screen's saved rows. Returns the called screen's key.
+    ''' </summary>
+    Public Function CallForm(ByVal InFormName As String, ByVal InTableName As String, ByVal InKeyField As String, ByVal InKeyValue As Object) As FormKeyInfo
+        Dim FormType As Type = FindFormType(InFormName)
+        If FormType Is Nothing Then
+            MsgBox("Screen " & InFormName & " not found !")
+            Return New FormKeyInfo
+        End If
+        Dim Called As StdDBForm = CType(Activator.CreateInstance(FormType), StdDBForm)
+        Try
+            Called.SystemInfo = SystemInfo
+            Called.SystemManager = SystemManager
+            Called.FormsSecurityInfo = FormsSecurityInfo
+            Called.PrintEngine = PrintEngine
+            Called.SetRights(Me, FormType.FullName)
+            Called.CallAfterFormInit()
+            Called.m_SearchField = InKeyField
+            Called.m_SearchValue = InKeyValue
+            Dim CalledKeyInfo As FormKeyInfo = Called.m_KeyInfo
+            Dim CalledDataset As DataSet = Called.Dataset
+            RaiseEvent BeforeCallForm(Called, CalledKeyInfo, CalledDataset)
+            Called.ShowDialog()
+            CalledKeyInfo = Called.m_KeyInfo
+            If Called.m_BindingSource Is Nothing OrElse Called.m_BindingSource.Current IsNot Nothing Then CalledKeyInfo = Called.KeyInfo
+            CalledDataset = Called.Dataset
+            RaiseEvent AfterCallForm(Called, CalledKeyInfo, CalledDataset)
+            If InTableName <> "" Then RefreshTable(InTableName, Called.Dataset)
+            Return CalledKeyInfo
+        Finally
+            Called.Dispose()
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The form type named "Assembly.Class", matched without regard to case: looked up in the loaded
+    ''' assemblies, else in the assembly named by the first part, loaded by name. Nothing if absent.
+    ''' </summary>
+    Public Shared Function FindFormType(ByVal InFormName As String) As Type
+        For Each Asm As Reflection.Assembly In AppDomain.CurrentDomain.GetAssemblies()
+            Dim Found As Type = Asm.GetType(InFormName, False, True)
+            If Found IsNot Nothing Then Return Found
+        Next
+        Try
+            Return Reflection.Assembly.Load(InFormName.Split("."c)(0)).GetType(InFormName, False, True)
+        Catch ex As IO.FileNotFoundException
+            Return Nothing
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The rights of FormsSecurityInfo's entry for InClassName (none if it may not be viewed);
+    ''' without an entry, the rights of InCaller.
+    ''' </summary>
+    Private Sub SetRights(ByVal InCaller As StdDBForm, ByVal InClassName As String)
+        m_AllowAdd = InCaller.m_AllowAdd
+        m_AllowEdit = InCaller.m_AllowEdit
+        m_AllowDel = InCaller.m_AllowDel
+        m_AllowPrint = InCaller.m_AllowPrint
+        If FormsSecurityInfo Is Nothing Then Return
+        For Each Entry As Object In FormsSecurityInfo
+            If TypeOf Entry Is JalsaLia.FormCreateInfoDef Then
+                Dim Info As JalsaLia.FormCreateInfoDef = CType(Entry, JalsaLia.FormCreateInfoDef)
+                If String.Equals(Info.ClassName, InClassName, StringComparison.OrdinalIgnoreCase) Then
+                    m_AllowAdd = Info.AllowAdd AndAlso Info.AllowView
+                    m_AllowEdit = Info.AllowEdit AndAlso Info.AllowView
+                    m_AllowDel = Info.AllowDel AndAlso Info.AllowView
+                    m_AllowPrint = Info.AllowPrint AndAlso Info.AllowView
+                    Return
+                End If
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Brings this screen's table InTableName to the saved rows of the same table in InSource,
+    ''' keeping the table object: rows are matched on the primary key, columns by name.
+    ''' </summary>
+    Private Sub RefreshTable(ByVal InTableName As String, ByVal InSource As DataSet)
+        If Dataset Is Nothing OrElse InSource Is Nothing Then Return
+        If Not Dataset.Tables.Contains(InTableName) OrElse Not InSource.Tables.Contains(InTableName) Then Return
+        Dim Target As DataTable = Dataset.Tables(InTableName)
+        Dim Source As DataTable = InSource.Tables(InTableName)
+        If Target.PrimaryKey.Length = 0 OrElse Not Target.PrimaryKey.All(Function(k) Source.Columns.Contains(k.ColumnName)) Then Return
+        Dim Columns = (From c As DataColumn In Target.Columns Where c.Expression = "" AndAlso Source.Columns.Contains(c.ColumnName)).ToList()
+        Dim Kept As New HashSet(Of DataRow)
+        For Each SourceRow As DataRow In Source.Rows
+            If SourceRow.RowState = DataRowState.Added Then Continue For
+            Dim Key As Object() = Target.PrimaryKey.Select(Function(k) SourceRow(k.ColumnName, DataRowVersion.Original)).ToArray()
+            Dim Row As DataRow = Target.Rows.Find(Key)
+            If Row Is Nothing Then Row = Target.NewRow()
+            For Each Column As DataColumn In Columns
+                If Row.RowState = DataRowState.Detached OrElse Not Column.ReadOnly Then Row(Column) = SourceRow(Column.ColumnName, DataRowVersion.Original)
+            Next
+            If Row.RowState = DataRowState.Detached Then Target.Rows.Add(Row)
+            Kept.Add(Row)
+        Next
+        For i As Integer = Target.Rows.Count - 1 To 0 Step -1
+            If Not Kept.Contains(Target.Rows(i)) Then Target.Rows.RemoveAt(i)
+        Next
+        Target.AcceptChanges()
+    End Sub
+#End Region
+
+#Region "Toolbar"
+    Private Sub tsbtnNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbtnNew.Click
+        NewOrEdit(True)
+    End Sub
+
+    Private Sub tsbtnEdit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbtnEdit.Click
+        NewOrEdit(False)
+    End Sub
+
+    Private Sub NewOrEdit(ByVal InIsNew As Boolean)
+        Dim e As New BeforeAfterEditNewEventAgrs(InIsNew)
+        RaiseEvent BeforeNewAndEdit(Me, e)
+        If e.Cancel Then Return
+        If InIsNew Then AddNewRow(m_BindingSource)
+        SetDBStatus(If(InIsNew, FormDBStatus.NewData, FormDBStatus.EDIT))
+        ShowEditPage()
+        DBControlsEnabled(True)
+        RaiseEvent AfterNewAndEdit(Me, New BeforeAfterEditNewEventAgrs(InIsNew))
+        Dim First As Control = FirstControl
+        If First IsNot Nothing Then First.Select()
+        CheckNvgButtons()
+    End Sub
+
+    ''' <summary>
+    ''' BindingSource.AddNew. The screens' AddingNew handlers add the new row to the table and hand
+    ''' it back in NewObject; .NET Framework then only records its position, whereas Mono's
+    ''' BindingSource also adds NewObject to the DataView, which refuses it after the row is in.
+    ''' </summary>
+    Private Shared Sub AddNewRow(ByVal InSource As BindingSource)
+        Dim OldCount As Integer = InSource.Count
+        Try
+            InSource.AddNew()
+        Catch ex As Exception When InSource.Count > OldCount AndAlso (TypeOf ex Is ArgumentException OrElse TypeOf ex Is InvalidOperationException)
+        End Try
+    End Sub
+
+    Private Sub tsbtnSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbtnSave.Click
+        Save()
+    End Sub
+
+    ''' <summary>
+    ''' Validates the input (New and Edit only), lets the screen refuse, then the screen saves in
+    ''' tsbtnSaveClick. A refusal or a failed save keeps the state, so the user can mend and save
+    ''' again or cancel.
+    ''' </summary>
+    Private Sub Save()
+        If m_DBStatus = FormDBStatus.NewData OrElse m_DBStatus = FormDBStatus.EDIT Then
+            RaiseEvent BeforeValidateSave(Me, EventArgs.Empty)
+            Dim Valid As Boolean = ValidateChildren(ValidationConstraints.Enabled)
+            RaiseEvent AfterValidateSave(Me, EventArgs.Empty)
+            If Not Valid Then Return
+        End If
+        Dim ce As New System.ComponentModel.CancelEventArgs
+        RaiseEvent BeforesbtnSaveclick(Me, ce)
+        If ce.Cancel Then Return
+        Try
+            RaiseEvent tsbtnSaveClick(Me, EventArgs.Empty)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            CheckNvgButtons()
+            Return
+        End Try
+        m_SkipValidate += 1
+        Try
+            RaiseEvent BeforeCtrlEnableSave(Me, EventArgs.Empty)
+            DBControlsEnabled(False)
+            RaiseEvent AfterCtrlEnableSave(Me, EventArgs.Empty)
+        Finally
+            m_SkipValidate -= 1
+        End Try
+        ErrorProvider1.Clear()
+        SetDBStatus(BrowseStatus())
+        RaiseEvent AftertsbtnSaveclick(Me, EventArgs.Empty)
+    End Sub
+
+    Private Sub tsbtnCancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbtnCancel.Click
+        Dim ce As New System.ComponentModel.CancelEventArgs
+        RaiseEvent BeforesbtnCancelClick(Me, ce)
+        If ce.Cancel Then Return
+        m_SkipValidate += 1
+        Try
+            RaiseEvent tsbtnCancelClick(Me, EventArgs.Empty)
+            DBControlsEnabled(False)
+        Finally
+            m_SkipValidate -= 1
+        End Try
+        ErrorProvider1.Clear()
+        SetDBStatus(BrowseStatus())
+        RaiseEvent AftertsbtnCancelClick(Me, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' Removes the current record with the detail rows the screen shows under it, then saves at
+    ''' once with the state DB_DELETE.
+    ''' </summary>
+    Private Sub tsbtnDelete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbtnDelete.Click
+        Dim ce As New System.ComponentModel.CancelEventArgs
+        RaiseEvent BeforeDelete(Me, ce)
+        If ce.Cancel Then Return
+        SetDBStatus(FormDBStatus.DB_DELETE)
+        Dim Current As DataRowView = TryCast(m_BindingSource.Current, DataRowView)
+        If Current IsNot Nothing Then DeleteDetailRows(m_BindingSource, Current.Row)
+        m_BindingSource.RemoveCurrent()
+        Save()
+    End Sub
+
+    ''' <summary>Deletes the rows of InRow shown by the lists chained to InSource, deepest first.</summary>
+    Private Sub DeleteDetailRows(ByVal InSource As BindingSource, ByVal InRow As DataRow)
+        For Each Field As Reflection.FieldInfo In Me.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+            Dim Detail As BindingSource = TryCast(Field.GetValue(Me), BindingSource)
+            If Detail IsNot Nothing AndAlso Detail.DataSource Is InSource AndAlso InRow.Table.ChildRelations.Contains(Detail.DataMember) Then
+                For Each ChildRow As DataRow In InRow.GetChildRows(Detail.DataMember)
+                    DeleteDetailRows(Detail, ChildRow)
+                    ChildRow.Delete()
+                Next
+            End If
+        Next
+    End Sub
+
+    Private Sub tsbtnPrint_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbtnPrint.Click
+        RaiseEvent tsbtnPrintClick(Me, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Moves to the next record holding the text asked for in any column.</summary>
+    Private Sub tsbtnFind_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbtnFind.Click
+        Dim Text As String = InputBox("Find :", Me.Text)
+        If Text = "" Then Return
+        For i As Integer = 1 To m_BindingSource.Count
+            Dim Pos As Integer = (m_BindingSource.Position + i) Mod m_BindingSource.Count
+            Dim Row As DataRowView = TryCast(m_BindingSource(Pos), DataRowView)
+            If Row IsNot Nothing AndAlso Row.Row.ItemArray.Any(Function(v) Convert.ToString(v).IndexOf(Text, StringComparison.OrdinalIgnoreCase) >= 0) Then
+                m_BindingSource.Position = Pos
+                Return
+            End If
+        Next
+        MsgBox("Not found !")
+    End Sub
+#End Region
+
+#Region "State"
+    Friend Function IsEditing() As Boolean
+        Return m_DBStatus = FormDBStatus.NewData OrElse m_DBStatus = FormDBStatus.EDIT OrElse m_DBStatus = FormDBStatus.DB_DELETE
+    End Function
+
+    Private Function BrowseStatus() As FormDBStatus
+        If m_BindingSource Is Nothing OrElse m_BindingSource.Count = 0 Then Return FormDBStatus.NoData
+        Return FormDBStatus.Browse
+    End Function
+
+    Private Sub SetDBStatus(ByVal InStatus As FormDBStatus)
+        If InStatus <> m_DBStatus Then
+            m_DBStatus = InStatus
+            RaiseEvent DBStatusChanged(Me, EventArgs.Empty)
+        End If
+        CheckNvgButtons()
+    End Sub
+
+    Private Sub BindingSource_Changed(ByVal sender As Object, ByVal e As EventArgs)
+        If Not IsEditing() AndAlso m_DBStatus <> BrowseStatus() Then SetDBStatus(BrowseStatus()) Else CheckNvgButtons()
+    End Sub
+
+    ''' <summary>
+    ''' The key of the Validating event in Control's event list on Mono only. Mono's Binding sets
+    ''' e.Cancel of Validating from its own push, which drops a cancel that the screen's handler set
+    ''' before it; .NET Framework's Binding only ever sets it.
+    ''' </summary>
+    Private Shared ReadOnly m_MonoValidatingKey As Object = If(Type.GetType("Mono.Runtime") Is Nothing, Nothing, GetType(Control).GetField("ValidatingEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)?.GetValue(Nothing))
+
+    ''' <summary>On Mono, wraps each binding's Validating handler so that a cancel set before it stands.</summary>
+    Private Sub KeepValidatingCancel(ByVal InParent As Control)
+        For Each Ctl As Control In InParent.Controls
+            If Ctl.DataBindings.Count > 0 Then
+                Dim Events As System.ComponentModel.EventHandlerList = CType(GetType(System.ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Ctl), System.ComponentModel.EventHandlerList)
+                Dim Handlers As [Delegate] = Events(m_MonoValidatingKey)
+                If Handlers IsNot Nothing Then
+                    For Each Handler As System.ComponentModel.CancelEventHandler In Handlers.GetInvocationList()
+                        Events.RemoveHandler(m_MonoValidatingKey, Handler)
+                        If TypeOf Handler.Target Is Binding Then
+                            Dim Inner As System.ComponentModel.CancelEventHandler = Handler
+                            Handler = Sub(sender As Object, e As System.ComponentModel.CancelEventArgs)
+                                          Dim Cancelled As Boolean = e.Cancel
+                                          Inner(sender, e)
+                                          If Cancelled Then e.Cancel = True
+                                      End Sub
+                        End If
+                        Events.AddHandler(m_MonoValidatingKey, Handler)
+                    Next
+                End If
+            End If
+            KeepValidatingCancel(Ctl)
+        Next
+    End Sub
+
+    ''' <summary>StdDBTranForm turns to its edit page.</summary>
+    Friend Overridable Sub ShowEditPage()
+    End Sub
+
+    ''' <summary>The MaxLength of the DataColumn behind InControl's first binding; -1 if none.</summary>
+    Private Shared Function BoundMaxLength(ByVal InControl As Control) As Integer
+        If InControl.DataBindings.Count = 0 Then Return -1
+        Dim Bound As Binding = InControl.DataBindings(0)
+        Dim Table As DataTable = Nothing
+        Dim Source As BindingSource = TryCast(Bound.DataSource, BindingSource)
+        If Source IsNot Nothing AndAlso TypeOf Source.List Is DataView Then
+            Table = CType(Source.List, DataView).Table
+        ElseIf TypeOf Bound.DataSource Is DataSet AndAlso Bound.BindingMemberInfo.BindingPath <> "" Then
+            Table = CType(Bound.DataSource, DataSet).Tables(Bound.BindingMemberInfo.BindingPath)
+        ElseIf TypeOf Bound.DataSource Is DataTable Then
+            Table = CType(Bound.DataSource, DataTable)
+        End If
+        If Table Is Nothing OrElse Not Table.Columns.Contains(Bound.BindingMemberInfo.BindingField) Then Return -1
+        Return Table.Columns(Bound.BindingMemberInfo.BindingField).MaxLength
+    End Function
+#End Region
+
+    ''' <summary>A screen called with a key is positioned on it once its Load has bound its list.</summary>
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        MyBase.OnLoad(e)
+        If m_SearchField <> "" AndAlso m_BindingSource IsNot Nothing Then
+            Dim Pos As Integer = m_BindingSource.Find(m_SearchField, m_SearchValue)
+            If Pos >= 0 Then m_BindingSource.Position = Pos
+            RaiseEvent AfterCallFormSearch(Me, EventArgs.Empty)
+        End If
+    End Sub
+
+    ''' <summary>A field that fails its validation does not keep the window from closing.</summary>
+    Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
+        e.Cancel = False
+        MyBase.OnFormClosing(e)
+    End Sub
+End Class
