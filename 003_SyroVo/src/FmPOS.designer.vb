@@ -246,7 +246,6 @@ Partial Public Class FmPOS
         Me.TRN_POSBindingSource.DataMember = "TRN_POS"
         Me.TRN_POSBindingSource.DataSource = Me.POSDBDataset
         Me.TRN_POSBindingSource.Filter = "IS_DELETED = 0"
-        Me.TRN_POSBindingSource.Sort = "RCPNO"
         '
         'POSDBDataset
         '
@@ -502,8 +501,8 @@ Partial Public Class FmPOS
         '
         'FKTRNPOSDTRNPOSBindingSource
         '
-        Me.FKTRNPOSDTRNPOSBindingSource.DataMember = "FK_TRN_POSD_TRN_POS"
         Me.FKTRNPOSDTRNPOSBindingSource.DataSource = Me.TRN_POSBindingSource
+        Me.FKTRNPOSDTRNPOSBindingSource.DataMember = "FK_TRN_POSD_TRN_POS"
         '
         'PRICETextBox
         '
@@ -563,8 +562,8 @@ Partial Public Class FmPOS
         '
         'FKTRNPOSPAYTRNPOSBindingSource
         '
-        Me.FKTRNPOSPAYTRNPOSBindingSource.DataMember = "FK_TRN_POSPAY_TRN_POS"
         Me.FKTRNPOSPAYTRNPOSBindingSource.DataSource = Me.TRN_POSBindingSource
+        Me.FKTRNPOSPAYTRNPOSBindingSource.DataMember = "FK_TRN_POSPAY_TRN_POS"
         '
         'TAOTALPAYTextBox
         '
@@ -968,6 +967,7 @@ Partial Public Class FmPOS
         Me.Text = "Dralerel Point of Sales"
         CType(Me.TRN_POSBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.POSDBDataset, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TRN_POSBindingSource.Sort = "RCPNO"
         Me.GrpCommand.ResumeLayout(False)
         CType(Me.TRN_POSDBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FKTRNPOSDTRNPOSBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

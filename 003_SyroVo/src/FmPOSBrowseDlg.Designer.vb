@@ -63,7 +63,6 @@ Partial Class FmPOSBrowseDlg
     Me.TRN_POSBindingSource.DataMember = "TRN_POS"
     Me.TRN_POSBindingSource.DataSource = Me.POSDBDataset
     Me.TRN_POSBindingSource.Filter = "IS_DELETED = 0"
-    Me.TRN_POSBindingSource.Sort = "RCPNO"
     '
     'TRN_POSDataGridView
     '
@@ -202,6 +201,7 @@ Partial Class FmPOSBrowseDlg
     Me.Controls.SetChildIndex(Me.TRN_POSDataGridView, 0)
     CType(Me.POSDBDataset, System.ComponentModel.ISupportInitialize).EndInit()
     CType(Me.TRN_POSBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+    Me.TRN_POSBindingSource.Sort = "RCPNO"
     CType(Me.TRN_POSDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
     Me.ResumeLayout(False)
 

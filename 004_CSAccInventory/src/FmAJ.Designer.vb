@@ -267,7 +267,7 @@ Partial Class FmAJ
         'MSTWAREHOUSEBindingSource
         '
         Me.MSTWAREHOUSEBindingSource.DataMember = "MST_WAREHOUSE"
-        Me.MSTWAREHOUSEBindingSource.DataSource = GetType(ZalnoTia.GarvoZaAJDataset)
+        Me.MSTWAREHOUSEBindingSource.DataSource = Me.GarvoZaAJDataset
         '
         'MEMODataGridViewTextBoxColumn
         '
@@ -302,8 +302,8 @@ Partial Class FmAJ
         '
         'TRN_AJDBindingSource
         '
-        Me.TRN_AJDBindingSource.DataMember = "FK_TRN_AJD_TRN_AJ"
         Me.TRN_AJDBindingSource.DataSource = Me.TRN_AJBindingSource
+        Me.TRN_AJDBindingSource.DataMember = "FK_TRN_AJD_TRN_AJ"
         '
         'TRN_AJDDataGridView
         '
@@ -400,7 +400,7 @@ Partial Class FmAJ
         'MSTWAREHOUSEBindingSource1
         '
         Me.MSTWAREHOUSEBindingSource1.DataMember = "MST_WAREHOUSE"
-        Me.MSTWAREHOUSEBindingSource1.DataSource = GetType(ZalnoTia.GarvoZaAJDataset)
+        Me.MSTWAREHOUSEBindingSource1.DataSource = Me.GarvoZaAJDataset
         '
         'TOTAL_COSTTextBox
         '

@@ -243,8 +243,8 @@ Public Class FmAJ
     End Sub
 
     Private Sub FmAJ_BeforesbtnSaveclick(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.BeforesbtnSaveclick
-        ' No line-count check or amount copy in browse mode.
-        If DBStatus = ZalnoTia.FormDBStatus.Browse Then
+        ' No line-count check or amount copy in browse mode or on a delete.
+        If DBStatus = ZalnoTia.FormDBStatus.Browse OrElse DBStatus = ZalnoTia.FormDBStatus.DB_DELETE Then
             Return
         End If
         If TRN_AJDBindingSource.Count = 0 Then

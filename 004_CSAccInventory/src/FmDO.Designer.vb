@@ -287,7 +287,7 @@ Partial Class FmDO
         'MSTWAREHOUSEBindingSource
         '
         Me.MSTWAREHOUSEBindingSource.DataMember = "MST_WAREHOUSE"
-        Me.MSTWAREHOUSEBindingSource.DataSource = GetType(ZalnoTia.GarvoZaDODataset)
+        Me.MSTWAREHOUSEBindingSource.DataSource = Me.GarvoZaDODataset
         '
         'MEMODataGridViewTextBoxColumn
         '
@@ -318,8 +318,8 @@ Partial Class FmDO
         '
         'TRN_DODBindingSource
         '
-        Me.TRN_DODBindingSource.DataMember = "FK_TRN_DOD_TRN_DO"
         Me.TRN_DODBindingSource.DataSource = Me.TRN_DOBindingSource
+        Me.TRN_DODBindingSource.DataMember = "FK_TRN_DOD_TRN_DO"
         '
         'TRN_DODDataGridView
         '
@@ -412,7 +412,7 @@ Partial Class FmDO
         'MSTWAREHOUSEBindingSource1
         '
         Me.MSTWAREHOUSEBindingSource1.DataMember = "MST_WAREHOUSE"
-        Me.MSTWAREHOUSEBindingSource1.DataSource = GetType(ZalnoTia.GarvoZaDODataset)
+        Me.MSTWAREHOUSEBindingSource1.DataSource = Me.GarvoZaDODataset
         '
         'TRAN_CODETextBox
         '
@@ -483,7 +483,7 @@ Partial Class FmDO
         'MSTCUSTOMERBindingSource
         '
         Me.MSTCUSTOMERBindingSource.DataMember = "MST_CUSTOMER"
-        Me.MSTCUSTOMERBindingSource.DataSource = GetType(ZalnoTia.GarvoZaDODataset)
+        Me.MSTCUSTOMERBindingSource.DataSource = Me.GarvoZaDODataset
         '
         'SHIPADDR1TextBox
         '

@@ -289,7 +289,7 @@ Public Class FmDO
     End Sub
 
     Private Sub FmDO_BeforesbtnSaveclick(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.BeforesbtnSaveclick
-        If DBStatus = ZalnoTia.FormDBStatus.Browse Then
+        If DBStatus = ZalnoTia.FormDBStatus.Browse OrElse DBStatus = ZalnoTia.FormDBStatus.DB_DELETE Then
             Exit Sub
         End If
         ' An order with no lines cannot be saved.

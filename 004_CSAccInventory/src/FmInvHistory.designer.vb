@@ -311,7 +311,7 @@ Partial Class FmInvHistory
         'MSTWAREHOUSEBindingSource
         '
         Me.MSTWAREHOUSEBindingSource.DataMember = "MST_WAREHOUSE"
-        Me.MSTWAREHOUSEBindingSource.DataSource = GetType(ZalnoTia.GarvoZaSummaryDataset)
+        Me.MSTWAREHOUSEBindingSource.DataSource = Me.GarvoZaSummaryDataset
         '
         'FmInvHistory
         '

@@ -254,7 +254,7 @@ Partial Class FmReceiving
         'MSTWAREHOUSEBindingSource
         '
         Me.MSTWAREHOUSEBindingSource.DataMember = "MST_WAREHOUSE"
-        Me.MSTWAREHOUSEBindingSource.DataSource = GetType(ZalnoTia.GarvoZaRcvDataset)
+        Me.MSTWAREHOUSEBindingSource.DataSource = Me.GarvoZaRcvDataset
         '
         'MEMODataGridViewTextBoxColumn
         '
@@ -345,8 +345,8 @@ Partial Class FmReceiving
         '
         'TRN_RCDBindingSource
         '
-        Me.TRN_RCDBindingSource.DataMember = "FK_TRN_RCD_TRN_RC"
         Me.TRN_RCDBindingSource.DataSource = Me.TRN_RCBindingSource
+        Me.TRN_RCDBindingSource.DataMember = "FK_TRN_RCD_TRN_RC"
         '
         'TRN_RCDDataGridView
         '
@@ -449,7 +449,7 @@ Partial Class FmReceiving
         'MSTWAREHOUSEBindingSource1
         '
         Me.MSTWAREHOUSEBindingSource1.DataMember = "MST_WAREHOUSE"
-        Me.MSTWAREHOUSEBindingSource1.DataSource = GetType(ZalnoTia.GarvoZaDODataset)
+        Me.MSTWAREHOUSEBindingSource1.DataSource = Me.GarvoZaRcvDataset
         '
         'TOTAL_PRICETextBox
         '
@@ -522,7 +522,7 @@ Partial Class FmReceiving
         'MSTVENDORBindingSource
         '
         Me.MSTVENDORBindingSource.DataMember = "MST_VENDOR"
-        Me.MSTVENDORBindingSource.DataSource = GetType(ZalnoTia.GarvoZaRcvDataset)
+        Me.MSTVENDORBindingSource.DataSource = Me.GarvoZaRcvDataset
         '
         'ContextMenuStrip1
         '

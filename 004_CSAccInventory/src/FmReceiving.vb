@@ -264,7 +264,7 @@ Public Class FmReceiving
     End Sub
 
     Private Sub FmReceiving_BeforesbtnSaveclick(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.BeforesbtnSaveclick
-        If DBStatus <> FormDBStatus.Browse Then
+        If DBStatus <> FormDBStatus.Browse AndAlso DBStatus <> FormDBStatus.DB_DELETE Then
             ' Blocks saving a receipt with no lines.
             If TRN_RCDBindingSource.Count = 0 Then
                 MsgBox("Receiving must at least have 1 item !")

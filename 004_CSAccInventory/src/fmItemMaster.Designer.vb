@@ -421,7 +421,7 @@ Partial Class fmItemMaster
         'MSTITEMTYPEBindingSource
         '
         Me.MSTITEMTYPEBindingSource.DataMember = "MST_ITEM_TYPE"
-        Me.MSTITEMTYPEBindingSource.DataSource = GetType(ZalnoTia.CSAccInvDataset)
+        Me.MSTITEMTYPEBindingSource.DataSource = Me.CSAccInvDataset
         '
         'UNITPRICEDataGridViewTextBoxColumn
         '
@@ -528,7 +528,7 @@ Partial Class fmItemMaster
         'MSTACCOUNTBindingSource1
         '
         Me.MSTACCOUNTBindingSource1.DataMember = "MST_ACCOUNT"
-        Me.MSTACCOUNTBindingSource1.DataSource = GetType(ZalnoTia.CSAccInvDataset)
+        Me.MSTACCOUNTBindingSource1.DataSource = Me.CSAccInvDataset
         Me.MSTACCOUNTBindingSource1.Filter = "ACC_TYPE=7"
         '
         'INV_ACCComboBox
@@ -548,7 +548,7 @@ Partial Class fmItemMaster
         'MSTACCOUNTBindingSource2
         '
         Me.MSTACCOUNTBindingSource2.DataMember = "MST_ACCOUNT"
-        Me.MSTACCOUNTBindingSource2.DataSource = GetType(ZalnoTia.CSAccInvDataset)
+        Me.MSTACCOUNTBindingSource2.DataSource = Me.CSAccInvDataset
         Me.MSTACCOUNTBindingSource2.Filter = "ACC_TYPE=2"
         '
         'MEMOTextBox
@@ -620,7 +620,7 @@ Partial Class fmItemMaster
         'MSTITMCOLORBindingSource
         '
         Me.MSTITMCOLORBindingSource.DataMember = "MST_ITMCOLOR"
-        Me.MSTITMCOLORBindingSource.DataSource = GetType(ZalnoTia.CSAccInvDataset)
+        Me.MSTITMCOLORBindingSource.DataSource = Me.CSAccInvDataset
         '
         'SIZE_CODEComboBox
         '
@@ -638,7 +638,7 @@ Partial Class fmItemMaster
         'MSTITMSIZEBindingSource
         '
         Me.MSTITMSIZEBindingSource.DataMember = "MST_ITMSIZE"
-        Me.MSTITMSIZEBindingSource.DataSource = GetType(ZalnoTia.CSAccInvDataset)
+        Me.MSTITMSIZEBindingSource.DataSource = Me.CSAccInvDataset
         '
         'ITMGRP_CODETextBox
         '
@@ -812,7 +812,7 @@ Partial Class fmItemMaster
         'MSTCLASS1BindingSource
         '
         Me.MSTCLASS1BindingSource.DataMember = "MST_CLASS1"
-        Me.MSTCLASS1BindingSource.DataSource = GetType(ZalnoTia.CSAccInvDataset)
+        Me.MSTCLASS1BindingSource.DataSource = Me.CSAccInvDataset
         '
         'CLASS2_CODEComboBox
         '
@@ -829,7 +829,7 @@ Partial Class fmItemMaster
         'MSTCLASS2BindingSource
         '
         Me.MSTCLASS2BindingSource.DataMember = "MST_CLASS2"
-        Me.MSTCLASS2BindingSource.DataSource = GetType(ZalnoTia.CSAccInvDataset)
+        Me.MSTCLASS2BindingSource.DataSource = Me.CSAccInvDataset
         '
         'Button1
         '

@@ -171,6 +171,14 @@ Friend Module ServerDB
             Return
         End If
         Dim NewKey As Object = Scalar(conn, tran, Sql & "; SELECT SCOPE_IDENTITY()", Args.ToArray())
+        ' The datasets number new rows 0, 1, 2 ...: an added row still to be written may hold NewKey, so it moves to -NewKey first.
+        Dim Clash As DataRow = row.Table.Select("", "", DataViewRowState.Added).FirstOrDefault(Function(r) r IsNot row AndAlso Convert.ToDecimal(r(Identity)) = Convert.ToDecimal(NewKey))
+        If Clash IsNot Nothing Then SetIdentity(Clash, Identity, -Convert.ToDecimal(NewKey))
+        SetIdentity(row, Identity, NewKey)
+    End Sub
+
+    ''' <summary>Sets the identity of row, and of its added child rows.</summary>
+    Private Sub SetIdentity(ByVal row As DataRow, ByVal Identity As DataColumn, ByVal NewKey As Object)
         Dim OldKey As Object = row(Identity)
         For Each Rel As DataRelation In row.Table.ChildRelations
             If Rel.ParentColumns.Length = 1 AndAlso Rel.ParentColumns(0) Is Identity Then

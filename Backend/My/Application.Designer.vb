@@ -1,0 +1,34 @@
+Namespace My
+    ''' <summary>
+    ''' The back office: the remoting client of App.config, the login, then the MDI window.
+    ''' </summary>
+    Partial Friend Class MyApplication
+        Private Login As Global.Backend.FmLogin
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.IsSingleInstance = False
+            Me.EnableVisualStyles = True
+            Me.SaveMySettingsOnExit = False
+            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Global.Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
+            Global.System.Runtime.Remoting.RemotingConfiguration.Configure(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile, False)
+            Login = New Global.Backend.FmLogin With {.SystemManager = CType(New JalsaLia.CSProxy().CreateProxy(GetType(ZalnoTia.IZalnoTia)), ZalnoTia.IZalnoTia)}
+            Try
+                Login.InitControls()
+            Catch ex As Global.System.Net.Sockets.SocketException
+                MsgBox("Server inactive or no network connection !")
+                e.Cancel = True
+                Return
+            End Try
+            e.Cancel = Login.ShowDialog() <> DialogResult.OK
+        End Sub
+
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = New Global.Backend.FmMain(Login)
+        End Sub
+    End Class
+End Namespace
