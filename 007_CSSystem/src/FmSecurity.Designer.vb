@@ -87,19 +87,18 @@ Partial Class FmSecurity
         '
         'MST_USERBindingSource
         '
-        Me.MST_USERBindingSource.DataMember = "FK_MST_ROLES_MST_USER"
         Me.MST_USERBindingSource.DataSource = Me.MST_ROLESBindingSource
+        Me.MST_USERBindingSource.DataMember = "FK_MST_ROLES_MST_USER"
         '
         'MST_ROLEFORMBindingSource
         '
-        Me.MST_ROLEFORMBindingSource.DataMember = "FK_MST_ROLEFORM_MST_ROLES"
         Me.MST_ROLEFORMBindingSource.DataSource = Me.MST_ROLESBindingSource
+        Me.MST_ROLEFORMBindingSource.DataMember = "FK_MST_ROLEFORM_MST_ROLES"
         '
         'MST_FORMSBindingSource
         '
         Me.MST_FORMSBindingSource.DataMember = "MST_FORMS"
         Me.MST_FORMSBindingSource.DataSource = Me.CSSystemDBDataset
-        Me.MST_FORMSBindingSource.Sort = "FORM_NAME"
         '
         'ROLE_NAMELabel
         '

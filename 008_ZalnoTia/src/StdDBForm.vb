@@ -408,6 +408,9 @@ Partial Public Class StdDBForm
             InSource.AddNew()
         Catch ex As Exception When InSource.Count > OldCount AndAlso (TypeOf ex Is ArgumentException OrElse TypeOf ex Is InvalidOperationException)
         End Try
+        ' Mono raises no CurrentChanged for the first row of an empty list, so the detail lists
+        ' chained to this one are told here that their parent row changed.
+        If OldCount = 0 Then InSource.ResetBindings(True)
     End Sub
 
     Private Sub tsbtnSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbtnSave.Click

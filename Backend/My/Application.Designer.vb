@@ -19,7 +19,7 @@ Namespace My
             Login = New Global.Backend.FmLogin With {.SystemManager = CType(New JalsaLia.CSProxy().CreateProxy(GetType(ZalnoTia.IZalnoTia)), ZalnoTia.IZalnoTia)}
             Try
                 Login.InitControls()
-            Catch ex As Global.System.Net.Sockets.SocketException
+            Catch ex As Exception When TypeOf ex Is Global.System.Net.Sockets.SocketException OrElse TypeOf ex Is Global.System.Runtime.Remoting.RemotingException
                 MsgBox("Server inactive or no network connection !")
                 e.Cancel = True
                 Return

@@ -1,125 +1,718 @@
+Imports System.Data.SqlClient
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports ZalnoTia
 
+''' <summary>
+''' The inventory jobs (004) through their screens as the back office opens them after the
+''' administrator's login, driven through their controls and toolbar; then the rules they rest on.
+''' While a step runs, a timer answers what the screen opens modally (message boxes, dialogs,
+''' called screens). The masters the documents need are stored through the server.
+''' </summary>
 <Collection("Server")>
 Public Class InventoryTests
     Implements IDisposable
 
     Private ReadOnly Server As TestServer
     Private ReadOnly SM As IZalnoTia
-    Private ReadOnly Opened As New List(Of Form)
+    Private ReadOnly Main As Backend.FmMain
+    Private ReadOnly Login As Backend.FmLogin
+    Private ReadOnly Today As Date = Date.Today
 
     Public Sub New(ByVal InServer As TestServer)
         Server = InServer
         SM = InServer.SystemManager
         SM.SetConnectionStr(TestServer.CompanyDB)
+        Dim Crypto As New JalsaLia.CSSimpleCrypto
+        Dim Admin As CompsDBs.AdminDataRow = SM.GetCompsDBs().AdminData(0)
+        Login = New Backend.FmLogin With {.SystemManager = SM}
+        Login.InitControls()
+        Login.Show()
+        Ctl(Of TextBox)(Login, "UserID").Text = Crypto.Decrypt(Admin.AdminName)
+        Ctl(Of TextBox)(Login, "UserPasswd").Text = Crypto.Decrypt(Admin.AdminPass)
+        Ctl(Of Button)(Login, "OK_Button").PerformClick()
+        Login.Hide()
+        Main = New Backend.FmMain(Login)
+        Main.Show()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each F As Form In Opened
-            F.Close()
+        For Each F As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot Main AndAlso f IsNot Login).ToList()
             F.Dispose()
         Next
+        Main.Dispose()
+        Login.Dispose()
     End Sub
 
+#Region "Jobs"
+
+    ' Item types, colours, sizes, groups, class 1 and class 2, each added on its own screen from
+    ' the menu and stored.
     <Fact>
-    Public Sub Experiment()
-        Dim Item As String = NewItem()
-        NewWarehouse()
-        NewCustomer()
-        Dim Info As New JalsaLia.CSSystemInfo
-        Info.GenerateAccPeriod(CShort(Date.Today.Year), 1)
-        Info.BusinessDate = Date.Today
-        Info.StartDate = New Date(Date.Today.Year, 1, 1)
-        Info.EndDate = New Date(Date.Today.Year, 12, 31)
-        Dim F As New CSAccInventory.FmDO
-        F.SystemInfo = Info
-        F.SystemManager = SM
-        F.CallAfterFormInit()
-        F.Show()
-        Opened.Add(F)
-        Application.DoEvents()
-        Dim Grid As DataGridView = CType(F.Controls.Find("TRN_DODDataGridView", True)(0), DataGridView)
-        Console.WriteLine("rows " & Grid.Rows.Count)
-        For Each N As String In {"MSTWAREHOUSEBindingSource", "MSTCUSTOMERBindingSource", "MST_ITEMSBindingSource", "TRN_DOBindingSource", "TRN_DODBindingSource"}
-            Dim B As BindingSource = Member(Of BindingSource)(F, N)
-            Console.WriteLine(N & " " & B.DataMember & " " & B.List.GetType().Name & " " & B.Count & " " & If(B.Current Is Nothing, "-", B.Current.GetType().Name))
-        Next
+    Public Sub MaintainItemMasters()
+        Dim Key As String = "M" & SM.GetKey("TESTINV")
+        Dim F As StdDBForm = Open("Item Type")
         Click(F, "tsbtnNew")
-        For Each N As String In {"TRN_DOBindingSource", "TRN_DODBindingSource"}
-            Dim B As BindingSource = Member(Of BindingSource)(F, N)
-            Console.WriteLine(N & " " & B.DataMember & " " & B.List.GetType().Name & " " & B.Count & " " & B.Position & " " & B.AllowNew & " " & If(B.Current Is Nothing, "-", B.Current.GetType().Name))
+        Ctl(Of TextBox)(F, "ITEM_TYPE_NAMETextBox").Text = "Type " & Key
+        Ctl(Of CheckBox)(F, "IS_SERVICECheckBox").Checked = True
+        Save(F)
+        Assert.Equal(True, CBool(Scalar("SELECT IS_SERVICE FROM MST_ITEM_TYPE WHERE ITEM_TYPE_NAME = @P", "Type " & Key)))
+        For Each Screen As String() In {New String() {"Color", "COLOR", "MST_ITMCOLOR"}, New String() {"Size", "SIZE", "MST_ITMSIZE"},
+                                         New String() {"Item Group", "ITMGRP", "MST_ITMGRP"}, New String() {"Class 1", "CLASS1", "MST_CLASS1"},
+                                         New String() {"Class 2", "CLASS2", "MST_CLASS2"}}
+            F = Open(Screen(0))
+            Click(F, "tsbtnNew")
+            Ctl(Of TextBox)(F, Screen(1) & "_CODETextBox").Text = Key
+            Ctl(Of TextBox)(F, Screen(1) & "_NAMETextBox").Text = Screen(0) & " " & Key
+            Save(F)
+            Assert.Equal(Screen(0) & " " & Key, Scalar("SELECT " & Screen(1) & "_NAME FROM " & Screen(2) & " WHERE " & Screen(1) & "_CODE = @P", Key))
         Next
-        Console.WriteLine("status " & F.DBStatus.ToString() & " rows " & Grid.Rows.Count & " allowadd " & Grid.AllowUserToAddRows)
-        Ctl(Of TextBox)(F, "TRAN_CODETextBox").Text = "DOX" & SM.GetKey("TESTINV")
-        Grid.Focus()
-        Grid.CurrentCell = Grid.Rows(Grid.NewRowIndex).Cells(0)
-        Try
-            Console.WriteLine("begin " & Grid.BeginEdit(True))
-            Console.WriteLine("editing " & (Grid.EditingControl IsNot Nothing))
-            Grid.EditingControl.Text = Item
-            Console.WriteLine("end " & Grid.EndEdit())
-        Catch ex As Exception
-            Console.WriteLine(ex.ToString())
-        End Try
-        Dim ds As GarvoZaDODataset = CType(F.Dataset, GarvoZaDODataset)
-        Console.WriteLine("lines " & ds.TRN_DOD.Select("", "", DataViewRowState.Added).Length & " rows " & Grid.Rows.Count)
     End Sub
 
-    Private Function NewItem() As String
-        SM.LoadGarvoZaDataset()
-        Dim ds As CSAccInvDataset = SM.GetGarvoZaDataset()
-        If ds.MST_ITEM_TYPE.Rows.Count = 0 Then
-            ds.MST_ITEM_TYPE.AddMST_ITEM_TYPERow(SM.GetKey("ITEMTYPENO"), "Goods", False)
-        End If
-        Dim No As Integer = SM.GetKey("ITEMNO")
-        Dim R As DataRow = ds.MST_ITEMS.NewRow()
-        R("ITEM_NO") = No : R("ITEM_CODE") = "IT" & No : R("ITEM_NAME") = "Item " & No : R("ITEM_TYPE_NO") = ds.MST_ITEM_TYPE(0).ITEM_TYPE_NO
-        R("UNIT_PRICE") = 10D : R("STD_COST") = 4D : R("COGS_ACC") = "7200" : R("INV_ACC") = "2100" : R("ISACTIVE") = True : R("MEMO") = ""
-        ds.MST_ITEMS.Rows.Add(R)
-        SM.SaveGarvoZaDataset(ds)
-        Return "IT" & No
-    End Function
+    ' A warehouse with its address and phone.
+    <Fact>
+    Public Sub MaintainWarehouses()
+        Dim Name As String = "Store " & SM.GetKey("TESTINV")
+        Dim F As StdDBForm = Open("Warehouse")
+        Click(F, "tsbtnNew")
+        Ctl(Of TextBox)(F, "WH_NAMETextBox").Text = Name
+        Ctl(Of TextBox)(F, "WH_ADDR1TextBox").Text = "1 Harbour Road"
+        Ctl(Of TextBox)(F, "CONTACTTextBox").Text = "Ann"
+        Save(F)
+        Assert.Equal("1 Harbour Road", Scalar("SELECT WH_ADDR1 FROM MST_WAREHOUSE WHERE WH_NAME = @P", Name))
+    End Sub
 
-    Private Function NewWarehouse() As Integer
-        SM.LoadGarvoZaDataset()
-        Dim ds As CSAccInvDataset = SM.GetGarvoZaDataset()
-        Dim No As Integer = SM.GetKey("WHNO")
-        AddRow(ds.MST_WAREHOUSE, "WHNO", No, "WH_NAME", "Store " & No)
-        SM.SaveGarvoZaDataset(ds)
-        Return No
-    End Function
-
-    Private Function NewCustomer() As String
-        SM.LoadCSCustomerMaster()
-        Dim ds As CSMasterDataset = SM.GetCSMasterDataset()
-        Dim Code As String = "C" & SM.GetKey("TESTINV")
-        AddRow(ds.MST_CUSTOMER, "CUSTOMER_CODE", Code, "CUSTOMER_NAME", "Customer " & Code, "DISCDAY", 0, "DISCPTG", 0D, "DUEDAY", 30,
-               "CURR_CODE", "RM", "IS_COD", False, "CREDIT_LIMIT", 0D, "IS_SUSPEND", False, "IS_PRINTSTM", False,
-               "SHIPADDR1", "1 Road", "SHIPADDR2", "", "SHIPADDR3", "", "SHIPADDR4", "", "PHONE", "123", "FAX", "")
-        SM.SaveCSCustomerMaster(ds)
-        Return Code
-    End Function
-
-    Private Shared Function AddRow(ByVal InTable As DataTable, ByVal ParamArray InValues() As Object) As DataRow
-        Dim Row As DataRow = InTable.NewRow()
-        For i As Integer = 0 To InValues.Length - 2 Step 2
-            Row(CStr(InValues(i))) = InValues(i + 1)
+    ' An item with its type, accounts, colour, size, group (picked in the group dialog), classes
+    ' and a barcode; the net price is computed from a tax-inclusive price.
+    <Fact>
+    Public Sub MaintainItems()
+        Dim M As Masters = NewMasters()
+        Dim Code As String = "ITM" & SM.GetKey("TESTINV")
+        Dim F As StdDBForm = Open("Item Master File")
+        Click(F, "tsbtnNew")
+        Ctl(Of TextBox)(F, "ITEM_CODETextBox").Text = Code
+        Ctl(Of TextBox)(F, "ITEM_NAMETextBox").Text = "Name " & Code
+        Ctl(Of TextBox)(F, "STD_COSTTextBox").Text = "60"
+        Ctl(Of TextBox)(F, "BARCODE1TextBox").Text = "B" & Code
+        Ctl(Of ComboBox)(F, "ITEM_TYPE_NOComboBox").SelectedValue = M.ItemType
+        For Each Pick As String In {"COLOR", "SIZE", "CLASS1", "CLASS2"}
+            Ctl(Of ComboBox)(F, Pick & "_CODEComboBox").SelectedValue = M.Code
         Next
-        InTable.Rows.Add(Row)
-        Return Row
-    End Function
+        Dim Group As TextBox = Ctl(Of TextBox)(F, "ITMGRP_CODETextBox")
+        Answer(Sub() Key(Group, Keys.Space), InDialog:=Sub(D)
+                                                           Ctl(Of TextBox)(D, "TextBox1").Text = M.Code
+                                                           Ctl(Of Button)(D, "OK_Button").PerformClick()
+                                                       End Sub)
+        Assert.Equal(M.Code, Group.Text)
+        Assert.Equal("Group " & M.Code, Ctl(Of Label)(F, "lbItmGrpName").Text)
+        Ctl(Of TextBox)(F, "TextBox1").Text = "10"
+        Ctl(Of TextBox)(F, "TextBox2").Text = "121"
+        Key(Ctl(Of TextBox)(F, "TextBox2"), Keys.Return)
+        Assert.Equal("110", Ctl(Of TextBox)(F, "UNIT_PRICETextBox").Text)
+        Save(F)
+        Dim Row As DataRow = Query("SELECT * FROM MST_ITEMS WHERE ITEM_CODE = @P", Code).Rows(0)
+        Assert.Equal(110D, CDec(Row("UNIT_PRICE")))
+        Assert.Equal(60D, CDec(Row("STD_COST")))
+        Assert.Equal(M.ItemType, CInt(Row("ITEM_TYPE_NO")))
+        Assert.Equal("7200", Row("COGS_ACC"))
+        Assert.Equal("2100", Row("INV_ACC"))
+        Assert.Equal("B" & Code, Row("BARCODE1"))
+        Assert.True(CBool(Row("ISACTIVE")))
+        For Each Column As String In {"COLOR_CODE", "SIZE_CODE", "ITMGRP_CODE", "CLASS1_CODE", "CLASS2_CODE"}
+            Assert.Equal(M.Code, Row(Column))
+        Next
+    End Sub
 
-    Private Shared Function Member(Of T)(ByVal InObject As Object, ByVal InName As String) As T
-        Return CType(InObject.GetType().GetProperty(InName, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(InObject), T)
+    ' A receipt of two items into a warehouse: its amount, its lines, its ledger rows (inventory
+    ' against payables) and the stock it adds.
+    <Fact>
+    Public Sub ReceiveGoods()
+        Dim M As Masters = NewMasters()
+        Dim Other As String = NewItem(M, 2D)
+        Dim F As StdDBForm = Open("Receiving")
+        Dim No As Integer = NewDocument(F, "RC", "TRN_RCBindingSource", M)
+        Ctl(Of ComboBox)(F, "VendorCombobox").SelectedValue = M.Vendor
+        AddLine(F, "TRN_RCD", M.Item, 10)
+        AddLine(F, "TRN_RCD", Other, 5)
+        Save(F)
+        Assert.Equal(10 * 4D + 5 * 2D, CDec(Scalar("SELECT RC_AMT FROM TRN_RC WHERE RCNO = @P", No)))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM TRN_RCD WHERE RCNO = @P", No)))
+        Dim Posted As Dictionary(Of String, Decimal) = Ledger("RC", No)
+        Assert.Equal(50D, Posted("2100"))
+        Assert.Equal(-50D, Posted("4100"))
+        Assert.Equal(10, Balance(M, M.Item)("RC_QTY"))
+    End Sub
+
+    ' A delivery order to a customer: the ship-to comes from the customer, the amount from the
+    ' lines, the cost goes to the ledger and the stock goes down.
+    <Fact>
+    Public Sub IssueDeliveryOrder()
+        Dim M As Masters = NewMasters()
+        Dim F As StdDBForm = Open("Delivery Order")
+        Dim No As Integer = NewDocument(F, "DO", "TRN_DOBindingSource", M)
+        Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox").SelectedValue = M.Customer
+        Assert.Equal("1 Ship Road", Ctl(Of TextBox)(F, "SHIPADDR1TextBox").Text)
+        AddLine(F, "TRN_DOD", M.Item, 3)
+        Save(F)
+        Dim Row As DataRow = Query("SELECT * FROM TRN_DO WHERE DONO = @P", No).Rows(0)
+        Assert.Equal(30D, CDec(Row("DO_AMT")))
+        Assert.Equal(M.Customer, Row("CUSTOMER_CODE"))
+        Assert.Equal("1 Ship Road", Row("SHIPADDR1"))
+        Assert.Equal(12D, Ledger("DO", No)("7200"))
+        Assert.Equal(-12D, Ledger("DO", No)("2100"))
+        Assert.Equal(3, Balance(M, M.Item)("DO_QTY"))
+    End Sub
+
+    ' The delivery order as a picker (as the customer invoice opens it): OK returns the chosen
+    ' order's number and code with the screen's dataset.
+    <Fact>
+    Public Sub PickDeliveryOrder()
+        Dim M As Masters = NewMasters()
+        Dim DoNo As Integer = SaveDO(M, M.Item, 1)
+        Dim Caller As StdDBForm = Open("Warehouse")
+        AddHandler Caller.BeforeCallForm, AddressOf ShowPickerButtons
+        Dim Picked As FormKeyInfo
+        Dim Picker As Form = Nothing
+        Answer(Sub() Picked = Caller.CallForm("CSAccInventory.FmDO", "", "", ""),
+               InDialog:=Sub(D)
+                             Picker = D
+                             Dim Orders As BindingSource = Member(Of BindingSource)(D, "TRN_DOBindingSource")
+                             Orders.Position = Orders.Find("DONO", DoNo)
+                             Ctl(Of Button)(D, "btnOK").PerformClick()
+                         End Sub)
+        Assert.Equal(DialogResult.OK, Picker.DialogResult)
+        Assert.Equal(DoNo, Picked.KeyNo)
+        Assert.Equal("DO" & DoNo, Picked.KeyCode)
+    End Sub
+
+    ' A write-off of two units: its type, cost amount, ledger rows and the stock it takes.
+    <Fact>
+    Public Sub AdjustStock()
+        Dim M As Masters = NewMasters()
+        Dim F As StdDBForm = Open("Adjustment")
+        Dim No As Integer = NewDocument(F, "AJ", "TRN_AJBindingSource", M)
+        Ctl(Of ComboBox)(F, "AJ_TYPEComboBox").Text = "Write Off"
+        AddLine(F, "TRN_AJD", M.Item, -2)
+        Save(F)
+        Dim Row As DataRow = Query("SELECT * FROM TRN_AJ WHERE AJNO = @P", No).Rows(0)
+        Assert.Equal("Write Off", Row("AJ_TYPE"))
+        Assert.Equal(-8D, CDec(Row("AJ_AMT")))
+        Assert.Equal(-8D, Ledger("AJ", No)("2100"))
+        Assert.Equal(8D, Ledger("AJ", No)("7200"))
+        Assert.Equal(-2, Balance(M, M.Item)("AJ_QTY"))
+    End Sub
+
+    ' The yearly balances of a warehouse after a receipt, a delivery and an adjustment; a total
+    ' column opens its months, another column the item's history, whose rows open their document.
+    <Fact>
+    Public Sub InquireStockBalancesAndHistory()
+        Dim M As Masters = NewMasters()
+        Dim RcNo As Integer = SaveRC(M, 10)
+        SaveDO(M, M.Item, 4)
+        SaveAJ(M, -1)
+        Dim F As StdDBForm = Open("Inventory Total")
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "YearGrid")
+        Dim Row As DataGridViewRow = Retrieve(F, M, M.Item)
+        Dim Month As String = Today.Month.ToString("00")
+        Assert.Equal(10, CInt(Cell(Row, "RC_QTY")))
+        Assert.Equal(10, CInt(Cell(Row, "RC_QTY_" & Month)))
+        Assert.Equal(4, CInt(Cell(Row, "DO_QTY")))
+        Assert.Equal(-1, CInt(Cell(Row, "AJ_QTY")))
+        Assert.Equal(5, CInt(Cell(Row, "TOTAL_YEAR")))
+
+        Dim MonthColumn As DataGridViewColumn = Column(Grid, "RC_QTY_" & Month)
+        Dim Shown As Boolean = MonthColumn.Visible
+        DoubleClick(Grid, Row.Index, Column(Grid, "RC_QTY").Index)
+        Assert.NotEqual(Shown, MonthColumn.Visible)
+
+        Dim Types As New List(Of String)
+        Dim Drilled As Object = Nothing
+        Answer(Sub() DoubleClick(Grid, Row.Index, Column(Grid, "ITEM_CODE").Index),
+               InDialog:=Sub(History)
+                             Dim Moves As BindingSource = Member(Of BindingSource)(History, "TRN_ITMHISTORYBindingSource")
+                             Types.AddRange(Moves.Cast(Of DataRowView)().Select(Function(r) CStr(r("TRAN_TYPE")) & CInt(r("QTY"))))
+                             Moves.Position = Moves.Find("TRAN_TYPE", "RC")
+                             Answer(Sub() InvokeOn(Ctl(Of DataGridView)(History, "HistoryGrid"), "OnDoubleClick", EventArgs.Empty),
+                                    InDialog:=Sub(Document)
+                                                  Drilled = CType(Member(Of BindingSource)(Document, "TRN_RCBindingSource").Current, DataRowView)("RCNO")
+                                                  Document.Close()
+                                              End Sub)
+                             History.Close()
+                         End Sub)
+        Assert.Equal(New String() {"AJ-1", "DO-4", "RC10"}, Types.OrderBy(Function(t) t).ToArray())
+        Assert.Equal(RcNo, CInt(Drilled))
+    End Sub
+
+    ' The receiving, delivery order and adjustment listings and one delivery order, from the Print
+    ' menus of their screens.
+    <Fact>
+    Public Sub PrintListingsAndDeliveryOrder()
+        Dim M As Masters = NewMasters()
+        Dim RcNo As Integer = SaveRC(M, 1)
+        Dim DoNo As Integer = SaveDO(M, M.Item, 2)
+        Dim AjNo As Integer = SaveAJ(M, 1)
+        Assert.Contains("RC" & RcNo, Print(Open("Receiving"), "RCListingToolStripMenuItem", "RCListing"))
+        Assert.Contains("AJ" & AjNo, Print(Open("Adjustment"), "AdjustmentListingToolStripMenuItem", "AJListing"))
+        Dim F As StdDBForm = Open("Delivery Order")
+        Assert.Contains("DO" & DoNo, Print(F, "DOListingToolStripMenuItem", "DOListing"))
+        Dim Orders As BindingSource = Member(Of BindingSource)(F, "TRN_DOBindingSource")
+        Orders.Position = Orders.Find("DONO", DoNo)
+        Dim Text As String = Print(F, "DOPrintingToolStripMenuItem", "DeliveryOrder")
+        Assert.Contains("TRAN_CODE: DO" & DoNo, Text)
+        Assert.Contains("SHIPADDR1: 1 Ship Road", Text)
+        Assert.Contains(M.Item, Text)
+    End Sub
+
+    ' Space in a line's Item# cell opens the item dialog; the item found there fills the line.
+    <Fact>
+    Public Sub PickItemInDialog()
+        Dim M As Masters = NewMasters()
+        Dim F As StdDBForm = Open("Adjustment")
+        NewDocument(F, "AJ", "TRN_AJBindingSource", M)
+        Dim Line As DataRowView = AddLine(F, "TRN_AJD", M.Item, 1)
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_AJDDataGridView")
+        Dim Other As String = NewItemThroughScreen(F, M)
+        Grid.CurrentCell = Grid.Rows(Member(Of BindingSource)(F, "TRN_AJDBindingSource").Position).Cells(Column(Grid, "ITEM_CODE").Index)
+        Grid.BeginEdit(True)
+        Answer(Sub() Key(Grid.EditingControl, Keys.Space),
+               InDialog:=Sub(D)
+                             Ctl(Of TextBox)(D, "TextBox1").Text = Other
+                             Key(Ctl(Of TextBox)(D, "TextBox1"), Keys.Space Or Keys.Control)
+                             Key(D, Keys.Enter)
+                         End Sub)
+        Grid.EndEdit()
+        Assert.Equal(Other, Line("ITEM_CODE"))
+        Assert.Equal(7D, CDec(Line("STD_COST")))
+    End Sub
+
+#End Region
+
+#Region "Rules"
+
+    ' Item codes and names are unique; a barcode may not repeat one of the item's own or another
+    ' item's. Item type and warehouse names are unique.
+    <Fact>
+    Public Sub CodesNamesAndBarcodesAreUnique()
+        Dim M As Masters = NewMasters()
+        Dim F As StdDBForm = Open("Item Master File")
+        Click(F, "tsbtnNew")
+        Ctl(Of TextBox)(F, "ITEM_CODETextBox").Text = M.Item
+        Ctl(Of TextBox)(F, "ITEM_NAMETextBox").Text = "Unique " & M.Code
+        Assert.Contains("Item# or Item Name already exists, please use another Item# or Item Name !", Answer(Sub() Click(F, "tsbtnSave")))
+        Ctl(Of TextBox)(F, "ITEM_CODETextBox").Text = "U" & M.Code
+        Ctl(Of TextBox)(F, "ITEM_NAMETextBox").Text = "Item " & M.Item
+        Assert.Contains("Item# or Item Name already exists, please use another Item# or Item Name !", Answer(Sub() Click(F, "tsbtnSave")))
+        Ctl(Of TextBox)(F, "ITEM_NAMETextBox").Text = "Unique " & M.Code
+        Ctl(Of TextBox)(F, "BARCODE1TextBox").Text = "BC" & M.Item
+        Ctl(Of TextBox)(F, "BARCODE2TextBox").Text = "BC" & M.Item
+        Click(F, "tsbtnSave")
+        Assert.Equal("Barcode already exists !", ErrorOf(F, "BARCODE1TextBox"))
+        Ctl(Of TextBox)(F, "BARCODE1TextBox").Text = "Own" & M.Code
+        Ctl(Of TextBox)(F, "BARCODE2TextBox").Text = "Own" & M.Code
+        Click(F, "tsbtnSave")
+        Assert.Equal("Barcode already exists !", ErrorOf(F, "BARCODE2TextBox"))
+        Ctl(Of TextBox)(F, "BARCODE2TextBox").Text = ""
+        Save(F)
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM MST_ITEMS WHERE ITEM_CODE = @P", "U" & M.Code)))
+
+        F = Open("Item Type")
+        Click(F, "tsbtnNew")
+        Ctl(Of TextBox)(F, "ITEM_TYPE_NAMETextBox").Text = "Goods " & M.Code
+        Assert.Contains("Item Type Name Exists, please use another name !", Answer(Sub() Click(F, "tsbtnSave")))
+        F = Open("Warehouse")
+        Click(F, "tsbtnNew")
+        Ctl(Of TextBox)(F, "WH_NAMETextBox").Text = "Store " & M.Warehouse
+        Assert.Contains("Warehouse Name exists, please use another name !", Answer(Sub() Click(F, "tsbtnSave")))
+    End Sub
+
+    ' A document number is unique per document kind, and a document needs at least one line.
+    <Fact>
+    Public Sub DocumentsNeedAUniqueNumberAndALine()
+        Dim M As Masters = NewMasters()
+        Dim Taken As Integer = SaveDO(M, M.Item, 1)
+        For Each Doc As String() In {New String() {"Delivery Order", "DO", "D.O. must at least have 1 item !"},
+                                      New String() {"Receiving", "RC", "Receiving must at least have 1 item !"},
+                                      New String() {"Adjustment", "AJ", "Adjustment must at least have 1 item !"}}
+            Dim F As StdDBForm = Open(Doc(0))
+            NewDocument(F, Doc(1), "TRN_" & Doc(1) & "BindingSource", M)
+            If Doc(1) = "DO" Then
+                Ctl(Of TextBox)(F, "TRAN_CODETextBox").Text = "DO" & Taken
+                Click(F, "tsbtnSave")
+                Assert.Equal("DO# already exists, please key in another no. !", ErrorOf(F, "TRAN_CODETextBox"))
+                Ctl(Of TextBox)(F, "TRAN_CODETextBox").Text = "DX" & Taken
+            End If
+            Assert.Contains(Doc(2), Answer(Sub() Click(F, "tsbtnSave")))
+            Assert.Equal(FormDBStatus.NewData, F.DBStatus)
+        Next
+    End Sub
+
+    ' An item already on a delivery order is refused on a second line of it.
+    <Fact>
+    Public Sub DeliveryOrderRefusesADuplicateItem()
+        Dim M As Masters = NewMasters()
+        Dim F As StdDBForm = Open("Delivery Order")
+        NewDocument(F, "DO", "TRN_DOBindingSource", M)
+        AddLine(F, "TRN_DOD", M.Item, 1)
+        Dim Messages As List(Of String) = Answer(Sub() AddLine(F, "TRN_DOD", M.Item, 1))
+        Assert.Contains("Item already entered !", Messages)
+    End Sub
+
+    ' The amount of a document is the sum of its lines, also after a line changes in an edit.
+    <Fact>
+    Public Sub DocumentTotalsAreTheSumOfTheLines()
+        Dim M As Masters = NewMasters()
+        Dim Other As String = NewItem(M, 3D)
+        Dim F As StdDBForm = Open("Delivery Order")
+        Dim No As Integer = NewDocument(F, "DO", "TRN_DOBindingSource", M)
+        AddLine(F, "TRN_DOD", M.Item, 2)
+        Dim Line As DataRowView = AddLine(F, "TRN_DOD", Other, 1)
+        Save(F)
+        Assert.Equal(2 * 10D + 6D, CDec(Scalar("SELECT DO_AMT FROM TRN_DO WHERE DONO = @P", No)))
+        Click(F, "tsbtnEdit")
+        Line("QTY") = 4
+        Save(F)
+        Assert.Equal(2 * 10D + 4 * 6D, CDec(Scalar("SELECT DO_AMT FROM TRN_DO WHERE DONO = @P", No)))
+        Assert.Equal(2 * 4D + 4 * 3D, Ledger("DO", No)("7200"))
+    End Sub
+
+    ' Masters in use cannot be deleted: an item with documents, its colour, size and group, a
+    ' warehouse with stock movements and an item type with items.
+    <Fact>
+    Public Sub MastersInUseAreNotDeleted()
+        Dim M As Masters = NewMasters()
+        SaveRC(M, 1)
+        For Each Check As String() In {New String() {"Item Master File", "MST_ITEMSBindingSource", "ITEM_CODE", M.Item, "Cannot delete item if transaction exists !"},
+                                        New String() {"Color", "MST_ITMCOLORBindingSource", "COLOR_CODE", M.Code, "Cannot delete record because Color# exists in items master !"},
+                                        New String() {"Size", "MST_ITMSIZEBindingSource", "SIZE_CODE", M.Code, "Cannot delete record because Size# exists in items master !"},
+                                        New String() {"Item Group", "MST_ITMGRPBindingSource", "ITMGRP_CODE", M.Code, "Cannot delete record because Item group exists in items master !"},
+                                        New String() {"Warehouse", "MST_WAREHOUSEBindingSource", "WHNO", CStr(M.Warehouse), "Cannot delete warehouse with transaction !"},
+                                        New String() {"Item Type", "MST_ITEM_TYPEBindingSource", "ITEM_TYPE_NO", CStr(M.ItemType), "Cannot delete item type if item record(s) exists !"}}
+            Dim F As StdDBForm = Open(Check(0))
+            Dim List As BindingSource = Member(Of BindingSource)(F, Check(1))
+            List.Position = List.Find(Check(2), If(Check(2) = "WHNO" OrElse Check(2) = "ITEM_TYPE_NO", CObj(CInt(Check(3))), Check(3)))
+            Assert.Contains(Check(4), Answer(Sub() Click(F, "tsbtnDelete")))
+            Assert.Equal(FormDBStatus.Browse, F.DBStatus)
+        Next
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM MST_ITEMS WHERE ITEM_CODE = @P", M.Item)))
+    End Sub
+
+    ' Deleting a document takes back its ledger rows, also when it is the last one in the list.
+    <Fact>
+    Public Sub DeletingADocumentTakesBackItsPosting()
+        Dim M As Masters = NewMasters()
+        Dim No As Integer = SaveAJ(M, 3)
+        Dim F As StdDBForm = Open("Adjustment")
+        Dim List As BindingSource = Member(Of BindingSource)(F, "TRN_AJBindingSource")
+        List.Filter = "AJNO = " & No
+        Click(F, "tsbtnDelete")
+        Assert.Equal(FormDBStatus.NoData, F.DBStatus)
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM TRN_AJ WHERE AJNO = @P", No)))
+        Assert.Empty(Ledger("AJ", No))
+    End Sub
+
+#End Region
+
+#Region "Screens"
+
+    ''' <summary>Opens the screen of the menu entry InTitle as the back office does.</summary>
+    Private Function Open(ByVal InTitle As String) As StdDBForm
+        Dim Entry As ToolStripItem = CType(Main.Controls("MenuStrip1"), MenuStrip).Items.OfType(Of ToolStripMenuItem)() _
+            .First(Function(m) m.Text = "CSAccInventory").DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = InTitle)
+        Entry.PerformClick()
+        Application.DoEvents()
+        Return CType(Main.MdiChildren.Last(), StdDBForm)
     End Function
 
     Private Shared Sub Click(ByVal F As Form, ByVal InName As String)
         CType(F.Controls("BindingNavigator1"), ToolStrip).Items(InName).PerformClick()
     End Sub
 
-    Private Shared Function Ctl(Of T As Control)(ByVal F As Form, ByVal InName As String) As T
+    ''' <summary>Saves and expects the screen back in browse.</summary>
+    Private Sub Save(ByVal F As StdDBForm)
+        Dim Messages As List(Of String) = Answer(Sub() Click(F, "tsbtnSave"))
+        Assert.True(F.DBStatus = FormDBStatus.Browse, F.Text & " not saved: " & String.Join(" | ", Messages))
+    End Sub
+
+    ''' <summary>New on a document screen: a number, the masters' warehouse; returns the document's key.</summary>
+    Private Function NewDocument(ByVal F As StdDBForm, ByVal InKind As String, ByVal InList As String, ByVal M As Masters) As Integer
+        Click(F, "tsbtnNew")
+        Dim Current As DataRowView = CType(Member(Of BindingSource)(F, InList).Current, DataRowView)
+        Dim No As Integer = CInt(Current(InKind & "NO"))
+        Ctl(Of TextBox)(F, "TRAN_CODETextBox").Text = InKind & No
+        Ctl(Of ComboBox)(F, "WHNOComboBox").SelectedValue = M.Warehouse
+        Return No
+    End Function
+
+    ''' <summary>
+    ''' Adds a line as the grid's new-row line does, through the line list's AddNew (whose AddingNew
+    ''' handler builds the line), then types the item code and quantity into its cells.
+    ''' </summary>
+    Private Function AddLine(ByVal F As Form, ByVal InTable As String, ByVal InItemCode As String, ByVal InQty As Integer) As DataRowView
+        Dim Lines As BindingSource = Member(Of BindingSource)(F, InTable & "BindingSource")
+        Dim Count As Integer = Lines.Count
+        Try
+            Lines.AddNew()
+        Catch ex As InvalidOperationException When Lines.Count > Count
+            ' Mono's BindingSource refuses the row the handler has already added to the table.
+        End Try
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, InTable & "DataGridView")
+        Dim Row As Integer = Lines.Position
+        EditCell(Grid, Row, "ITEM_CODE", InItemCode)
+        EditCell(Grid, Row, "QTY", CStr(InQty))
+        Return CType(Lines(Row), DataRowView)
+    End Function
+
+    Private Shared Sub EditCell(ByVal Grid As DataGridView, ByVal InRow As Integer, ByVal InProperty As String, ByVal InText As String)
+        Grid.CurrentCell = Grid.Rows(InRow).Cells(Column(Grid, InProperty).Index)
+        Grid.BeginEdit(True)
+        Grid.EditingControl.Text = InText
+        Grid.EndEdit()
+    End Sub
+
+    Private Shared Function Column(ByVal Grid As DataGridView, ByVal InProperty As String) As DataGridViewColumn
+        Return Grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = InProperty)
+    End Function
+
+    Private Shared Function Cell(ByVal Row As DataGridViewRow, ByVal InProperty As String) As Object
+        Return Row.Cells(Column(Row.DataGridView, InProperty).Index).Value
+    End Function
+
+    ''' <summary>The item's row of FmInvTotal after Retrieve for the masters' warehouse and this year.</summary>
+    Private Function Retrieve(ByVal F As StdDBForm, ByVal M As Masters, ByVal InItemCode As String) As DataGridViewRow
+        Ctl(Of ComboBox)(F, "WHCombobox").SelectedValue = M.Warehouse
+        Ctl(Of Button)(F, "Button1").PerformClick()
+        Application.DoEvents()
+        Return Ctl(Of DataGridView)(F, "YearGrid").Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(Cell(r, "ITEM_CODE")) = InItemCode)
+    End Function
+
+    ''' <summary>The balance columns of the item for the masters' warehouse, read on FmInvTotal.</summary>
+    Private Function Balance(ByVal M As Masters, ByVal InItemCode As String) As Dictionary(Of String, Integer)
+        Dim F As StdDBForm = Open("Inventory Total")
+        Dim Row As DataGridViewRow = Retrieve(F, M, InItemCode)
+        Balance = New Dictionary(Of String, Integer)
+        For Each Name As String In {"OPEN_QTY", "RC_QTY", "DO_QTY", "AJ_QTY", "TOTAL_YEAR"}
+            Balance(Name) = CInt(Cell(Row, Name))
+        Next
+        F.Close()
+    End Function
+
+    ''' <summary>Prints through the Print button's menu item InItem; returns the text the report shows.</summary>
+    Private Function Print(ByVal F As StdDBForm, ByVal InItem As String, ByVal InReport As String) As String
+        Click(F, "tsbtnPrint")
+        Member(Of ToolStripMenuItem)(F, InItem).PerformClick()
+        Dim Report As Form = Application.OpenForms.Cast(Of Form)().Last(Function(r) r.Text = InReport)
+        Print = Report.Controls(0).Controls.OfType(Of TextBox)().First().Text
+        Report.Close()
+    End Function
+
+    ''' <summary>Adds an item on the item master that a document screen's "..." opens; returns its code.</summary>
+    Private Function NewItemThroughScreen(ByVal F As StdDBForm, ByVal M As Masters) As String
+        Dim Code As String = "N" & SM.GetKey("TESTINV")
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_AJDDataGridView")
+        Answer(Sub() InvokeOn(Grid, "OnCellContentClick", New DataGridViewCellEventArgs(Grid.Columns("ItemButtonColumn").Index, 0)),
+               InDialog:=Sub(Items)
+                             Click(Items, "tsbtnNew")
+                             Ctl(Of TextBox)(Items, "ITEM_CODETextBox").Text = Code
+                             Ctl(Of TextBox)(Items, "ITEM_NAMETextBox").Text = "Name " & Code
+                             Ctl(Of TextBox)(Items, "STD_COSTTextBox").Text = "7"
+                             Save(CType(Items, StdDBForm))
+                             Items.Close()
+                         End Sub)
+        Return Code
+    End Function
+
+    Private Shared Sub ShowPickerButtons(ByVal CurrentForm As StdDBForm, ByRef InFormKeyInfo As FormKeyInfo, ByRef InDataset As DataSet)
+        CType(CurrentForm, StdDBTranForm).btnOKCancelPanel.Visible = True
+    End Sub
+
+    Private Shared Function Ctl(Of T As Control)(ByVal F As Control, ByVal InName As String) As T
         Return CType(F.Controls.Find(InName, True)(0), T)
     End Function
+
+    ''' <summary>A Friend member (designer field or property) of a screen.</summary>
+    Private Shared Function Member(Of T)(ByVal InObject As Object, ByVal InName As String) As T
+        Return CType(InObject.GetType().GetProperty(InName, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(InObject), T)
+    End Function
+
+    Private Shared Function ErrorOf(ByVal F As StdDBForm, ByVal InControl As String) As String
+        Return Member(Of ErrorProvider)(F, "ErrorProvider1").GetError(Ctl(Of Control)(F, InControl))
+    End Function
+
+    ''' <summary>Calls a protected On... method of a control, as the control does on user input.</summary>
+    Private Shared Sub InvokeOn(ByVal InControl As Control, ByVal InMethod As String, ByVal InArgs As EventArgs)
+        InControl.GetType().GetMethod(InMethod, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {InArgs.GetType()}, Nothing).Invoke(InControl, {InArgs})
+    End Sub
+
+    Private Shared Sub Key(ByVal InControl As Control, ByVal InKey As Keys)
+        InvokeOn(InControl, "OnKeyDown", New KeyEventArgs(InKey))
+    End Sub
+
+    Private Shared Sub DoubleClick(ByVal Grid As DataGridView, ByVal InRow As Integer, ByVal InColumn As Integer)
+        Grid.CurrentCell = Grid.Rows(InRow).Cells(InColumn)
+        InvokeOn(Grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(InColumn, InRow))
+    End Sub
+
+    ''' <summary>
+    ''' Runs InAction while a timer answers the modal windows it opens: a message box is closed with
+    ''' InReply and its text returned; any other window is handed to InDialog, which closes it.
+    ''' </summary>
+    Private Shared Function Answer(ByVal InAction As Action, Optional ByVal InReply As DialogResult = DialogResult.OK, Optional ByVal InDialog As Action(Of Form) = Nothing) As List(Of String)
+        Dim Messages As New List(Of String)
+        Dim Known As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim Ticker As New Timer With {.Interval = 50}
+        AddHandler Ticker.Tick,
+            Sub()
+                For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If Known.Contains(F) OrElse Not F.Visible OrElse Not F.Modal Then Continue For
+                    Known.Add(F)
+                    Dim Text As FieldInfo = F.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                    If Text IsNot Nothing Then
+                        Messages.Add(CStr(Text.GetValue(F)))
+                        F.DialogResult = InReply
+                    ElseIf InDialog IsNot Nothing Then
+                        InDialog(F)
+                    Else
+                        F.Close()
+                    End If
+                Next
+            End Sub
+        Ticker.Start()
+        Try
+            InAction()
+        Finally
+            Ticker.Dispose()
+        End Try
+        Return Messages
+    End Function
+
+#End Region
+
+#Region "Data"
+
+    ''' <summary>Masters stored through the server for one test: all named after Code.</summary>
+    Private Class Masters
+        Public Code As String
+        Public ItemType As Integer
+        Public Warehouse As Integer
+        Public Item As String
+        Public Customer As String
+        Public Vendor As String
+    End Class
+
+    ''' <summary>
+    ''' An item type, a colour, size, group and classes, a warehouse, a customer, a vendor and an
+    ''' item (price 10, cost 4) with the seeded accounts 7200 (cost of goods) and 2100 (inventory).
+    ''' </summary>
+    Private Function NewMasters() As Masters
+        Dim M As New Masters With {.Code = "T" & SM.GetKey("TESTINV")}
+        SM.LoadGarvoZaDataset()
+        Dim Inv As CSAccInvDataset = SM.GetGarvoZaDataset()
+        M.ItemType = SM.GetKey("ITEMTYPENO")
+        AddRow(Inv.MST_ITEM_TYPE, "ITEM_TYPE_NO", M.ItemType, "ITEM_TYPE_NAME", "Goods " & M.Code, "IS_SERVICE", False)
+        AddRow(Inv.MST_ITMCOLOR, "COLOR_CODE", M.Code, "COLOR_NAME", "Color " & M.Code)
+        AddRow(Inv.MST_ITMSIZE, "SIZE_CODE", M.Code, "SIZE_NAME", "Size " & M.Code)
+        AddRow(Inv.MST_ITMGRP, "ITMGRP_CODE", M.Code, "ITMGRP_NAME", "Group " & M.Code)
+        AddRow(Inv.MST_CLASS1, "CLASS1_CODE", M.Code, "CLASS1_NAME", "Class1 " & M.Code)
+        AddRow(Inv.MST_CLASS2, "CLASS2_CODE", M.Code, "CLASS2_NAME", "Class2 " & M.Code)
+        M.Warehouse = SM.GetKey("WHNO")
+        AddRow(Inv.MST_WAREHOUSE, "WHNO", M.Warehouse, "WH_NAME", "Store " & M.Warehouse)
+        SM.SaveGarvoZaDataset(Inv)
+        SM.SaveGarvoZaDataset_ItmGrp(Inv)
+        SM.SaveGarvoZaDatset_Class(Inv)
+        M.Item = NewItem(M, 4D)
+        AddRow(Inv.MST_ITEMS.Select("ITEM_CODE = '" & M.Item & "'").Length.ToString(), "")
+
+        SM.LoadCSCustomerMaster()
+        Dim Cust As CSMasterDataset = SM.GetCSMasterDataset()
+        M.Customer = "C" & M.Code
+        AddRow(Cust.MST_CUSTOMER, "CUSTOMER_CODE", M.Customer, "CUSTOMER_NAME", "Customer " & M.Code, "DISCDAY", 0, "DISCPTG", 0D, "DUEDAY", 30,
+               "CURR_CODE", "RM", "IS_COD", False, "CREDIT_LIMIT", 0D, "IS_SUSPEND", False, "IS_PRINTSTM", False, "SHIPNAME", "Ship " & M.Code,
+               "SHIPADDR1", "1 Ship Road", "SHIPADDR2", "", "SHIPADDR3", "", "SHIPADDR4", "", "PHONE", "555", "FAX", "")
+        SM.SaveCSCustomerMaster(Cust)
+
+        SM.LoadCSAccPayableDataset()
+        Dim Pay As CSAccPayableDataset = SM.GetCSAccPayableDataset()
+        M.Vendor = "V" & M.Code
+        AddRow(Pay.MST_VENDOR, "VENDOR_CODE", M.Vendor, "VENDOR_NAME", "Vendor " & M.Code, "CURR_CODE", "RM")
+        SM.SaveCSAccPayableMasterDataset(Pay)
+        Return M
+    End Function
+
+    ''' <summary>An active item of the masters' type with price 2.5 x cost; returns its code.</summary>
+    Private Function NewItem(ByVal M As Masters, ByVal InCost As Decimal) As String
+        Dim ds As New CSAccInvDataset
+        Dim No As Integer = SM.GetKey("ITEMNO")
+        AddRow(ds.MST_ITEMS, "ITEM_NO", No, "ITEM_CODE", "I" & No, "ITEM_NAME", "Item I" & No, "ITEM_TYPE_NO", M.ItemType, "UNIT_PRICE", InCost * 2.5D,
+               "STD_COST", InCost, "COGS_ACC", "7200", "INV_ACC", "2100", "ISACTIVE", True, "MEMO", "", "COLOR_CODE", M.Code, "SIZE_CODE", M.Code,
+               "ITMGRP_CODE", M.Code, "BARCODE1", "BC" & "I" & No)
+        SM.SaveGarvoZaDataset(ds)
+        Return "I" & No
+    End Function
+
+    Private Function SaveRC(ByVal M As Masters, ByVal InQty As Integer) As Integer
+        Dim ds As New GarvoZaRcvDataset
+        Dim No As Integer = SM.GetKey("RCNO")
+        AddRow(ds.TRN_RC, "RCNO", No, "TRAN_CODE", "RC" & No, "TRAN_DATE", Today, "WHNO", M.Warehouse, "MEMO", "", "RC_AMT", InQty * 4D,
+               "ACC_YEAR", Today.Year, "ACC_MONTH", Today.Month, "VENDOR_CODE", M.Vendor)
+        AddRow(ds.TRN_RCD, "RCDNO", SM.GetKey("RCDNO"), "RCNO", No, "WHNO", M.Warehouse, "ITEM_NO", ItemNo(M.Item), "ITEM_CODE", M.Item,
+               "QTY", InQty, "UNIT_PRICE", 4D)
+        SM.SaveGarvoZaRcvDataset(ds)
+        Return No
+    End Function
+
+    Private Function SaveDO(ByVal M As Masters, ByVal InItemCode As String, ByVal InQty As Integer) As Integer
+        Dim ds As New GarvoZaDODataset
+        Dim No As Integer = SM.GetKey("DONO")
+        AddRow(ds.TRN_DO, "DONO", No, "TRAN_CODE", "DO" & No, "ACC_YEAR", Today.Year, "ACC_MONTH", Today.Month, "TRAN_DATE", Today, "WHNO", M.Warehouse,
+               "CUSTOMER_CODE", M.Customer, "DO_AMT", InQty * 10D, "MEMO", "", "SHIPADDR1", "1 Ship Road")
+        AddRow(ds.TRN_DOD, "DODNO", SM.GetKey("DODNO"), "DONO", No, "WHNO", M.Warehouse, "ITEM_NO", ItemNo(InItemCode), "ITEM_CODE", InItemCode,
+               "QTY", InQty, "UNIT_PRICE", 10D, "STD_COST", 4D)
+        SM.SaveGarvoZaDODataset(ds)
+        Return No
+    End Function
+
+    Private Function SaveAJ(ByVal M As Masters, ByVal InQty As Integer) As Integer
+        Dim ds As New GarvoZaAJDataset
+        Dim No As Integer = SM.GetKey("AJNO")
+        AddRow(ds.TRN_AJ, "AJNO", No, "TRAN_CODE", "AJ" & No, "ACC_YEAR", Today.Year, "ACC_MONTH", Today.Month, "TRAN_DATE", Today, "WHNO", M.Warehouse,
+               "AJ_AMT", InQty * 4D, "AJ_TYPE", "Adjustment", "MEMO", "")
+        AddRow(ds.TRN_AJD, "AJDNO", SM.GetKey("AJDNO"), "AJNO", No, "WHNO", M.Warehouse, "ITEM_NO", ItemNo(M.Item), "ITEM_CODE", M.Item, "QTY", InQty,
+               "STD_COST", 4D)
+        SM.SaveGarvoZaAJDataset(ds)
+        Return No
+    End Function
+
+    Private Function ItemNo(ByVal InItemCode As String) As Integer
+        Return CInt(Scalar("SELECT ITEM_NO FROM MST_ITEMS WHERE ITEM_CODE = @P", InItemCode))
+    End Function
+
+    Private Shared Sub AddRow(ByVal InTable As DataTable, ByVal ParamArray InValues() As Object)
+        Dim Row As DataRow = InTable.NewRow()
+        For i As Integer = 0 To InValues.Length - 2 Step 2
+            Row(CStr(InValues(i))) = InValues(i + 1)
+        Next
+        InTable.Rows.Add(Row)
+    End Sub
+
+    ''' <summary>The ledger rows of a document, summed per account.</summary>
+    Private Function Ledger(ByVal InType As String, ByVal InNo As Integer) As Dictionary(Of String, Decimal)
+        Return Query("SELECT ACC_CODE, SUM(ACC_AMT) AS AMT FROM TRN_ACCHISTORY WHERE TRANTYPE = '" & InType & "' AND TRAN_NO = @P GROUP BY ACC_CODE", InNo) _
+            .Rows.Cast(Of DataRow)().ToDictionary(Function(r) CStr(r("ACC_CODE")), Function(r) CDec(r("AMT")))
+    End Function
+
+    Private Function Scalar(ByVal InSql As String, ByVal InValue As Object) As Object
+        Dim Result As DataTable = Query(InSql, InValue)
+        Return If(Result.Rows.Count = 0, Nothing, Result.Rows(0)(0))
+    End Function
+
+    Private Function Query(ByVal InSql As String, ByVal InValue As Object) As DataTable
+        Using Conn As New SqlConnection(Server.CompanyConnectionString), Adapter As New SqlDataAdapter(InSql, Conn)
+            Adapter.SelectCommand.Parameters.AddWithValue("@P", InValue)
+            Query = New DataTable
+            Adapter.Fill(Query)
+        End Using
+    End Function
+
+#End Region
+
 End Class
