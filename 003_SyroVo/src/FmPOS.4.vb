@@ -397,6 +397,7 @@ Partial Public Class FmPOS
                                    MessageBoxButtons.YesNo, MessageBoxIcon.Warning, _
                                    MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
                     TRN_POSDBindingSource.RemoveCurrent()
+                    If TRN_POSDBindingSource.Count > 0 Then UpdatePOSTotal()
                     POSSalesStatus = SalesStatus.Item
                     txtPOSEdit.Text = ""
                     txtPOSEdit.Select()

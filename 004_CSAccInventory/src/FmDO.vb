@@ -141,12 +141,12 @@ Public Class FmDO
         r.ACC_YEAR = SystemInfo.BusinessPeriod.AccYear
         r.ACC_MONTH = SystemInfo.BusinessPeriod.AccPeriod
         r.CUSTOMER_CODE = rCustomer.Item("CUSTOMER_CODE")
-        r.SHIPADDR1 = rCustomer.Item("SHIPADDR1")
-        r.SHIPADDR2 = rCustomer.Item("SHIPADDR2")
-        r.SHIPADDR3 = rCustomer.Item("SHIPADDR3")
-        r.SHIPADDR4 = rCustomer.Item("SHIPADDR4")
-        r.PHONE = rCustomer.Item("PHONE")
-        r.FAX = rCustomer.Item("FAX")
+        r.Item("SHIPADDR1") = rCustomer.Item("SHIPADDR1")
+        r.Item("SHIPADDR2") = rCustomer.Item("SHIPADDR2")
+        r.Item("SHIPADDR3") = rCustomer.Item("SHIPADDR3")
+        r.Item("SHIPADDR4") = rCustomer.Item("SHIPADDR4")
+        r.Item("PHONE") = rCustomer.Item("PHONE")
+        r.Item("FAX") = rCustomer.Item("FAX")
         GarvoZaDODataset.TRN_DO.AddTRN_DORow(r)
         e.NewObject = r
         ' Moves to the end so the added row becomes current.

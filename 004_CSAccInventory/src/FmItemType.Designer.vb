@@ -155,7 +155,7 @@ Partial Class FmItemType
         '
         'IS_SERVICECheckBox
         '
-        Me.IS_SERVICECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MST_ITEM_TYPEBindingSource, "IS_SERVICE", True))
+        Me.IS_SERVICECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MST_ITEM_TYPEBindingSource, "IS_SERVICE", True))
         Me.IS_SERVICECheckBox.Location = New System.Drawing.Point(114, 64)
         Me.IS_SERVICECheckBox.Name = "IS_SERVICECheckBox"
         Me.IS_SERVICECheckBox.Size = New System.Drawing.Size(104, 24)

@@ -369,7 +369,6 @@ Partial Class FmReceiving
         Me.ItemColumn.DataPropertyName = "ITEM_CODE"
         Me.ItemColumn.HeaderText = "Item#"
         Me.ItemColumn.Name = "ItemColumn"
-        Me.ItemColumn.ReadOnly = True
         Me.ItemColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.ItemColumn.Width = 70
         '
@@ -405,7 +404,6 @@ Partial Class FmReceiving
         Me.DataGridViewTextBoxColumn6.DefaultCellStyle = DataGridViewCellStyle2
         Me.DataGridViewTextBoxColumn6.HeaderText = "Qty"
         Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
-        Me.DataGridViewTextBoxColumn6.ReadOnly = True
         Me.DataGridViewTextBoxColumn6.Width = 60
         '
         'DataGridViewTextBoxColumn7
@@ -417,7 +415,6 @@ Partial Class FmReceiving
         Me.DataGridViewTextBoxColumn7.DefaultCellStyle = DataGridViewCellStyle3
         Me.DataGridViewTextBoxColumn7.HeaderText = "Unit Cost"
         Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
-        Me.DataGridViewTextBoxColumn7.ReadOnly = True
         Me.DataGridViewTextBoxColumn7.Width = 80
         '
         'SubtotalColumn

@@ -694,7 +694,7 @@ Partial Class fmItemMaster
         '
         'ISACTIVECheckBox
         '
-        Me.ISACTIVECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MST_ITEMSBindingSource, "ISACTIVE", True))
+        Me.ISACTIVECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MST_ITEMSBindingSource, "ISACTIVE", True))
         Me.ISACTIVECheckBox.Location = New System.Drawing.Point(272, 292)
         Me.ISACTIVECheckBox.Name = "ISACTIVECheckBox"
         Me.ISACTIVECheckBox.Size = New System.Drawing.Size(14, 24)

@@ -317,8 +317,8 @@ Partial Class FmDTO
         '
         'TRN_DTODBindingSource
         '
-        Me.TRN_DTODBindingSource.DataMember = "FK_TRN_DTOD_TRN_DTO"
         Me.TRN_DTODBindingSource.DataSource = Me.TRN_DTOBindingSource
+        Me.TRN_DTODBindingSource.DataMember = "FK_TRN_DTOD_TRN_DTO"
         '
         'TRN_DTODDataGridView
         '
@@ -417,8 +417,8 @@ Partial Class FmDTO
         '
         'TRN_DTOWHBindingSource
         '
-        Me.TRN_DTOWHBindingSource.DataMember = "FK_TRN_DTOWH_TRN_DTO"
         Me.TRN_DTOWHBindingSource.DataSource = Me.TRN_DTOBindingSource
+        Me.TRN_DTOWHBindingSource.DataMember = "FK_TRN_DTOWH_TRN_DTO"
         '
         'TRN_DTOWHDataGridView
         '
@@ -558,7 +558,7 @@ Partial Class FmDTO
         'MSTWAREHOUSEBindingSource1
         '
         Me.MSTWAREHOUSEBindingSource1.DataMember = "MST_WAREHOUSE"
-        Me.MSTWAREHOUSEBindingSource1.DataSource = GetType(ZalnoTia.CSPOSDTODataset)
+        Me.MSTWAREHOUSEBindingSource1.DataSource = Me.CSPOSDTODataset
         '
         'Button1
         '

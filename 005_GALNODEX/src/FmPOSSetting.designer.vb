@@ -101,7 +101,7 @@ Partial Class FmPOSSetting
         'MSTACCOUNTBindingSource
         '
         Me.MSTACCOUNTBindingSource.DataMember = "MST_ACCOUNT"
-        Me.MSTACCOUNTBindingSource.DataSource = GetType(ZalnoTia.GALNODEXMasterDataset)
+        Me.MSTACCOUNTBindingSource.DataSource = Me.GALNODEXMasterDataset
         Me.MSTACCOUNTBindingSource.Filter = "ACC_TYPE=6"
         '
         'cbDiscount
@@ -118,7 +118,7 @@ Partial Class FmPOSSetting
         'MSTACCOUNTBindingSource1
         '
         Me.MSTACCOUNTBindingSource1.DataMember = "MST_ACCOUNT"
-        Me.MSTACCOUNTBindingSource1.DataSource = GetType(ZalnoTia.GALNODEXMasterDataset)
+        Me.MSTACCOUNTBindingSource1.DataSource = Me.GALNODEXMasterDataset
         Me.MSTACCOUNTBindingSource1.Filter = "(ACC_TYPE=6) OR (ACC_TYPE=7)"
         '
         'lbDiscount
@@ -144,7 +144,7 @@ Partial Class FmPOSSetting
         'MSTACCOUNTBindingSource2
         '
         Me.MSTACCOUNTBindingSource2.DataMember = "MST_ACCOUNT"
-        Me.MSTACCOUNTBindingSource2.DataSource = GetType(ZalnoTia.GALNODEXMasterDataset)
+        Me.MSTACCOUNTBindingSource2.DataSource = Me.GALNODEXMasterDataset
         Me.MSTACCOUNTBindingSource2.Filter = "ACC_TYPE=4"
         '
         'lbTax
@@ -170,7 +170,7 @@ Partial Class FmPOSSetting
         'MSTACCOUNTBindingSource3
         '
         Me.MSTACCOUNTBindingSource3.DataMember = "MST_ACCOUNT"
-        Me.MSTACCOUNTBindingSource3.DataSource = GetType(ZalnoTia.GALNODEXMasterDataset)
+        Me.MSTACCOUNTBindingSource3.DataSource = Me.GALNODEXMasterDataset
         Me.MSTACCOUNTBindingSource3.Filter = "ACC_TYPE=2"
         '
         'lbCash

@@ -341,7 +341,7 @@ Partial Class FmPOSTSL
         'MSTWAREHOUSEBindingSource
         '
         Me.MSTWAREHOUSEBindingSource.DataMember = "MST_WAREHOUSE"
-        Me.MSTWAREHOUSEBindingSource.DataSource = GetType(ZalnoTia.CSPOSPOSTDataset)
+        Me.MSTWAREHOUSEBindingSource.DataSource = Me.CSPOSPOSTDataset
         '
         'TOWHNO
         '
@@ -360,7 +360,7 @@ Partial Class FmPOSTSL
         'MSTWAREHOUSEBindingSource1
         '
         Me.MSTWAREHOUSEBindingSource1.DataMember = "MST_WAREHOUSE"
-        Me.MSTWAREHOUSEBindingSource1.DataSource = GetType(ZalnoTia.CSPOSPOSTDataset)
+        Me.MSTWAREHOUSEBindingSource1.DataSource = Me.CSPOSPOSTDataset
         '
         'DataGridViewTextBoxColumn2
         '
@@ -388,8 +388,8 @@ Partial Class FmPOSTSL
         '
         'TRN_POSTSLDBindingSource
         '
-        Me.TRN_POSTSLDBindingSource.DataMember = "FK_TRN_POSTSLD_TRN_POSTSL"
         Me.TRN_POSTSLDBindingSource.DataSource = Me.TRN_POSTSLBindingSource
+        Me.TRN_POSTSLDBindingSource.DataMember = "FK_TRN_POSTSLD_TRN_POSTSL"
         '
         'TRN_POSTSLDDataGridView
         '
@@ -539,7 +539,7 @@ Partial Class FmPOSTSL
         'MSTACCOUNTBindingSource
         '
         Me.MSTACCOUNTBindingSource.DataMember = "MST_ACCOUNT"
-        Me.MSTACCOUNTBindingSource.DataSource = GetType(ZalnoTia.CSPOSPOSTDataset)
+        Me.MSTACCOUNTBindingSource.DataSource = Me.CSPOSPOSTDataset
         Me.MSTACCOUNTBindingSource.Filter = "ACC_TYPE=2"
         '
         'SALESACCComboBox
@@ -557,7 +557,7 @@ Partial Class FmPOSTSL
         'MSTACCOUNTBindingSource1
         '
         Me.MSTACCOUNTBindingSource1.DataMember = "MST_ACCOUNT"
-        Me.MSTACCOUNTBindingSource1.DataSource = GetType(ZalnoTia.CSPOSPOSTDataset)
+        Me.MSTACCOUNTBindingSource1.DataSource = Me.CSPOSPOSTDataset
         Me.MSTACCOUNTBindingSource1.Filter = "ACC_TYPE=6"
         '
         'DISCACCComboBox
@@ -575,7 +575,7 @@ Partial Class FmPOSTSL
         'MSTACCOUNTBindingSource3
         '
         Me.MSTACCOUNTBindingSource3.DataMember = "MST_ACCOUNT"
-        Me.MSTACCOUNTBindingSource3.DataSource = GetType(ZalnoTia.CSPOSPOSTDataset)
+        Me.MSTACCOUNTBindingSource3.DataSource = Me.CSPOSPOSTDataset
         Me.MSTACCOUNTBindingSource3.Filter = "(ACC_TYPE=6) OR (ACC_TYPE=7)"
         '
         'TAXACCComboBox
@@ -593,7 +593,7 @@ Partial Class FmPOSTSL
         'MSTACCOUNTBindingSource2
         '
         Me.MSTACCOUNTBindingSource2.DataMember = "MST_ACCOUNT"
-        Me.MSTACCOUNTBindingSource2.DataSource = GetType(ZalnoTia.CSPOSPOSTDataset)
+        Me.MSTACCOUNTBindingSource2.DataSource = Me.CSPOSPOSTDataset
         Me.MSTACCOUNTBindingSource2.Filter = "ACC_TYPE=4"
         '
         'btnGenSales

@@ -303,7 +303,8 @@ Public Class FmPOSTSL
         DRV = CType(TRN_POSTSLBindingSource.Current, DataRowView)
         If Not DRV Is Nothing Then
             ' The stored totals take the values shown in the total boxes at save time. New rows
-            ' start them at zero.
+            ' start them at zero. EndEdit first: a row still being edited sums no lines.
+            TRN_POSTSLBindingSource.EndEdit()
             DRV("TCASHAMT") = DRV("TOTALCASH")
             DRV("TSALESAMT") = DRV("TOTALSALES")
             DRV("TDISCAMT") = DRV("TOTALDISC")

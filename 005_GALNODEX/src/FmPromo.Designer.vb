@@ -242,8 +242,8 @@ Partial Class FmPromo
         '
         'TRN_PROMOITMBindingSource
         '
-        Me.TRN_PROMOITMBindingSource.DataMember = "FK_TRN_PROMOITM_TRN_PROMO"
         Me.TRN_PROMOITMBindingSource.DataSource = Me.TRN_PROMOBindingSource
+        Me.TRN_PROMOITMBindingSource.DataMember = "FK_TRN_PROMOITM_TRN_PROMO"
         '
         'MSTITEMSBindingSource
         '
@@ -299,8 +299,8 @@ Partial Class FmPromo
         '
         'TRN_PRMRULESBindingSource
         '
-        Me.TRN_PRMRULESBindingSource.DataMember = "FK_TRN_PRMRULES_TRN_PROMO"
         Me.TRN_PRMRULESBindingSource.DataSource = Me.TRN_PROMOBindingSource
+        Me.TRN_PRMRULESBindingSource.DataMember = "FK_TRN_PRMRULES_TRN_PROMO"
         '
         'RulesGridView
         '
@@ -445,8 +445,8 @@ Partial Class FmPromo
         '
         'TRN_PROMORPBindingSource
         '
-        Me.TRN_PROMORPBindingSource.DataMember = "FK_TRN_PROMORP_TRN_PROMORULE"
         Me.TRN_PROMORPBindingSource.DataSource = Me.TRN_PRMRULESBindingSource
+        Me.TRN_PROMORPBindingSource.DataMember = "FK_TRN_PROMORP_TRN_PROMORULE"
         '
         'GroupBox1
         '

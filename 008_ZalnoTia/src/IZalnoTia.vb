@@ -133,4 +133,8 @@ Public Interface IZalnoTia
     Sub LoadCSGLDataset(ByVal InStartDate As Date, ByVal InEndDate As Date)
     Function GetCSGLDataset() As CSGLDataset
     Sub SaveCSGLDataset(ByVal InDataset As CSGLDataset)
+    Sub SaveCSMasterDataset(ByVal InDataset As CSMasterDataset)
+    Function CheckCurrencyExists(ByVal InCurrCode As String) As Boolean
+    Function CheckAccountExists(ByVal InAccCode As String) As Boolean
+    Function CheckBankExists(ByVal InBankNo As Integer) As Boolean
 End Interface

@@ -62,6 +62,7 @@ Partial Public Class StdDBForm
         End Get
         Set(ByVal value As IZalnoTia)
             m_SystemManager = value
+            HoldDetailLists(True)
         End Set
     End Property
 
@@ -181,7 +182,10 @@ Partial Public Class StdDBForm
         m_BindingSource = InBindingSource
         m_SkipValidate += 1
         Try
-            If m_MonoValidatingKey IsNot Nothing Then KeepValidatingCancel(Me)
+            If m_MonoValidatingKey IsNot Nothing Then
+                RestoreDataMembers()
+                KeepValidatingCancel(Me)
+            End If
             BindingNavigator1.BindingSource = InBindingSource
             DBControlsEnabled(False)
         Finally
@@ -545,10 +549,17 @@ Partial Public Class StdDBForm
     ''' </summary>
     Private Shared ReadOnly m_MonoValidatingKey As Object = If(Type.GetType("Mono.Runtime") Is Nothing, Nothing, GetType(Control).GetField("ValidatingEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)?.GetValue(Nothing))
 
-    ''' <summary>On Mono, wraps each binding's Validating handler so that a cancel set before it stands.</summary>
+    ''' <summary>
+    ''' On Mono, wraps each binding's Validating handler so that a cancel set before it stands, and
+    ''' has each binding parse as .NET Framework's does (ParseAsNet).
+    ''' </summary>
     Private Sub KeepValidatingCancel(ByVal InParent As Control)
         For Each Ctl As Control In InParent.Controls
             If Ctl.DataBindings.Count > 0 Then
+                For Each Bound As Binding In Ctl.DataBindings
+                    RemoveHandler Bound.Parse, AddressOf ParseAsNet
+                    AddHandler Bound.Parse, AddressOf ParseAsNet
+                Next
                 Dim Events As System.ComponentModel.EventHandlerList = CType(GetType(System.ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Ctl), System.ComponentModel.EventHandlerList)
                 Dim Handlers As [Delegate] = Events(m_MonoValidatingKey)
                 If Handlers IsNot Nothing Then
@@ -568,6 +579,61 @@ Partial Public Class StdDBForm
             End If
             KeepValidatingCancel(Ctl)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Mono: a detail list chained to another BindingSource reads its parent's current row while
+    ''' the parent is still taking a new list (rows counted, no position yet) and throws. The screens
+    ''' rebind their lists when SystemManager is set, so the detail lists wait (as in their
+    ''' designer's initialisation) until Load, when they follow their parent's row.
+    ''' </summary>
+    Private Sub HoldDetailLists(ByVal InHold As Boolean)
+        If Type.GetType("Mono.Runtime") Is Nothing Then Return
+        For Each Field As Reflection.FieldInfo In Me.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Dim Detail As System.ComponentModel.ISupportInitializeNotification = TryCast(Field.GetValue(Me), BindingSource)
+            If Detail Is Nothing OrElse Not TypeOf CType(Detail, BindingSource).DataSource Is BindingSource OrElse Detail.IsInitialized <> InHold Then Continue For
+            If InHold Then Detail.BeginInit() Else Detail.EndInit()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Mono: what .NET Framework's Binding does before it writes a control's value to the row and
+    ''' Mono's does not: the row enters edit (the value stays proposed until EndEdit, so checks on
+    ''' the table see its rows as they were), and an empty text is DBNull in a column of a value type.
+    ''' </summary>
+    Private Shared Sub ParseAsNet(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        Dim Manager As BindingManagerBase = CType(sender, Binding).BindingManagerBase
+        If Manager IsNot Nothing AndAlso Manager.Count > 0 AndAlso TypeOf Manager.Current Is System.ComponentModel.IEditableObject Then CType(Manager.Current, System.ComponentModel.IEditableObject).BeginEdit()
+        If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" AndAlso e.DesiredType.IsValueType Then e.Value = DBNull.Value
+    End Sub
+
+    ''' <summary>
+    ''' Mono: a BindingSource given a DataMember and then a DataSet type (GetType), or a parent list
+    ''' still initialising, by its designer forgets the DataMember: it then lists the dataset's
+    ''' tables, or its parent's rows, instead of the table's or relation's rows. The designer named it
+    ''' after the table (MSTVENDORBindingSource and MSTTAXBindingSource1 for MST_TAX,
+    ''' TRN_APINVDBindingSource for the relation to TRN_APINVD), which gives the DataMember back.
+    ''' </summary>
+    Private Sub RestoreDataMembers()
+        Dim Restored As Boolean = True
+        While Restored
+            Restored = False
+            For Each Field As Reflection.FieldInfo In Me.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                Dim List As BindingSource = TryCast(Field.GetValue(Me), BindingSource)
+                If List Is Nothing OrElse List.DataMember <> "" Then Continue For
+                Dim Name As String = System.Text.RegularExpressions.Regex.Replace(Field.Name, "BindingSource\d*$", "").Replace("_", "")
+                Dim Members As New List(Of String)
+                If TypeOf List.DataSource Is DataSet Then
+                    Members.AddRange(From t As DataTable In CType(List.DataSource, DataSet).Tables Where String.Equals(t.TableName.Replace("_", ""), Name, StringComparison.OrdinalIgnoreCase) Select t.TableName)
+                ElseIf TypeOf List.DataSource Is BindingSource AndAlso TypeOf CType(List.DataSource, BindingSource).List Is DataView Then
+                    Members.AddRange(From r As DataRelation In CType(CType(List.DataSource, BindingSource).List, DataView).Table.ChildRelations Where String.Equals(r.ChildTable.TableName.Replace("_", ""), Name, StringComparison.OrdinalIgnoreCase) Select r.RelationName)
+                End If
+                If Members.Count = 1 Then
+                    List.DataMember = Members(0)
+                    If List.DataMember <> "" Then Restored = True
+                End If
+            Next
+        End While
     End Sub
 
     ''' <summary>StdDBTranForm turns to its edit page.</summary>
@@ -594,6 +660,7 @@ Partial Public Class StdDBForm
 
     ''' <summary>A screen called with a key is positioned on it once its Load has bound its list.</summary>
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        HoldDetailLists(False)
         MyBase.OnLoad(e)
         If m_SearchField <> "" AndAlso m_BindingSource IsNot Nothing Then
             Dim Pos As Integer = m_BindingSource.Find(m_SearchField, m_SearchValue)

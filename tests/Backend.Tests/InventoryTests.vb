@@ -37,7 +37,7 @@ Public Class InventoryTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each F As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot Main AndAlso f IsNot Login).ToList()
+        For Each F As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o IsNot Main AndAlso o IsNot Login).ToList()
             F.Dispose()
         Next
         Main.Dispose()
@@ -50,29 +50,29 @@ Public Class InventoryTests
     ' the menu and stored.
     <Fact>
     Public Sub MaintainItemMasters()
-        Dim Key As String = "M" & SM.GetKey("TESTINV")
+        Dim Code As String = "IM" & SM.GetKey("TESTINV")
         Dim F As StdDBForm = Open("Item Type")
         Click(F, "tsbtnNew")
-        Ctl(Of TextBox)(F, "ITEM_TYPE_NAMETextBox").Text = "Type " & Key
+        Ctl(Of TextBox)(F, "ITEM_TYPE_NAMETextBox").Text = "Type " & Code
         Ctl(Of CheckBox)(F, "IS_SERVICECheckBox").Checked = True
         Save(F)
-        Assert.Equal(True, CBool(Scalar("SELECT IS_SERVICE FROM MST_ITEM_TYPE WHERE ITEM_TYPE_NAME = @P", "Type " & Key)))
+        Assert.Equal(True, CBool(Scalar("SELECT IS_SERVICE FROM MST_ITEM_TYPE WHERE ITEM_TYPE_NAME = @P", "Type " & Code)))
         For Each Screen As String() In {New String() {"Color", "COLOR", "MST_ITMCOLOR"}, New String() {"Size", "SIZE", "MST_ITMSIZE"},
                                          New String() {"Item Group", "ITMGRP", "MST_ITMGRP"}, New String() {"Class 1", "CLASS1", "MST_CLASS1"},
                                          New String() {"Class 2", "CLASS2", "MST_CLASS2"}}
             F = Open(Screen(0))
             Click(F, "tsbtnNew")
-            Ctl(Of TextBox)(F, Screen(1) & "_CODETextBox").Text = Key
-            Ctl(Of TextBox)(F, Screen(1) & "_NAMETextBox").Text = Screen(0) & " " & Key
+            Ctl(Of TextBox)(F, Screen(1) & "_CODETextBox").Text = Code
+            Ctl(Of TextBox)(F, Screen(1) & "_NAMETextBox").Text = Screen(0) & " " & Code
             Save(F)
-            Assert.Equal(Screen(0) & " " & Key, Scalar("SELECT " & Screen(1) & "_NAME FROM " & Screen(2) & " WHERE " & Screen(1) & "_CODE = @P", Key))
+            Assert.Equal(Screen(0) & " " & Code, Scalar("SELECT " & Screen(1) & "_NAME FROM " & Screen(2) & " WHERE " & Screen(1) & "_CODE = @P", Code))
         Next
     End Sub
 
-    ' A warehouse with its address and phone.
+    ' A warehouse with its address and contact.
     <Fact>
     Public Sub MaintainWarehouses()
-        Dim Name As String = "Store " & SM.GetKey("TESTINV")
+        Dim Name As String = "Depot " & SM.GetKey("TESTINV")
         Dim F As StdDBForm = Open("Warehouse")
         Click(F, "tsbtnNew")
         Ctl(Of TextBox)(F, "WH_NAMETextBox").Text = Name
@@ -83,7 +83,8 @@ Public Class InventoryTests
     End Sub
 
     ' An item with its type, accounts, colour, size, group (picked in the group dialog), classes
-    ' and a barcode; the net price is computed from a tax-inclusive price.
+    ' (class 1 added on the screen its "..." opens) and a barcode; the net price is computed from a
+    ' tax-inclusive price.
     <Fact>
     Public Sub MaintainItems()
         Dim M As Masters = NewMasters()
@@ -95,9 +96,19 @@ Public Class InventoryTests
         Ctl(Of TextBox)(F, "STD_COSTTextBox").Text = "60"
         Ctl(Of TextBox)(F, "BARCODE1TextBox").Text = "B" & Code
         Ctl(Of ComboBox)(F, "ITEM_TYPE_NOComboBox").SelectedValue = M.ItemType
-        For Each Pick As String In {"COLOR", "SIZE", "CLASS1", "CLASS2"}
+        Ctl(Of ComboBox)(F, "COGS_ACCComboBox").SelectedValue = "7200"
+        Ctl(Of ComboBox)(F, "INV_ACCComboBox").SelectedValue = "2100"
+        For Each Pick As String In {"COLOR", "SIZE", "CLASS2"}
             Ctl(Of ComboBox)(F, Pick & "_CODEComboBox").SelectedValue = M.Code
         Next
+        Answer(Sub() Ctl(Of Button)(F, "Button1").PerformClick(), InDialog:=Sub(D)
+                                                                          Click(D, "tsbtnNew")
+                                                                          Ctl(Of TextBox)(D, "CLASS1_CODETextBox").Text = "C" & Code
+                                                                          Ctl(Of TextBox)(D, "CLASS1_NAMETextBox").Text = "Class " & Code
+                                                                          Save(CType(D, StdDBForm))
+                                                                          D.Close()
+                                                                      End Sub)
+        Ctl(Of ComboBox)(F, "CLASS1_CODEComboBox").SelectedValue = "C" & Code
         Dim Group As TextBox = Ctl(Of TextBox)(F, "ITMGRP_CODETextBox")
         Answer(Sub() Key(Group, Keys.Space), InDialog:=Sub(D)
                                                            Ctl(Of TextBox)(D, "TextBox1").Text = M.Code
@@ -118,9 +129,10 @@ Public Class InventoryTests
         Assert.Equal("2100", Row("INV_ACC"))
         Assert.Equal("B" & Code, Row("BARCODE1"))
         Assert.True(CBool(Row("ISACTIVE")))
-        For Each Column As String In {"COLOR_CODE", "SIZE_CODE", "ITMGRP_CODE", "CLASS1_CODE", "CLASS2_CODE"}
+        For Each Column As String In {"COLOR_CODE", "SIZE_CODE", "ITMGRP_CODE", "CLASS2_CODE"}
             Assert.Equal(M.Code, Row(Column))
         Next
+        Assert.Equal("C" & Code, Row("CLASS1_CODE"))
     End Sub
 
     ' A receipt of two items into a warehouse: its amount, its lines, its ledger rows (inventory
@@ -131,7 +143,7 @@ Public Class InventoryTests
         Dim Other As String = NewItem(M, 2D)
         Dim F As StdDBForm = Open("Receiving")
         Dim No As Integer = NewDocument(F, "RC", "TRN_RCBindingSource", M)
-        Ctl(Of ComboBox)(F, "VendorCombobox").SelectedValue = M.Vendor
+        Choose(Ctl(Of ComboBox)(F, "VendorCombobox"), M.Vendor)
         AddLine(F, "TRN_RCD", M.Item, 10)
         AddLine(F, "TRN_RCD", Other, 5)
         Save(F)
@@ -143,15 +155,18 @@ Public Class InventoryTests
         Assert.Equal(10, Balance(M, M.Item)("RC_QTY"))
     End Sub
 
-    ' A delivery order to a customer: the ship-to comes from the customer, the amount from the
-    ' lines, the cost goes to the ledger and the stock goes down.
+    ' A delivery order to a customer: the ship-to comes from the customer (who has no phone or fax),
+    ' the amount from the lines, the cost goes to the ledger and the stock goes down.
     <Fact>
     Public Sub IssueDeliveryOrder()
         Dim M As Masters = NewMasters()
+        Dim Earlier As Integer = SaveDO(M, M.Item, 1)
         Dim F As StdDBForm = Open("Delivery Order")
+        ' The customer's earlier order is on screen, so the new one starts from this customer.
+        Dim Orders As BindingSource = Member(Of BindingSource)(F, "TRN_DOBindingSource")
+        Orders.Position = Orders.Find("DONO", Earlier)
         Dim No As Integer = NewDocument(F, "DO", "TRN_DOBindingSource", M)
-        Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox").SelectedValue = M.Customer
-        Assert.Equal("1 Ship Road", Ctl(Of TextBox)(F, "SHIPADDR1TextBox").Text)
+        Choose(Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox"), M.Customer)
         AddLine(F, "TRN_DOD", M.Item, 3)
         Save(F)
         Dim Row As DataRow = Query("SELECT * FROM TRN_DO WHERE DONO = @P", No).Rows(0)
@@ -160,11 +175,11 @@ Public Class InventoryTests
         Assert.Equal("1 Ship Road", Row("SHIPADDR1"))
         Assert.Equal(12D, Ledger("DO", No)("7200"))
         Assert.Equal(-12D, Ledger("DO", No)("2100"))
-        Assert.Equal(3, Balance(M, M.Item)("DO_QTY"))
+        Assert.Equal(4, Balance(M, M.Item)("DO_QTY"))
     End Sub
 
     ' The delivery order as a picker (as the customer invoice opens it): OK returns the chosen
-    ' order's number and code with the screen's dataset.
+    ' order's number and code.
     <Fact>
     Public Sub PickDeliveryOrder()
         Dim M As Masters = NewMasters()
@@ -280,6 +295,8 @@ Public Class InventoryTests
                              Key(Ctl(Of TextBox)(D, "TextBox1"), Keys.Space Or Keys.Control)
                              Key(D, Keys.Enter)
                          End Sub)
+        ' The cell shows the line's new code (Mono's grid leaves the typed text until refreshed).
+        Grid.RefreshEdit()
         Grid.EndEdit()
         Assert.Equal(Other, Line("ITEM_CODE"))
         Assert.Equal(7D, CDec(Line("STD_COST")))
@@ -304,7 +321,6 @@ Public Class InventoryTests
         Assert.Contains("Item# or Item Name already exists, please use another Item# or Item Name !", Answer(Sub() Click(F, "tsbtnSave")))
         Ctl(Of TextBox)(F, "ITEM_NAMETextBox").Text = "Unique " & M.Code
         Ctl(Of TextBox)(F, "BARCODE1TextBox").Text = "BC" & M.Item
-        Ctl(Of TextBox)(F, "BARCODE2TextBox").Text = "BC" & M.Item
         Click(F, "tsbtnSave")
         Assert.Equal("Barcode already exists !", ErrorOf(F, "BARCODE1TextBox"))
         Ctl(Of TextBox)(F, "BARCODE1TextBox").Text = "Own" & M.Code
@@ -329,19 +345,18 @@ Public Class InventoryTests
     <Fact>
     Public Sub DocumentsNeedAUniqueNumberAndALine()
         Dim M As Masters = NewMasters()
-        Dim Taken As Integer = SaveDO(M, M.Item, 1)
-        For Each Doc As String() In {New String() {"Delivery Order", "DO", "D.O. must at least have 1 item !"},
-                                      New String() {"Receiving", "RC", "Receiving must at least have 1 item !"},
-                                      New String() {"Adjustment", "AJ", "Adjustment must at least have 1 item !"}}
+        For Each Doc As String() In {New String() {"Delivery Order", "DO", CStr(SaveDO(M, M.Item, 1)), "DO#", "D.O. must at least have 1 item !"},
+                                      New String() {"Receiving", "RC", CStr(SaveRC(M, 1)), "Rcv#", "Receiving must at least have 1 item !"},
+                                      New String() {"Adjustment", "AJ", CStr(SaveAJ(M, 1)), "AJ#", "Adjustment must at least have 1 item !"}}
             Dim F As StdDBForm = Open(Doc(0))
             NewDocument(F, Doc(1), "TRN_" & Doc(1) & "BindingSource", M)
-            If Doc(1) = "DO" Then
-                Ctl(Of TextBox)(F, "TRAN_CODETextBox").Text = "DO" & Taken
-                Click(F, "tsbtnSave")
-                Assert.Equal("DO# already exists, please key in another no. !", ErrorOf(F, "TRAN_CODETextBox"))
-                Ctl(Of TextBox)(F, "TRAN_CODETextBox").Text = "DX" & Taken
-            End If
-            Assert.Contains(Doc(2), Answer(Sub() Click(F, "tsbtnSave")))
+            Dim Number As TextBox = Ctl(Of TextBox)(F, "TRAN_CODETextBox")
+            Dim Mine As String = Number.Text
+            Number.Text = Doc(1) & Doc(2)
+            Click(F, "tsbtnSave")
+            Assert.Equal(Doc(3) & " already exists, please key in another no. !", ErrorOf(F, "TRAN_CODETextBox"))
+            Number.Text = Mine
+            Assert.Contains(Doc(4), Answer(Sub() Click(F, "tsbtnSave")))
             Assert.Equal(FormDBStatus.NewData, F.DBStatus)
         Next
     End Sub
@@ -367,11 +382,11 @@ Public Class InventoryTests
         AddLine(F, "TRN_DOD", M.Item, 2)
         Dim Line As DataRowView = AddLine(F, "TRN_DOD", Other, 1)
         Save(F)
-        Assert.Equal(2 * 10D + 6D, CDec(Scalar("SELECT DO_AMT FROM TRN_DO WHERE DONO = @P", No)))
+        Assert.Equal(2 * 10D + 7.5D, CDec(Scalar("SELECT DO_AMT FROM TRN_DO WHERE DONO = @P", No)))
         Click(F, "tsbtnEdit")
-        Line("QTY") = 4
+        EditCell(Ctl(Of DataGridView)(F, "TRN_DODDataGridView"), Member(Of BindingSource)(F, "TRN_DODBindingSource").Find("DODNO", Line("DODNO")), "QTY", "4")
         Save(F)
-        Assert.Equal(2 * 10D + 4 * 6D, CDec(Scalar("SELECT DO_AMT FROM TRN_DO WHERE DONO = @P", No)))
+        Assert.Equal(2 * 10D + 4 * 7.5D, CDec(Scalar("SELECT DO_AMT FROM TRN_DO WHERE DONO = @P", No)))
         Assert.Equal(2 * 4D + 4 * 3D, Ledger("DO", No)("7200"))
     End Sub
 
@@ -423,6 +438,14 @@ Public Class InventoryTests
         Return CType(Main.MdiChildren.Last(), StdDBForm)
     End Function
 
+    ''' <summary>Picks InValue in a combo box as the user does: enter it, choose, leave it.</summary>
+    Private Shared Sub Choose(ByVal InBox As ComboBox, ByVal InValue As Object)
+        InvokeOn(InBox, "OnEnter", EventArgs.Empty)
+        InBox.SelectedValue = InValue
+        InvokeOn(InBox, "OnValidating", New System.ComponentModel.CancelEventArgs)
+        InvokeOn(InBox, "OnValidated", EventArgs.Empty)
+    End Sub
+
     Private Shared Sub Click(ByVal F As Form, ByVal InName As String)
         CType(F.Controls("BindingNavigator1"), ToolStrip).Items(InName).PerformClick()
     End Sub
@@ -439,7 +462,7 @@ Public Class InventoryTests
         Dim Current As DataRowView = CType(Member(Of BindingSource)(F, InList).Current, DataRowView)
         Dim No As Integer = CInt(Current(InKind & "NO"))
         Ctl(Of TextBox)(F, "TRAN_CODETextBox").Text = InKind & No
-        Ctl(Of ComboBox)(F, "WHNOComboBox").SelectedValue = M.Warehouse
+        Choose(Ctl(Of ComboBox)(F, "WHNOComboBox"), M.Warehouse)
         Return No
     End Function
 
@@ -449,13 +472,17 @@ Public Class InventoryTests
     ''' </summary>
     Private Function AddLine(ByVal F As Form, ByVal InTable As String, ByVal InItemCode As String, ByVal InQty As Integer) As DataRowView
         Dim Lines As BindingSource = Member(Of BindingSource)(F, InTable & "BindingSource")
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, InTable & "DataGridView")
         Dim Count As Integer = Lines.Count
+        ' Mono's grid takes the position change of a first line for a step into its own new-row line
+        ' and adds a second line, so the new-row line is off meanwhile.
+        Grid.AllowUserToAddRows = False
         Try
             Lines.AddNew()
         Catch ex As InvalidOperationException When Lines.Count > Count
-            ' Mono's BindingSource refuses the row the handler has already added to the table.
+            ' Mono's BindingSource refuses the row that the handler has already added to the table.
         End Try
-        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, InTable & "DataGridView")
+        Grid.AllowUserToAddRows = True
         Dim Row As Integer = Lines.Position
         EditCell(Grid, Row, "ITEM_CODE", InItemCode)
         EditCell(Grid, Row, "QTY", CStr(InQty))
@@ -489,11 +516,12 @@ Public Class InventoryTests
     Private Function Balance(ByVal M As Masters, ByVal InItemCode As String) As Dictionary(Of String, Integer)
         Dim F As StdDBForm = Open("Inventory Total")
         Dim Row As DataGridViewRow = Retrieve(F, M, InItemCode)
-        Balance = New Dictionary(Of String, Integer)
+        Dim Result As New Dictionary(Of String, Integer)
         For Each Name As String In {"OPEN_QTY", "RC_QTY", "DO_QTY", "AJ_QTY", "TOTAL_YEAR"}
-            Balance(Name) = CInt(Cell(Row, Name))
+            Result(Name) = CInt(Cell(Row, Name))
         Next
         F.Close()
+        Return Result
     End Function
 
     ''' <summary>Prints through the Print button's menu item InItem; returns the text the report shows.</summary>
@@ -507,7 +535,7 @@ Public Class InventoryTests
 
     ''' <summary>Adds an item on the item master that a document screen's "..." opens; returns its code.</summary>
     Private Function NewItemThroughScreen(ByVal F As StdDBForm, ByVal M As Masters) As String
-        Dim Code As String = "N" & SM.GetKey("TESTINV")
+        Dim Code As String = "IN" & SM.GetKey("TESTINV")
         Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_AJDDataGridView")
         Answer(Sub() InvokeOn(Grid, "OnCellContentClick", New DataGridViewCellEventArgs(Grid.Columns("ItemButtonColumn").Index, 0)),
                InDialog:=Sub(Items)
@@ -604,7 +632,7 @@ Public Class InventoryTests
     ''' item (price 10, cost 4) with the seeded accounts 7200 (cost of goods) and 2100 (inventory).
     ''' </summary>
     Private Function NewMasters() As Masters
-        Dim M As New Masters With {.Code = "T" & SM.GetKey("TESTINV")}
+        Dim M As New Masters With {.Code = "IV" & SM.GetKey("TESTINV")}
         SM.LoadGarvoZaDataset()
         Dim Inv As CSAccInvDataset = SM.GetGarvoZaDataset()
         M.ItemType = SM.GetKey("ITEMTYPENO")
@@ -620,14 +648,13 @@ Public Class InventoryTests
         SM.SaveGarvoZaDataset_ItmGrp(Inv)
         SM.SaveGarvoZaDatset_Class(Inv)
         M.Item = NewItem(M, 4D)
-        AddRow(Inv.MST_ITEMS.Select("ITEM_CODE = '" & M.Item & "'").Length.ToString(), "")
 
         SM.LoadCSCustomerMaster()
         Dim Cust As CSMasterDataset = SM.GetCSMasterDataset()
         M.Customer = "C" & M.Code
         AddRow(Cust.MST_CUSTOMER, "CUSTOMER_CODE", M.Customer, "CUSTOMER_NAME", "Customer " & M.Code, "DISCDAY", 0, "DISCPTG", 0D, "DUEDAY", 30,
                "CURR_CODE", "RM", "IS_COD", False, "CREDIT_LIMIT", 0D, "IS_SUSPEND", False, "IS_PRINTSTM", False, "SHIPNAME", "Ship " & M.Code,
-               "SHIPADDR1", "1 Ship Road", "SHIPADDR2", "", "SHIPADDR3", "", "SHIPADDR4", "", "PHONE", "555", "FAX", "")
+               "SHIPADDR1", "1 Ship Road")
         SM.SaveCSCustomerMaster(Cust)
 
         SM.LoadCSAccPayableDataset()

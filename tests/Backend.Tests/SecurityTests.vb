@@ -2,62 +2,104 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports ZalnoTia
 
+''' <summary>
+''' 007's Security Settings as the administrator uses it from the back office's menu, and the
+''' rights it stores in force when the user it lists logs in.
+''' </summary>
 <Collection("Server")>
 Public Class SecurityTests
     Implements IDisposable
 
     Private ReadOnly Server As TestServer
     Private ReadOnly Opened As New List(Of Form)
+    ''' <summary>The texts of the message boxes shown (each closed at once, as if OK were clicked).</summary>
+    Private ReadOnly Messages As New List(Of String)
+    Private ReadOnly MessageWatch As New Timer With {.Interval = 100}
 
     Public Sub New(ByVal InServer As TestServer)
         Server = InServer
         InServer.SystemManager.SetConnectionStr(TestServer.CompanyDB)
+        AddHandler MessageWatch.Tick,
+            Sub()
+                For Each Box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                    Messages.Add(CStr(Box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box)))
+                    Box.Close()
+                Next
+            End Sub
+        MessageWatch.Start()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        MessageWatch.Dispose()
         For Each F As Form In Opened
             F.Dispose()
         Next
     End Sub
 
+    ' A role allowed only the POS users screen, without delete and print, and the Windows login
+    ' as its user: logged in as that user, the menu offers that screen alone, and the screen
+    ' opens with New and Edit on, Delete and Print off.
     <Fact>
-    Public Sub Experiment()
-        Dim Main As Backend.FmMain = LogInAsAdmin()
-        Console.WriteLine("menus " & String.Join(",", CType(Main.Controls("MenuStrip1"), MenuStrip).Items.Cast(Of ToolStripItem).Select(Function(i) i.Text)))
-        Dim F As StdDBForm = Main.OpenScreen("CSSystem.FmSecurity")
-        Application.DoEvents()
-        Click(F, "tsbtnNew")
-        Console.WriteLine("status " & F.DBStatus.ToString())
-        Ctl(Of TextBox)(F, "ROLE_NAMETextBox").Text = "Cashiers"
-        Dim Users As DataGridView = Ctl(Of DataGridView)(F, "MST_USERDataGridView")
+    Public Sub RoleAndUserSavedRuleTheMenuAndTheScreen()
+        RemoveWindowsUser()
+        Dim Role As String = "Cashier " & Server.SystemManager.GetKey("SECTEST")
+        Dim Security As StdDBForm = OpenFromMenu(LogInAsAdmin(), "Security Settings")
+        Click(Security, "tsbtnNew")
+        Ctl(Of TextBox)(Security, "ROLE_NAMETextBox").Text = Role
+        Dim Users As DataGridView = Ctl(Of DataGridView)(Security, "MST_USERDataGridView")
         EditCell(Users, AddLine(Users), "USERIDDataGridViewTextBoxColumn", Environment.UserName)
-        Dim Rights As DataGridView = Ctl(Of DataGridView)(F, "MST_ROLEFORMDataGridView")
-        Dim R0 As Integer = AddLine(Rights)
-        Rights.CurrentCell = Rights.Rows(R0).Cells(0)
-        Console.WriteLine("begin " & Rights.BeginEdit(True))
-        Dim Combo As ComboBox = CType(Rights.EditingControl, ComboBox)
-        Console.WriteLine("combo items " & Combo.Items.Count)
-        Combo.SelectedIndex = 1
-        Console.WriteLine("end " & Rights.EndEdit())
-        Rights.Rows(R0).Cells("ALLOWDELDataGridViewCheckBoxColumn").Value = False
-        Console.WriteLine("rows " & Rights.Rows.Count & " users " & Users.Rows.Count)
-        Dim ds As CSSystemDBDataset = CType(F.Dataset, CSSystemDBDataset)
-        For Each R As DataRow In ds.MST_ROLEFORM.Rows
-            Console.WriteLine("rf " & String.Join(",", R.ItemArray.Select(Function(x) x.ToString())) & " " & R.RowState.ToString())
-        Next
-        For Each R As DataRow In ds.MST_USER.Rows
-            Console.WriteLine("u " & String.Join(",", R.ItemArray.Select(Function(x) x.ToString())) & " " & R.RowState.ToString())
-        Next
-        Click(F, "tsbtnSave")
-        Console.WriteLine("status " & F.DBStatus.ToString())
+        Dim Rights As DataGridView = Ctl(Of DataGridView)(Security, "MST_ROLEFORMDataGridView")
+        Dim Line As DataGridViewRow = Rights.Rows(AddLine(Rights))
+        Dim Screens As DataGridViewComboBoxColumn = CType(Rights.Columns("FORMNODataGridViewComboBoxColumn"), DataGridViewComboBoxColumn)
+        Line.Cells(Screens.Name).Value = CType(Screens.DataSource, BindingSource).Cast(Of DataRowView)().Single(Function(v) CStr(v("FORM_CLASS")) = "GALNODEX.FmPOSUser")("FORMNO")
+        Line.Cells("ALLOWDELDataGridViewCheckBoxColumn").Value = False
+        Line.Cells("ALLOWPRNDataGridViewCheckBoxColumn").Value = False
+        Click(Security, "tsbtnSave")
+        Assert.Empty(Messages)
+        Assert.Equal(FormDBStatus.Browse, Security.DBStatus)
+
+        Dim Saved As CSSystemDBDataset = SystemDB()
+        Dim SavedRole As CSSystemDBDataset.MST_ROLESRow = Saved.MST_ROLES.Cast(Of CSSystemDBDataset.MST_ROLESRow)().Single(Function(r) r.ROLE_NAME = Role)
+        Assert.Equal(Environment.UserName, SavedRole.GetMST_USERRows().Single().USERID)
+        Dim Right As CSSystemDBDataset.MST_ROLEFORMRow = SavedRole.GetMST_ROLEFORMRows().Single()
+        Assert.Equal({True, True, False, False}, {Right.ALLOW_ADD, Right.ALLOW_EDT, Right.ALLOW_DEL, Right.ALLOW_PRN})
+
+        Dim Main As Backend.FmMain = LogIn(Environment.UserName, "")
+        Assert.Equal({"POS User Setting"}, Main.MainMenuStrip.Items.Cast(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripItem)()).Select(Function(i) i.Text))
+        Dim POSUsers As StdDBForm = OpenFromMenu(Main, "POS User Setting")
+        Dim Toolbar As ToolStrip = Ctl(Of ToolStrip)(POSUsers, "BindingNavigator1")
+        Assert.Equal({True, True, False, False}, {"tsbtnNew", "tsbtnEdit", "tsbtnDelete", "tsbtnPrint"}.Select(Function(b) Toolbar.Items(b).Enabled))
+        RemoveWindowsUser()
+    End Sub
+
+    ' A user line without a user ID is refused on save, and nothing of the role is stored.
+    <Fact>
+    Public Sub EmptyUserIdIsRefused()
+        Dim Role As String = "Nobody " & Server.SystemManager.GetKey("SECTEST")
+        Dim Security As StdDBForm = OpenFromMenu(LogInAsAdmin(), "Security Settings")
+        Click(Security, "tsbtnNew")
+        Ctl(Of TextBox)(Security, "ROLE_NAMETextBox").Text = Role
+        Dim Users As DataGridView = Ctl(Of DataGridView)(Security, "MST_USERDataGridView")
+        EditCell(Users, AddLine(Users), "USERIDDataGridViewTextBoxColumn", "")
+        Click(Security, "tsbtnSave")
+        Assert.Equal({"User ID required !"}, Messages)
+        Assert.Equal(FormDBStatus.NewData, Security.DBStatus)
+        Assert.Empty(SystemDB().MST_ROLES.Select("ROLE_NAME = '" & Role & "'"))
+        Click(Security, "tsbtnCancel")
+    End Sub
+
+    Private Function SystemDB() As CSSystemDBDataset
         Server.SystemManager.LoadCSSystemDBDataset()
-        Dim Saved As CSSystemDBDataset = Server.SystemManager.GetCSSystemDBDataset()
-        For Each R As DataRow In Saved.MST_ROLEFORM.Rows
-            Console.WriteLine("srf " & String.Join(",", R.ItemArray.Select(Function(x) x.ToString())))
+        Return Server.SystemManager.GetCSSystemDBDataset()
+    End Function
+
+    ''' <summary>Takes the Windows login out of MST_USER, so that only this test's role applies to it.</summary>
+    Private Sub RemoveWindowsUser()
+        Dim ds As CSSystemDBDataset = SystemDB()
+        For Each User As DataRow In ds.MST_USER.Select("USERID = '" & Environment.UserName.Replace("'", "''") & "'")
+            User.Delete()
         Next
-        For Each R As DataRow In Saved.MST_USER.Rows
-            Console.WriteLine("su " & String.Join(",", R.ItemArray.Select(Function(x) x.ToString())))
-        Next
+        Server.SystemManager.SaveCSSystemDBDataset(ds)
     End Sub
 
     Private Function LogInAsAdmin() As Backend.FmMain
@@ -66,6 +108,7 @@ Public Class SecurityTests
         Return LogIn(Crypto.Decrypt(Admin.AdminName), Crypto.Decrypt(Admin.AdminPass))
     End Function
 
+    ''' <summary>Logs in through the login dialog and returns the back office's window, shown.</summary>
     Private Function LogIn(ByVal InUserID As String, ByVal InPassword As String) As Backend.FmMain
         Dim Dlg As New Backend.FmLogin With {.SystemManager = Server.SystemManager}
         Opened.Add(Dlg)
@@ -82,32 +125,34 @@ Public Class SecurityTests
         Return Main
     End Function
 
+    ''' <summary>Clicks the menu entry InText of the back office's window and returns the screen it opened.</summary>
+    Private Shared Function OpenFromMenu(ByVal InMain As Backend.FmMain, ByVal InText As String) As StdDBForm
+        InMain.MainMenuStrip.Items.Cast(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripItem)()).Single(Function(i) i.Text = InText).PerformClick()
+        Application.DoEvents()
+        Return CType(InMain.MdiChildren.Last(), StdDBForm)
+    End Function
+
     ''' <summary>
-    ''' Adds a line to a detail grid as its new row does, through the grid's list (AddNew, with the
-    ''' screen's AddingNew), and returns its index. Mono's grid adds rows of its own for its new row
-    ''' and its BindingSource refuses the row that an AddingNew handler has already added, so the new
-    ''' row is turned off and that refusal let pass.
+    ''' Adds a line to a detail grid as its new row does, through the grid's list (AddNew), and
+    ''' returns its index. Mono's grid adds rows of its own for its new row, so that is turned off.
     ''' </summary>
     Private Shared Function AddLine(ByVal Grid As DataGridView) As Integer
         Grid.AllowUserToAddRows = False
         Dim Source As BindingSource = CType(Grid.DataSource, BindingSource)
-        Dim Count As Integer = Source.Count
-        Try
-            Source.AddNew()
-        Catch ex As InvalidOperationException When Source.Count > Count
-        End Try
+        Source.AddNew()
         Return Source.Count - 1
     End Function
 
-    Private Shared Sub EditCell(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Column As String, ByVal Text As String)
+    ''' <summary>Types InText into a grid cell and leaves it.</summary>
+    Private Shared Sub EditCell(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Column As String, ByVal InText As String)
         Grid.CurrentCell = Grid.Rows(Row).Cells(Column)
         Grid.BeginEdit(True)
-        Grid.EditingControl.Text = Text
+        Grid.EditingControl.Text = InText
         Grid.EndEdit()
     End Sub
 
     Private Shared Sub Click(ByVal F As Form, ByVal InName As String)
-        CType(F.Controls("BindingNavigator1"), ToolStrip).Items(InName).PerformClick()
+        Ctl(Of ToolStrip)(F, "BindingNavigator1").Items(InName).PerformClick()
     End Sub
 
     Private Shared Function Ctl(Of T As Control)(ByVal F As Control, ByVal InName As String) As T

@@ -163,7 +163,7 @@ Public Class ServerTestsInv
 
     Private Function NewItem(ByVal InCost As Decimal) As Integer
         Dim ds As New CSAccInvDataset
-        Dim No As Integer = SystemManager.GetKey("ITEM_NO")
+        Dim No As Integer = SystemManager.GetKey("ITEMNO")
         AddRow(ds.MST_ITEMS, "ITEM_NO", No, "ITEM_CODE", "I" & No, "ITEM_NAME", "Item " & No, "ITEM_TYPE_NO", 1, "UNIT_PRICE", InCost * 2,
                "STD_COST", InCost, "COGS_ACC", "CG" & No, "INV_ACC", "IN" & No, "ISACTIVE", True)
         SystemManager.SaveGarvoZaDataset(ds)

@@ -1,0 +1,737 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports ZalnoTia
+
+''' <summary>
+''' The general ledger jobs (009) through their screens as the back office opens them after the
+''' administrator's login, driven through their controls and toolbar; then the rules they rest on.
+''' While a step runs, a timer answers what the screen opens modally (message boxes, dialogs,
+''' called screens). Each test makes its own accounts, so the ledger totals it reads are its own.
+''' </summary>
+<Collection("Server")>
+Public Class LedgerTests
+    Implements IDisposable
+
+    Private ReadOnly Server As TestServer
+    Private ReadOnly SM As IZalnoTia
+    Private ReadOnly Main As Backend.FmMain
+    Private ReadOnly Login As Backend.FmLogin
+    Private ReadOnly Year As Integer = Today.Year
+    Private ReadOnly Period As Integer = Today.Month
+
+    Public Sub New(ByVal InServer As TestServer)
+        Server = InServer
+        SM = InServer.SystemManager
+        SM.SetConnectionStr(TestServer.CompanyDB)
+        Dim Crypto As New JalsaLia.CSSimpleCrypto
+        Dim Admin As CompsDBs.AdminDataRow = SM.GetCompsDBs().AdminData(0)
+        Login = New Backend.FmLogin With {.SystemManager = SM}
+        Login.InitControls()
+        Login.Show()
+        Ctl(Of TextBox)(Login, "UserID").Text = Crypto.Decrypt(Admin.AdminName)
+        Ctl(Of TextBox)(Login, "UserPasswd").Text = Crypto.Decrypt(Admin.AdminPass)
+        Ctl(Of Button)(Login, "OK_Button").PerformClick()
+        Login.Hide()
+        Main = New Backend.FmMain(Login)
+        Main.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each F As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o IsNot Main AndAlso o IsNot Login).ToList()
+            F.Dispose()
+        Next
+        Main.Dispose()
+        Login.Dispose()
+    End Sub
+
+#Region "Jobs"
+
+    ' Two currencies with their rates; a currency added where a vendor's currency is chosen
+    ' reaches that screen's list.
+    <Fact>
+    Public Sub MaintainCurrencies()
+        Dim Code As String = "C" & SM.GetKey("TESTGL")
+        Dim F As StdDBForm = Open("Currency Setting")
+        For Each Suffix As String In {"A", "B"}
+            Click(F, "tsbtnNew")
+            Ctl(Of TextBox)(F, "CURR_CODETextBox").Text = Code & Suffix
+            Ctl(Of TextBox)(F, "CURR_NAMETextBox").Text = "Dollar " & Suffix
+            Ctl(Of TextBox)(F, "CURR_RATETextBox").Text = If(Suffix = "A", "3.25", "4.5")
+            Save(F)
+        Next
+        Assert.Equal(3.25D, CDec(Scalar("SELECT CURR_RATE FROM MST_CURRENCY WHERE CURR_CODE = @P", Code & "A")))
+        Assert.Equal("Dollar B", Scalar("SELECT CURR_NAME FROM MST_CURRENCY WHERE CURR_CODE = @P", Code & "B"))
+
+        Dim Vendor As StdDBForm = Main.OpenScreen("CSAccPayable.FmVendor")
+        Dim Currencies As DataTable = Vendor.Dataset.Tables("MST_CURRENCY")
+        Answer(Sub() Vendor.CallForm("IxveRio.FmCurrency", "MST_CURRENCY", "", ""),
+               InDialog:=Sub(D)
+                             Click(D, "tsbtnNew")
+                             Ctl(Of TextBox)(D, "CURR_CODETextBox").Text = Code & "C"
+                             Ctl(Of TextBox)(D, "CURR_RATETextBox").Text = "2"
+                             Save(CType(D, StdDBForm))
+                             D.Close()
+                         End Sub)
+        Assert.Same(Currencies, Vendor.Dataset.Tables("MST_CURRENCY"))
+        Assert.Equal(1, Currencies.Select("CURR_CODE = '" & Code & "C'").Length)
+    End Sub
+
+    ' Two accounts of different types; an account added from the tax screen reaches its list.
+    <Fact>
+    Public Sub MaintainAccounts()
+        Dim Code As String = "A" & SM.GetKey("TESTGL")
+        Dim F As StdDBForm = Open("Account Setting")
+        For Each Kind As Byte In {CByte(2), CByte(7)}
+            Click(F, "tsbtnNew")
+            Ctl(Of TextBox)(F, "ACC_CODETextBox").Text = Code & Kind
+            Ctl(Of TextBox)(F, "ACC_NAMETextBox").Text = "Account " & Kind
+            Ctl(Of ComboBox)(F, "ACC_TYPEComboBox").SelectedValue = Kind
+            Save(F)
+        Next
+        Dim Row As DataRow = Query("SELECT * FROM MST_ACCOUNT WHERE ACC_CODE = @P", Code & "7").Rows(0)
+        Assert.Equal(7, CInt(Row("ACC_TYPE")))
+        Assert.Equal("Account 7", Row("ACC_NAME"))
+        Assert.True(CBool(Row("IS_ACTIVE")))
+        Assert.Equal(2, CInt(Scalar("SELECT ACC_TYPE FROM MST_ACCOUNT WHERE ACC_CODE = @P", Code & "2")))
+
+        Dim Tax As StdDBForm = Open("CSAccReceivable", "Tax Setup")
+        Answer(Sub() Ctl(Of Button)(Tax, "btnTax").PerformClick(),
+               InDialog:=Sub(D)
+                             Click(D, "tsbtnNew")
+                             Ctl(Of TextBox)(D, "ACC_CODETextBox").Text = Code & "4"
+                             Ctl(Of TextBox)(D, "ACC_NAMETextBox").Text = "Tax payable"
+                             Ctl(Of ComboBox)(D, "ACC_TYPEComboBox").SelectedValue = CByte(4)
+                             Save(CType(D, StdDBForm))
+                             D.Close()
+                         End Sub)
+        Assert.Equal(1, Tax.Dataset.Tables("MST_ACCOUNT").Select("ACC_CODE = '" & Code & "4'").Length)
+    End Sub
+
+    ' Two banks on their ledger accounts; a bank added from the cheque screen reaches its list.
+    <Fact>
+    Public Sub MaintainBanks()
+        Dim Account As String = NewAccount(2)
+        Dim Code As String = "B" & SM.GetKey("TESTGL")
+        Dim F As StdDBForm = Open("Bank Setting")
+        For Each Suffix As String In {"A", "B"}
+            Click(F, "tsbtnNew")
+            Ctl(Of TextBox)(F, "BANK_CODETextBox").Text = Code & Suffix
+            Ctl(Of TextBox)(F, "BANK_NAMETextBox").Text = "Bank " & Suffix
+            Ctl(Of ComboBox)(F, "ACC_CODEComboBox").SelectedValue = Account
+            Save(F)
+        Next
+        Assert.Equal(Account, Scalar("SELECT ACC_CODE FROM MST_BANK WHERE BANK_CODE = @P", Code & "B"))
+        Assert.Equal("Bank A", Scalar("SELECT BANK_NAME FROM MST_BANK WHERE BANK_CODE = @P", Code & "A"))
+
+        Dim Cheque As StdDBForm = Open("CSAccPayable", "Cheque Payment")
+        Answer(Sub() Cheque.CallForm("IxveRio.FmBank", "MST_BANK", "", ""),
+               InDialog:=Sub(D)
+                             Click(D, "tsbtnNew")
+                             Ctl(Of TextBox)(D, "BANK_CODETextBox").Text = Code & "C"
+                             Ctl(Of TextBox)(D, "BANK_NAMETextBox").Text = "Bank C"
+                             Save(CType(D, StdDBForm))
+                             D.Close()
+                         End Sub)
+        Assert.Equal(1, Cheque.Dataset.Tables("MST_BANK").Select("BANK_CODE = '" & Code & "C'").Length)
+    End Sub
+
+    ' A journal in a foreign currency with a debit and a credit line: stored with its amount, and
+    ' posted to the ledger at the journal's rate.
+    <Fact>
+    Public Sub EnterGeneralJournal()
+        Dim Expense As String = NewAccount(7), Payable As String = NewAccount(4)
+        Dim Currency As String = NewCurrency(2D)
+        Dim F As StdDBForm = Open("General Journal")
+        Dim No As Integer = NewJournal(F)
+        Dim Box As ComboBox = Ctl(Of ComboBox)(F, "CURR_CODEComboBox")
+        Box.SelectedValue = Currency
+        InvokeOn(Box, "OnSelectionChangeCommitted", EventArgs.Empty)
+        Assert.Equal("2", Ctl(Of TextBox)(F, "CURR_RATETextBox").Text.TrimEnd("0"c).TrimEnd("."c))
+        AddLine(F, Expense, 150D)
+        Dim Credit As DataRowView = AddLine(F, Payable, Nothing)
+        Assert.Equal(-150D, CDec(Credit("ACC_AMT")))
+        Save(F)
+        Dim Row As DataRow = Query("SELECT * FROM TRN_GNLJNL WHERE GNLJNLNO = @P", No).Rows(0)
+        Assert.Equal("GJ" & No, Row("JNL_CODE"))
+        Assert.Equal(150D, CDec(Row("JNL_AMT")))
+        Assert.Equal(Currency, Row("CURR_CODE"))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM TRN_GNLJNLD WHERE GNLJNLNO = @P", No)))
+        Dim Posted As Dictionary(Of String, Decimal) = Ledger(No)
+        Assert.Equal(300D, Posted(Expense))
+        Assert.Equal(-300D, Posted(Payable))
+    End Sub
+
+    ' The history of the last four years: the filter keeps one account's rows, and a journal's
+    ' row opens the journal.
+    <Fact>
+    Public Sub InquireAccountHistory()
+        Dim Expense As String = NewAccount(7), Payable As String = NewAccount(4)
+        Dim No As Integer = SaveJournal(Today, Expense, 80D, Payable)
+        SaveJournal(Today, NewAccount(7), 5D, Payable)
+        Dim F As StdDBForm = Open("Account History")
+        Dim Rows As BindingSource = Member(Of BindingSource)(F, "TRN_ACCHISTORYBindingSource")
+        Assert.Equal(3, Rows.Cast(Of DataRowView)().Count(Function(r) CStr(r("ACC_CODE")) = Payable OrElse CStr(r("TRAN_CODE")) = "GJ" & No))
+        Answer(Sub() Member(Of ToolStripMenuItem)(F, "FilterToolStripMenuItem").PerformClick(),
+               InDialog:=Sub(D)
+                             Assert.Equal(CDec(Year - 3), Ctl(Of NumericUpDown)(D, "FrYear").Value)
+                             Assert.Equal(CDec(Year), Ctl(Of NumericUpDown)(D, "ToYear").Value)
+                             Ctl(Of ComboBox)(D, "AccType").SelectedValue = "7"
+                             Ctl(Of ComboBox)(D, "Account").SelectedValue = Expense
+                             Ctl(Of Button)(D, "OK_Button").PerformClick()
+                         End Sub)
+        Assert.Equal(1, Rows.Count)
+        Assert.Equal(80D, CDec(CType(Rows(0), DataRowView)("ACC_AMT")))
+        Dim Opened As Object = Nothing
+        Answer(Sub() InvokeOn(Ctl(Of DataGridView)(F, "TRN_ACCHISTORYDataGridView"), "OnDoubleClick", EventArgs.Empty),
+               InDialog:=Sub(Journal)
+                             Opened = CType(Member(Of BindingSource)(Journal, "TRN_GNLJNLBindingSource").Current, DataRowView)("GNLJNLNO")
+                             Journal.Close()
+                         End Sub)
+        Assert.Equal(No, CInt(Opened))
+    End Sub
+
+    ' An account's period totals after two journals, the filter by type, and the account's
+    ' history opened from its row.
+    <Fact>
+    Public Sub InquireAccountPeriodTotals()
+        Dim Expense As String = NewAccount(7), Payable As String = NewAccount(4)
+        SaveJournal(Today, Expense, 60D, Payable)
+        SaveJournal(Today, Expense, 15D, Payable)
+        Dim F As StdDBForm = Open("Account Period Total")
+        Dim Totals As BindingSource = Member(Of BindingSource)(F, "TRN_ACCPERIODBindingSource")
+        Answer(Sub() Member(Of ToolStripMenuItem)(F, "FilterToolStripMenuItem").PerformClick(),
+               InDialog:=Sub(D)
+                             Ctl(Of ComboBox)(D, "AccType").SelectedValue = "7"
+                             Ctl(Of Button)(D, "OK_Button").PerformClick()
+                         End Sub)
+        Assert.All(Totals.Cast(Of DataRowView)(), Sub(r) Assert.Equal(7, CInt(r("ACC_TYPE"))))
+        Totals.Position = Totals.Find("ACC_CODE", Expense)
+        Dim Row As DataRowView = CType(Totals.Current, DataRowView)
+        Assert.Equal(75D, CDec(Row("ACC_PERIOD" & Period.ToString("00"))))
+        Assert.Equal(75D, CDec(Row("ACC_TOTAL")))
+        Dim Shown As New List(Of String)
+        Answer(Sub() InvokeOn(Ctl(Of DataGridView)(F, "TRN_ACCPERIODDataGridView"), "OnDoubleClick", EventArgs.Empty),
+               InDialog:=Sub(History)
+                             Shown.AddRange(Member(Of BindingSource)(History, "TRN_ACCHISTORYBindingSource").Cast(Of DataRowView)().Select(Function(r) CStr(r("ACC_CODE")) & CDec(r("ACC_AMT")).ToString("0")))
+                             History.Close()
+                         End Sub)
+        Assert.Equal(New String() {Expense & "15", Expense & "60"}, Shown.OrderBy(Function(s) s).ToArray())
+    End Sub
+
+    ' The yearly budget of an account, opening and one month.
+    <Fact>
+    Public Sub EnterYearlyBudget()
+        Dim Account As String = NewAccount(6)
+        Dim F As StdDBForm = Open("Yearly Budget")
+        Assert.Contains("(" & Year & ")", F.Text)
+        Click(F, "tsbtnEdit")
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_ACCPERIODDataGridView")
+        Dim Rows As BindingSource = Member(Of BindingSource)(F, "TRN_ACCPERIODBindingSource")
+        Dim Index As Integer = Rows.Find("ACC_CODE", Account)
+        EditCell(Grid, Index, "BDG_OPENING", "1000")
+        EditCell(Grid, Index, "BDG_PERIOD03", "250")
+        Save(F)
+        Dim Row As DataRow = Query("SELECT * FROM TRN_ACCPERIOD WHERE ACC_CODE = @P", Account).Rows(0)
+        Assert.Equal(Year, CInt(Row("ACC_YEAR")))
+        Assert.Equal(1000D, CDec(Row("BDG_OPENING")))
+        Assert.Equal(250D, CDec(Row("BDG_PERIOD03")))
+    End Sub
+
+    ' A bank reconciliation of the business month: the cleared rows ticked and a closing amount
+    ' that agrees; the ticks are stored on the ledger rows.
+    <Fact>
+    Public Sub ReconcileBank()
+        Dim Bank As Bank = NewBank()
+        Dim Other As String = NewAccount(6)
+        SaveJournal(Today, Bank.Account, 300D, Other)
+        SaveJournal(Today, Other, 120D, Bank.Account)
+        SaveJournal(Today, Bank.Account, 40D, Other)
+        Dim F As StdDBForm = Open("Bank Reconciliation")
+        Dim No As Integer = NewReconciliation(F, Bank, Period)
+        Assert.Equal(0D, OpenAmount(F))
+        Dim Rows As BindingSource = Member(Of BindingSource)(F, "TRN_ACCHISTORYBindingSource")
+        Assert.Equal(3, Rows.Count)
+        Tick(F, 300D)
+        Tick(F, -120D)
+        Ctl(Of TextBox)(F, "CLOSE_AMTTextBox").Text = "180"
+        Save(F)
+        Dim Row As DataRow = Query("SELECT * FROM TRN_RECON WHERE RECONNO = @P", No).Rows(0)
+        Assert.Equal(Bank.No, CInt(Row("BANKNO")))
+        Assert.Equal(Period, CInt(Row("ACC_MONTH")))
+        Assert.Equal(180D, CDec(Row("CLOSE_AMT")))
+        Assert.Equal(New String() {"-120True", "300True", "40False"},
+                     Query("SELECT ACC_AMT, RECONCILED FROM TRN_ACCHISTORY WHERE ACC_CODE = @P", Bank.Account).Rows.Cast(Of DataRow)() _
+                     .Select(Function(r) CDec(r("ACC_AMT")).ToString("0") & CBool(r("RECONCILED"))).OrderBy(Function(s) s).ToArray())
+    End Sub
+
+    ' A balance sheet template with a detail line over an account range and a total line that the
+    ' detail adds into; then copied as a new template.
+    <Fact>
+    Public Sub MaintainReportTemplates()
+        Dim Name As String = "BS" & SM.GetKey("TESTGL")
+        Dim F As StdDBForm = Open("Financial Report Template")
+        Click(F, "tsbtnNew")
+        Ctl(Of TextBox)(F, "ACCRPT_NAMETextBox").Text = Name
+        Dim Lines As DataGridView = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDataGridView")
+        Dim Detail As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
+        EditCell(Lines, Lines.CurrentCell.RowIndex, "PRINTDESC", "Current assets")
+        Detail("RPTTYPE_CODE") = "DETAIL"
+        Dim Total As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
+        Total("PRINTDESC") = "Total assets"
+        Total("RPTTYPE_CODE") = "TOTAL"
+        Total("SORTORDER") = 10
+        Member(Of BindingSource)(F, "MST_ACCREPORTDBindingSource").Position = 0
+        Dim Range As DataRowView = AddGridRow(F, "MST_ACCREPORTDD", Ctl(Of DataGridView)(F, "MST_ACCREPORTDDDataGridView"))
+        Range("FRACC") = "2100"
+        Range("TOACC") = "2100"
+        Dim Link As DataRowView = AddGridRow(F, "MST_ACCTOTAL", Ctl(Of DataGridView)(F, "MST_ACCTOTALDataGridView"))
+        Link("ADDTOTALNO") = Total("ACCRPTDNO")
+        Save(F)
+        Dim No As Integer = CInt(Scalar("SELECT ACCRPTNO FROM MST_ACCREPORT WHERE ACCRPT_NAME = @P", Name))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM MST_ACCREPORTD WHERE ACCRPTNO = @P", No)))
+        Assert.Equal("2100", Scalar("SELECT D.FRACC FROM MST_ACCREPORTDD D INNER JOIN MST_ACCREPORTD L ON D.ACCRPTDNO = L.ACCRPTDNO WHERE L.ACCRPTNO = @P", No))
+        Assert.Equal(CInt(Total("ACCRPTDNO")), CInt(Scalar("SELECT T.ADDTOTALNO FROM MST_ACCTOTAL T INNER JOIN MST_ACCREPORTD L ON T.ACCRPTDNO = L.ACCRPTDNO WHERE L.ACCRPTNO = @P", No)))
+
+        Assert.Contains("New template generated successfully !", Answer(Sub() Ctl(Of Button)(F, "btnCopyNew").PerformClick()))
+        Dim Copy As Integer = CInt(Scalar("SELECT ACCRPTNO FROM MST_ACCREPORT WHERE ACCRPT_NAME = @P", Name & "_New"))
+        Assert.Equal(New String() {"Current assets DETAIL", "Total assets TOTAL"},
+                     Query("SELECT PRINTDESC, RPTTYPE_CODE FROM MST_ACCREPORTD WHERE ACCRPTNO = @P ORDER BY SORTORDER", Copy).Rows.Cast(Of DataRow)() _
+                     .Select(Function(r) r(0) & " " & r(1)).ToArray())
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM MST_ACCTOTAL T INNER JOIN MST_ACCREPORTD L ON T.ADDTOTALNO = L.ACCRPTDNO WHERE L.ACCRPTNO = @P", Copy)))
+    End Sub
+
+    ' The account history printed: the rows that pass the filter.
+    <Fact>
+    Public Sub PrintAccountHistory()
+        Dim Expense As String = NewAccount(7), Payable As String = NewAccount(4)
+        Dim No As Integer = SaveJournal(Today, Expense, 42D, Payable)
+        Dim F As StdDBForm = Open("Account History")
+        Answer(Sub() Member(Of ToolStripMenuItem)(F, "FilterToolStripMenuItem").PerformClick(),
+               InDialog:=Sub(D)
+                             Ctl(Of ComboBox)(D, "Account").SelectedValue = Payable
+                             Ctl(Of Button)(D, "OK_Button").PerformClick()
+                         End Sub)
+        Member(Of ToolStripMenuItem)(F, "PrintToolStripMenuItem").PerformClick()
+        Dim Report As Form = Application.OpenForms.Cast(Of Form)().Last(Function(r) r.Text = "AccHistoryListing")
+        Dim Text As String = Report.Controls(0).Controls.OfType(Of TextBox)().First().Text
+        Report.Close()
+        Assert.Contains("GJ" & No, Text)
+        Assert.Contains(Payable, Text)
+        Assert.DoesNotContain(Expense, Text)
+    End Sub
+
+#End Region
+
+#Region "Rules"
+
+    ' A journal whose lines do not sum to zero, or that has no line, is refused; balanced, it is
+    ' stored. The server refuses an unbalanced journal sent to it.
+    <Fact>
+    Public Sub JournalMustBalance()
+        Dim Expense As String = NewAccount(7), Payable As String = NewAccount(4)
+        Dim F As StdDBForm = Open("General Journal")
+        Dim No As Integer = NewJournal(F)
+        Assert.Contains("General journal must at least have 1 line !", Answer(Sub() Click(F, "tsbtnSave")))
+        AddLine(F, Expense, 100D)
+        Dim Credit As DataRowView = AddLine(F, Payable, -60D)
+        Assert.Contains("Debit and credit are not balanced, difference -40.00 !", Answer(Sub() Click(F, "tsbtnSave")))
+        Assert.Equal(FormDBStatus.NewData, F.DBStatus)
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM TRN_GNLJNL WHERE GNLJNLNO = @P", No)))
+        EditCell(Ctl(Of DataGridView)(F, "TRN_GNLJNLDDataGridView"), 1, "ACC_AMT", "-100")
+        Save(F)
+        Assert.Equal(100D, Ledger(No)(Expense))
+
+        Dim ds As New CSGLDataset
+        Dim Bad As Integer = SM.GetKey("GNLJNLNO")
+        AddRow(ds.TRN_GNLJNL, "GNLJNLNO", Bad, "JNL_CODE", "GJ" & Bad, "JNL_DATE", Today, "JNL_AMT", 10D, "ACC_YEAR", Year, "ACC_PERIOD", Period, "CURR_CODE", "RM", "CURR_RATE", 1D)
+        AddRow(ds.TRN_GNLJNLD, "GNLJNLDNO", SM.GetKey("GNLJNLDNO"), "GNLJNLNO", Bad, "ACC_CODE", Expense, "ACC_AMT", 10D)
+        Assert.ThrowsAny(Of Exception)(Sub() SM.SaveCSGLDataset(ds))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM TRN_GNLJNL WHERE GNLJNLNO = @P", Bad)))
+    End Sub
+
+    ' The period totals follow a journal: its period gets the amounts, a change replaces them and
+    ' a delete takes them back.
+    <Fact>
+    Public Sub PeriodTotalsFollowTheJournal()
+        Dim Expense As String = NewAccount(7), Payable As String = NewAccount(4)
+        Dim No As Integer = SaveJournal(Today, Expense, 70D, Payable)
+        Dim Column As String = "ACC_PERIOD" & Period.ToString("00")
+        Assert.Equal(70D, CDec(Scalar("SELECT " & Column & " FROM TRN_ACCPERIOD WHERE ACC_CODE = @P", Expense)))
+        Assert.Equal(-70D, CDec(Scalar("SELECT " & Column & " FROM TRN_ACCPERIOD WHERE ACC_CODE = @P", Payable)))
+        Dim F As StdDBForm = Open("General Journal")
+        Dim Journals As BindingSource = Member(Of BindingSource)(F, "TRN_GNLJNLBindingSource")
+        Journals.Position = Journals.Find("GNLJNLNO", No)
+        Click(F, "tsbtnEdit")
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_GNLJNLDDataGridView")
+        EditCell(Grid, 0, "ACC_AMT", "90")
+        EditCell(Grid, 1, "ACC_AMT", "-90")
+        Save(F)
+        Assert.Equal(90D, CDec(Scalar("SELECT " & Column & " FROM TRN_ACCPERIOD WHERE ACC_CODE = @P", Expense)))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM TRN_ACCHISTORY WHERE TRANTYPE = 'GNLJNL' AND TRAN_NO = @P", No)))
+        Journals.Position = Journals.Find("GNLJNLNO", No)
+        Click(F, "tsbtnDelete")
+        Assert.Equal(0D, CDec(Scalar("SELECT " & Column & " FROM TRN_ACCPERIOD WHERE ACC_CODE = @P", Expense)))
+        Assert.Empty(Ledger(No))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM TRN_GNLJNLD WHERE GNLJNLNO = @P", No)))
+    End Sub
+
+    ' The opening of a month is the year's opening plus the months before it; a closing amount
+    ' that the ticked rows do not reach is refused, and a bank has one reconciliation a month.
+    <Fact>
+    Public Sub ReconciliationOpeningAndClosing()
+        Dim Bank As Bank = NewBank()
+        Dim Other As String = NewAccount(6)
+        SaveJournal(New Date(Year, 1, 10), Bank.Account, 500D, Other)
+        SaveJournal(New Date(Year, 1, 20), Other, 75D, Bank.Account)
+        SaveJournal(New Date(Year, 2, 5), Bank.Account, 60D, Other)
+        Dim F As StdDBForm = Open("Bank Reconciliation")
+        NewReconciliation(F, Bank, 2)
+        Assert.Equal(425D, OpenAmount(F))
+        Tick(F, 60D)
+        Ctl(Of TextBox)(F, "CLOSE_AMTTextBox").Text = "500"
+        Assert.Contains("Reconcile amount is different than Closing Amount !", Answer(Sub() Click(F, "tsbtnSave")))
+        Assert.Equal(FormDBStatus.NewData, F.DBStatus)
+        Ctl(Of TextBox)(F, "CLOSE_AMTTextBox").Text = "485"
+        Save(F)
+
+        NewReconciliation(F, Bank, 2)
+        Tick(F, 60D)
+        Ctl(Of TextBox)(F, "CLOSE_AMTTextBox").Text = "485"
+        Assert.Contains("Bank reconciliation for current Year and Month already exists !", Answer(Sub() Click(F, "tsbtnSave")))
+        Click(F, "tsbtnCancel")
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM TRN_RECON WHERE BANKNO = @P", Bank.No)))
+    End Sub
+
+    ' A template with a name needs a line; a detail line needs an account range; a line that a
+    ' total adds into can neither be deleted nor stop being a total.
+    <Fact>
+    Public Sub TemplateLineChecks()
+        Dim F As StdDBForm = Open("Financial Report Template")
+        Click(F, "tsbtnNew")
+        Ctl(Of TextBox)(F, "ACCRPT_NAMETextBox").Text = "PL" & SM.GetKey("TESTGL")
+        Dim Lines As DataGridView = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDataGridView")
+        Assert.Contains("Detail Name required !", Answer(Sub() Validate(Lines)))
+        Dim Detail As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
+        Detail("PRINTDESC") = "Sales"
+        Detail("RPTTYPE_CODE") = "DETAIL"
+        Dim Ranges As DataGridView = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDDataGridView")
+        Assert.Contains("Please setup account range to add up for current detail name !", Answer(Sub() Validate(Ranges)))
+        Dim Total As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
+        Total("PRINTDESC") = "Net"
+        Total("RPTTYPE_CODE") = "TOTAL"
+        Member(Of BindingSource)(F, "MST_ACCREPORTDBindingSource").Position = 0
+        Dim Link As DataRowView = AddGridRow(F, "MST_ACCTOTAL", Ctl(Of DataGridView)(F, "MST_ACCTOTALDataGridView"))
+        Link("ADDTOTALNO") = Total("ACCRPTDNO")
+        Member(Of BindingSource)(F, "MST_ACCREPORTDBindingSource").Position = 1
+        Dim Refused As New System.ComponentModel.CancelEventArgs
+        Dim TotalRow As DataGridViewRow = Lines.Rows(1)
+        Dim Deleting As New DataGridViewRowCancelEventArgs(TotalRow)
+        Assert.Contains("Cannot delete row if data exists in "" Add to Total "" !", Answer(Sub() InvokeOn(Lines, "OnUserDeletingRow", Deleting)))
+        Assert.True(Deleting.Cancel)
+        Dim TypeColumn As DataGridViewColumn = Column(Lines, "RPTTYPE_CODE")
+        Dim Changing As DataGridViewCellValidatingEventArgs = CellValidating(TypeColumn.Index, 1, "Detail")
+        Assert.Contains("Only Type ""Total"" allowed to change if data exists in "" Add to Total "" !", Answer(Sub() InvokeOn(Lines, "OnCellValidating", Changing)))
+        Assert.True(Changing.Cancel)
+        Click(F, "tsbtnCancel")
+    End Sub
+
+    ' Masters in use are not deleted and keep their codes; a code is unique.
+    <Fact>
+    Public Sub MastersInUseAreKept()
+        Dim Bank As Bank = NewBank()
+        SM.LoadCSAPChequeDataset(Today, Today)
+        Dim Used As String = NewCurrency(1.5D)
+        SM.LoadCSAccPayableDataset()
+        Dim Pay As CSAccPayableDataset = SM.GetCSAccPayableDataset()
+        AddRow(Pay.MST_VENDOR, "VENDOR_CODE", "V" & Used, "VENDOR_NAME", "Vendor " & Used, "CURR_CODE", Used)
+        SM.SaveCSAccPayableMasterDataset(Pay)
+        SaveRecon(Bank)
+        For Each Check As String() In {New String() {"Currency Setting", "MST_CURRENCYBindingSource", "CURR_CODE", Used, "Cannot delete currency if it is used by the company, vendors, customers or transactions !"},
+                                        New String() {"Account Setting", "MST_ACCOUNTBindingSource", "ACC_CODE", Bank.Account, "Cannot delete account if transactions, the company, banks, taxes or items use it !"},
+                                        New String() {"Bank Setting", "MST_BANKBindingSource", "BANK_CODE", Bank.Code, "Cannot delete bank if cheques, payments or reconciliations use it !"}}
+            Dim F As StdDBForm = Open(Check(0))
+            Dim List As BindingSource = Member(Of BindingSource)(F, Check(1))
+            List.Position = List.Find(Check(2), Check(3))
+            Assert.Contains(Check(4), Answer(Sub() Click(F, "tsbtnDelete")))
+            Assert.Equal(FormDBStatus.Browse, F.DBStatus)
+            If Check(2) <> "BANK_CODE" Then
+                Click(F, "tsbtnEdit")
+                Assert.False(Ctl(Of TextBox)(F, Check(2) & "TextBox").Enabled)
+                Click(F, "tsbtnCancel")
+            End If
+        Next
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM MST_ACCOUNT WHERE ACC_CODE = @P", Bank.Account)))
+
+        Dim Accounts As StdDBForm = Open("Account Setting")
+        Click(Accounts, "tsbtnNew")
+        Ctl(Of TextBox)(Accounts, "ACC_CODETextBox").Text = Bank.Account
+        Ctl(Of TextBox)(Accounts, "ACC_NAMETextBox").Text = "Twin"
+        Click(Accounts, "tsbtnSave")
+        Assert.Equal("Account# already exists !", ErrorOf(Accounts, "ACC_CODETextBox"))
+        Ctl(Of TextBox)(Accounts, "ACC_CODETextBox").Text = ""
+        Click(Accounts, "tsbtnSave")
+        Assert.Equal("Account# required !", ErrorOf(Accounts, "ACC_CODETextBox"))
+        Assert.Equal(FormDBStatus.NewData, Accounts.DBStatus)
+        Click(Accounts, "tsbtnCancel")
+
+        Dim Unused As String = NewCurrency(1D)
+        Dim Currencies As StdDBForm = Open("Currency Setting")
+        Dim Rows As BindingSource = Member(Of BindingSource)(Currencies, "MST_CURRENCYBindingSource")
+        Rows.Position = Rows.Find("CURR_CODE", Unused)
+        Click(Currencies, "tsbtnDelete")
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM MST_CURRENCY WHERE CURR_CODE = @P", Unused)))
+    End Sub
+
+#End Region
+
+#Region "Screens"
+
+    ''' <summary>Opens the screen of the menu entry InTitle of the module InModule as the back office does.</summary>
+    Private Function Open(ByVal InModule As String, ByVal InTitle As String) As StdDBForm
+        Dim Entry As ToolStripItem = CType(Main.Controls("MenuStrip1"), MenuStrip).Items.OfType(Of ToolStripMenuItem)() _
+            .First(Function(m) m.Text = InModule).DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = InTitle)
+        Entry.PerformClick()
+        Application.DoEvents()
+        Return CType(Main.MdiChildren.Last(), StdDBForm)
+    End Function
+
+    Private Function Open(ByVal InTitle As String) As StdDBForm
+        Return Open("IxveRio", InTitle)
+    End Function
+
+    Private Shared Sub Click(ByVal F As Form, ByVal InName As String)
+        CType(F.Controls("BindingNavigator1"), ToolStrip).Items(InName).PerformClick()
+    End Sub
+
+    ''' <summary>Saves and expects the screen back in browse.</summary>
+    Private Shared Sub Save(ByVal F As StdDBForm)
+        Dim Messages As List(Of String) = Answer(Sub() Click(F, "tsbtnSave"))
+        Assert.True(F.DBStatus = FormDBStatus.Browse, F.Text & " not saved: " & String.Join(" | ", Messages))
+    End Sub
+
+    ''' <summary>New on the general journal with a journal number; returns the journal's key.</summary>
+    Private Shared Function NewJournal(ByVal F As StdDBForm) As Integer
+        Click(F, "tsbtnNew")
+        Dim No As Integer = CInt(CType(Member(Of BindingSource)(F, "TRN_GNLJNLBindingSource").Current, DataRowView)("GNLJNLNO"))
+        Ctl(Of TextBox)(F, "JNL_CODETextBox").Text = "GJ" & No
+        Ctl(Of TextBox)(F, "JNL_DESCTextBox").Text = "Journal " & No
+        Return No
+    End Function
+
+    ''' <summary>
+    ''' Adds a journal line as the grid's new-row line does, then types the account and (unless
+    ''' Nothing) the amount into its cells.
+    ''' </summary>
+    Private Shared Function AddLine(ByVal F As Form, ByVal InAccount As String, ByVal InAmount As Decimal?) As DataRowView
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_GNLJNLDDataGridView")
+        Dim Line As DataRowView = AddGridRow(F, "TRN_GNLJNLD", Grid)
+        EditCell(Grid, Grid.CurrentCell.RowIndex, "ACC_CODE", InAccount)
+        If InAmount.HasValue Then EditCell(Grid, Grid.CurrentCell.RowIndex, "ACC_AMT", InAmount.Value.ToString())
+        Return Line
+    End Function
+
+    ''' <summary>A new row of the list InTable through its AddNew, as the grid's new-row line adds it.</summary>
+    Private Shared Function AddGridRow(ByVal F As Form, ByVal InTable As String, ByVal Grid As DataGridView) As DataRowView
+        Dim Lines As BindingSource = Member(Of BindingSource)(F, InTable & "BindingSource")
+        Dim Count As Integer = Lines.Count
+        ' Mono's grid takes the position change of a first line for a step into its own new-row line
+        ' and adds a second line, so the new-row line is off meanwhile.
+        Dim Adding As Boolean = Grid.AllowUserToAddRows
+        Grid.AllowUserToAddRows = False
+        Try
+            Lines.AddNew()
+        Catch ex As InvalidOperationException When Lines.Count > Count
+            ' Mono's BindingSource refuses the row that the handler has already added to the table.
+        End Try
+        Grid.AllowUserToAddRows = Adding
+        Dim Row As Integer = Lines.Count - 1
+        Lines.Position = Row
+        Grid.CurrentCell = Grid.Rows(Row).Cells(Grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible AndAlso Not c.ReadOnly).Index)
+        Return CType(Lines(Row), DataRowView)
+    End Function
+
+    Private Shared Sub EditCell(ByVal Grid As DataGridView, ByVal InRow As Integer, ByVal InProperty As String, ByVal InText As String)
+        Grid.CurrentCell = Grid.Rows(InRow).Cells(Column(Grid, InProperty).Index)
+        Grid.BeginEdit(True)
+        Grid.EditingControl.Text = InText
+        Grid.EndEdit()
+    End Sub
+
+    Private Shared Function Column(ByVal Grid As DataGridView, ByVal InProperty As String) As DataGridViewColumn
+        Return Grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = InProperty)
+    End Function
+
+    Private Shared Function CellValidating(ByVal InColumn As Integer, ByVal InRow As Integer, ByVal InValue As Object) As DataGridViewCellValidatingEventArgs
+        Return CType(Activator.CreateInstance(GetType(DataGridViewCellValidatingEventArgs), BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing,
+                                              New Object() {InColumn, InRow, InValue}, Nothing), DataGridViewCellValidatingEventArgs)
+    End Function
+
+    ''' <summary>New on the reconciliation screen for the bank and month (of the business year); returns its key.</summary>
+    Private Shared Function NewReconciliation(ByVal F As StdDBForm, ByVal InBank As Bank, ByVal InMonth As Integer) As Integer
+        Click(F, "tsbtnNew")
+        Dim BankBox As ComboBox = Ctl(Of ComboBox)(F, "BANKNOComboBox")
+        BankBox.SelectedValue = InBank.No
+        Dim Month As NumericUpDown = Ctl(Of NumericUpDown)(F, "ACC_MONTHNumericUpDown")
+        If Month.Value = InMonth Then Month.Value = If(InMonth = 1, 2, 1)
+        Month.Value = InMonth
+        Return CInt(CType(Member(Of BindingSource)(F, "TRN_RECONBindingSource").Current, DataRowView)("RECONNO"))
+    End Function
+
+    Private Shared Function OpenAmount(ByVal F As StdDBForm) As Decimal
+        Return CDec(CType(Member(Of BindingSource)(F, "TRN_RECONBindingSource").Current, DataRowView)("OPEN_AMT"))
+    End Function
+
+    ''' <summary>Ticks the ledger row of the amount as cleared, clicking its Reconciled cell.</summary>
+    Private Shared Sub Tick(ByVal F As StdDBForm, ByVal InAmount As Decimal)
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_ACCHISTORYDataGridView")
+        Dim Rows As BindingSource = Member(Of BindingSource)(F, "TRN_ACCHISTORYBindingSource")
+        Dim Index As Integer = Rows.Cast(Of DataRowView)().ToList().FindIndex(Function(r) CDec(r("ACC_AMT")) = InAmount)
+        Dim Ticks As Integer = Column(Grid, "RECONCILED").Index
+        Grid.CurrentCell = Grid.Rows(Index).Cells(Ticks)
+        InvokeOn(Grid, "OnCellClick", New DataGridViewCellEventArgs(Ticks, Index))
+    End Sub
+
+    ''' <summary>Validates a control as leaving it does.</summary>
+    Private Shared Sub Validate(ByVal InControl As Control)
+        InvokeOn(InControl, "OnValidating", New System.ComponentModel.CancelEventArgs)
+    End Sub
+
+    Private Shared Function Ctl(Of T As Control)(ByVal F As Control, ByVal InName As String) As T
+        Return CType(F.Controls.Find(InName, True)(0), T)
+    End Function
+
+    ''' <summary>A Friend member (designer field or property) of a screen.</summary>
+    Private Shared Function Member(Of T)(ByVal InObject As Object, ByVal InName As String) As T
+        Return CType(InObject.GetType().GetProperty(InName, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(InObject), T)
+    End Function
+
+    Private Shared Function ErrorOf(ByVal F As StdDBForm, ByVal InControl As String) As String
+        Return Member(Of ErrorProvider)(F, "ErrorProvider1").GetError(Ctl(Of Control)(F, InControl))
+    End Function
+
+    ''' <summary>Calls a protected On... method of a control, as the control does on user input.</summary>
+    Private Shared Sub InvokeOn(ByVal InControl As Control, ByVal InMethod As String, ByVal InArgs As EventArgs)
+        InControl.GetType().GetMethod(InMethod, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {InArgs.GetType()}, Nothing).Invoke(InControl, {InArgs})
+    End Sub
+
+    ''' <summary>
+    ''' Runs InAction while a timer answers the modal windows it opens: a message box is closed with
+    ''' OK and its text returned; any other window is handed to InDialog, which closes it.
+    ''' </summary>
+    Private Shared Function Answer(ByVal InAction As Action, Optional ByVal InDialog As Action(Of Form) = Nothing) As List(Of String)
+        Dim Messages As New List(Of String)
+        Dim Known As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim Ticker As New Timer With {.Interval = 50}
+        AddHandler Ticker.Tick,
+            Sub()
+                For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If Known.Contains(F) OrElse Not F.Visible OrElse Not F.Modal Then Continue For
+                    Known.Add(F)
+                    Dim Text As FieldInfo = F.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                    If Text IsNot Nothing Then
+                        Messages.Add(CStr(Text.GetValue(F)))
+                        F.DialogResult = DialogResult.OK
+                    ElseIf InDialog IsNot Nothing Then
+                        InDialog(F)
+                    Else
+                        F.Close()
+                    End If
+                Next
+            End Sub
+        Ticker.Start()
+        Try
+            InAction()
+        Finally
+            Ticker.Dispose()
+        End Try
+        Return Messages
+    End Function
+
+#End Region
+
+#Region "Data"
+
+    Private Class Bank
+        Public No As Integer
+        Public Code As String
+        Public Account As String
+    End Class
+
+    ''' <summary>A new active account of the type, stored through the server; returns its code.</summary>
+    Private Function NewAccount(ByVal InType As Byte) As String
+        Dim ds As New CSMasterDataset
+        Dim Code As String = "L" & SM.GetKey("TESTGL")
+        AddRow(ds.MST_ACCOUNT, "ACC_CODE", Code, "ACC_NAME", "Ledger " & Code, "ACC_TYPE", InType, "RETAINED_EARNINGS", False, "IS_ACTIVE", True)
+        SM.SaveCSMasterDataset(ds)
+        Return Code
+    End Function
+
+    Private Function NewCurrency(ByVal InRate As Decimal) As String
+        Dim ds As New CSMasterDataset
+        Dim Code As String = "X" & SM.GetKey("TESTGL")
+        AddRow(ds.MST_CURRENCY, "CURR_CODE", Code, "CURR_NAME", "Currency " & Code, "CURR_RATE", InRate)
+        SM.SaveCSMasterDataset(ds)
+        Return Code
+    End Function
+
+    ''' <summary>A bank on a new current asset account.</summary>
+    Private Function NewBank() As Bank
+        Dim B As New Bank With {.Account = NewAccount(2), .No = SM.GetKey("BANKNO")}
+        B.Code = "K" & B.No
+        Dim ds As New CSMasterDataset
+        AddRow(ds.MST_ACCOUNT, "ACC_CODE", B.Account)
+        ds.MST_ACCOUNT.AcceptChanges()
+        AddRow(ds.MST_BANK, "BANKNO", B.No, "BANK_CODE", B.Code, "BANK_NAME", "Bank " & B.Code, "ACC_CODE", B.Account)
+        SM.SaveCSMasterDataset(ds)
+        Return B
+    End Function
+
+    Private Sub SaveRecon(ByVal B As Bank)
+        Dim ds As New CSReconDataSet
+        AddRow(ds.TRN_RECON, "RECONNO", SM.GetKey("RECONNO"), "BANKNO", B.No, "ACC_YEAR", Year, "ACC_MONTH", 1, "OPEN_AMT", 0D, "CLOSE_AMT", 0D)
+        SM.SaveCSReconDataset(ds)
+    End Sub
+
+    ''' <summary>A journal in the home currency debiting InDebit and crediting InCredit with InAmount; returns its key.</summary>
+    Private Function SaveJournal(ByVal InDate As Date, ByVal InDebit As String, ByVal InAmount As Decimal, ByVal InCredit As String) As Integer
+        Dim ds As New CSGLDataset
+        Dim No As Integer = SM.GetKey("GNLJNLNO")
+        AddRow(ds.TRN_GNLJNL, "GNLJNLNO", No, "JNL_CODE", "GJ" & No, "JNL_DESC", "Journal " & No, "JNL_DATE", InDate, "JNL_AMT", InAmount,
+               "ACC_YEAR", Year, "ACC_PERIOD", InDate.Month, "CURR_CODE", "RM", "CURR_RATE", 1D)
+        AddRow(ds.TRN_GNLJNLD, "GNLJNLDNO", SM.GetKey("GNLJNLDNO"), "GNLJNLNO", No, "ACC_CODE", InDebit, "ACC_AMT", InAmount)
+        AddRow(ds.TRN_GNLJNLD, "GNLJNLDNO", SM.GetKey("GNLJNLDNO"), "GNLJNLNO", No, "ACC_CODE", InCredit, "ACC_AMT", -InAmount)
+        SM.SaveCSGLDataset(ds)
+        Return No
+    End Function
+
+    Private Shared Sub AddRow(ByVal InTable As DataTable, ByVal ParamArray InValues() As Object)
+        Dim Row As DataRow = InTable.NewRow()
+        For i As Integer = 0 To InValues.Length - 2 Step 2
+            Row(CStr(InValues(i))) = InValues(i + 1)
+        Next
+        InTable.Rows.Add(Row)
+    End Sub
+
+    ''' <summary>The ledger rows of a journal, summed per account.</summary>
+    Private Function Ledger(ByVal InNo As Integer) As Dictionary(Of String, Decimal)
+        Return Query("SELECT ACC_CODE, SUM(ACC_AMT) AS AMT FROM TRN_ACCHISTORY WHERE TRANTYPE = 'GNLJNL' AND TRAN_NO = @P GROUP BY ACC_CODE", InNo) _
+            .Rows.Cast(Of DataRow)().ToDictionary(Function(r) CStr(r("ACC_CODE")), Function(r) CDec(r("AMT")))
+    End Function
+
+    Private Function Scalar(ByVal InSql As String, ByVal InValue As Object) As Object
+        Dim Result As DataTable = Query(InSql, InValue)
+        Return If(Result.Rows.Count = 0, Nothing, Result.Rows(0)(0))
+    End Function
+
+    Private Function Query(ByVal InSql As String, ByVal InValue As Object) As DataTable
+        Using Conn As New SqlConnection(Server.CompanyConnectionString), Adapter As New SqlDataAdapter(InSql, Conn)
+            Adapter.SelectCommand.Parameters.AddWithValue("@P", InValue)
+            Query = New DataTable
+            Adapter.Fill(Query)
+        End Using
+    End Function
+
+#End Region
+
+End Class

@@ -1,0 +1,389 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports ZalnoTia
+
+''' <summary>
+''' The payables jobs (001) through their screens as the back office opens them after the
+''' administrator's login, driven through their controls and toolbar; then the rules they rest on.
+''' The masters a job does not maintain itself (accounts, banks) are stored through the server.
+''' </summary>
+<Collection("Server")>
+Public Class PayablesTests
+    Implements IDisposable
+
+    Private ReadOnly S As ScreenSteps
+    Private ReadOnly Today As Date = Date.Today
+
+    Public Sub New(ByVal InServer As TestServer)
+        S = New ScreenSteps(InServer, "CSAccPayable")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        S.Dispose()
+    End Sub
+
+#Region "Jobs"
+
+    ' Two vendors added with their terms; a third without a name is refused; a vendor without
+    ' transactions is deleted.
+    <Fact>
+    Public Sub MaintainVendors()
+        Dim Code As String = "V" & S.SM.GetKey("TESTAP")
+        Dim F As StdDBForm = S.Open("Vendor Settings")
+        For Each Suffix As String In {"A", "B"}
+            S.Click(F, "tsbtnNew")
+            S.Ctl(Of TextBox)(F, "VENDOR_CODETextBox").Text = Code & Suffix
+            S.Ctl(Of TextBox)(F, "VENDOR_NAMETextBox").Text = "Vendor " & Code & Suffix
+            S.Ctl(Of TextBox)(F, "DUEDAYTextBox").Text = "30"
+            S.Ctl(Of TextBox)(F, "DISCDAYTextBox").Text = "10"
+            S.Ctl(Of TextBox)(F, "DISCPTGTextBox").Text = "2"
+            S.Ctl(Of TextBox)(F, "ADDR1TextBox").Text = "1 Mill Road"
+            S.Save(F)
+        Next
+        Dim Row As DataRow = S.Query("SELECT * FROM MST_VENDOR WHERE VENDOR_CODE = @P", Code & "B").Rows(0)
+        Assert.Equal("Vendor " & Code & "B", Row("VENDOR_NAME"))
+        Assert.Equal(30, CInt(Row("DUEDAY")))
+        Assert.Equal(2D, CDec(Row("DISCPTG")))
+        Assert.Equal("RM", Row("CURR_CODE"))
+
+        S.Click(F, "tsbtnNew")
+        S.Ctl(Of TextBox)(F, "VENDOR_CODETextBox").Text = Code & "C"
+        S.Click(F, "tsbtnSave")
+        Assert.Equal("Vendor Name required !", S.ErrorOf(F, "VENDOR_NAMETextBox"))
+        S.Click(F, "tsbtnCancel")
+
+        S.Position(F, "MST_VENDORBindingSource", "VENDOR_CODE", Code & "A")
+        S.Click(F, "tsbtnDelete")
+        Assert.Equal(0, CInt(S.Scalar("SELECT COUNT(*) FROM MST_VENDOR WHERE VENDOR_CODE = @P", Code & "A")))
+        Assert.Equal(1, CInt(S.Scalar("SELECT COUNT(*) FROM MST_VENDOR WHERE VENDOR_CODE = @P", Code & "B")))
+    End Sub
+
+    ' An invoice in the vendor's currency (rate 1.5) with two distribution lines, the second
+    ' account picked with Space: its dates come from the vendor's terms, its lines and ledger rows
+    ' are stored in home currency; a second, unpaid invoice is deleted with its postings.
+    <Fact>
+    Public Sub EnterVendorInvoice()
+        Dim M As Masters = NewMasters()
+        Dim F As StdDBForm = S.Open("Vendor Invoice")
+        Dim No As Integer = NewInvoice(F, M, "INV" & M.Key, 1000D)
+        Assert.Equal(Today.AddDays(30), S.Ctl(Of DateTimePicker)(F, "DUEDATEDateTimePicker").Value)
+        Assert.Equal(Today.AddDays(10), S.Ctl(Of DateTimePicker)(F, "DISCDATEDateTimePicker").Value)
+        AddLine(F, M.Account1, "600")
+        Dim Line As DataRowView = S.AddLine(F, "TRN_APINVDBindingSource", "TRN_APINVDDataGridView")
+        Assert.Equal(400D, CDec(Line("ACC_AMT")))
+        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView")
+        Grid.CurrentCell = Grid.Rows(1).Cells(S.Column(Grid, "ACC_CODE").Index)
+        Grid.BeginEdit(True)
+        Grid.EditingControl.Text = "E" & M.Key
+        S.Answer(Sub() S.Key(Grid.EditingControl, Keys.Space),
+                 InDialog:=Sub(D)
+                               Dim Accounts As BindingSource = S.Member(Of BindingSource)(D, "MST_ACCOUNTBindingSource")
+                               Assert.Equal(M.Account1, CType(Accounts.Current, DataRowView)("ACC_CODE"))
+                               Assert.Equal(-1, Accounts.Find("ACC_CODE", M.Inactive))
+                               Accounts.MoveNext()
+                               S.Key(S.Ctl(Of DataGridView)(D, "MST_ACCOUNTDataGridView"), Keys.Enter)
+                           End Sub)
+        Assert.Equal(M.Account2, Line("ACC_CODE"))
+        S.Save(F)
+
+        Dim Row As DataRow = S.Query("SELECT * FROM TRN_APINV WHERE APINVNO = @P", No).Rows(0)
+        Assert.Equal(1000D, CDec(Row("INVAMT")))
+        Assert.Equal(1.5D, CDec(Row("CURR_RATE")))
+        Assert.Equal(M.Currency, Row("CURR_CODE"))
+        Assert.Equal(Today.AddDays(30), CDate(Row("DUEDATE")))
+        Assert.Equal(2D, CDec(Row("DISCRATE")))
+        Dim Posted As Dictionary(Of String, Decimal) = S.Ledger("APINV", No)
+        Assert.Equal(900D, Posted(M.Account1))
+        Assert.Equal(600D, Posted(M.Account2))
+        Assert.Equal(-1500D, Posted("4100"))
+
+        Dim Other As Integer = NewInvoice(F, M, "INV" & M.Key & "B", 50D)
+        S.AddLine(F, "TRN_APINVDBindingSource", "TRN_APINVDDataGridView")
+        S.Save(F)
+        Assert.Equal(75D, S.Ledger("APINV", Other)(M.Account1))
+        S.Click(F, "tsbtnDelete")
+        Assert.Equal(0, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_APINV WHERE APINVNO = @P", Other)))
+        Assert.Empty(S.Ledger("APINV", Other))
+        Assert.Equal(1, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_APINV WHERE APINVNO = @P", No)))
+    End Sub
+
+#End Region
+
+#Region "Steps"
+
+    Private Class Masters
+        Public Key As Integer
+        Public Vendor, Currency, Account1, Account2, Inactive As String
+        Public Bank As Integer
+    End Class
+
+    ''' <summary>
+    ''' A currency U&lt;n&gt; at 1.5, a vendor V&lt;n&gt; in it (due in 30 days, 2% discount within 10),
+    ''' two active expense accounts and an inactive one, and a bank.
+    ''' </summary>
+    Private Function NewMasters() As Masters
+        Dim M As New Masters With {.Key = S.SM.GetKey("TESTAP")}
+        M.Vendor = "V" & M.Key
+        M.Currency = "U" & M.Key
+        M.Account1 = "E" & M.Key & "1"
+        M.Account2 = "E" & M.Key & "2"
+        M.Inactive = "E" & M.Key & "9"
+        S.Exec("INSERT INTO MST_CURRENCY (CURR_CODE, CURR_NAME, CURR_RATE) VALUES (@P, 'Dollar', 1.5)", M.Currency)
+        For Each Acc As String In {M.Account1, M.Account2, M.Inactive}
+            S.Exec("INSERT INTO MST_ACCOUNT (ACC_CODE, ACC_NAME, ACC_TYPE, RETAINED_EARNINGS, IS_ACTIVE) VALUES (@P, 'Expense " & Acc & "', 7, 0, " & If(Acc = M.Inactive, 0, 1) & ")", Acc)
+        Next
+        M.Bank = S.SM.GetKey("BANKNO")
+        S.Exec("INSERT INTO MST_BANK (BANKNO, BANK_CODE, BANK_NAME, ACC_CODE) VALUES (" & M.Bank & ", @P, 'Bank', '2100')", "B" & M.Key)
+        S.SM.LoadCSAccPayableDataset()
+        Dim Pay As CSAccPayableDataset = S.SM.GetCSAccPayableDataset()
+        S.AddRow(Pay.MST_VENDOR, "VENDOR_CODE", M.Vendor, "VENDOR_NAME", "Vendor " & M.Key, "CURR_CODE", M.Currency, "DUEDAY", 30, "DISCDAY", 10, "DISCPTG", 2D)
+        S.SM.SaveCSAccPayableMasterDataset(Pay)
+        Return M
+    End Function
+
+    ''' <summary>
+    ''' New on the invoice screen for the masters' vendor; returns the invoice's key. The vendor list
+    ''' stands on the vendor first (as it does on an invoice of the vendor), because New takes its
+    ''' defaults from there and the other tests' vendors have no terms.
+    ''' </summary>
+    Private Function NewInvoice(ByVal F As StdDBForm, ByVal M As Masters, ByVal InInvoiceNo As String, ByVal InAmount As Decimal) As Integer
+        S.Position(F, "MSTVENDORBindingSource", "VENDOR_CODE", M.Vendor)
+        S.Click(F, "tsbtnNew")
+        S.Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").SelectedValue = M.Vendor
+        S.Ctl(Of TextBox)(F, "INVOICENOTextBox").Text = InInvoiceNo
+        S.Type(F, "TOTAL_AMTTextBox", CStr(InAmount))
+        Return CInt(CType(S.Member(Of BindingSource)(F, "TRN_APINVBindingSource").Current, DataRowView)("APINVNO"))
+    End Function
+
+    ''' <summary>A distribution line of the invoice with its account and amount typed in.</summary>
+    Private Sub AddLine(ByVal F As StdDBForm, ByVal InAccount As String, ByVal InAmount As String)
+        Dim Line As DataRowView = S.AddLine(F, "TRN_APINVDBindingSource", "TRN_APINVDDataGridView")
+        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView")
+        Dim Row As Integer = S.Member(Of BindingSource)(F, "TRN_APINVDBindingSource").Position
+        Dim LL As BindingSource = S.Member(Of BindingSource)(F, "TRN_APINVDBindingSource")
+        Console.WriteLine("DBG lines=" & LL.Count & " pos=" & Row & " grid=" & Grid.Rows.Count & " gridsrc=" & (Grid.DataSource Is LL) & " tbl=" & CType(LL.List, DataView).Table.Rows.Count & " " & String.Join(";", CType(LL.List, DataView).Table.Rows.Cast(Of DataRow).Select(Function(r) String.Join(",", r.ItemArray))))
+        S.EditCell(Grid, Row, "ACC_CODE", InAccount)
+        S.EditCell(Grid, Row, "ACC_AMT", InAmount)
+    End Sub
+
+#End Region
+
+End Class
+
+''' <summary>
+''' What the payables and receivables tests do on the screens: log in as the administrator, open a
+''' screen from the back office's menu, press toolbar buttons and keys, answer the modal windows a
+''' step opens, and read back what the server stored.
+''' </summary>
+Friend Class ScreenSteps
+    Implements IDisposable
+
+    Public ReadOnly Server As TestServer
+    Public ReadOnly SM As IZalnoTia
+    Public ReadOnly Main As Backend.FmMain
+    Public ReadOnly Login As Backend.FmLogin
+    Private ReadOnly ModuleName As String
+
+    Public Sub New(ByVal InServer As TestServer, ByVal InModule As String)
+        Server = InServer
+        SM = InServer.SystemManager
+        SM.SetConnectionStr(TestServer.CompanyDB)
+        ModuleName = InModule
+        Dim Crypto As New JalsaLia.CSSimpleCrypto
+        Dim Admin As CompsDBs.AdminDataRow = SM.GetCompsDBs().AdminData(0)
+        Login = New Backend.FmLogin With {.SystemManager = SM}
+        Login.InitControls()
+        Login.Show()
+        Ctl(Of TextBox)(Login, "UserID").Text = Crypto.Decrypt(Admin.AdminName)
+        Ctl(Of TextBox)(Login, "UserPasswd").Text = Crypto.Decrypt(Admin.AdminPass)
+        Ctl(Of Button)(Login, "OK_Button").PerformClick()
+        Login.Hide()
+        Main = New Backend.FmMain(Login)
+        Main.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each F As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o IsNot Main AndAlso o IsNot Login).ToList()
+            F.Dispose()
+        Next
+        Main.Dispose()
+        Login.Dispose()
+    End Sub
+
+    ''' <summary>Opens the screen of the module's menu entry InTitle as the back office does.</summary>
+    Public Function Open(ByVal InTitle As String) As StdDBForm
+        Dim Entry As ToolStripItem = CType(Main.Controls("MenuStrip1"), MenuStrip).Items.OfType(Of ToolStripMenuItem)() _
+            .First(Function(m) m.Text = ModuleName).DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = InTitle)
+        Entry.PerformClick()
+        Application.DoEvents()
+        Return CType(Main.MdiChildren.Last(), StdDBForm)
+    End Function
+
+    Public Sub Click(ByVal F As Form, ByVal InName As String)
+        CType(F.Controls("BindingNavigator1"), ToolStrip).Items(InName).PerformClick()
+    End Sub
+
+    ''' <summary>Saves and expects the screen back in browse; returns the messages shown.</summary>
+    Public Function Save(ByVal F As StdDBForm) As List(Of String)
+        Dim Messages As List(Of String) = Answer(Sub() Click(F, "tsbtnSave"))
+        If F.DBStatus <> FormDBStatus.Browse Then
+            Dim EP As ErrorProvider = Member(Of ErrorProvider)(F, "ErrorProvider1")
+            For Each C As Control In AllControls(F).Where(Function(x) TypeOf x Is TextBoxBase OrElse TypeOf x Is ComboBox)
+                If EP.GetError(C) <> "" Then Messages.Add(C.Name & ": " & EP.GetError(C))
+            Next
+        End If
+        Assert.True(F.DBStatus = FormDBStatus.Browse, F.Text & " not saved: " & String.Join(" | ", Messages))
+        Return Messages
+    End Function
+
+    Public Function AllControls(ByVal C As Control) As IEnumerable(Of Control)
+        Return C.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
+
+    ''' <summary>Moves the list InList of the screen to the row whose InField is InValue.</summary>
+    Public Sub Position(ByVal F As Form, ByVal InList As String, ByVal InField As String, ByVal InValue As Object)
+        Dim List As BindingSource = Member(Of BindingSource)(F, InList)
+        List.Position = List.Find(InField, InValue)
+        Assert.Equal(InValue, CType(List.Current, DataRowView)(InField))
+    End Sub
+
+    ''' <summary>Types InText into the box InName and leaves it, which writes the value to the row.</summary>
+    Public Sub Type(ByVal F As Control, ByVal InName As String, ByVal InText As String)
+        Dim Box As Control = Ctl(Of Control)(F, InName)
+        Box.Text = InText
+        InvokeOn(Box, "OnValidating", New System.ComponentModel.CancelEventArgs)
+        InvokeOn(Box, "OnValidated", EventArgs.Empty)
+    End Sub
+
+    Public Function Ctl(Of T As Control)(ByVal F As Control, ByVal InName As String) As T
+        Return CType(F.Controls.Find(InName, True)(0), T)
+    End Function
+
+    ''' <summary>A Friend member (designer field or property) of a screen.</summary>
+    Public Function Member(Of T)(ByVal InObject As Object, ByVal InName As String) As T
+        Dim Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+        Dim Prop As PropertyInfo = InObject.GetType().GetProperty(InName, Flags)
+        If Prop IsNot Nothing Then Return CType(Prop.GetValue(InObject), T)
+        Return CType(InObject.GetType().GetField(InName, Flags).GetValue(InObject), T)
+    End Function
+
+    Public Function ErrorOf(ByVal F As StdDBForm, ByVal InControl As String) As String
+        Return Member(Of ErrorProvider)(F, "ErrorProvider1").GetError(Ctl(Of Control)(F, InControl))
+    End Function
+
+    ''' <summary>Calls a protected On... method of a control, as the control does on user input.</summary>
+    Public Sub InvokeOn(ByVal InControl As Control, ByVal InMethod As String, ByVal InArgs As EventArgs)
+        InControl.GetType().GetMethod(InMethod, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {InArgs.GetType()}, Nothing).Invoke(InControl, {InArgs})
+    End Sub
+
+    Public Sub Key(ByVal InControl As Control, ByVal InKey As Keys)
+        InvokeOn(InControl, "OnKeyDown", New KeyEventArgs(InKey))
+    End Sub
+
+    ''' <summary>
+    ''' Adds a line as the grid's new-row line does: through the line list's AddNew, whose AddingNew
+    ''' handler builds the line (a DataGridView's own new-row line adds the row twice under Mono).
+    ''' </summary>
+    Public Function AddLine(ByVal F As Form, ByVal InList As String, ByVal InGrid As String) As DataRowView
+        Dim Lines As BindingSource = Member(Of BindingSource)(F, InList)
+        Ctl(Of DataGridView)(F, InGrid).CurrentCell = Nothing
+        CType(Lines.DataSource, BindingSource).EndEdit()
+        Application.DoEvents()
+        Dim Count As Integer = Lines.Count
+        Try
+            Lines.AddNew()
+        Catch ex As InvalidOperationException When Lines.Count > Count
+            ' Mono's BindingSource refuses the row the handler has already added to the table.
+        End Try
+        Return CType(Lines(Lines.Count - 1), DataRowView)
+    End Function
+
+    ''' <summary>Types InText into the cell of the grid's row InRow whose column shows InProperty.</summary>
+    Public Sub EditCell(ByVal Grid As DataGridView, ByVal InRow As Integer, ByVal InProperty As String, ByVal InText As String)
+        Grid.CurrentCell = Grid.Rows(InRow).Cells(Column(Grid, InProperty).Index)
+        Grid.BeginEdit(True)
+        Grid.EditingControl.Text = InText
+        Grid.EndEdit()
+    End Sub
+
+    Public Function Column(ByVal Grid As DataGridView, ByVal InProperty As String) As DataGridViewColumn
+        Return Grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = InProperty AndAlso c.Visible)
+    End Function
+
+    ''' <summary>Prints through InAction (the Print button or a menu item); returns the text the report shows.</summary>
+    Public Function Print(ByVal InAction As Action, ByVal InReport As String) As String
+        InAction()
+        Dim Report As Form = Application.OpenForms.Cast(Of Form)().Last(Function(r) r.Text = InReport)
+        Print = Report.Controls(0).Controls.OfType(Of TextBox)().First().Text
+        Report.Close()
+    End Function
+
+    ''' <summary>
+    ''' Runs InAction while a timer answers the modal windows it opens: a message box is closed with
+    ''' InReply and its text returned; any other window is handed to InDialog, which closes it.
+    ''' </summary>
+    Public Function Answer(ByVal InAction As Action, Optional ByVal InReply As DialogResult = DialogResult.OK, Optional ByVal InDialog As Action(Of Form) = Nothing) As List(Of String)
+        Dim Messages As New List(Of String)
+        Dim Known As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim Ticker As New Timer With {.Interval = 50}
+        AddHandler Ticker.Tick,
+            Sub()
+                For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If Known.Contains(F) OrElse Not F.Visible OrElse Not F.Modal Then Continue For
+                    Known.Add(F)
+                    Dim Text As FieldInfo = F.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                    If Text IsNot Nothing Then
+                        Messages.Add(CStr(Text.GetValue(F)))
+                        F.DialogResult = InReply
+                    ElseIf InDialog IsNot Nothing Then
+                        InDialog(F)
+                    Else
+                        F.Close()
+                    End If
+                Next
+            End Sub
+        Ticker.Start()
+        Try
+            InAction()
+        Finally
+            Ticker.Dispose()
+        End Try
+        Return Messages
+    End Function
+
+    Public Sub AddRow(ByVal InTable As DataTable, ByVal ParamArray InValues() As Object)
+        Dim Row As DataRow = InTable.NewRow()
+        For i As Integer = 0 To InValues.Length - 2 Step 2
+            Row(CStr(InValues(i))) = InValues(i + 1)
+        Next
+        InTable.Rows.Add(Row)
+    End Sub
+
+    ''' <summary>The ledger rows of a document, summed per account.</summary>
+    Public Function Ledger(ByVal InType As String, ByVal InNo As Integer) As Dictionary(Of String, Decimal)
+        Return Query("SELECT ACC_CODE, SUM(ACC_AMT) AS AMT FROM TRN_ACCHISTORY WHERE TRANTYPE = '" & InType & "' AND TRAN_NO = @P GROUP BY ACC_CODE", InNo) _
+            .Rows.Cast(Of DataRow)().ToDictionary(Function(r) CStr(r("ACC_CODE")), Function(r) CDec(r("AMT")))
+    End Function
+
+    Public Sub Exec(ByVal InSql As String, ByVal InValue As Object)
+        Using Conn As New SqlConnection(Server.CompanyConnectionString), Cmd As New SqlCommand(InSql, Conn)
+            Cmd.Parameters.AddWithValue("@P", InValue)
+            Conn.Open()
+            Cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Public Function Scalar(ByVal InSql As String, ByVal InValue As Object) As Object
+        Dim Result As DataTable = Query(InSql, InValue)
+        Return If(Result.Rows.Count = 0, Nothing, Result.Rows(0)(0))
+    End Function
+
+    Public Function Query(ByVal InSql As String, ByVal InValue As Object) As DataTable
+        Using Conn As New SqlConnection(Server.CompanyConnectionString), Adapter As New SqlDataAdapter(InSql, Conn)
+            Adapter.SelectCommand.Parameters.AddWithValue("@P", InValue)
+            Query = New DataTable
+            Adapter.Fill(Query)
+        End Using
+    End Function
+End Class
