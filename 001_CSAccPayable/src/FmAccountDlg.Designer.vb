@@ -42,7 +42,6 @@ Partial Class FmAccountDlg
         '
         Me.MST_ACCOUNTBindingSource.DataMember = "MST_ACCOUNT"
         Me.MST_ACCOUNTBindingSource.DataSource = Me.AlviNorDataset
-        Me.MST_ACCOUNTBindingSource.Sort = "ACC_CODE"
         '
         'SYSACCTYPEBindingSource
         '

@@ -326,6 +326,8 @@ Partial Public Class FmPOS
                 Dim FmPOSBrowseDlg As New FmPOSBrowseDlg
                 FmPOSBrowseDlg.POSDBDataset = POSDBDataset
                 FmPOSBrowseDlg.TRN_POSBindingSource.DataSource = FmPOSBrowseDlg.POSDBDataset
+                ' Mono drops the sort when the data source changes; the positions below assume it.
+                FmPOSBrowseDlg.TRN_POSBindingSource.Sort = "RCPNO"
                 ' The browser starts on the current receipt. Its position is copied back only on
                 ' OK, but the state is reset either way.
                 FmPOSBrowseDlg.TRN_POSBindingSource.Position = TRN_POSBindingSource.Position

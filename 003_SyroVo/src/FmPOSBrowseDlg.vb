@@ -18,6 +18,8 @@ Public Class FmPOSBrowseDlg
       Me.Close()
       ' Keeps the grid from also handling Enter by moving to the next row.
       e.SuppressKeyPress = True
+      ' Mono's grid moves all the same; unbound, it leaves the chosen receipt current.
+      TRN_POSDataGridView.DataSource = Nothing
     End If
   End Sub
 

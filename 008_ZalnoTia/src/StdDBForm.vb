@@ -184,6 +184,7 @@ Partial Public Class StdDBForm
         Try
             If m_MonoValidatingKey IsNot Nothing Then
                 RestoreDataMembers()
+                WatchDetailParents()
                 KeepValidatingCancel(Me)
             End If
             BindingNavigator1.BindingSource = InBindingSource
@@ -634,6 +635,23 @@ Partial Public Class StdDBForm
                 End If
             Next
         End While
+    End Sub
+
+    ''' <summary>
+    ''' Mono: a detail list whose parent list has no row yet forgets its DataMember again (a new
+    ''' document's first rule, then its tiers); when a row comes into a parent list, it is given back.
+    ''' </summary>
+    Private Sub WatchDetailParents()
+        For Each Field As Reflection.FieldInfo In Me.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Dim Parent As BindingSource = TryCast(TryCast(Field.GetValue(Me), BindingSource)?.DataSource, BindingSource)
+            If Parent Is Nothing Then Continue For
+            RemoveHandler Parent.ListChanged, AddressOf DetailParent_ListChanged
+            AddHandler Parent.ListChanged, AddressOf DetailParent_ListChanged
+        Next
+    End Sub
+
+    Private Sub DetailParent_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then RestoreDataMembers()
     End Sub
 
     ''' <summary>StdDBTranForm turns to its edit page.</summary>

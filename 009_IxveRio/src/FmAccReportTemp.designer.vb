@@ -219,9 +219,8 @@ Partial Class FmAccReportTemp
         '
         'MST_ACCREPORTDBindingSource
         '
-        Me.MST_ACCREPORTDBindingSource.DataMember = "FK_MST_ACCREPORTD_MST_ACCREPORT"
         Me.MST_ACCREPORTDBindingSource.DataSource = Me.MST_ACCREPORTBindingSource
-        Me.MST_ACCREPORTDBindingSource.Sort = "SORTORDER ASC"
+        Me.MST_ACCREPORTDBindingSource.DataMember = "FK_MST_ACCREPORTD_MST_ACCREPORT"
         '
         'MST_ACCREPORTDDataGridView
         '
@@ -282,8 +281,8 @@ Partial Class FmAccReportTemp
         '
         'MST_ACCREPORTDDBindingSource
         '
-        Me.MST_ACCREPORTDDBindingSource.DataMember = "FK_MST_ACCREPORTDD_MST_ACCREPORTD"
         Me.MST_ACCREPORTDDBindingSource.DataSource = Me.MST_ACCREPORTDBindingSource
+        Me.MST_ACCREPORTDDBindingSource.DataMember = "FK_MST_ACCREPORTDD_MST_ACCREPORTD"
         Me.MST_ACCREPORTDDBindingSource.Sort = ""
         '
         'MST_ACCREPORTDDDataGridView
@@ -337,8 +336,8 @@ Partial Class FmAccReportTemp
         '
         'MST_ACCTOTALBindingSource
         '
-        Me.MST_ACCTOTALBindingSource.DataMember = "FK_MST_ACCTOTAL_MST_ACCREPORTD"
         Me.MST_ACCTOTALBindingSource.DataSource = Me.MST_ACCREPORTDBindingSource
+        Me.MST_ACCTOTALBindingSource.DataMember = "FK_MST_ACCTOTAL_MST_ACCREPORTD"
         '
         'MST_ACCTOTALDataGridView
         '
@@ -370,8 +369,8 @@ Partial Class FmAccReportTemp
         '
         'MSTACCREPORTDBindingSource
         '
-        Me.MSTACCREPORTDBindingSource.DataMember = "FK_MST_ACCREPORTD_MST_ACCREPORT"
         Me.MSTACCREPORTDBindingSource.DataSource = Me.MST_ACCREPORTBindingSource
+        Me.MSTACCREPORTDBindingSource.DataMember = "FK_MST_ACCREPORTD_MST_ACCREPORT"
         Me.MSTACCREPORTDBindingSource.Filter = "(RPTTYPE_CODE='TOTAL') OR (RPTTYPE_CODE='TOTALR')"
         '
         'btnCopyNew

@@ -255,8 +255,8 @@ Partial Class FmGL
         '
         'TRN_GNLJNLDBindingSource
         '
-        Me.TRN_GNLJNLDBindingSource.DataMember = "FK_TRN_GNLJNLD_GNLJNLNO"
         Me.TRN_GNLJNLDBindingSource.DataSource = Me.TRN_GNLJNLBindingSource
+        Me.TRN_GNLJNLDBindingSource.DataMember = "FK_TRN_GNLJNLD_GNLJNLNO"
         '
         'MSTACCOUNTBindingSource
         '

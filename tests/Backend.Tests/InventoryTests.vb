@@ -418,6 +418,7 @@ Public Class InventoryTests
         Dim No As Integer = SaveAJ(M, 3)
         Dim F As StdDBForm = Open("Adjustment")
         Dim List As BindingSource = Member(Of BindingSource)(F, "TRN_AJBindingSource")
+        ' Only this adjustment is listed, so the delete leaves no document on the screen.
         List.Filter = "AJNO = " & No
         Click(F, "tsbtnDelete")
         Assert.Equal(FormDBStatus.NoData, F.DBStatus)

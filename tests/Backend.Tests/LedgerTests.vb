@@ -13,6 +13,7 @@ Imports ZalnoTia
 Public Class LedgerTests
     Implements IDisposable
 
+    Private Shared Probing As Boolean
     Private ReadOnly Server As TestServer
     Private ReadOnly SM As IZalnoTia
     Private ReadOnly Main As Backend.FmMain
@@ -22,6 +23,10 @@ Public Class LedgerTests
 
     Public Sub New(ByVal InServer As TestServer)
         Server = InServer
+        If Not Probing Then
+            Probing = True
+            AddHandler AppDomain.CurrentDomain.FirstChanceException, Sub(o, e) If TypeOf e.Exception Is ArgumentOutOfRangeException Then IO.File.AppendAllText("/tmp/ledger/fce.txt", "FCE " & e.Exception.ToString() & vbLf & Environment.StackTrace & vbLf)
+        End If
         SM = InServer.SystemManager
         SM.SetConnectionStr(TestServer.CompanyDB)
         Dim Crypto As New JalsaLia.CSSimpleCrypto
@@ -96,7 +101,7 @@ Public Class LedgerTests
         Assert.Equal(2, CInt(Scalar("SELECT ACC_TYPE FROM MST_ACCOUNT WHERE ACC_CODE = @P", Code & "2")))
 
         Dim Tax As StdDBForm = Open("CSAccReceivable", "Tax Setup")
-        Answer(Sub() Ctl(Of Button)(Tax, "btnTax").PerformClick(),
+        Answer(Sub() InvokeOn(Ctl(Of Button)(Tax, "btnTax"), "OnClick", EventArgs.Empty),
                InDialog:=Sub(D)
                              Click(D, "tsbtnNew")
                              Ctl(Of TextBox)(D, "ACC_CODETextBox").Text = Code & "4"
@@ -275,12 +280,15 @@ Public Class LedgerTests
         Ctl(Of TextBox)(F, "ACCRPT_NAMETextBox").Text = Name
         Dim Lines As DataGridView = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDataGridView")
         Dim Detail As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
-        EditCell(Lines, Lines.CurrentCell.RowIndex, "PRINTDESC", "Current assets")
+        EditCell(Lines, 0, "PRINTDESC", "Current assets")
+        EditCell(Lines, 0, "SORTORDER", "1")
         Detail("RPTTYPE_CODE") = "DETAIL"
+        Detail.EndEdit()
         Dim Total As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
         Total("PRINTDESC") = "Total assets"
         Total("RPTTYPE_CODE") = "TOTAL"
         Total("SORTORDER") = 10
+        Total.EndEdit()
         Member(Of BindingSource)(F, "MST_ACCREPORTDBindingSource").Position = 0
         Dim Range As DataRowView = AddGridRow(F, "MST_ACCREPORTDD", Ctl(Of DataGridView)(F, "MST_ACCREPORTDDDataGridView"))
         Range("FRACC") = "2100"
@@ -324,6 +332,48 @@ Public Class LedgerTests
 #End Region
 
 #Region "Rules"
+
+    <Fact>
+    Public Sub ZZProbe()
+        Dim Log As New Text.StringBuilder
+        Dim F As StdDBForm = Open("Financial Report Template")
+        Dim Dump As Action(Of String) = Sub(Stage)
+                                            Log.AppendLine("-- " & Stage & " status " & F.DBStatus.ToString())
+                                            For Each N As String In {"MST_ACCREPORTBindingSource", "MST_ACCREPORTDBindingSource", "MST_ACCREPORTDDBindingSource", "MST_ACCTOTALBindingSource", "MSTACCREPORTDBindingSource"}
+                                                Dim B As BindingSource = Member(Of BindingSource)(F, N)
+                                                Log.AppendLine(N & ": " & B.List.GetType().Name & " count " & B.Count & " pos " & B.Position & " filter " & B.Filter & " sort " & B.Sort)
+                                            Next
+                                            For Each G As String In {"MST_ACCREPORTDDataGridView", "MST_ACCREPORTDDDataGridView", "MST_ACCTOTALDataGridView"}
+                                                Dim D As DataGridView = Ctl(Of DataGridView)(F, G)
+                                                Log.AppendLine(G & ": ro " & D.ReadOnly & " rows " & D.Rows.Count & " add " & D.AllowUserToAddRows & " enabled " & D.Enabled & " cols " & String.Join(",", D.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.DataPropertyName & If(c.ReadOnly, "(ro)", "") & If(c.Visible, "", "(hid)"))))
+                                            Next
+                                        End Sub
+        Try
+            Dump("opened")
+            Click(F, "tsbtnNew")
+            Dump("new")
+            Ctl(Of TextBox)(F, "ACCRPT_NAMETextBox").Text = "PX" & SM.GetKey("TESTGL")
+            Dim Lines As DataGridView = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDataGridView")
+            Dim Detail As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
+            Dump("detail added")
+            Detail("PRINTDESC") = "Sales"
+            Detail("RPTTYPE_CODE") = "DETAIL"
+            Detail("SORTORDER") = 1
+            Detail.EndEdit()
+            Dump("detail ended")
+            Dim Total As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
+            Total("PRINTDESC") = "Net"
+            Total("RPTTYPE_CODE") = "TOTAL"
+            Total("SORTORDER") = 2
+            Total.EndEdit()
+            Dump("total ended")
+            Member(Of BindingSource)(F, "MST_ACCREPORTDBindingSource").Position = 0
+            Dump("pos 0")
+        Catch ex As Exception
+            Log.AppendLine("EX " & ex.ToString())
+        End Try
+        IO.File.WriteAllText("/tmp/ledger/probe-out.txt", Log.ToString())
+    End Sub
 
     ' A journal whose lines do not sum to zero, or that has no line, is refused; balanced, it is
     ' stored. The server refuses an unbalanced journal sent to it.
@@ -395,8 +445,8 @@ Public Class LedgerTests
         Ctl(Of TextBox)(F, "CLOSE_AMTTextBox").Text = "485"
         Save(F)
 
+        ' The month's cleared row is ticked already.
         NewReconciliation(F, Bank, 2)
-        Tick(F, 60D)
         Ctl(Of TextBox)(F, "CLOSE_AMTTextBox").Text = "485"
         Assert.Contains("Bank reconciliation for current Year and Month already exists !", Answer(Sub() Click(F, "tsbtnSave")))
         Click(F, "tsbtnCancel")
@@ -415,16 +465,19 @@ Public Class LedgerTests
         Dim Detail As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
         Detail("PRINTDESC") = "Sales"
         Detail("RPTTYPE_CODE") = "DETAIL"
+        Detail("SORTORDER") = 1
+        Detail.EndEdit()
         Dim Ranges As DataGridView = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDDataGridView")
         Assert.Contains("Please setup account range to add up for current detail name !", Answer(Sub() Validate(Ranges)))
         Dim Total As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
         Total("PRINTDESC") = "Net"
         Total("RPTTYPE_CODE") = "TOTAL"
+        Total("SORTORDER") = 2
+        Total.EndEdit()
         Member(Of BindingSource)(F, "MST_ACCREPORTDBindingSource").Position = 0
         Dim Link As DataRowView = AddGridRow(F, "MST_ACCTOTAL", Ctl(Of DataGridView)(F, "MST_ACCTOTALDataGridView"))
         Link("ADDTOTALNO") = Total("ACCRPTDNO")
         Member(Of BindingSource)(F, "MST_ACCREPORTDBindingSource").Position = 1
-        Dim Refused As New System.ComponentModel.CancelEventArgs
         Dim TotalRow As DataGridViewRow = Lines.Rows(1)
         Dim Deleting As New DataGridViewRowCancelEventArgs(TotalRow)
         Assert.Contains("Cannot delete row if data exists in "" Add to Total "" !", Answer(Sub() InvokeOn(Lines, "OnUserDeletingRow", Deleting)))
@@ -440,7 +493,6 @@ Public Class LedgerTests
     <Fact>
     Public Sub MastersInUseAreKept()
         Dim Bank As Bank = NewBank()
-        SM.LoadCSAPChequeDataset(Today, Today)
         Dim Used As String = NewCurrency(1.5D)
         SM.LoadCSAccPayableDataset()
         Dim Pay As CSAccPayableDataset = SM.GetCSAccPayableDataset()
@@ -547,7 +599,7 @@ Public Class LedgerTests
         Grid.AllowUserToAddRows = Adding
         Dim Row As Integer = Lines.Count - 1
         Lines.Position = Row
-        Grid.CurrentCell = Grid.Rows(Row).Cells(Grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible AndAlso Not c.ReadOnly).Index)
+        Grid.CurrentCell = Grid.Rows(Row).Cells(Grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index)
         Return CType(Lines(Row), DataRowView)
     End Function
 
@@ -570,11 +622,11 @@ Public Class LedgerTests
     ''' <summary>New on the reconciliation screen for the bank and month (of the business year); returns its key.</summary>
     Private Shared Function NewReconciliation(ByVal F As StdDBForm, ByVal InBank As Bank, ByVal InMonth As Integer) As Integer
         Click(F, "tsbtnNew")
-        Dim BankBox As ComboBox = Ctl(Of ComboBox)(F, "BANKNOComboBox")
-        BankBox.SelectedValue = InBank.No
+        Settle()
+        Ctl(Of ComboBox)(F, "BANKNOComboBox").SelectedValue = InBank.No
         Dim Month As NumericUpDown = Ctl(Of NumericUpDown)(F, "ACC_MONTHNumericUpDown")
-        If Month.Value = InMonth Then Month.Value = If(InMonth = 1, 2, 1)
-        Month.Value = InMonth
+        If Month.Value <> InMonth Then Month.Value = InMonth
+        Settle()
         Return CInt(CType(Member(Of BindingSource)(F, "TRN_RECONBindingSource").Current, DataRowView)("RECONNO"))
     End Function
 
@@ -590,6 +642,15 @@ Public Class LedgerTests
         Dim Ticks As Integer = Column(Grid, "RECONCILED").Index
         Grid.CurrentCell = Grid.Rows(Index).Cells(Ticks)
         InvokeOn(Grid, "OnCellClick", New DataGridViewCellEventArgs(Ticks, Index))
+    End Sub
+
+    ''' <summary>Lets the screen's timers run, as they do while the user looks at it.</summary>
+    Private Shared Sub Settle()
+        Dim Until As Date = Now.AddMilliseconds(400)
+        While Now < Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
     End Sub
 
     ''' <summary>Validates a control as leaving it does.</summary>
@@ -680,8 +741,6 @@ Public Class LedgerTests
         Dim B As New Bank With {.Account = NewAccount(2), .No = SM.GetKey("BANKNO")}
         B.Code = "K" & B.No
         Dim ds As New CSMasterDataset
-        AddRow(ds.MST_ACCOUNT, "ACC_CODE", B.Account)
-        ds.MST_ACCOUNT.AcceptChanges()
         AddRow(ds.MST_BANK, "BANKNO", B.No, "BANK_CODE", B.Code, "BANK_NAME", "Bank " & B.Code, "ACC_CODE", B.Account)
         SM.SaveCSMasterDataset(ds)
         Return B

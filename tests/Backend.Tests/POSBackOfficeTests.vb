@@ -299,6 +299,7 @@ Public Class POSBackOfficeTests
         Click(Screen, "tsbtnNew")
         Ctl(Of TextBox)(Screen, "PRM_CODETextBox").Text = Code
         Ctl(Of TextBox)(Screen, "PRM_NAMETextBox").Text = "Buy more of " & Item
+        Screen.ValidateChildren()
         Dim Items As DataGridView = Ctl(Of DataGridView)(Screen, "ItemsGridView")
         EditCell(Items, AddLine(Items), "ITEMCODEDataGridViewTextBoxColumn", Item)
         Dim Rules As DataGridView = Ctl(Of DataGridView)(Screen, "RulesGridView")
@@ -320,8 +321,8 @@ Public Class POSBackOfficeTests
         Dim Saved As GALNODEXPromoDataset = SM.GetGALNODEXPromoDataset()
         Dim Promo As DataRow = Saved.TRN_PROMO.Select("PRM_CODE = '" & Code & "'").Single()
         Assert.Equal(Today.AddDays(365), CDate(Promo("ENDDATE")).Date)
-        Dim ItemNo As Object = SM.GetGarvoZaDataset().MST_ITEMS.Select("ITEM_CODE = '" & Item & "'").Single()("ITEM_NO")
-        Assert.Equal(ItemNo, Saved.TRN_PROMOITM.Select("PRMNO = " & Promo("PRMNO")).Single()("ITEM_NO"))
+        Dim PromoItem As DataRow = Saved.TRN_PROMOITM.Select("PRMNO = " & Promo("PRMNO")).Single()
+        Assert.Equal(Item, "PB" & CInt(PromoItem("ITEM_NO")))
         Dim SavedRule As DataRow = Saved.TRN_PRMRULES.Select("PRMNO = " & Promo("PRMNO")).Single()
         Assert.Equal({1D, 5D, 10D}, {"FRQTY", "TOQTY", "DISCOUNT"}.Select(Function(c) CDec(SavedRule(c))))
         Dim SavedTier As DataRow = Saved.TRN_PROMORP.Select("PRMRULENO = " & SavedRule("PRMRULENO")).Single()

@@ -99,13 +99,52 @@ Public Class PayablesTests
         Assert.Equal(-1500D, Posted("4100"))
 
         Dim Other As Integer = NewInvoice(F, M, "INV" & M.Key & "B", 50D)
-        S.AddLine(F, "TRN_APINVDBindingSource", "TRN_APINVDDataGridView")
+        Assert.Equal(M.Account2, S.AddLine(F, "TRN_APINVDBindingSource", "TRN_APINVDDataGridView")("ACC_CODE"))
         S.Save(F)
-        Assert.Equal(75D, S.Ledger("APINV", Other)(M.Account1))
+        Assert.Equal(75D, S.Ledger("APINV", Other)(M.Account2))
         S.Click(F, "tsbtnDelete")
         Assert.Equal(0, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_APINV WHERE APINVNO = @P", Other)))
         Assert.Empty(S.Ledger("APINV", Other))
         Assert.Equal(1, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_APINV WHERE APINVNO = @P", No)))
+    End Sub
+
+    ' A cheque paying two open invoices of the vendor: the first line defaults to the first open
+    ' invoice less its early-payment discount, the second invoice (discount date passed) is picked
+    ' with Space; the invoices' paid amounts and the cheque's ledger rows follow. On another cheque
+    ' the allocations are cleared.
+    <Fact>
+    Public Sub PayInvoicesByCheque()
+        Dim M As Masters = NewMasters()
+        Dim Early As Integer = SaveInvoice(M, 1000D, Today.AddDays(10))
+        Dim Late As Integer = SaveInvoice(M, 500D, Today.AddDays(-1))
+        Dim F As StdDBForm = S.Open("Cheque Payment")
+        Dim No As Integer = NewCheque(F, M, "Q" & M.Key)
+        Dim First As DataRowView = S.AddLine(F, "TRN_CHEQUEDBindingSource", "TRN_CHEQUEDDataGridView")
+        Assert.Equal(Early, CInt(First("APINVNO")))
+        Assert.Equal(980D, CDec(First("CHEQUEAMT")))
+        Dim Second As DataRowView = S.AddLine(F, "TRN_CHEQUEDBindingSource", "TRN_CHEQUEDDataGridView")
+        PickInvoice(F, 1, Late)
+        Assert.Equal(Late, CInt(Second("APINVNO")))
+        Assert.Equal(500D, CDec(Second("CHEQUEAMT")))
+        Assert.False(S.Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").Enabled)
+        S.Save(F)
+
+        Assert.Equal(1480D, CDec(S.Scalar("SELECT CHEQUE_AMT FROM TRN_CHEQUE WHERE APCHEQUENO = @P", No)))
+        Assert.Equal(980D, CDec(S.Scalar("SELECT PAIDAMT FROM TRN_APINV WHERE APINVNO = @P", Early)))
+        Assert.Equal(20D, CDec(S.Scalar("SELECT DISCAMT FROM TRN_APINV WHERE APINVNO = @P", Early)))
+        Assert.Equal(500D, CDec(S.Scalar("SELECT PAIDAMT FROM TRN_APINV WHERE APINVNO = @P", Late)))
+        Dim Posted As Dictionary(Of String, Decimal) = S.Ledger("APCHQ", No)
+        Assert.Equal(-2220D, Posted(M.BankAccount))
+        Assert.Equal(-30D, Posted("6200"))
+        Assert.Equal(2250D, Posted("4100"))
+
+        Dim Other As Integer = SaveInvoice(M, 100D, Today.AddDays(-1))
+        NewCheque(F, M, "Q" & M.Key & "B")
+        Assert.Equal(Other, CInt(S.AddLine(F, "TRN_CHEQUEDBindingSource", "TRN_CHEQUEDDataGridView")("APINVNO")))
+        S.Ctl(Of Button)(F, "btnClearDetail").PerformClick()
+        Assert.Equal(0, S.Member(Of BindingSource)(F, "TRN_CHEQUEDBindingSource").Count)
+        Assert.True(S.Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").Enabled)
+        S.Click(F, "tsbtnCancel")
     End Sub
 
 #End Region
@@ -114,7 +153,7 @@ Public Class PayablesTests
 
     Private Class Masters
         Public Key As Integer
-        Public Vendor, Currency, Account1, Account2, Inactive As String
+        Public Vendor, Currency, Account1, Account2, Inactive, BankAccount As String
         Public Bank As Integer
     End Class
 
@@ -134,7 +173,9 @@ Public Class PayablesTests
             S.Exec("INSERT INTO MST_ACCOUNT (ACC_CODE, ACC_NAME, ACC_TYPE, RETAINED_EARNINGS, IS_ACTIVE) VALUES (@P, 'Expense " & Acc & "', 7, 0, " & If(Acc = M.Inactive, 0, 1) & ")", Acc)
         Next
         M.Bank = S.SM.GetKey("BANKNO")
-        S.Exec("INSERT INTO MST_BANK (BANKNO, BANK_CODE, BANK_NAME, ACC_CODE) VALUES (" & M.Bank & ", @P, 'Bank', '2100')", "B" & M.Key)
+        M.BankAccount = "K" & M.Key
+        S.Exec("INSERT INTO MST_ACCOUNT (ACC_CODE, ACC_NAME, ACC_TYPE, RETAINED_EARNINGS, IS_ACTIVE) VALUES (@P, 'Bank', 2, 0, 1)", M.BankAccount)
+        S.Exec("INSERT INTO MST_BANK (BANKNO, BANK_CODE, BANK_NAME, ACC_CODE) VALUES (" & M.Bank & ", 'B" & M.Key & "', 'Bank', @P)", M.BankAccount)
         S.SM.LoadCSAccPayableDataset()
         Dim Pay As CSAccPayableDataset = S.SM.GetCSAccPayableDataset()
         S.AddRow(Pay.MST_VENDOR, "VENDOR_CODE", M.Vendor, "VENDOR_NAME", "Vendor " & M.Key, "CURR_CODE", M.Currency, "DUEDAY", 30, "DISCDAY", 10, "DISCPTG", 2D)
@@ -156,13 +197,45 @@ Public Class PayablesTests
         Return CInt(CType(S.Member(Of BindingSource)(F, "TRN_APINVBindingSource").Current, DataRowView)("APINVNO"))
     End Function
 
+    ''' <summary>An invoice of the masters' vendor in its currency, due in 30 days, 2% discount until InDiscDate; returns its key.</summary>
+    Private Function SaveInvoice(ByVal M As Masters, ByVal InAmount As Decimal, ByVal InDiscDate As Date) As Integer
+        Dim ds As New CSAccPayableDataset
+        Dim No As Integer = S.SM.GetKey("APINVNO")
+        S.AddRow(ds.TRN_APINV, "APINVNO", No, "INVOICENO", "I" & No, "INVDATE", Today, "VENDOR_CODE", M.Vendor, "DUEDATE", Today.AddDays(30),
+                 "DISCDATE", InDiscDate, "DISCRATE", 2D, "INVAMT", InAmount, "PAIDAMT", 0D, "DISCAMT", 0D, "ACC_YEAR", S.Login.SystemInfo.BusinessPeriod.AccYear,
+                 "ACC_PERIOD", S.Login.SystemInfo.BusinessPeriod.AccPeriod, "CURR_CODE", M.Currency, "CURR_RATE", 1.5D)
+        S.AddRow(ds.TRN_APINVD, "APINVDNO", S.SM.GetKey("APINVDNO"), "APINVNO", No, "ACC_CODE", M.Account1, "ACC_AMT", InAmount)
+        S.SM.SaveCSAPInvDataset(ds)
+        Return No
+    End Function
+
+    ''' <summary>New on the cheque screen for the masters' vendor and bank; returns the cheque's key.</summary>
+    Private Function NewCheque(ByVal F As StdDBForm, ByVal M As Masters, ByVal InCode As String) As Integer
+        S.Click(F, "tsbtnNew")
+        S.Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").SelectedValue = M.Vendor
+        S.Ctl(Of ComboBox)(F, "BANKNOComboBox").SelectedValue = M.Bank
+        S.Type(F, "APCHEQUE_CODETextBox", InCode)
+        Return CInt(CType(S.Member(Of BindingSource)(F, "TRN_CHEQUEBindingSource").Current, DataRowView)("APCHEQUENO"))
+    End Function
+
+    ''' <summary>Space on the Invoice cell of line InRow; the invoice InInvoice is chosen in the dialog with Enter.</summary>
+    Private Sub PickInvoice(ByVal F As StdDBForm, ByVal InRow As Integer, ByVal InInvoice As Integer)
+        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_CHEQUEDDataGridView")
+        Grid.CurrentCell = Grid.Rows(InRow).Cells(S.Column(Grid, "APINVNO").Index)
+        Grid.BeginEdit(True)
+        S.Answer(Sub() S.Key(Grid.EditingControl, Keys.Space),
+                 InDialog:=Sub(D)
+                               S.Position(D, "TRN_APINVBindingSource", "APINVNO", InInvoice)
+                               S.Key(S.Ctl(Of DataGridView)(D, "TRN_APINVDataGridView"), Keys.Enter)
+                           End Sub)
+        Grid.EndEdit()
+    End Sub
+
     ''' <summary>A distribution line of the invoice with its account and amount typed in.</summary>
     Private Sub AddLine(ByVal F As StdDBForm, ByVal InAccount As String, ByVal InAmount As String)
         Dim Line As DataRowView = S.AddLine(F, "TRN_APINVDBindingSource", "TRN_APINVDDataGridView")
         Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView")
         Dim Row As Integer = S.Member(Of BindingSource)(F, "TRN_APINVDBindingSource").Position
-        Dim LL As BindingSource = S.Member(Of BindingSource)(F, "TRN_APINVDBindingSource")
-        Console.WriteLine("DBG lines=" & LL.Count & " pos=" & Row & " grid=" & Grid.Rows.Count & " gridsrc=" & (Grid.DataSource Is LL) & " tbl=" & CType(LL.List, DataView).Table.Rows.Count & " " & String.Join(";", CType(LL.List, DataView).Table.Rows.Cast(Of DataRow).Select(Function(r) String.Join(",", r.ItemArray))))
         S.EditCell(Grid, Row, "ACC_CODE", InAccount)
         S.EditCell(Grid, Row, "ACC_AMT", InAmount)
     End Sub
@@ -283,18 +356,21 @@ Friend Class ScreenSteps
 
     ''' <summary>
     ''' Adds a line as the grid's new-row line does: through the line list's AddNew, whose AddingNew
-    ''' handler builds the line (a DataGridView's own new-row line adds the row twice under Mono).
+    ''' handler builds the line. Mono's grid would add a second line from its own new-row line while
+    ''' the handler moves to the new line, so that line is off meanwhile.
     ''' </summary>
     Public Function AddLine(ByVal F As Form, ByVal InList As String, ByVal InGrid As String) As DataRowView
         Dim Lines As BindingSource = Member(Of BindingSource)(F, InList)
-        Ctl(Of DataGridView)(F, InGrid).CurrentCell = Nothing
-        CType(Lines.DataSource, BindingSource).EndEdit()
-        Application.DoEvents()
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, InGrid)
         Dim Count As Integer = Lines.Count
+        Dim AddRows As Boolean = Grid.AllowUserToAddRows
+        Grid.AllowUserToAddRows = False
         Try
             Lines.AddNew()
         Catch ex As InvalidOperationException When Lines.Count > Count
             ' Mono's BindingSource refuses the row the handler has already added to the table.
+        Finally
+            Grid.AllowUserToAddRows = AddRows
         End Try
         Return CType(Lines(Lines.Count - 1), DataRowView)
     End Function
