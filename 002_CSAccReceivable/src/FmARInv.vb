@@ -365,7 +365,7 @@ Public Class FmARInv
                         ' During CellValidating the typed value has not reached the row yet, so
                         ' the new price is read from e.FormattedValue and QTY, DISCOUNT and
                         ' TAX_RATE1 come from the row.
-                        CurRow("TAX_AMT1") = Math.Round(((CDec(CurRow("TAX_RATE1")) / 100) * (CDec(e.FormattedValue) * CDec(CurRow("QTY"))) - Math.Round(((CDec(e.FormattedValue) * CDec(CurRow("QTY"))) * CDec(CurRow("DISCOUNT"))) / 100, 2)) * CDec(CurRowParent("CURR_RATE")), 2)
+                        CurRow("TAX_AMT1") = Math.Round((CDec(CurRow("TAX_RATE1")) / 100) * ((CDec(e.FormattedValue) * CDec(CurRow("QTY"))) - Math.Round(((CDec(e.FormattedValue) * CDec(CurRow("QTY"))) * CDec(CurRow("DISCOUNT"))) / 100, 2)) * CDec(CurRowParent("CURR_RATE")), 2)
                         ' PRICEWTAX is the price plus its tax rate, rounded to 2 places; for
                         ' example 100 at a 6% rate gives 106.00.
                         CurRow("PRICEWTAX") = Math.Round(CDec(e.FormattedValue) + (CDec(e.FormattedValue) * (CDec(CurRow("TAX_RATE1")) / 100)), 2)
@@ -402,7 +402,7 @@ Public Class FmARInv
                         Else
                             CurRow("TAX_RATE1") = 0
                         End If
-                        CurRow("TAX_AMT1") = Math.Round(((CDec(CurRow("TAX_RATE1")) / 100) * (CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) - Math.Round(((CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) * CDec(CurRow("DISCOUNT"))) / 100, 2)) * CDec(CurRowParent("CURR_RATE")), 2)
+                        CurRow("TAX_AMT1") = Math.Round((CDec(CurRow("TAX_RATE1")) / 100) * ((CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) - Math.Round(((CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) * CDec(CurRow("DISCOUNT"))) / 100, 2)) * CDec(CurRowParent("CURR_RATE")), 2)
                         Me.TRN_ARINVDDataGridView.EndEdit()
                         CurRow.EndEdit()
                     Else
@@ -432,7 +432,7 @@ Public Class FmARInv
                         ' The new quantity is read from e.FormattedValue because the row still
                         ' holds the old one. When the line has no tax code, nothing is
                         ' recalculated.
-                        CurRow("TAX_AMT1") = Math.Round(((CDec(CurRow("TAX_RATE1")) / 100) * (CDec(CurRow("UNIT_PRICE")) * CDec(e.FormattedValue)) - Math.Round(((CDec(CurRow("UNIT_PRICE")) * CDec(e.FormattedValue)) * CDec(CurRow("DISCOUNT"))) / 100, 2)) * CDec(CurRowParent("CURR_RATE")), 2)
+                        CurRow("TAX_AMT1") = Math.Round((CDec(CurRow("TAX_RATE1")) / 100) * ((CDec(CurRow("UNIT_PRICE")) * CDec(e.FormattedValue)) - Math.Round(((CDec(CurRow("UNIT_PRICE")) * CDec(e.FormattedValue)) * CDec(CurRow("DISCOUNT"))) / 100, 2)) * CDec(CurRowParent("CURR_RATE")), 2)
                         CurRow.EndEdit()
                     End If
 
@@ -455,7 +455,7 @@ Public Class FmARInv
                     End If
                     ' The new discount is read from e.FormattedValue because the row still holds
                     ' the old one.
-                    CurRow("TAX_AMT1") = Math.Round(((CDec(CurRow("TAX_RATE1")) / 100) * (CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) - Math.Round(((CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) * CDec(e.FormattedValue)) / 100, 2)) * CDec(CurRowParent("CURR_RATE")), 2)
+                    CurRow("TAX_AMT1") = Math.Round((CDec(CurRow("TAX_RATE1")) / 100) * ((CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) - Math.Round(((CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) * CDec(e.FormattedValue)) / 100, 2)) * CDec(CurRowParent("CURR_RATE")), 2)
                     CurRow.EndEdit()
                 Else
                     MsgBox("Decimal value required !")
@@ -473,7 +473,7 @@ Public Class FmARInv
                 Else
                     CurRow("TAX_RATE1") = 0
                 End If
-                CurRow("TAX_AMT1") = Math.Round(((CDec(CurRow("TAX_RATE1")) / 100) * (CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) - Math.Round(((CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) * CDec(CurRow("DISCOUNT"))) / 100, 2)) * CDec(CurRowParent("CURR_RATE")), 2)
+                CurRow("TAX_AMT1") = Math.Round((CDec(CurRow("TAX_RATE1")) / 100) * ((CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) - Math.Round(((CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) * CDec(CurRow("DISCOUNT"))) / 100, 2)) * CDec(CurRowParent("CURR_RATE")), 2)
                 CurRow("PRICEWTAX") = CDec(CurRow("UNIT_PRICE"))
                 CurRow.EndEdit()
 
@@ -588,10 +588,10 @@ Public Class FmARInv
     End Sub
 
     Private Sub FmARInv_AfterCallForm(ByVal CurrentForm As StdDBForm, ByRef InFormKeyInfo As FormKeyInfo, ByRef InDataset As System.Data.DataSet) Handles Me.AfterCallForm
-        ' The import runs only when the called form closed with OK and this form is in Browse
-        ' status.
+        ' The import runs only when the called form closed with OK and this form is editing an
+        ' invoice (the button is enabled only then).
         If CurrentForm.DialogResult = Windows.Forms.DialogResult.OK Then
-            If DBStatus = FormDBStatus.Browse Then
+            If DBStatus <> FormDBStatus.Browse Then
                 Dim DODB As GarvoZaDODataset = InDataset
                 Dim SelectedDORows As DataRow() = DODB.TRN_DO.Select("DONO='" & InFormKeyInfo.KeyNo & "'")
                 If SelectedDORows.Length > 0 Then
@@ -810,7 +810,7 @@ Public Class FmARInv
                             CurRowChild("ITEM_CODE") = dlg.ItemCode
                             CurRowChild("ITEM_NAME") = dlg.ItemName
                             CurRowChild("UNIT_PRICE") = dlg.Price
-                            CurRowChild("TAX_AMT1") = Math.Round(((CDec(CurRowChild("TAX_RATE1")) / 100) * (CDec(CurRowChild("UNIT_PRICE")) * CDec(CurRowChild("QTY"))) - Math.Round(((CDec(CurRowChild("UNIT_PRICE")) * CDec(CurRowChild("QTY"))) * CDec(CurRowChild("DISCOUNT"))) / 100, 2)) * CDec(CurRowParent("CURR_RATE")), 2)
+                            CurRowChild("TAX_AMT1") = Math.Round((CDec(CurRowChild("TAX_RATE1")) / 100) * ((CDec(CurRowChild("UNIT_PRICE")) * CDec(CurRowChild("QTY"))) - Math.Round(((CDec(CurRowChild("UNIT_PRICE")) * CDec(CurRowChild("QTY"))) * CDec(CurRowChild("DISCOUNT"))) / 100, 2)) * CDec(CurRowParent("CURR_RATE")), 2)
                             ' Here PRICEWTAX is the unit price plus the computed line tax amount,
                             ' not the price times the rate.
                             CurRowChild("PRICEWTAX") = CDec(CurRowChild("UNIT_PRICE")) + CDec(CurRowChild("TAX_AMT1"))

@@ -243,7 +243,7 @@ Partial Public Class FmPOS
         End With
 
         Me.POSDBDataset.TRN_POS.AddTRN_POSRow(NewTran)
-        ' Lets the lines and payments follow the new receipt also when it is the first row.
+        ' Mono tells the lines and payments of no new current row when it is the list's first.
         TRN_POSBindingSource.ResetBindings(False)
         CType(TRN_POSBindingSource.Current, DataRowView).EndEdit()
         ' AddTRN_POSRow appends, so index Count - 1 is the new row as long as the binding source

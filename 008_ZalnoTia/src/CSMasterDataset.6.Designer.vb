@@ -938,8 +938,11 @@ Partial Public Class CSMasterDataset
             Me.columnC2PHONE.MaxLength = 15
             Me.columnC2FAX.MaxLength = 15
             Me.columnDISCDAY.AllowDBNull = false
+            Me.columnDISCDAY.DefaultValue = CType(0,Integer)
             Me.columnDISCPTG.AllowDBNull = false
+            Me.columnDISCPTG.DefaultValue = CType(0D,Decimal)
             Me.columnDUEDAY.AllowDBNull = false
+            Me.columnDUEDAY.DefaultValue = CType(0,Integer)
             Me.columnCURR_CODE.AllowDBNull = false
             Me.columnCURR_CODE.MaxLength = 10
             Me.columnIS_COD.AllowDBNull = false

@@ -63,6 +63,10 @@ Partial Public Class StdDBForm
         Set(ByVal value As IZalnoTia)
             m_SystemManager = value
             HoldDetailLists(True)
+            If m_MonoValidatingKey IsNot Nothing Then
+                WatchDataMembers()
+                BindAsNet(Me)
+            End If
         End Set
     End Property
 
@@ -185,6 +189,7 @@ Partial Public Class StdDBForm
             If m_MonoValidatingKey IsNot Nothing Then
                 RestoreDataMembers()
                 WatchDetailParents()
+                BindAsNet(Me)
                 KeepValidatingCancel(Me)
             End If
             BindingNavigator1.BindingSource = InBindingSource
@@ -406,11 +411,14 @@ Partial Public Class StdDBForm
     ''' BindingSource.AddNew. The screens' AddingNew handlers add the new row to the table and hand
     ''' it back in NewObject; .NET Framework then only records its position, whereas Mono's
     ''' BindingSource also adds NewObject to the DataView, which refuses it after the row is in.
+    ''' Without a handler the list's own new row is made; Mono's BindingSource, unlike .NET's, then
+    ''' stays on the row it stood on, so it is moved to the new one.
     ''' </summary>
     Private Shared Sub AddNewRow(ByVal InSource As BindingSource)
         Dim OldCount As Integer = InSource.Count
         Try
-            InSource.AddNew()
+            Dim Added As DataRowView = TryCast(InSource.AddNew(), DataRowView)
+            If Added IsNot Nothing AndAlso Added.IsNew Then InSource.Position = InSource.IndexOf(Added)
         Catch ex As Exception When InSource.Count > OldCount AndAlso (TypeOf ex Is ArgumentException OrElse TypeOf ex Is InvalidOperationException)
         End Try
         ' Mono raises no CurrentChanged for the first row of an empty list, so the detail lists
@@ -550,17 +558,10 @@ Partial Public Class StdDBForm
     ''' </summary>
     Private Shared ReadOnly m_MonoValidatingKey As Object = If(Type.GetType("Mono.Runtime") Is Nothing, Nothing, GetType(Control).GetField("ValidatingEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)?.GetValue(Nothing))
 
-    ''' <summary>
-    ''' On Mono, wraps each binding's Validating handler so that a cancel set before it stands, and
-    ''' has each binding parse as .NET Framework's does (ParseAsNet).
-    ''' </summary>
+    ''' <summary>On Mono, wraps each binding's Validating handler so that a cancel set before it stands.</summary>
     Private Sub KeepValidatingCancel(ByVal InParent As Control)
         For Each Ctl As Control In InParent.Controls
             If Ctl.DataBindings.Count > 0 Then
-                For Each Bound As Binding In Ctl.DataBindings
-                    RemoveHandler Bound.Parse, AddressOf ParseAsNet
-                    AddHandler Bound.Parse, AddressOf ParseAsNet
-                Next
                 Dim Events As System.ComponentModel.EventHandlerList = CType(GetType(System.ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Ctl), System.ComponentModel.EventHandlerList)
                 Dim Handlers As [Delegate] = Events(m_MonoValidatingKey)
                 If Handlers IsNot Nothing Then
@@ -597,15 +598,35 @@ Partial Public Class StdDBForm
         Next
     End Sub
 
+    ''' <summary>On Mono, has each binding format and parse as .NET Framework's does.</summary>
+    Private Shared Sub BindAsNet(ByVal InParent As Control)
+        For Each Ctl As Control In InParent.Controls
+            For Each Bound As Binding In Ctl.DataBindings
+                RemoveHandler Bound.Parse, AddressOf ParseAsNet
+                AddHandler Bound.Parse, AddressOf ParseAsNet
+                RemoveHandler Bound.Format, AddressOf FormatAsNet
+                AddHandler Bound.Format, AddressOf FormatAsNet
+            Next
+            BindAsNet(Ctl)
+        Next
+    End Sub
+
     ''' <summary>
     ''' Mono: what .NET Framework's Binding does before it writes a control's value to the row and
-    ''' Mono's does not: the row enters edit (the value stays proposed until EndEdit, so checks on
-    ''' the table see its rows as they were), and an empty text is DBNull in a column of a value type.
+    ''' Mono's does not: a row of the table enters edit (the value stays proposed until EndEdit, so
+    ''' checks on the table see its rows as they were), an empty text is DBNull in a column of a
+    ''' value type, and a CheckState is a Boolean (DBNull when indeterminate).
     ''' </summary>
     Private Shared Sub ParseAsNet(ByVal sender As Object, ByVal e As ConvertEventArgs)
         Dim Manager As BindingManagerBase = CType(sender, Binding).BindingManagerBase
-        If Manager IsNot Nothing AndAlso Manager.Count > 0 AndAlso TypeOf Manager.Current Is System.ComponentModel.IEditableObject Then CType(Manager.Current, System.ComponentModel.IEditableObject).BeginEdit()
+        If Manager IsNot Nothing AndAlso Manager.Count > 0 AndAlso TypeOf Manager.Current Is DataRowView AndAlso Not CType(Manager.Current, DataRowView).IsNew Then CType(Manager.Current, DataRowView).BeginEdit()
         If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" AndAlso e.DesiredType.IsValueType Then e.Value = DBNull.Value
+        If TypeOf e.Value Is CheckState AndAlso e.DesiredType Is GetType(Boolean) Then e.Value = If(CType(e.Value, CheckState) = CheckState.Indeterminate, CObj(DBNull.Value), CType(e.Value, CheckState) = CheckState.Checked)
+    End Sub
+
+    ''' <summary>Mono: a Boolean shown as a CheckState, as .NET Framework's Binding shows it (DBNull indeterminate).</summary>
+    Private Shared Sub FormatAsNet(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If e.DesiredType Is GetType(CheckState) AndAlso (TypeOf e.Value Is Boolean OrElse IsDBNull(e.Value)) Then e.Value = If(IsDBNull(e.Value), CheckState.Indeterminate, If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked))
     End Sub
 
     ''' <summary>
@@ -615,7 +636,7 @@ Partial Public Class StdDBForm
     ''' after the table (MSTVENDORBindingSource and MSTTAXBindingSource1 for MST_TAX,
     ''' TRN_APINVDBindingSource for the relation to TRN_APINVD), which gives the DataMember back.
     ''' </summary>
-    Private Sub RestoreDataMembers()
+    Private Sub RestoreDataMembers(Optional ByVal sender As Object = Nothing, Optional ByVal e As EventArgs = Nothing)
         Dim Restored As Boolean = True
         While Restored
             Restored = False
@@ -652,6 +673,19 @@ Partial Public Class StdDBForm
 
     Private Sub DetailParent_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then RestoreDataMembers()
+    End Sub
+
+    ''' <summary>
+    ''' Mono: the lists are given their DataMember back (RestoreDataMembers) as soon as the screen
+    ''' points them at its loaded dataset, before its own code reads them.
+    ''' </summary>
+    Private Sub WatchDataMembers()
+        For Each Field As Reflection.FieldInfo In Me.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Dim List As BindingSource = TryCast(Field.GetValue(Me), BindingSource)
+            If List Is Nothing Then Continue For
+            RemoveHandler List.DataSourceChanged, AddressOf RestoreDataMembers
+            AddHandler List.DataSourceChanged, AddressOf RestoreDataMembers
+        Next
     End Sub
 
     ''' <summary>StdDBTranForm turns to its edit page.</summary>

@@ -221,6 +221,7 @@ Partial Class FmGL
         'CURR_RATETextBox
         '
         Me.CURR_RATETextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TRN_GNLJNLBindingSource, "CURR_RATE", True))
+        Me.CURR_RATETextBox.Enabled = False
         Me.CURR_RATETextBox.Location = New System.Drawing.Point(354, 34)
         Me.CURR_RATETextBox.Name = "CURR_RATETextBox"
         Me.CURR_RATETextBox.Size = New System.Drawing.Size(90, 20)

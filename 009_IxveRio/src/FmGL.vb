@@ -24,7 +24,6 @@ Public Class FmGL
         JNL_DATEDateTimePicker.Enabled = InValue
         ACC_PERIODNumericUpDown.Enabled = InValue
         CURR_CODEComboBox.Enabled = InValue
-        CURR_RATETextBox.Enabled = InValue
         JNL_DESCTextBox.Enabled = InValue
         TRN_GNLJNLDDataGridView.ReadOnly = Not InValue
         TRN_GNLJNLDDataGridView.AllowUserToAddRows = InValue
@@ -174,12 +173,12 @@ Public Class FmGL
         e.Cancel = Not ValidateLength(JNL_DESCTextBox, False)
     End Sub
 
-    ''' <summary>Choosing a currency takes its rate.</summary>
-    Private Sub CURR_CODEComboBox_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles CURR_CODEComboBox.SelectionChangeCommitted
+    ''' <summary>The journal takes the rate of the currency chosen (the combo box moves the currency list).</summary>
+    Private Sub CURR_CODEComboBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles CURR_CODEComboBox.Validated
         If CheckSkipValidate() OrElse MSTCURRENCYBindingSource.Current Is Nothing Then Return
-        Dim Current As DataRowView = CType(TRN_GNLJNLBindingSource.Current, DataRowView)
-        Current("CURR_CODE") = CURR_CODEComboBox.SelectedValue
-        Current("CURR_RATE") = CType(MSTCURRENCYBindingSource.Current, DataRowView)("CURR_RATE")
+        Dim Rate As Object = CType(MSTCURRENCYBindingSource.Current, DataRowView)("CURR_RATE")
+        CType(TRN_GNLJNLBindingSource.Current, DataRowView)("CURR_RATE") = Rate
+        CURR_RATETextBox.Text = CStr(Rate)
     End Sub
 
     ''' <summary>A line's account must exist and be active.</summary>

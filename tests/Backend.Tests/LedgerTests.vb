@@ -13,7 +13,6 @@ Imports ZalnoTia
 Public Class LedgerTests
     Implements IDisposable
 
-    Private Shared Probing As Boolean
     Private ReadOnly Server As TestServer
     Private ReadOnly SM As IZalnoTia
     Private ReadOnly Main As Backend.FmMain
@@ -23,10 +22,6 @@ Public Class LedgerTests
 
     Public Sub New(ByVal InServer As TestServer)
         Server = InServer
-        If Not Probing Then
-            Probing = True
-            AddHandler AppDomain.CurrentDomain.FirstChanceException, Sub(o, e) If TypeOf e.Exception Is ArgumentOutOfRangeException Then IO.File.AppendAllText("/tmp/ledger/fce.txt", "FCE " & e.Exception.ToString() & vbLf & Environment.StackTrace & vbLf)
-        End If
         SM = InServer.SystemManager
         SM.SetConnectionStr(TestServer.CompanyDB)
         Dim Crypto As New JalsaLia.CSSimpleCrypto
@@ -52,8 +47,8 @@ Public Class LedgerTests
 
 #Region "Jobs"
 
-    ' Two currencies with their rates; a currency added where a vendor's currency is chosen
-    ' reaches that screen's list.
+    ' Two currencies with their rates; a currency added from the vendor screen's "..." reaches its
+    ' list (the same table object).
     <Fact>
     Public Sub MaintainCurrencies()
         Dim Code As String = "C" & SM.GetKey("TESTGL")
@@ -68,9 +63,9 @@ Public Class LedgerTests
         Assert.Equal(3.25D, CDec(Scalar("SELECT CURR_RATE FROM MST_CURRENCY WHERE CURR_CODE = @P", Code & "A")))
         Assert.Equal("Dollar B", Scalar("SELECT CURR_NAME FROM MST_CURRENCY WHERE CURR_CODE = @P", Code & "B"))
 
-        Dim Vendor As StdDBForm = Main.OpenScreen("CSAccPayable.FmVendor")
+        Dim Vendor As StdDBForm = Open("CSAccPayable", "Vendor Settings")
         Dim Currencies As DataTable = Vendor.Dataset.Tables("MST_CURRENCY")
-        Answer(Sub() Vendor.CallForm("IxveRio.FmCurrency", "MST_CURRENCY", "", ""),
+        Answer(Sub() InvokeOn(Ctl(Of Button)(Vendor, "btnCurrency"), "OnClick", EventArgs.Empty),
                InDialog:=Sub(D)
                              Click(D, "tsbtnNew")
                              Ctl(Of TextBox)(D, "CURR_CODETextBox").Text = Code & "C"
@@ -113,7 +108,7 @@ Public Class LedgerTests
         Assert.Equal(1, Tax.Dataset.Tables("MST_ACCOUNT").Select("ACC_CODE = '" & Code & "4'").Length)
     End Sub
 
-    ' Two banks on their ledger accounts; a bank added from the cheque screen reaches its list.
+    ' Two banks on their ledger accounts; a bank added from the cheque screen's "..." reaches its list.
     <Fact>
     Public Sub MaintainBanks()
         Dim Account As String = NewAccount(2)
@@ -130,7 +125,7 @@ Public Class LedgerTests
         Assert.Equal("Bank A", Scalar("SELECT BANK_NAME FROM MST_BANK WHERE BANK_CODE = @P", Code & "A"))
 
         Dim Cheque As StdDBForm = Open("CSAccPayable", "Cheque Payment")
-        Answer(Sub() Cheque.CallForm("IxveRio.FmBank", "MST_BANK", "", ""),
+        Answer(Sub() InvokeOn(Ctl(Of Button)(Cheque, "BtnBank"), "OnClick", EventArgs.Empty),
                InDialog:=Sub(D)
                              Click(D, "tsbtnNew")
                              Ctl(Of TextBox)(D, "BANK_CODETextBox").Text = Code & "C"
@@ -149,10 +144,8 @@ Public Class LedgerTests
         Dim Currency As String = NewCurrency(2D)
         Dim F As StdDBForm = Open("General Journal")
         Dim No As Integer = NewJournal(F)
-        Dim Box As ComboBox = Ctl(Of ComboBox)(F, "CURR_CODEComboBox")
-        Box.SelectedValue = Currency
-        InvokeOn(Box, "OnSelectionChangeCommitted", EventArgs.Empty)
-        Assert.Equal("2", Ctl(Of TextBox)(F, "CURR_RATETextBox").Text.TrimEnd("0"c).TrimEnd("."c))
+        Choose(Ctl(Of ComboBox)(F, "CURR_CODEComboBox"), Currency)
+        Assert.Equal(2D, CDec(Ctl(Of TextBox)(F, "CURR_RATETextBox").Text))
         AddLine(F, Expense, 150D)
         Dim Credit As DataRowView = AddLine(F, Payable, Nothing)
         Assert.Equal(-150D, CDec(Credit("ACC_AMT")))
@@ -177,14 +170,15 @@ Public Class LedgerTests
         Dim F As StdDBForm = Open("Account History")
         Dim Rows As BindingSource = Member(Of BindingSource)(F, "TRN_ACCHISTORYBindingSource")
         Assert.Equal(3, Rows.Cast(Of DataRowView)().Count(Function(r) CStr(r("ACC_CODE")) = Payable OrElse CStr(r("TRAN_CODE")) = "GJ" & No))
+        Dim Years As String = ""
         Answer(Sub() Member(Of ToolStripMenuItem)(F, "FilterToolStripMenuItem").PerformClick(),
                InDialog:=Sub(D)
-                             Assert.Equal(CDec(Year - 3), Ctl(Of NumericUpDown)(D, "FrYear").Value)
-                             Assert.Equal(CDec(Year), Ctl(Of NumericUpDown)(D, "ToYear").Value)
+                             Years = Ctl(Of NumericUpDown)(D, "FrYear").Value & "-" & Ctl(Of NumericUpDown)(D, "ToYear").Value
                              Ctl(Of ComboBox)(D, "AccType").SelectedValue = "7"
                              Ctl(Of ComboBox)(D, "Account").SelectedValue = Expense
                              Ctl(Of Button)(D, "OK_Button").PerformClick()
                          End Sub)
+        Assert.Equal((Year - 3) & "-" & Year, Years)
         Assert.Equal(1, Rows.Count)
         Assert.Equal(80D, CDec(CType(Rows(0), DataRowView)("ACC_AMT")))
         Dim Opened As Object = Nothing
@@ -333,48 +327,6 @@ Public Class LedgerTests
 
 #Region "Rules"
 
-    <Fact>
-    Public Sub ZZProbe()
-        Dim Log As New Text.StringBuilder
-        Dim F As StdDBForm = Open("Financial Report Template")
-        Dim Dump As Action(Of String) = Sub(Stage)
-                                            Log.AppendLine("-- " & Stage & " status " & F.DBStatus.ToString())
-                                            For Each N As String In {"MST_ACCREPORTBindingSource", "MST_ACCREPORTDBindingSource", "MST_ACCREPORTDDBindingSource", "MST_ACCTOTALBindingSource", "MSTACCREPORTDBindingSource"}
-                                                Dim B As BindingSource = Member(Of BindingSource)(F, N)
-                                                Log.AppendLine(N & ": " & B.List.GetType().Name & " count " & B.Count & " pos " & B.Position & " filter " & B.Filter & " sort " & B.Sort)
-                                            Next
-                                            For Each G As String In {"MST_ACCREPORTDDataGridView", "MST_ACCREPORTDDDataGridView", "MST_ACCTOTALDataGridView"}
-                                                Dim D As DataGridView = Ctl(Of DataGridView)(F, G)
-                                                Log.AppendLine(G & ": ro " & D.ReadOnly & " rows " & D.Rows.Count & " add " & D.AllowUserToAddRows & " enabled " & D.Enabled & " cols " & String.Join(",", D.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.DataPropertyName & If(c.ReadOnly, "(ro)", "") & If(c.Visible, "", "(hid)"))))
-                                            Next
-                                        End Sub
-        Try
-            Dump("opened")
-            Click(F, "tsbtnNew")
-            Dump("new")
-            Ctl(Of TextBox)(F, "ACCRPT_NAMETextBox").Text = "PX" & SM.GetKey("TESTGL")
-            Dim Lines As DataGridView = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDataGridView")
-            Dim Detail As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
-            Dump("detail added")
-            Detail("PRINTDESC") = "Sales"
-            Detail("RPTTYPE_CODE") = "DETAIL"
-            Detail("SORTORDER") = 1
-            Detail.EndEdit()
-            Dump("detail ended")
-            Dim Total As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
-            Total("PRINTDESC") = "Net"
-            Total("RPTTYPE_CODE") = "TOTAL"
-            Total("SORTORDER") = 2
-            Total.EndEdit()
-            Dump("total ended")
-            Member(Of BindingSource)(F, "MST_ACCREPORTDBindingSource").Position = 0
-            Dump("pos 0")
-        Catch ex As Exception
-            Log.AppendLine("EX " & ex.ToString())
-        End Try
-        IO.File.WriteAllText("/tmp/ledger/probe-out.txt", Log.ToString())
-    End Sub
-
     ' A journal whose lines do not sum to zero, or that has no line, is refused; balanced, it is
     ' stored. The server refuses an unbalanced journal sent to it.
     <Fact>
@@ -384,7 +336,7 @@ Public Class LedgerTests
         Dim No As Integer = NewJournal(F)
         Assert.Contains("General journal must at least have 1 line !", Answer(Sub() Click(F, "tsbtnSave")))
         AddLine(F, Expense, 100D)
-        Dim Credit As DataRowView = AddLine(F, Payable, -60D)
+        AddLine(F, Payable, -60D)
         Assert.Contains("Debit and credit are not balanced, difference -40.00 !", Answer(Sub() Click(F, "tsbtnSave")))
         Assert.Equal(FormDBStatus.NewData, F.DBStatus)
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM TRN_GNLJNL WHERE GNLJNLNO = @P", No)))
@@ -454,7 +406,8 @@ Public Class LedgerTests
     End Sub
 
     ' A template with a name needs a line; a detail line needs an account range; a line that a
-    ' total adds into can neither be deleted nor stop being a total.
+    ' total adds into can neither be deleted nor stop being a total; a line's name has at most 40
+    ' characters and its print order is a whole number.
     <Fact>
     Public Sub TemplateLineChecks()
         Dim F As StdDBForm = Open("Financial Report Template")
@@ -477,6 +430,7 @@ Public Class LedgerTests
         Member(Of BindingSource)(F, "MST_ACCREPORTDBindingSource").Position = 0
         Dim Link As DataRowView = AddGridRow(F, "MST_ACCTOTAL", Ctl(Of DataGridView)(F, "MST_ACCTOTALDataGridView"))
         Link("ADDTOTALNO") = Total("ACCRPTDNO")
+        Link.EndEdit()
         Member(Of BindingSource)(F, "MST_ACCREPORTDBindingSource").Position = 1
         Dim TotalRow As DataGridViewRow = Lines.Rows(1)
         Dim Deleting As New DataGridViewRowCancelEventArgs(TotalRow)
@@ -486,10 +440,18 @@ Public Class LedgerTests
         Dim Changing As DataGridViewCellValidatingEventArgs = CellValidating(TypeColumn.Index, 1, "Detail")
         Assert.Contains("Only Type ""Total"" allowed to change if data exists in "" Add to Total "" !", Answer(Sub() InvokeOn(Lines, "OnCellValidating", Changing)))
         Assert.True(Changing.Cancel)
+        Dim Checks As New List(Of String)
+        For Each Entry As String() In {New String() {"PRINTDESC", New String("x"c, 41)}, New String() {"SORTORDER", "first"}}
+            Dim Args As DataGridViewCellValidatingEventArgs = CellValidating(Column(Lines, Entry(0)).Index, 1, Entry(1))
+            Checks.AddRange(Answer(Sub() InvokeOn(Lines, "OnCellValidating", Args)))
+            Assert.True(Args.Cancel)
+        Next
+        Assert.Equal(New String() {"Detail Name exceed limit [40] char(s)", "Integer value required !"}, Checks.ToArray())
         Click(F, "tsbtnCancel")
     End Sub
 
-    ' Masters in use are not deleted and keep their codes; a code is unique.
+    ' Masters in use are not deleted and keep their codes, unused ones are deleted; a code is
+    ' required and unique.
     <Fact>
     Public Sub MastersInUseAreKept()
         Dim Bank As Bank = NewBank()
@@ -527,12 +489,14 @@ Public Class LedgerTests
         Assert.Equal(FormDBStatus.NewData, Accounts.DBStatus)
         Click(Accounts, "tsbtnCancel")
 
-        Dim Unused As String = NewCurrency(1D)
-        Dim Currencies As StdDBForm = Open("Currency Setting")
-        Dim Rows As BindingSource = Member(Of BindingSource)(Currencies, "MST_CURRENCYBindingSource")
-        Rows.Position = Rows.Find("CURR_CODE", Unused)
-        Click(Currencies, "tsbtnDelete")
-        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM MST_CURRENCY WHERE CURR_CODE = @P", Unused)))
+        For Each Unused As String() In {New String() {"Currency Setting", "MST_CURRENCY", "CURR_CODE", NewCurrency(1D)},
+                                        New String() {"Account Setting", "MST_ACCOUNT", "ACC_CODE", NewAccount(7)}}
+            Dim F As StdDBForm = Open(Unused(0))
+            Dim Rows As BindingSource = Member(Of BindingSource)(F, Unused(1) & "BindingSource")
+            Rows.Position = Rows.Find(Unused(2), Unused(3))
+            Click(F, "tsbtnDelete")
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM " & Unused(1) & " WHERE " & Unused(2) & " = @P", Unused(3))))
+        Next
     End Sub
 
 #End Region
@@ -551,6 +515,14 @@ Public Class LedgerTests
     Private Function Open(ByVal InTitle As String) As StdDBForm
         Return Open("IxveRio", InTitle)
     End Function
+
+    ''' <summary>Picks InValue in a combo box as the user does: enter it, choose, leave it.</summary>
+    Private Shared Sub Choose(ByVal InBox As ComboBox, ByVal InValue As Object)
+        InvokeOn(InBox, "OnEnter", EventArgs.Empty)
+        InBox.SelectedValue = InValue
+        InvokeOn(InBox, "OnValidating", New System.ComponentModel.CancelEventArgs)
+        InvokeOn(InBox, "OnValidated", EventArgs.Empty)
+    End Sub
 
     Private Shared Sub Click(ByVal F As Form, ByVal InName As String)
         CType(F.Controls("BindingNavigator1"), ToolStrip).Items(InName).PerformClick()

@@ -46,7 +46,7 @@ Public Class POSBackOfficeTests
         Dim Screen As StdDBForm = OpenFromMenu("POS User Setting")
         Dim Codes As New List(Of String)
         For Each Group As String In {"RadioButton2", "RadioButton3"}
-            Dim Code As String = "C" & SM.GetKey("POSBOTEST")
+            Dim Code As String = "BOU" & SM.GetKey("POSBOTEST")
             Codes.Add(Code)
             Click(Screen, "tsbtnNew")
             Ctl(Of TextBox)(Screen, "POSUSER_CODETextBox").Text = Code
@@ -75,7 +75,7 @@ Public Class POSBackOfficeTests
     <Fact>
     Public Sub POSUserPasswordIsAtMost15Characters()
         Dim Screen As StdDBForm = OpenFromMenu("POS User Setting")
-        Dim Code As String = "C" & SM.GetKey("POSBOTEST")
+        Dim Code As String = "BOU" & SM.GetKey("POSBOTEST")
         Click(Screen, "tsbtnNew")
         Ctl(Of TextBox)(Screen, "POSUSER_CODETextBox").Text = Code
         Ctl(Of TextBox)(Screen, "POSUSER_NAMETextBox").Text = "Cashier " & Code
@@ -109,16 +109,18 @@ Public Class POSBackOfficeTests
         Dim Expected As New Dictionary(Of String, String) From {{"GST/VAT", "6.5"}, {"CASHACC", "2100"}, {"SALESACC", "6100"}, {"DISCACC", "7200"}, {"TAXACC", "4100"}, {"PRICETAX", "True"}, {"ROUNDD", "True"}}
         Assert.Equal(Expected, StoredPOSSettings())
 
-        ' Prices without tax again, as the other tests' sales are.
         Click(Screen, "tsbtnEdit")
         Ctl(Of CheckBox)(Screen, "cxPriceTax").Checked = False
         Ctl(Of TextBox)(Screen, "txtGST").Text = "7"
         Click(Screen, "tsbtnCancel")
         Assert.Equal({"6.5", True}, New Object() {Ctl(Of TextBox)(Screen, "txtGST").Text, Ctl(Of CheckBox)(Screen, "cxPriceTax").Checked})
+
+        ' Prices without tax and no rounding again, as the other tests' sales are.
         Click(Screen, "tsbtnEdit")
         Ctl(Of CheckBox)(Screen, "cxPriceTax").Checked = False
+        Ctl(Of CheckBox)(Screen, "cxRoundd").Checked = False
         Click(Screen, "tsbtnSave")
-        Assert.Equal("False", StoredPOSSettings()("PRICETAX"))
+        Assert.Equal({"False", "False"}, {StoredPOSSettings()("PRICETAX"), StoredPOSSettings()("ROUNDD")})
     End Sub
 
     ' The GST/VAT rate must be a number from 0 to 100: anything else is refused with a message.
@@ -241,7 +243,7 @@ Public Class POSBackOfficeTests
         Dim Source As Integer = NewOutlet()
         Dim Targets() As Integer = {NewOutlet(), NewOutlet()}
         Dim Items() As String = {NewItem(4D), NewItem(2.5D)}
-        Dim Code As String = "DTO" & SM.GetKey("POSBOTEST")
+        Dim Code As String = "BODTO" & SM.GetKey("POSBOTEST")
         Dim Screen As StdDBForm = OpenFromMenu("Distribution Order")
         Click(Screen, "tsbtnNew")
         Ctl(Of TextBox)(Screen, "TRAN_CODETextBox").Text = Code
@@ -294,7 +296,7 @@ Public Class POSBackOfficeTests
     <Fact>
     Public Sub PromotionIsSaved()
         Dim Item As String = NewItem(8D)
-        Dim Code As String = "PRM" & SM.GetKey("POSBOTEST")
+        Dim Code As String = "BOPRM" & SM.GetKey("POSBOTEST")
         Dim Screen As StdDBForm = OpenFromMenu("Promotion Setting")
         Click(Screen, "tsbtnNew")
         Ctl(Of TextBox)(Screen, "PRM_CODETextBox").Text = Code
@@ -322,7 +324,7 @@ Public Class POSBackOfficeTests
         Dim Promo As DataRow = Saved.TRN_PROMO.Select("PRM_CODE = '" & Code & "'").Single()
         Assert.Equal(Today.AddDays(365), CDate(Promo("ENDDATE")).Date)
         Dim PromoItem As DataRow = Saved.TRN_PROMOITM.Select("PRMNO = " & Promo("PRMNO")).Single()
-        Assert.Equal(Item, "PB" & CInt(PromoItem("ITEM_NO")))
+        Assert.Equal(Item, "BOI" & CInt(PromoItem("ITEM_NO")))
         Dim SavedRule As DataRow = Saved.TRN_PRMRULES.Select("PRMNO = " & Promo("PRMNO")).Single()
         Assert.Equal({1D, 5D, 10D}, {"FRQTY", "TOQTY", "DISCOUNT"}.Select(Function(c) CDec(SavedRule(c))))
         Dim SavedTier As DataRow = Saved.TRN_PROMORP.Select("PRMRULENO = " & SavedRule("PRMRULENO")).Single()
@@ -336,10 +338,10 @@ Public Class POSBackOfficeTests
         Dim ds As CSAccInvDataset = SM.GetGarvoZaDataset()
         If ds.MST_ITEM_TYPE.Rows.Count = 0 Then AddRow(ds.MST_ITEM_TYPE, "ITEM_TYPE_NO", SM.GetKey("ITEMTYPENO"), "ITEM_TYPE_NAME", "Goods", "IS_SERVICE", False)
         Dim No As Integer = SM.GetKey("ITEMNO")
-        AddRow(ds.MST_ITEMS, "ITEM_NO", No, "ITEM_CODE", "PB" & No, "ITEM_NAME", "Item " & No, "ITEM_TYPE_NO", ds.MST_ITEM_TYPE.Rows(0)("ITEM_TYPE_NO"),
+        AddRow(ds.MST_ITEMS, "ITEM_NO", No, "ITEM_CODE", "BOI" & No, "ITEM_NAME", "Item " & No, "ITEM_TYPE_NO", ds.MST_ITEM_TYPE.Rows(0)("ITEM_TYPE_NO"),
                "UNIT_PRICE", InPrice, "STD_COST", InPrice / 2, "COGS_ACC", "7200", "INV_ACC", "2100", "ISACTIVE", True, "MEMO", "")
         SM.SaveGarvoZaDataset(ds)
-        Return "PB" & No
+        Return "BOI" & No
     End Function
 
 

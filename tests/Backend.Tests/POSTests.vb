@@ -86,9 +86,24 @@ Public Class POSTests
     Public Sub Dispose() Implements IDisposable.Dispose
         If Pos IsNot Nothing AndAlso Not Pos.IsDisposed Then
             Deadline = Now.AddSeconds(30)
+            Try
+            AddHandler Pos.FormClosing, Sub(o, a) IO.File.AppendAllText("/tmp/pos/dbg4.txt", "closing cancel=" & a.Cancel & vbLf)
             Pos.Close()
+            IO.File.AppendAllText("/tmp/pos/dbg4.txt", "after close disposed=" & Pos.IsDisposed & " visible=" & Pos.Visible & vbLf)
             Pos.Dispose()
+            Catch ex As Exception
+                IO.File.AppendAllText("/tmp/pos/dbg4.txt", "DISPOSE " & ex.ToString() & vbLf)
+            End Try
         End If
+        Dim W As Object = If(Pos Is Nothing, Nothing, Member(Of Object)(Member(Of Object)(Pos, "POSDisplay"), "m_Writer"))
+        Dim Err As String = "ok"
+        Try
+            Using T As New StreamWriter(Path.Combine(Folder, "display.txt"), True)
+            End Using
+        Catch ex As Exception
+            Err = ex.Message
+        End Try
+        IO.File.AppendAllText("/tmp/pos/dbg4.txt", "disposed " & (Pos Is Nothing OrElse Pos.IsDisposed) & " writer=" & (W IsNot Nothing) & " reopen=" & Err & vbLf)
         Watch.Dispose()
         For Each Box As Form In Answered
             Box.Dispose()
@@ -436,6 +451,7 @@ Public Class POSTests
             Steps.Enqueue(Pair("FmPOSLogin", Try1))
         Next
         Open()
+        IO.File.AppendAllText("/tmp/pos/dbg4.txt", Environment.StackTrace.Split(CChar(vbLf)).Where(Function(l) l.Contains("POSTests.") AndAlso Not l.Contains("StartPOS")).FirstOrDefault() & " msgs=" & String.Join(" | ", Messages) & " forms=" & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & ":" & f.Visible)) & " display=" & CStr(Setting("DEFAULT_WH")) & " port=" & Local("SELECT TMLSET_VALUE FROM MST_TMLSETTING WHERE TMLSET_NAME = 'DISPLAY_PORT'") & " len=" & Length("display.txt") & vbLf)
         Assert.Empty(Steps)
         Assert.Empty(Errors)
     End Sub

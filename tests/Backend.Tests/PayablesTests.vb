@@ -138,18 +138,214 @@ Public Class PayablesTests
         Assert.Equal(-30D, Posted("6200"))
         Assert.Equal(2250D, Posted("4100"))
 
-        Dim Other As Integer = SaveInvoice(M, 100D, Today.AddDays(-1))
         NewCheque(F, M, "Q" & M.Key & "B")
-        Assert.Equal(Other, CInt(S.AddLine(F, "TRN_CHEQUEDBindingSource", "TRN_CHEQUEDDataGridView")("APINVNO")))
+        S.AddLine(F, "TRN_CHEQUEDBindingSource", "TRN_CHEQUEDDataGridView")
+        Assert.False(S.Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").Enabled)
         S.Ctl(Of Button)(F, "btnClearDetail").PerformClick()
         Assert.Equal(0, S.Member(Of BindingSource)(F, "TRN_CHEQUEDBindingSource").Count)
         Assert.True(S.Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").Enabled)
         S.Click(F, "tsbtnCancel")
     End Sub
 
+    ' The vendor listing, the invoices and the cheques from the Print buttons of their screens.
+    <Fact>
+    Public Sub PrintVendorsInvoicesAndCheques()
+        Dim M As Masters = NewMasters()
+        Dim Inv As Integer = SaveInvoice(M, 700D, Today)
+        Dim ChequeCode As String = SaveCheque(M, Inv, 200D)
+        Dim F As StdDBForm = S.Open("Vendor Settings")
+        Dim Text As String = S.Print(Sub() S.Click(F, "tsbtnPrint"), "VendorListing")
+        Assert.Contains(M.Vendor, Text)
+        Assert.Contains("Vendor " & M.Key, Text)
+        F = S.Open("Vendor Invoice")
+        Text = S.Print(Sub() S.Click(F, "tsbtnPrint"), "VendorInvoices")
+        Assert.Contains("I" & Inv, Text)
+        Assert.Contains("700", Text)
+        F = S.Open("Cheque Payment")
+        Text = S.Print(Sub() S.Click(F, "tsbtnPrint"), "VendorCheques")
+        Assert.Contains(ChequeCode, Text)
+        Assert.Contains("Vendor " & M.Key, Text)
+    End Sub
+
+    ' The maintenance screens the payables screens open: a vendor added on the vendor screen opened
+    ' from the invoice is in the invoice's vendor list at once; currency, account and bank
+    ' maintenance open from their buttons.
+    <Fact>
+    Public Sub OpenMaintenanceFromScreens()
+        Dim M As Masters = NewMasters()
+        Dim Code As String = M.Vendor & "M"
+        Dim F As StdDBForm = S.Open("Vendor Invoice")
+        S.EditPage(F)
+        S.Answer(Sub() S.Ctl(Of Button)(F, "btnVendor").PerformClick(),
+                 InDialog:=Sub(D)
+                               S.Click(D, "tsbtnNew")
+                               S.Ctl(Of TextBox)(D, "VENDOR_CODETextBox").Text = Code
+                               S.Ctl(Of TextBox)(D, "VENDOR_NAMETextBox").Text = "Vendor " & Code
+                               S.Save(CType(D, StdDBForm))
+                               D.Close()
+                           End Sub)
+        Assert.NotEqual(-1, S.Member(Of BindingSource)(F, "MSTVENDORBindingSource").Find("VENDOR_CODE", Code))
+        Assert.Equal("FmCurrency", Called(Sub() S.Ctl(Of Button)(F, "btnCurrency").PerformClick()))
+        NewInvoice(F, M, "INV" & Code, 10D)
+        S.AddLine(F, "TRN_APINVDBindingSource", "TRN_APINVDDataGridView")
+        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView")
+        Assert.Equal("FmAccount", Called(Sub() S.InvokeOn(Grid, "OnCellContentClick", New DataGridViewCellEventArgs(Grid.Columns("AccButtonColumn").Index, 0))))
+        S.Click(F, "tsbtnCancel")
+        F = S.Open("Cheque Payment")
+        S.EditPage(F)
+        Assert.Equal("FmVendor", Called(Sub() S.Ctl(Of Button)(F, "btnVendor").PerformClick()))
+        Assert.Equal("FmBank", Called(Sub() S.Ctl(Of Button)(F, "BtnBank").PerformClick()))
+        Assert.Equal("FmCurrency", Called(Sub() S.Ctl(Of Button)(F, "BtnCurrency").PerformClick()))
+        F = S.Open("Vendor Settings")
+        S.EditPage(F)
+        Assert.Equal("FmCurrency", Called(Sub() S.Ctl(Of Button)(F, "btnCurrency").PerformClick()))
+    End Sub
+
+#End Region
+
+#Region "Rules"
+
+    ' The invoice total must equal the sum of its lines (an invoice without lines is refused too),
+    ' and a line's account must exist and be active.
+    <Fact>
+    Public Sub InvoiceTotalMustAgreeWithLines()
+        Dim M As Masters = NewMasters()
+        Dim F As StdDBForm = S.Open("Vendor Invoice")
+        Dim No As Integer = NewInvoice(F, M, "T" & M.Key, 1000D)
+        Assert.Contains("Total Amount is not tally !", S.Answer(Sub() S.Click(F, "tsbtnSave")))
+        AddLine(F, M.Account1, "600")
+        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView")
+        Assert.Contains("Account is not active !", S.Answer(Sub() S.EditCell(Grid, 0, "ACC_CODE", M.Inactive)))
+        Grid.CancelEdit()
+        Assert.Contains("Incorrect Acc# !", S.Answer(Sub() S.EditCell(Grid, 0, "ACC_CODE", "NONE" & M.Key)))
+        Grid.CancelEdit()
+        AddLine(F, M.Account2, "300")
+        Assert.Contains("Total Amount is not tally !", S.Answer(Sub() S.Click(F, "tsbtnSave")))
+        Assert.Equal(FormDBStatus.NewData, F.DBStatus)
+        S.EditCell(Grid, 1, "ACC_AMT", "400")
+        S.Save(F)
+        Assert.Equal(2, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_APINVD WHERE APINVNO = @P", No)))
+        Assert.Equal(M.Account1, S.Scalar("SELECT ACC_CODE FROM TRN_APINVD WHERE ACC_AMT = 600 AND APINVNO = " & No, 0))
+    End Sub
+
+    ' The due and discount dates are the invoice date plus the vendor's due and discount days,
+    ' also when the invoice date changes.
+    <Fact>
+    Public Sub DueAndDiscountDatesFollowVendorTerms()
+        Dim M As Masters = NewMasters()
+        Dim F As StdDBForm = S.Open("Vendor Invoice")
+        Dim No As Integer = NewInvoice(F, M, "D" & M.Key, 100D)
+        Dim InvDate As DateTimePicker = S.Ctl(Of DateTimePicker)(F, "INVDATEDateTimePicker")
+        InvDate.Value = Today.AddDays(-5)
+        S.InvokeOn(InvDate, "OnValidating", New System.ComponentModel.CancelEventArgs)
+        S.InvokeOn(InvDate, "OnValidated", EventArgs.Empty)
+        AddLine(F, M.Account1, "100")
+        S.Save(F)
+        Dim Row As DataRow = S.Query("SELECT * FROM TRN_APINV WHERE APINVNO = @P", No).Rows(0)
+        Assert.Equal(Today.AddDays(-5), CDate(Row("INVDATE")))
+        Assert.Equal(Today.AddDays(25), CDate(Row("DUEDATE")))
+        Assert.Equal(Today.AddDays(5), CDate(Row("DISCDATE")))
+    End Sub
+
+    ' A cheque dated on or before the invoice's discount date pays it less the discount rate
+    ' (covered in PayInvoicesByCheque); dated after, it pays the whole amount and earns no discount.
+    <Fact>
+    Public Sub DiscountOnlyOnEarlyPayment()
+        Dim M As Masters = NewMasters()
+        Dim Inv As Integer = SaveInvoice(M, 1000D, Today.AddDays(3))
+        Dim F As StdDBForm = S.Open("Cheque Payment")
+        Dim No As Integer = NewCheque(F, M, "L" & M.Key)
+        Dim ChequeDate As DateTimePicker = S.Ctl(Of DateTimePicker)(F, "CHEQUE_DATEDateTimePicker")
+        ChequeDate.Value = Today.AddDays(4)
+        S.InvokeOn(ChequeDate, "OnValidating", New System.ComponentModel.CancelEventArgs)
+        Dim Line As DataRowView = S.AddLine(F, "TRN_CHEQUEDBindingSource", "TRN_CHEQUEDDataGridView")
+        Assert.Equal(Inv, CInt(Line("APINVNO")))
+        Assert.Equal(1000D, CDec(Line("DISC_INVAMT")))
+        Assert.Equal(1000D, CDec(Line("CHEQUEAMT")))
+        S.Save(F)
+        Assert.Equal(1000D, CDec(S.Scalar("SELECT PAIDAMT FROM TRN_APINV WHERE APINVNO = @P", Inv)))
+        Assert.Equal(0D, CDec(S.Scalar("SELECT DISCAMT FROM TRN_APINV WHERE APINVNO = @P", Inv)))
+        Assert.False(S.Ledger("APCHQ", No).ContainsKey("6200"))
+    End Sub
+
+    ' A cheque line may bring the invoice's paid amount up to its (discounted) amount, not over it.
+    <Fact>
+    Public Sub OverPaymentIsRefused()
+        Dim M As Masters = NewMasters()
+        Dim Inv As Integer = SaveInvoice(M, 500D, Today.AddDays(-1))
+        SaveCheque(M, Inv, 300D)
+        Dim F As StdDBForm = S.Open("Cheque Payment")
+        Dim No As Integer = NewCheque(F, M, "O" & M.Key)
+        Dim Line As DataRowView = S.AddLine(F, "TRN_CHEQUEDBindingSource", "TRN_CHEQUEDDataGridView")
+        Assert.Equal(200D, CDec(Line("CHEQUEAMT")))
+        S.EditCell(S.Ctl(Of DataGridView)(F, "TRN_CHEQUEDDataGridView"), 0, "CHEQUEAMT", "250")
+        Assert.Contains("Invoice : I" & Inv & " pay amount exceeds bill amount !", S.Answer(Sub() S.Click(F, "tsbtnSave")))
+        Assert.Equal(FormDBStatus.NewData, F.DBStatus)
+        Assert.Equal(0, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_CHEQUE WHERE APCHEQUENO = @P", No)))
+        S.EditCell(S.Ctl(Of DataGridView)(F, "TRN_CHEQUEDDataGridView"), 0, "CHEQUEAMT", "200")
+        S.Save(F)
+        Assert.Equal(500D, CDec(S.Scalar("SELECT PAIDAMT FROM TRN_APINV WHERE APINVNO = @P", Inv)))
+    End Sub
+
+    ' Invoices and cheques of a year other than the business year cannot be edited.
+    <Fact>
+    Public Sub EditingAClosedYearIsRefused()
+        Dim M As Masters = NewMasters()
+        Dim Inv As Integer = SaveInvoice(M, 100D, Today)
+        Dim Chq As String = SaveCheque(M, Inv, 10D)
+        Dim LastYear As Integer = S.Login.SystemInfo.BusinessPeriod.AccYear - 1
+        S.Exec("UPDATE TRN_APINV SET ACC_YEAR = " & LastYear & " WHERE APINVNO = @P", Inv)
+        S.Exec("UPDATE TRN_CHEQUE SET ACC_YEAR = " & LastYear & " WHERE APCHEQUE_CODE = @P", Chq)
+        Dim F As StdDBForm = S.Open("Vendor Invoice")
+        S.Position(F, "TRN_APINVBindingSource", "APINVNO", Inv)
+        Assert.Contains("Cannot edit closed transactions !", S.Answer(Sub() S.Click(F, "tsbtnEdit")))
+        Assert.Equal(FormDBStatus.Browse, F.DBStatus)
+        F = S.Open("Cheque Payment")
+        S.Position(F, "TRN_CHEQUEBindingSource", "APCHEQUE_CODE", Chq)
+        Assert.Contains("Cannot edit closed transactions !", S.Answer(Sub() S.Click(F, "tsbtnEdit")))
+        Assert.Equal(FormDBStatus.Browse, F.DBStatus)
+    End Sub
+
+    ' A vendor with transactions keeps its code and cannot be deleted; a paid invoice can be
+    ' neither edited nor deleted; a vendor code is unique.
+    <Fact>
+    Public Sub InUseChecks()
+        Dim M As Masters = NewMasters()
+        Dim Inv As Integer = SaveInvoice(M, 100D, Today)
+        SaveCheque(M, Inv, 10D)
+        Dim F As StdDBForm = S.Open("Vendor Settings")
+        S.Position(F, "MST_VENDORBindingSource", "VENDOR_CODE", M.Vendor)
+        Assert.Contains("Cannot delete Vendor if transaction already exists !", S.Answer(Sub() S.Click(F, "tsbtnDelete")))
+        S.Click(F, "tsbtnEdit")
+        Assert.False(S.Ctl(Of TextBox)(F, "VENDOR_CODETextBox").Enabled)
+        S.Click(F, "tsbtnCancel")
+        S.Click(F, "tsbtnNew")
+        S.Ctl(Of TextBox)(F, "VENDOR_CODETextBox").Text = M.Vendor
+        S.Ctl(Of TextBox)(F, "VENDOR_NAMETextBox").Text = "Twin"
+        Assert.Contains("Vendor# already exists !", S.Answer(Sub() S.Click(F, "tsbtnSave")))
+        S.Click(F, "tsbtnCancel")
+        Assert.Equal(1, CInt(S.Scalar("SELECT COUNT(*) FROM MST_VENDOR WHERE VENDOR_CODE = @P", M.Vendor)))
+
+        F = S.Open("Vendor Invoice")
+        S.Position(F, "TRN_APINVBindingSource", "APINVNO", Inv)
+        Assert.Contains("Cannot edit invoice already paid !", S.Answer(Sub() S.Click(F, "tsbtnEdit")))
+        Assert.Contains("Cannot delete invoice already paid !", S.Answer(Sub() S.Click(F, "tsbtnDelete")))
+        Assert.Equal(1, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_APINV WHERE APINVNO = @P", Inv)))
+    End Sub
+
 #End Region
 
 #Region "Steps"
+
+    ''' <summary>The class of the screen that InAction opens (closed at once).</summary>
+    Private Function Called(ByVal InAction As Action) As String
+        Dim Name As String = Nothing
+        S.Answer(InAction, InDialog:=Sub(D)
+                                         Name = D.GetType().Name
+                                         D.Close()
+                                     End Sub)
+        Return Name
+    End Function
 
     Private Class Masters
         Public Key As Integer
@@ -209,6 +405,18 @@ Public Class PayablesTests
         Return No
     End Function
 
+    ''' <summary>A cheque of the masters' vendor and bank paying InAmount of invoice InInvoice; returns its number.</summary>
+    Private Function SaveCheque(ByVal M As Masters, ByVal InInvoice As Integer, ByVal InAmount As Decimal) As String
+        Dim ds As New CSAPChequeDataset
+        Dim No As Integer = S.SM.GetKey("CHEQUENO")
+        S.AddRow(ds.TRN_CHEQUE, "APCHEQUENO", No, "APCHEQUE_CODE", "Q" & No, "VENDOR_CODE", M.Vendor, "BANKNO", M.Bank, "CHEQUE_DATE", Today,
+                 "ACC_YEAR", S.Login.SystemInfo.BusinessPeriod.AccYear, "ACC_PERIOD", S.Login.SystemInfo.BusinessPeriod.AccPeriod, "CHEQUE_AMT", InAmount,
+                 "RECONCILED", "False", "CURR_CODE", M.Currency, "CURR_RATE", 1.5D)
+        S.AddRow(ds.TRN_CHEQUED, "APCHEQUEDNO", S.SM.GetKey("CHEQUEDNO"), "APCHEQUENO", No, "APINVNO", InInvoice, "CHEQUEAMT", InAmount)
+        S.SM.SaveCSAPChequeDataset(ds)
+        Return "Q" & No
+    End Function
+
     ''' <summary>New on the cheque screen for the masters' vendor and bank; returns the cheque's key.</summary>
     Private Function NewCheque(ByVal F As StdDBForm, ByVal M As Masters, ByVal InCode As String) As Integer
         S.Click(F, "tsbtnNew")
@@ -218,7 +426,11 @@ Public Class PayablesTests
         Return CInt(CType(S.Member(Of BindingSource)(F, "TRN_CHEQUEBindingSource").Current, DataRowView)("APCHEQUENO"))
     End Function
 
-    ''' <summary>Space on the Invoice cell of line InRow; the invoice InInvoice is chosen in the dialog with Enter.</summary>
+    ''' <summary>
+    ''' Space on the Invoice cell of line InRow; the invoice InInvoice is chosen in the dialog with
+    ''' Enter, which writes the line. The cell's edit is then left without a commit: Mono's combo cell
+    ''' would parse the invoice number it shows as the invoice key.
+    ''' </summary>
     Private Sub PickInvoice(ByVal F As StdDBForm, ByVal InRow As Integer, ByVal InInvoice As Integer)
         Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_CHEQUEDDataGridView")
         Grid.CurrentCell = Grid.Rows(InRow).Cells(S.Column(Grid, "APINVNO").Index)
@@ -228,7 +440,7 @@ Public Class PayablesTests
                                S.Position(D, "TRN_APINVBindingSource", "APINVNO", InInvoice)
                                S.Key(S.Ctl(Of DataGridView)(D, "TRN_APINVDataGridView"), Keys.Enter)
                            End Sub)
-        Grid.EndEdit()
+        Grid.CancelEdit()
     End Sub
 
     ''' <summary>A distribution line of the invoice with its account and amount typed in.</summary>
@@ -257,6 +469,10 @@ Friend Class ScreenSteps
     Public ReadOnly Main As Backend.FmMain
     Public ReadOnly Login As Backend.FmLogin
     Private ReadOnly ModuleName As String
+    ''' <summary>Message boxes shown outside Answer, closed by the watch so that a step never waits for a click.</summary>
+    Public ReadOnly Unexpected As New List(Of String)
+    Private ReadOnly Watch As New Timer With {.Interval = 250}
+    Private Answering As Boolean
 
     Public Sub New(ByVal InServer As TestServer, ByVal InModule As String)
         Server = InServer
@@ -274,9 +490,20 @@ Friend Class ScreenSteps
         Login.Hide()
         Main = New Backend.FmMain(Login)
         Main.Show()
+        AddHandler Watch.Tick,
+            Sub()
+                If Answering Then Return
+                For Each F As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal AndAlso o.Visible).ToList()
+                    Dim Text As FieldInfo = F.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                    Unexpected.Add(If(Text Is Nothing, F.Text, CStr(Text.GetValue(F))))
+                    F.Close()
+                Next
+            End Sub
+        Watch.Start()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Watch.Dispose()
         For Each F As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o IsNot Main AndAlso o IsNot Login).ToList()
             F.Dispose()
         Next
@@ -293,6 +520,12 @@ Friend Class ScreenSteps
         Return CType(Main.MdiChildren.Last(), StdDBForm)
     End Function
 
+    ''' <summary>Turns a StdDBTranForm to its edit page, where the record's controls are.</summary>
+    Public Sub EditPage(ByVal F As Form)
+        Dim Tabs As TabControl = Ctl(Of TabControl)(F, "TabControl")
+        Tabs.SelectedTab = Tabs.TabPages("EditPage")
+    End Sub
+
     Public Sub Click(ByVal F As Form, ByVal InName As String)
         CType(F.Controls("BindingNavigator1"), ToolStrip).Items(InName).PerformClick()
     End Sub
@@ -306,7 +539,7 @@ Friend Class ScreenSteps
                 If EP.GetError(C) <> "" Then Messages.Add(C.Name & ": " & EP.GetError(C))
             Next
         End If
-        Assert.True(F.DBStatus = FormDBStatus.Browse, F.Text & " not saved: " & String.Join(" | ", Messages))
+        Assert.True(F.DBStatus = FormDBStatus.Browse, F.Text & " not saved: " & String.Join(" | ", Messages.Concat(Unexpected)))
         Return Messages
     End Function
 
@@ -420,9 +653,11 @@ Friend Class ScreenSteps
                 Next
             End Sub
         Ticker.Start()
+        Answering = True
         Try
             InAction()
         Finally
+            Answering = False
             Ticker.Dispose()
         End Try
         Return Messages
