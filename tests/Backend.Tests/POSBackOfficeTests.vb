@@ -17,6 +17,8 @@ Public Class POSBackOfficeTests
     ''' <summary>The texts of the message boxes shown (each closed at once, as if OK were clicked).</summary>
     Private ReadOnly Messages As New List(Of String)
     Private ReadOnly MessageWatch As New Timer With {.Interval = 100}
+    ''' <summary>The day of the test receipts: away from today, whose receipts the terminal's tests download.</summary>
+    Private Shared ReadOnly SaleDay As New Date(2031, 5, 12)
 
     Public Sub New(ByVal InServer As TestServer)
         Server = InServer
@@ -147,10 +149,11 @@ Public Class POSBackOfficeTests
         Dim Screen As StdDBForm = OpenFromMenu("POS Daily Sales")
         Ctl(Of ComboBox)(Screen, "FrWH_NAMEComboBox").SelectedValue = Outlets(0)
         Ctl(Of ComboBox)(Screen, "ToWH_NAMEComboBox").SelectedValue = Outlets(1)
+        SetPeriod(Screen, "FrDate", "ToDate")
         Ctl(Of Button)(Screen, "btnRetrieve").PerformClick()
         Dim Grid As DataGridView = Ctl(Of DataGridView)(Screen, "DailySalesByWarehousesDataGridView")
         Dim Day As DataGridViewRow = Grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) Not r.IsNewRow)
-        Assert.Equal(Today, CDate(Day.Cells("TranDateColumn").Value))
+        Assert.Equal(SaleDay, CDate(Day.Cells("TranDateColumn").Value))
         Assert.Equal({30D, 5D, 0D}, {"WH01Column", "WH02Column", "WH03Column"}.Select(Function(c) CDec(Day.Cells(c).Value)))
         Assert.Equal({"Outlet " & Outlets(0), "Outlet " & Outlets(1)}, {Grid.Columns("WH01Column").HeaderText, Grid.Columns("WH02Column").HeaderText})
     End Sub
@@ -162,6 +165,7 @@ Public Class POSBackOfficeTests
         UploadSales(Outlet, 1, {10D, 20D, 10D})
         Dim Screen As StdDBForm = OpenFromMenu("POS Item Sales")
         Ctl(Of ComboBox)(Screen, "FrWH_NAMEComboBox").SelectedValue = Outlet
+        SetPeriod(Screen, "FrDate", "ToDate")
         Ctl(Of Button)(Screen, "btnRetrieve").PerformClick()
         Dim Rows = Ctl(Of DataGridView)(Screen, "DailySalesByWarehousesDataGridView").Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow)
         Assert.Equal({"I1 10", "I2 20", "I3 10"}, Rows.Select(Function(r) CStr(r.Cells("ITEMCODEDataGridViewTextBoxColumn").Value) & " " & CDec(r.Cells("TOTALAMTDataGridViewTextBoxColumn").Value).ToString("0")))
@@ -175,6 +179,7 @@ Public Class POSBackOfficeTests
         UploadSales(Outlet, 1, {10D, 20D})
         Dim Screen As StdDBForm = OpenFromMenu("POS Tender Sales")
         Ctl(Of ComboBox)(Screen, "FrWH_NAMEComboBox").SelectedValue = Outlet
+        SetPeriod(Screen, "FrDate", "ToDate")
         Ctl(Of Button)(Screen, "btnRetrieve").PerformClick()
         Dim Tender As DataGridViewRow = Ctl(Of DataGridView)(Screen, "DailySalesByWarehousesDataGridView").Rows.Cast(Of DataGridViewRow)().Single(Function(r) Not r.IsNewRow)
         Assert.Equal("RM", CStr(Tender.Cells("CURRCODEDataGridViewTextBoxColumn").Value))
@@ -194,6 +199,7 @@ Public Class POSBackOfficeTests
         Click(Screen, "tsbtnNew")
         Ctl(Of ComboBox)(Screen, "FRWHNOComboBox").SelectedValue = Outlet
         Ctl(Of ComboBox)(Screen, "TOWHNOComboBox").SelectedValue = Outlet
+        SetPeriod(Screen, "FRDATEDateTimePicker", "TODATEDateTimePicker")
         GenerateSummary(Screen)
         Click(Screen, "tsbtnSave")
         Assert.Empty(Messages)
@@ -228,6 +234,7 @@ Public Class POSBackOfficeTests
         Click(Screen, "tsbtnNew")
         Ctl(Of ComboBox)(Screen, "FRWHNOComboBox").SelectedValue = Outlets(0)
         Ctl(Of ComboBox)(Screen, "TOWHNOComboBox").SelectedValue = Outlets(1)
+        SetPeriod(Screen, "FRDATEDateTimePicker", "TODATEDateTimePicker")
         GenerateSummary(Screen)
         GenerateSummary(Screen)
         Dim Lines = Ctl(Of DataGridView)(Screen, "TRN_POSTSLDDataGridView").Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).
@@ -362,7 +369,7 @@ Public Class POSBackOfficeTests
     End Function
 
     ''' <summary>
-    ''' Uploads, as a terminal does, one receipt of today at the outlet per amount of InTotals (before
+    ''' Uploads, as a terminal does, one receipt of SaleDay at the outlet per amount of InTotals (before
     ''' tax, 6% tax on top), each one line of an item with that price.
     ''' </summary>
     Private Sub UploadSales(ByVal InWHNO As Integer, ByVal InUserNo As Integer, ByVal InTotals As Decimal())
@@ -374,7 +381,7 @@ Public Class POSBackOfficeTests
     End Sub
 
     ''' <summary>
-    ''' A receipt of today with a receipt discount, 6% tax on top and paid in RM in full; InLines are
+    ''' A receipt of SaleDay with a receipt discount, 6% tax on top and paid in RM in full; InLines are
     ''' {item, quantity, price, line discount}.
     ''' </summary>
     Private Shared Sub AddReceipt(ByVal ds As GALNODEXDataset, ByVal InWHNO As Integer, ByVal InUserNo As Integer, ByVal InDiscount As Decimal, ByVal InDeleted As Boolean, ByVal ParamArray InLines As Decimal()())
@@ -382,7 +389,7 @@ Public Class POSBackOfficeTests
         Dim SubTotal As Decimal = InLines.Sum(Function(l) l(1) * l(2) - l(3))
         Dim Total As Decimal = SubTotal - InDiscount
         Dim Tax As Decimal = Math.Round(Total * 0.06D, 2)
-        AddRow(ds.TRN_POS, "POSNO", POSNo, "WHNO", InWHNO, "RCPNO", ds.TRN_POS.Rows.Count + 1, "TRAN_DATE", Today.AddHours(10), "SUBTOTAL", SubTotal,
+        AddRow(ds.TRN_POS, "POSNO", POSNo, "WHNO", InWHNO, "RCPNO", ds.TRN_POS.Rows.Count + 1, "TRAN_DATE", SaleDay.AddHours(10), "SUBTOTAL", SubTotal,
                "ORG_DISCOUNT", InDiscount, "DISCOUNT", InDiscount, "TOTALAMT", Total, "PAYAMT", Total + Tax, "CHGAMT", 0D, "GSTRATE", 6D, "GSTAMT", Tax,
                "CREATEUSERNO", InUserNo, "IS_DELETED", InDeleted)
         For Each L As Decimal() In InLines
@@ -464,6 +471,12 @@ Public Class POSBackOfficeTests
         Grid.EditingControl.Text = InText
         Return Grid.EndEdit()
     End Function
+
+    ''' <summary>The period of an inquiry or a posting: the day before SaleDay and SaleDay.</summary>
+    Private Shared Sub SetPeriod(ByVal InScreen As StdDBForm, ByVal InFrom As String, ByVal InTo As String)
+        Ctl(Of DateTimePicker)(InScreen, InFrom).Value = SaleDay.AddDays(-1)
+        Ctl(Of DateTimePicker)(InScreen, InTo).Value = SaleDay
+    End Sub
 
     ''' <summary>
     ''' Leaves the posting's fields (their values go into the row) and clicks "Generate Sales Summary".

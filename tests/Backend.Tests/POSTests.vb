@@ -88,6 +88,16 @@ Public Class POSTests
             Deadline = Now.AddSeconds(30)
             Try
             AddHandler Pos.FormClosing, Sub(o, a) IO.File.AppendAllText("/tmp/pos/dbg4.txt", "closing cancel=" & a.Cancel & vbLf)
+            Dim Walk As Action(Of Control) = Nothing
+            Walk = Sub(c)
+                       For Each b As Binding In c.DataBindings
+                           IO.File.AppendAllText("/tmp/pos/dbg4.txt", "  " & c.Name & "." & b.PropertyName & "<-" & b.BindingMemberInfo.BindingField & " text=[" & c.Text & "] ctlval=[" & Convert.ToString(CallByName(c, b.PropertyName, CallType.Get)) & "] bm.pos=" & b.BindingManagerBase.Position & "/" & b.BindingManagerBase.Count & vbLf)
+                       Next
+                       For Each k As Control In c.Controls
+                           Walk(k)
+                       Next
+                   End Sub
+            Walk(Pos)
             Pos.Close()
             IO.File.AppendAllText("/tmp/pos/dbg4.txt", "after close disposed=" & Pos.IsDisposed & " visible=" & Pos.Visible & vbLf)
             Pos.Dispose()

@@ -109,7 +109,10 @@ Public Class ReceivablesTests
         For Each C As Control In S.AllControls(F).Where(Function(x) x.DataBindings.Count > 0)
             AddHandler C.Validating, Sub(o, e) Validated.Add(CType(o, Control).Name)
         Next
-        Dim TB As BindingSource = S.Member(Of BindingSource)(F, "MSTTAXBindingSource") : Dim CB = S.Ctl(Of ComboBox)(F, "TAX_CODE1ComboBox") : Console.WriteLine("DBG cb ctx=" & (CB.BindingContext Is F.BindingContext) & " created=" & CB.IsHandleCreated & " ds=" & (CB.DataSource Is TB) & " dm=" & CB.DisplayMember) : TB.ResetBindings(False) : Console.WriteLine("DBG after reset items=" & CB.Items.Count) : CB.BindingContext = CB.BindingContext : Console.WriteLine("DBG after ctx items=" & CB.Items.Count) : Console.WriteLine("DBG tax1=" & Convert.ToString(S.Ctl(Of ComboBox)(F, "TAX_CODE1ComboBox").SelectedValue) & " items=" & S.Ctl(Of ComboBox)(F, "TAX_CODE1ComboBox").Items.Count & " bs=" & TB.DataMember & " " & TB.Count & " " & TB.List.GetType().Name & " ds " & CType(TB.DataSource, DataSet).Tables("MST_TAX").Rows.Count)
+        For Each CB As ComboBox In S.AllControls(F).OfType(Of ComboBox)()
+            Dim DM As Object = GetType(ListControl).GetField("data_manager", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(CB)
+            Console.WriteLine("DBG " & CB.Name & " items=" & CB.Items.Count & " dm=" & If(DM Is Nothing, "null", CType(DM, CurrencyManager).Count & " same=" & (DM Is CB.BindingContext(CB.DataSource)) & " list=" & CType(DM, CurrencyManager).List.GetType().Name))
+        Next
         S.Save(F)
         Console.WriteLine("DBG validated " & String.Join(",", Validated))
         Dim Row As DataRow = S.Query("SELECT * FROM MST_CUSTOMER WHERE CUSTOMER_CODE = @P", "N" & M.Key).Rows(0)
