@@ -271,8 +271,8 @@ Public Class FmCheque
         End If
         DRV = TRN_CHEQUEBindingSource.Current
         ' Only invoices of the selected vendor are offered, at exactly the cheque's currency rate,
-        ' with PAIDAMT still below INVAMT - DISCAMT. CURR_CODEComboBox_SelectedIndexChanged and
-        ' SetupInvoiceDlg build the same filter, so keep all three in step.
+        ' with PAIDAMT still below INVAMT - DISCAMT. The vendor and currency SelectedIndexChanged
+        ' handlers and SetupInvoiceDlg build the same filter, so keep all four in step.
         TRNAPINVBindingSource1.Filter = "(VENDOR_CODE='" & CStr(VENDOR_CODEComboBox.SelectedValue) & _
                             "') AND (CURR_RATE=" & CStr(DRV("CURR_RATE")) & ") AND (PAIDAMT < (INVAMT - DISCAMT))"
         ' Making the first open invoice current lets a new detail line default to it.
@@ -415,6 +415,8 @@ Public Class FmCheque
         If Not CurrRow Is Nothing Then
             DRV("CURR_RATE") = CurrRow("CURR_RATE")
         End If
+        TRNAPINVBindingSource1.Filter = "(VENDOR_CODE='" & CStr(VENDOR_CODEComboBox.SelectedValue) & _
+                                        "') AND (CURR_RATE=" & CStr(DRV("CURR_RATE")) & ") AND (PAIDAMT < (INVAMT - DISCAMT))"
         ' setup invoice dlg
         UpdateDetailGridState()
     End Sub

@@ -418,6 +418,7 @@ Public Class FmARCheque
             DRV("CURR_RATE") = drCurrency("CURR_RATE")
             CURR_CODEComboBox.SelectedValue = DRV("CURR_CODE")
             CURR_RATETextBox.Text = CStr(CDec(DRV("CURR_RATE")))
+            TRNARINVBindingSource1.Filter = "(CUSTOMER_CODE='" + CStr(CUSTOMER_CODEComboBox.SelectedValue) + "') AND (CURR_RATE=" + CStr(drCurrency("CURR_RATE")) + ")"
         End If
 
         UpdateDetailGridState()

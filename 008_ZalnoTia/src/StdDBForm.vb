@@ -66,6 +66,7 @@ Partial Public Class StdDBForm
             If m_MonoValidatingKey IsNot Nothing Then
                 WatchDataMembers()
                 BindAsNet(Me)
+                ConnectControls(Me)
             End If
         End Set
     End Property
@@ -597,6 +598,26 @@ Partial Public Class StdDBForm
             If InHold Then Detail.BeginInit() Else Detail.EndInit()
         Next
     End Sub
+
+    ''' <summary>
+    ''' Mono: a control given its bindings, or a combo or list box its DataSource, before it was
+    ''' placed in a container that had not yet taken the form's BindingContext (a group box, in the
+    ''' designer's order) is never connected to its lists, so it shows nothing and writes nothing;
+    ''' it is connected here.
+    ''' </summary>
+    Private Sub ConnectControls(ByVal InParent As Control)
+        For Each Ctl As Control In InParent.Controls
+            Dim List As ListControl = TryCast(Ctl, ListControl)
+            If Ctl.DataBindings.Cast(Of Binding)().Any(Function(b) b.BindingManagerBase Is Nothing) OrElse
+               (List IsNot Nothing AndAlso List.DataSource IsNot Nothing AndAlso m_MonoDataManager IsNot Nothing AndAlso m_MonoDataManager.GetValue(List) Is Nothing) Then
+                Ctl.BindingContext = Nothing
+                Ctl.BindingContext = BindingContext
+            End If
+            ConnectControls(Ctl)
+        Next
+    End Sub
+
+    Private Shared ReadOnly m_MonoDataManager As Reflection.FieldInfo = If(Type.GetType("Mono.Runtime") Is Nothing, Nothing, GetType(ListControl).GetField("data_manager", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance))
 
     ''' <summary>On Mono, has each binding format and parse as .NET Framework's does.</summary>
     Private Shared Sub BindAsNet(ByVal InParent As Control)

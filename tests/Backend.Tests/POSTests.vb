@@ -86,34 +86,9 @@ Public Class POSTests
     Public Sub Dispose() Implements IDisposable.Dispose
         If Pos IsNot Nothing AndAlso Not Pos.IsDisposed Then
             Deadline = Now.AddSeconds(30)
-            Try
-            AddHandler Pos.FormClosing, Sub(o, a) IO.File.AppendAllText("/tmp/pos/dbg4.txt", "closing cancel=" & a.Cancel & vbLf)
-            Dim Walk As Action(Of Control) = Nothing
-            Walk = Sub(c)
-                       For Each b As Binding In c.DataBindings
-                           IO.File.AppendAllText("/tmp/pos/dbg4.txt", "  " & c.Name & "." & b.PropertyName & "<-" & b.BindingMemberInfo.BindingField & " text=[" & c.Text & "] ctlval=[" & Convert.ToString(CallByName(c, b.PropertyName, CallType.Get)) & "] bm.pos=" & b.BindingManagerBase.Position & "/" & b.BindingManagerBase.Count & vbLf)
-                       Next
-                       For Each k As Control In c.Controls
-                           Walk(k)
-                       Next
-                   End Sub
-            Walk(Pos)
             Pos.Close()
-            IO.File.AppendAllText("/tmp/pos/dbg4.txt", "after close disposed=" & Pos.IsDisposed & " visible=" & Pos.Visible & vbLf)
             Pos.Dispose()
-            Catch ex As Exception
-                IO.File.AppendAllText("/tmp/pos/dbg4.txt", "DISPOSE " & ex.ToString() & vbLf)
-            End Try
         End If
-        Dim W As Object = If(Pos Is Nothing, Nothing, Member(Of Object)(Member(Of Object)(Pos, "POSDisplay"), "m_Writer"))
-        Dim Err As String = "ok"
-        Try
-            Using T As New StreamWriter(Path.Combine(Folder, "display.txt"), True)
-            End Using
-        Catch ex As Exception
-            Err = ex.Message
-        End Try
-        IO.File.AppendAllText("/tmp/pos/dbg4.txt", "disposed " & (Pos Is Nothing OrElse Pos.IsDisposed) & " writer=" & (W IsNot Nothing) & " reopen=" & Err & vbLf)
         Watch.Dispose()
         For Each Box As Form In Answered
             Box.Dispose()
@@ -461,7 +436,6 @@ Public Class POSTests
             Steps.Enqueue(Pair("FmPOSLogin", Try1))
         Next
         Open()
-        IO.File.AppendAllText("/tmp/pos/dbg4.txt", Environment.StackTrace.Split(CChar(vbLf)).Where(Function(l) l.Contains("POSTests.") AndAlso Not l.Contains("StartPOS")).FirstOrDefault() & " msgs=" & String.Join(" | ", Messages) & " forms=" & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & ":" & f.Visible)) & " display=" & CStr(Setting("DEFAULT_WH")) & " port=" & Local("SELECT TMLSET_VALUE FROM MST_TMLSETTING WHERE TMLSET_NAME = 'DISPLAY_PORT'") & " len=" & Length("display.txt") & vbLf)
         Assert.Empty(Steps)
         Assert.Empty(Errors)
     End Sub
@@ -501,12 +475,14 @@ Public Class POSTests
             End Sub))
     End Sub
 
-    ''' <summary>Ctrl+Alt+Shift+C: the whole synchronisation, then the dialog closed.</summary>
+    ''' <summary>Ctrl+Alt+Shift+C: the whole synchronisation, the dialog closed, then F1.</summary>
     Private Sub SyncNow()
         Steps.Enqueue(Pair("FmConnectionDlg", Sub(d) Ctl(Of Button)(d, "OK_Button").PerformClick()))
         Steps.Enqueue(Pair("FmConnectionDlg", Sub(d) Ctl(Of Button)(d, "Cancel_Button").PerformClick()))
         Press(Keys.C Or Keys.Control Or Keys.Alt Or Keys.Shift)
         Assert.Empty(Steps)
+        ' A new receipt, as the last one brought down may be of another terminal.
+        Press(Keys.F1)
     End Sub
 
     ''' <summary>Sells one of each item, paid exactly in the home currency; returns the receipt's POSNO.</summary>

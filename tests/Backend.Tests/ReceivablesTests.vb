@@ -105,18 +105,8 @@ Public Class ReceivablesTests
         S.Ctl(Of TextBox)(F, "SHIPNAMETextBox").Text = "Dock 4"
         S.Ctl(Of TextBox)(F, "SHIPADDR1TextBox").Text = "4 Quay Street"
         S.Ctl(Of CheckBox)(F, "IS_CODCheckBox").Checked = True
-        Dim Validated As New List(Of String)
-        For Each C As Control In S.AllControls(F).Where(Function(x) x.DataBindings.Count > 0)
-            AddHandler C.Validating, Sub(o, e) Validated.Add(CType(o, Control).Name)
-        Next
-        For Each CB As ComboBox In S.AllControls(F).OfType(Of ComboBox)()
-            Dim DM As Object = GetType(ListControl).GetField("data_manager", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(CB)
-            Console.WriteLine("DBG " & CB.Name & " items=" & CB.Items.Count & " dm=" & If(DM Is Nothing, "null", CType(DM, CurrencyManager).Count & " same=" & (DM Is CB.BindingContext(CB.DataSource)) & " list=" & CType(DM, CurrencyManager).List.GetType().Name))
-        Next
         S.Save(F)
-        Console.WriteLine("DBG validated " & String.Join(",", Validated))
         Dim Row As DataRow = S.Query("SELECT * FROM MST_CUSTOMER WHERE CUSTOMER_CODE = @P", "N" & M.Key).Rows(0)
-        Console.WriteLine("DBG " & String.Join(";", Row.Table.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName & "=" & Convert.ToString(Row(c)))))
         Assert.Equal("RM", Row("CURR_CODE"))
         Assert.Equal(M.CustType, Row("CUSTTYPE_CODE"))
         Assert.Equal(M.Salesman, Row("SALES_CODE"))
