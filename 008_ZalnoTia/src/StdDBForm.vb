@@ -398,7 +398,18 @@ Partial Public Class StdDBForm
         Dim e As New BeforeAfterEditNewEventAgrs(InIsNew)
         RaiseEvent BeforeNewAndEdit(Me, e)
         If e.Cancel Then Return
-        If InIsNew Then AddNewRow(m_BindingSource)
+        If InIsNew Then
+            ' Mono: a grid's new-row line would move its list, which the new record empties, to a
+            ' line it does not have, and fail; the line is off while the record is added.
+            Dim Grids As DataGridView() = If(m_MonoValidatingKey Is Nothing, {}, AllGrids(Me).Where(Function(g) g.AllowUserToAddRows).ToArray())
+            For Each Grid As DataGridView In Grids
+                Grid.AllowUserToAddRows = False
+            Next
+            AddNewRow(m_BindingSource)
+            For Each Grid As DataGridView In Grids
+                Grid.AllowUserToAddRows = True
+            Next
+        End If
         SetDBStatus(If(InIsNew, FormDBStatus.NewData, FormDBStatus.EDIT))
         ShowEditPage()
         DBControlsEnabled(True)
@@ -619,6 +630,10 @@ Partial Public Class StdDBForm
 
     Private Shared ReadOnly m_MonoDataManager As Reflection.FieldInfo = If(Type.GetType("Mono.Runtime") Is Nothing, Nothing, GetType(ListControl).GetField("data_manager", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance))
 
+    Private Shared Function AllGrids(ByVal InParent As Control) As IEnumerable(Of DataGridView)
+        Return InParent.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is DataGridView, {CType(c, DataGridView)}, AllGrids(c)))
+    End Function
+
     ''' <summary>On Mono, has each binding format and parse as .NET Framework's does.</summary>
     Private Shared Sub BindAsNet(ByVal InParent As Control)
         For Each Ctl As Control In InParent.Controls
@@ -685,11 +700,41 @@ Partial Public Class StdDBForm
     ''' </summary>
     Private Sub WatchDetailParents()
         For Each Field As Reflection.FieldInfo In Me.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-            Dim Parent As BindingSource = TryCast(TryCast(Field.GetValue(Me), BindingSource)?.DataSource, BindingSource)
+            Dim Detail As BindingSource = TryCast(Field.GetValue(Me), BindingSource)
+            Dim Parent As BindingSource = TryCast(Detail?.DataSource, BindingSource)
             If Parent Is Nothing Then Continue For
             RemoveHandler Parent.ListChanged, AddressOf DetailParent_ListChanged
             AddHandler Parent.ListChanged, AddressOf DetailParent_ListChanged
+            RemoveHandler Detail.AddingNew, AddressOf Detail_AddingNew
+            AddHandler Detail.AddingNew, AddressOf Detail_AddingNew
         Next
+    End Sub
+
+    ''' <summary>The row a grid's new-row line last made (Detail_AddingNew).</summary>
+    Private m_GridRow As DataRow
+
+    ''' <summary>
+    ''' Mono: a grid's new-row line asks its list for a new row, and Mono's BindingSource refuses the
+    ''' row the screen's AddingNew handler has put in the table and hands back. The row goes out of
+    ''' the table again and the list makes its own new row, which takes the row's values.
+    ''' </summary>
+    Private Sub Detail_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs)
+        Dim Row As DataRow = If(TryCast(e.NewObject, DataRow), TryCast(e.NewObject, DataRowView)?.Row)
+        Dim Asks As Integer = New Diagnostics.StackTrace().GetFrames().Count(Function(f) f.GetMethod()?.DeclaringType Is GetType(DataGridView) AndAlso f.GetMethod().Name = "OnUserAddedRow")
+        If Row Is Nothing OrElse Row.RowState <> DataRowState.Added OrElse Asks = 0 Then Return
+        ' The grid, moved to the first line of an empty list, takes it for its new-row line and asks again.
+        If Asks > 1 AndAlso m_GridRow IsNot Nothing AndAlso m_GridRow.RowState = DataRowState.Added Then m_GridRow.Table.Rows.Remove(m_GridRow)
+        Dim Values As Object() = Row.ItemArray
+        Dim Table As DataTable = Row.Table
+        Table.Rows.Remove(Row)
+        Dim Fill As DataTableNewRowEventHandler = Nothing
+        Fill = Sub(s, a)
+                   RemoveHandler Table.TableNewRow, Fill
+                   a.Row.ItemArray = Values
+                   m_GridRow = a.Row
+               End Sub
+        AddHandler Table.TableNewRow, Fill
+        e.NewObject = Nothing
     End Sub
 
     Private Sub DetailParent_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)

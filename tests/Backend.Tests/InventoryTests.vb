@@ -217,6 +217,21 @@ Public Class InventoryTests
         Assert.Equal(-2, Balance(M, M.Item)("AJ_QTY"))
     End Sub
 
+    ' A line typed into the lines grid's new-row line as a user types it: one line, no error.
+    <Fact>
+    Public Sub TypeLineIntoNewRow()
+        Dim M As Masters = NewMasters()
+        Dim F As StdDBForm = Open("Adjustment")
+        Dim No As Integer = NewDocument(F, "AJ", "TRN_AJBindingSource", M)
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_AJDDataGridView")
+        EditCell(Grid, Grid.NewRowIndex, "ITEM_CODE", M.Item)
+        EditCell(Grid, 0, "QTY", "5")
+        Grid.CurrentCell = Grid.Rows(Grid.NewRowIndex).Cells(Column(Grid, "QTY").Index)
+        Save(F)
+        Assert.Equal(5, CInt(Scalar("SELECT SUM(QTY) FROM TRN_AJD WHERE AJNO = @P", No)))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM TRN_AJD WHERE AJNO = @P", No)))
+    End Sub
+
     ' The yearly balances of a warehouse after a receipt, a delivery and an adjustment; a total
     ' column opens its months, another column the item's history, whose rows open their document.
     <Fact>

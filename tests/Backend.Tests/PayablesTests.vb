@@ -590,7 +590,8 @@ Friend Class ScreenSteps
     ''' <summary>
     ''' Adds a line as the grid's new-row line does: through the line list's AddNew, whose AddingNew
     ''' handler builds the line. Mono's grid would add a second line from its own new-row line while
-    ''' the handler moves to the new line, so that line is off meanwhile.
+    ''' the handler moves to the new line, so that line is off meanwhile; and on an empty list it
+    ''' leaves the list's position on that line, which the list is first told to forget.
     ''' </summary>
     Public Function AddLine(ByVal F As Form, ByVal InList As String, ByVal InGrid As String) As DataRowView
         Dim Lines As BindingSource = Member(Of BindingSource)(F, InList)
@@ -598,6 +599,7 @@ Friend Class ScreenSteps
         Dim Count As Integer = Lines.Count
         Dim AddRows As Boolean = Grid.AllowUserToAddRows
         Grid.AllowUserToAddRows = False
+        If Count = 0 Then Lines.ResetBindings(False)
         Try
             Lines.AddNew()
         Catch ex As InvalidOperationException When Lines.Count > Count

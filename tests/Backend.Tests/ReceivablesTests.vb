@@ -127,20 +127,303 @@ Public Class ReceivablesTests
         Assert.Equal(0, CInt(S.Scalar("SELECT COUNT(*) FROM MST_CUSTOMER WHERE CUSTOMER_CODE = @P", "O" & M.Key)))
     End Sub
 
+    ' An invoice to the customer with two item lines, the first picked with Space in the item
+    ' dialog, with quantities, a line discount, the customer's tax on the lines and a second tax
+    ' on the invoice: the totals, the taxes and the ledger rows are stored.
+    <Fact>
+    Public Sub EnterCustomerInvoice()
+        Dim M As Masters = NewMasters()
+        Dim F As StdDBForm = S.Open("Customer Invoice")
+        Dim No As Integer = NewInvoice(F, M, "AR" & M.Key)
+        Assert.Equal(Today.AddDays(30), S.Ctl(Of DateTimePicker)(F, "DUEDATEDateTimePicker").Value)
+        S.Ctl(Of ComboBox)(F, "TAX_CODE2ComboBox").SelectedValue = M.Tax2
+        Dim First As DataRowView = S.AddLine(F, "TRN_ARINVDBindingSource", "TRN_ARINVDDataGridView")
+        Assert.Equal(M.Tax, First("TAX_CODE1"))
+        PickItem(F, 0, M.Item)
+        Assert.Equal("Item " & M.Item, First("ITEM_NAME"))
+        Assert.Equal(100D, CDec(First("UNIT_PRICE")))
+        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
+        S.EditCell(Grid, 0, "QTY", "2")
+        S.EditCell(Grid, 0, "DISCOUNT", "10")
+        Assert.Equal(180D, CDec(First("TOTAL_AMT")))
+        Assert.Equal(10.8D, CDec(First("TAX_AMT1")))
+        Dim Second As DataRowView = AddLine(F, M.Item2, "50")
+        Assert.Equal(3D, CDec(Second("TAX_AMT1")))
+        S.Save(F)
+
+        Dim Row As DataRow = S.Query("SELECT * FROM TRN_ARINV WHERE ARINVNO = @P", No).Rows(0)
+        Assert.Equal(230D, CDec(Row("INVAMT")))
+        Assert.Equal(13.8D, CDec(Row("TAX_AMT1")))
+        Assert.Equal(23D, CDec(Row("TAX_AMT2")))
+        Assert.Equal(M.Customer, Row("CUSTOMER_CODE"))
+        Assert.Equal(2, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_ARINVD WHERE ARINVNO = @P", No)))
+        Dim Posted As Dictionary(Of String, Decimal) = S.Ledger("ARINV", No)
+        Assert.Equal(-230D, Posted("6100"))
+        Assert.Equal(-36.8D, Posted(M.TaxAccount))
+        Assert.Equal(266.8D, Posted("2100"))
+    End Sub
+
+    ' A delivery order of the customer imported into a new invoice: its lines become the invoice's,
+    ' and the saved invoice is the one the delivery order points at.
+    <Fact>
+    Public Sub ImportDeliveryOrder()
+        Dim M As Masters = NewMasters()
+        Dim DoNo As Integer = SaveDO(M)
+        Dim F As StdDBForm = S.Open("Customer Invoice")
+        Dim No As Integer = NewInvoice(F, M, "DO" & M.Key)
+        ' Mono's grid would add a line of its own from its new-row line as the imported lines come in.
+        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
+        Grid.AllowUserToAddRows = False
+        S.Answer(Sub() S.Ctl(Of Button)(F, "btnImpDO").PerformClick(),
+                 InDialog:=Sub(D)
+                               S.Position(D, "TRN_DOBindingSource", "DONO", DoNo)
+                               S.Ctl(Of Button)(D, "btnOK").PerformClick()
+                           End Sub)
+        Grid.AllowUserToAddRows = True
+        Dim Lines As BindingSource = S.Member(Of BindingSource)(F, "TRN_ARINVDBindingSource")
+        Assert.Equal(2, Lines.Count)
+        S.Save(F)
+        Assert.Equal("Imported from D.O. - {DO" & DoNo & "}", S.Scalar("SELECT INVDESC FROM TRN_ARINV WHERE ARINVNO = @P", No))
+        Assert.Equal(3 * 100D + 50D, CDec(S.Scalar("SELECT INVAMT FROM TRN_ARINV WHERE ARINVNO = @P", No)))
+        Assert.Equal(DoNo, CInt(S.Scalar("SELECT DONO FROM TRN_ARINV WHERE ARINVNO = @P", No)))
+        Assert.Equal(No, CInt(S.Scalar("SELECT ARINVNO FROM TRN_DO WHERE DONO = @P", DoNo)))
+        Assert.Equal(M.Item, S.Scalar("SELECT ITEM_CODE FROM TRN_ARINVD WHERE QTY = 3 AND ARINVNO = " & No, 0))
+    End Sub
+
+    ' A payment of the customer allocated to two open invoices, the first by default less its
+    ' early-payment discount, the second picked with Space; the invoices' paid amounts and the
+    ' receipt's ledger rows follow. On another payment the allocations are cleared.
+    <Fact>
+    Public Sub RecordCustomerPayment()
+        Dim M As Masters = NewMasters()
+        Dim Early As Integer = SaveInvoice(M, 1000D, Today.AddDays(10))
+        Dim Late As Integer = SaveInvoice(M, 500D, Today.AddDays(-1))
+        Dim F As StdDBForm = S.Open("Customer Payment")
+        Dim No As Integer = NewPayment(F, M, M.Customer, "R" & M.Key)
+        Dim First As DataRowView = S.AddLine(F, "TRN_ARCHEQUEDBindingSource", "TRN_ARCHEQUEDDataGridView")
+        Assert.Equal(Early, CInt(First("ARINVNO")))
+        Assert.Equal(980D, CDec(First("CHEQUEAMT")))
+        Dim Second As DataRowView = S.AddLine(F, "TRN_ARCHEQUEDBindingSource", "TRN_ARCHEQUEDDataGridView")
+        PickInvoice(F, 1, Late)
+        Assert.Equal(Late, CInt(Second("ARINVNO")))
+        Assert.Equal(500D, CDec(Second("CHEQUEAMT")))
+        Assert.False(S.Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox").Enabled)
+        S.Save(F)
+
+        Assert.Equal(1480D, CDec(S.Scalar("SELECT CHEQUE_AMT FROM TRN_ARCHEQUE WHERE ARCHEQUENO = @P", No)))
+        Assert.Equal(980D, CDec(S.Scalar("SELECT PAIDAMT FROM TRN_ARINV WHERE ARINVNO = @P", Early)))
+        Assert.Equal(20D, CDec(S.Scalar("SELECT DISCAMT FROM TRN_ARINV WHERE ARINVNO = @P", Early)))
+        Assert.Equal(500D, CDec(S.Scalar("SELECT PAIDAMT FROM TRN_ARINV WHERE ARINVNO = @P", Late)))
+        Dim Posted As Dictionary(Of String, Decimal) = S.Ledger("ARCHQ", No)
+        Assert.Equal(1480D, Posted(M.BankAccount))
+        Assert.Equal(20D, Posted("7200"))
+        Assert.Equal(-1500D, Posted("2100"))
+
+        NewPayment(F, M, M.Customer, "R" & M.Key & "B")
+        S.AddLine(F, "TRN_ARCHEQUEDBindingSource", "TRN_ARCHEQUEDDataGridView")
+        Assert.False(S.Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox").Enabled)
+        S.Ctl(Of Button)(F, "btnClearDetail").PerformClick()
+        Assert.Equal(0, S.Member(Of BindingSource)(F, "TRN_ARCHEQUEDBindingSource").Count)
+        Assert.True(S.Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox").Enabled)
+        S.Click(F, "tsbtnCancel")
+    End Sub
+
+    ' The customer listing, the invoices listing, one invoice, the invoices with their taxes, the
+    ' receipts listing and one receipt.
+    <Fact>
+    Public Sub PrintReceivables()
+        Dim M As Masters = NewMasters()
+        Dim Inv As Integer = SaveInvoice(M, 700D, Today)
+        Dim Other As Integer = SaveInvoice(M, 300D, Today)
+        Dim Receipt As String = SavePayment(M, Inv, 200D)
+        Dim F As StdDBForm = S.Open("Customer Setup")
+        Dim Text As String = S.Print(Sub() S.Click(F, "tsbtnPrint"), "CustomerListing")
+        Assert.Contains(M.Customer, Text)
+        Assert.Contains("Customer " & M.Customer, Text)
+        F = S.Open("Customer Invoice")
+        Text = S.Print(Sub() S.Member(Of ToolStripMenuItem)(F, "CustomerInvoiceListingToolStripMenuItem").PerformClick(), "CustomerInvoices")
+        Assert.Contains("I" & Inv, Text)
+        Assert.Contains("I" & Other, Text)
+        S.Position(F, "TRN_ARINVBindingSource", "ARINVNO", Inv)
+        Text = S.Print(Sub() S.Member(Of ToolStripMenuItem)(F, "CustomerInvoiceToolStripMenuItem").PerformClick(), "CustomerInvoice")
+        Assert.Contains("I" & Inv, Text)
+        Assert.DoesNotContain("I" & Other, Text)
+        Assert.Contains(M.Item, Text)
+        Text = S.Print(Sub() S.Member(Of ToolStripMenuItem)(F, "CustomerInvoiceWithTaxToolStripMenuItem").PerformClick(), "InvoiceWithTax")
+        Assert.Contains("I" & Inv, Text)
+        Assert.Contains("Sales tax " & M.Key, Text)
+        F = S.Open("Customer Payment")
+        Text = S.Print(Sub() S.Member(Of ToolStripMenuItem)(F, "CustomerReceiptListingToolStripMenuItem").PerformClick(), "CustomerPayments")
+        Assert.Contains(Receipt, Text)
+        S.Position(F, "TRN_ARCHEQUEBindingSource", "ARCHEQUE_CODE", Receipt)
+        Text = S.Print(Sub() S.Member(Of ToolStripMenuItem)(F, "CustomerReceiptToolStripMenuItem").PerformClick(), "CustomerReceipt")
+        Assert.Contains(Receipt, Text)
+        Assert.Contains("I" & Inv, Text)
+        Assert.Contains("200", Text)
+    End Sub
+
+    ' The maintenance screens the receivables screens open: a customer type added on its screen
+    ' opened from the customer screen is in the customer's list at once; salesman, tax, currency,
+    ' customer, account and bank maintenance open from their buttons.
+    <Fact>
+    Public Sub OpenMaintenanceFromScreens()
+        Dim M As Masters = NewMasters()
+        Dim F As StdDBForm = S.Open("Customer Setup")
+        S.EditPage(F)
+        S.Answer(Sub() S.Ctl(Of Button)(F, "btnCustType").PerformClick(),
+                 InDialog:=Sub(D)
+                               S.Click(D, "tsbtnNew")
+                               S.Ctl(Of TextBox)(D, "CUSTTYPE_CODETextBox").Text = "W" & M.Key
+                               S.Ctl(Of TextBox)(D, "CUSTTYPE_NAMETextBox").Text = "Wholesale"
+                               S.Save(CType(D, StdDBForm))
+                               D.Close()
+                           End Sub)
+        Assert.NotEqual(-1, S.Member(Of BindingSource)(F, "MSTCUSTTYPEBindingSource").Find("CUSTTYPE_CODE", "W" & M.Key))
+        Assert.Equal("FmSalesman", Called(Sub() S.Ctl(Of Button)(F, "btnSalesman").PerformClick()))
+        Assert.Equal("FmTax", Called(Sub() S.Ctl(Of Button)(F, "btnTax1").PerformClick()))
+        Assert.Equal("FmCurrency", Called(Sub() S.Ctl(Of Button)(F, "btnCurrency").PerformClick()))
+        F = S.Open("Tax Setup")
+        S.EditPage(F)
+        Assert.Equal("FmAccount", Called(Sub() S.Ctl(Of Button)(F, "btnTax").PerformClick()))
+        F = S.Open("Customer Invoice")
+        S.EditPage(F)
+        Assert.Equal("FmCustomer", Called(Sub() S.Ctl(Of Button)(F, "btnCustomer").PerformClick()))
+        Assert.Equal("FmTax", Called(Sub() S.Ctl(Of Button)(F, "btnTax2").PerformClick()))
+        Assert.Equal("FmCurrency", Called(Sub() S.Ctl(Of Button)(F, "btnCurrency").PerformClick()))
+        F = S.Open("Customer Payment")
+        S.EditPage(F)
+        Assert.Equal("FmCustomer", Called(Sub() S.Ctl(Of Button)(F, "btnCustomer").PerformClick()))
+        Assert.Equal("FmBank", Called(Sub() S.Ctl(Of Button)(F, "BtnBank").PerformClick()))
+        Assert.Equal("FmCurrency", Called(Sub() S.Ctl(Of Button)(F, "BtnCurrency").PerformClick()))
+    End Sub
+
 #End Region
 
 #Region "Steps"
 
+    ''' <summary>The class of the screen that InAction opens (closed at once).</summary>
+    Private Function Called(ByVal InAction As Action) As String
+        Dim Name As String = Nothing
+        S.Answer(InAction, InDialog:=Sub(D)
+                                         Name = D.GetType().Name
+                                         D.Close()
+                                     End Sub)
+        Return Name
+    End Function
+
+    ''' <summary>
+    ''' New on the invoice screen for the masters' customer; returns the invoice's key. The customer
+    ''' list stands on the customer first (as it does on an invoice of the customer), because New
+    ''' takes its defaults from there.
+    ''' </summary>
+    Private Function NewInvoice(ByVal F As StdDBForm, ByVal M As Masters, ByVal InInvoiceNo As String) As Integer
+        S.Position(F, "MSTCUSTOMERBindingSource", "CUSTOMER_CODE", M.Customer)
+        S.Click(F, "tsbtnNew")
+        S.Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox").SelectedValue = M.Customer
+        S.Type(F, "INVOICENOTextBox", InInvoiceNo)
+        Return CInt(CType(S.Member(Of BindingSource)(F, "TRN_ARINVBindingSource").Current, DataRowView)("ARINVNO"))
+    End Function
+
+    ''' <summary>An item line with its code and price typed in.</summary>
+    Private Function AddLine(ByVal F As StdDBForm, ByVal InItem As String, ByVal InPrice As String) As DataRowView
+        Dim Line As DataRowView = S.AddLine(F, "TRN_ARINVDBindingSource", "TRN_ARINVDDataGridView")
+        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
+        Dim Row As Integer = S.Member(Of BindingSource)(F, "TRN_ARINVDBindingSource").Position
+        S.EditCell(Grid, Row, "ITEM_CODE", InItem)
+        S.EditCell(Grid, Row, "UNIT_PRICE", InPrice)
+        Return Line
+    End Function
+
+    ''' <summary>Space on the Item# cell of line InRow; the item is found in the dialog by its code and taken with Enter.</summary>
+    Private Sub PickItem(ByVal F As StdDBForm, ByVal InRow As Integer, ByVal InItem As String)
+        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
+        Grid.CurrentCell = Grid.Rows(InRow).Cells(S.Column(Grid, "ITEM_CODE").Index)
+        Grid.BeginEdit(True)
+        Grid.EditingControl.Text = InItem
+        S.Answer(Sub() S.Key(Grid.EditingControl, Keys.Space),
+                 InDialog:=Sub(D)
+                               S.Ctl(Of TextBox)(D, "TextBox1").Text = InItem
+                               S.Key(S.Ctl(Of TextBox)(D, "TextBox1"), Keys.Space Or Keys.Control)
+                               S.Key(D, Keys.Enter)
+                           End Sub)
+        Grid.EndEdit()
+    End Sub
+
+    ''' <summary>New on the payment screen for the customer InCustomer and the masters' bank; returns the payment's key.</summary>
+    Private Function NewPayment(ByVal F As StdDBForm, ByVal M As Masters, ByVal InCustomer As String, ByVal InCode As String) As Integer
+        S.Click(F, "tsbtnNew")
+        S.Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox").SelectedValue = InCustomer
+        S.Ctl(Of ComboBox)(F, "BANKNOComboBox").SelectedValue = M.Bank
+        S.Type(F, "ARCHEQUE_CODETextBox", InCode)
+        Return CInt(CType(S.Member(Of BindingSource)(F, "TRN_ARCHEQUEBindingSource").Current, DataRowView)("ARCHEQUENO"))
+    End Function
+
+    ''' <summary>
+    ''' Space on the Invoice cell of line InRow; the invoice InInvoice is chosen in the dialog with
+    ''' Enter, which writes the line. The cell's edit is then left without a commit: Mono's combo cell
+    ''' would parse the invoice number it shows as the invoice key.
+    ''' </summary>
+    Private Sub PickInvoice(ByVal F As StdDBForm, ByVal InRow As Integer, ByVal InInvoice As Integer)
+        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARCHEQUEDDataGridView")
+        Grid.CurrentCell = Grid.Rows(InRow).Cells(S.Column(Grid, "ARINVNO").Index)
+        Grid.BeginEdit(True)
+        S.Answer(Sub() S.Key(Grid.EditingControl, Keys.Space),
+                 InDialog:=Sub(D)
+                               S.Position(D, "TRN_ARINVBindingSource", "ARINVNO", InInvoice)
+                               S.Key(S.Ctl(Of DataGridView)(D, "TRN_ARINVDataGridView"), Keys.Enter)
+                           End Sub)
+        Grid.CancelEdit()
+    End Sub
+
+    ''' <summary>An invoice of the masters' customer: one line of the item at InAmount with the 6% tax, 2% discount until InDiscDate; returns its key.</summary>
+    Private Function SaveInvoice(ByVal M As Masters, ByVal InAmount As Decimal, ByVal InDiscDate As Date) As Integer
+        Dim ds As New CSAccReceivableDataset
+        Dim No As Integer = S.SM.GetKey("ARINVNO")
+        Dim Tax As Decimal = Math.Round(InAmount * 0.06D, 2)
+        S.AddRow(ds.TRN_ARINV, "ARINVNO", No, "INVOICENO", "I" & No, "INVDATE", Today, "CUSTOMER_CODE", M.Customer, "DUEDATE", Today.AddDays(30),
+                 "DISCDATE", InDiscDate, "DISCRATE", 2D, "INVAMT", InAmount, "PAIDAMT", 0D, "DISCAMT", 0D, "ACC_YEAR", S.Login.SystemInfo.BusinessPeriod.AccYear,
+                 "ACC_PERIOD", S.Login.SystemInfo.BusinessPeriod.AccPeriod, "CURR_CODE", "RM", "CURR_RATE", 1D, "TAX_CODE1", M.Tax, "TAX_AMT1", Tax,
+                 "TAX_AMT2", 0D, "IS_CASHBILL", False)
+        S.AddRow(ds.TRN_ARINVD, "ARINVDNO", S.SM.GetKey("ARINVDNO"), "ARINVNO", No, "ITEM_CODE", M.Item, "ITEM_NAME", "Item " & M.Item, "UNIT_PRICE", InAmount,
+                 "QTY", 1, "DISCOUNT", 0D, "TAX_CODE1", M.Tax, "TAX_RATE1", 6.0, "TAX_AMT1", Tax, "PRICEWTAX", InAmount + Tax)
+        S.SM.SaveCSAccReceivable(ds)
+        Return No
+    End Function
+
+    ''' <summary>A payment of the masters' customer into the masters' bank paying InAmount of invoice InInvoice; returns its number.</summary>
+    Private Function SavePayment(ByVal M As Masters, ByVal InInvoice As Integer, ByVal InAmount As Decimal) As String
+        Dim ds As New CSARChequeDataset
+        Dim No As Integer = S.SM.GetKey("ARCHQNO")
+        S.AddRow(ds.TRN_ARCHEQUE, "ARCHEQUENO", No, "ARCHEQUE_CODE", "R" & No, "CUSTOMER_CODE", M.Customer, "BANKNO", M.Bank, "CHEQUE_DATE", Today,
+                 "ACC_YEAR", S.Login.SystemInfo.BusinessPeriod.AccYear, "ACC_PERIOD", S.Login.SystemInfo.BusinessPeriod.AccPeriod, "CHEQUE_AMT", InAmount,
+                 "RECONCILED", False, "CURR_CODE", "RM", "CURR_RATE", 1D)
+        S.AddRow(ds.TRN_ARCHEQUED, "ARCHEQUEDNO", S.SM.GetKey("ARCHQDNO"), "ARCHEQUENO", No, "ARINVNO", InInvoice, "CHEQUEAMT", InAmount)
+        S.SM.SaveCSARChequeDataset(ds)
+        Return "R" & No
+    End Function
+
+    ''' <summary>A delivery order to the masters' customer of 3 of the item at 100 and 1 of the second item at 50; returns its key.</summary>
+    Private Function SaveDO(ByVal M As Masters) As Integer
+        Dim ds As New GarvoZaDODataset
+        Dim No As Integer = S.SM.GetKey("DONO")
+        S.AddRow(ds.TRN_DO, "DONO", No, "TRAN_CODE", "DO" & No, "ACC_YEAR", Today.Year, "ACC_MONTH", Today.Month, "TRAN_DATE", Today, "WHNO", M.Warehouse,
+                 "CUSTOMER_CODE", M.Customer, "DO_AMT", 350D, "MEMO", "")
+        S.AddRow(ds.TRN_DOD, "DODNO", S.SM.GetKey("DODNO"), "DONO", No, "WHNO", M.Warehouse, "ITEM_NO", M.ItemNo, "ITEM_CODE", M.Item, "QTY", 3, "UNIT_PRICE", 100D, "STD_COST", 40D)
+        S.AddRow(ds.TRN_DOD, "DODNO", S.SM.GetKey("DODNO"), "DONO", No, "WHNO", M.Warehouse, "ITEM_NO", M.ItemNo2, "ITEM_CODE", M.Item2, "QTY", 1, "UNIT_PRICE", 50D, "STD_COST", 20D)
+        S.SM.SaveGarvoZaDODataset(ds)
+        Return No
+    End Function
+
     Private Class Masters
         Public Key As Integer
-        Public CustType, Salesman, Tax, Tax2, TaxAccount, Customer, Suspended, BankAccount As String
-        Public Bank As Integer
+        Public CustType, Salesman, Tax, Tax2, TaxAccount, Customer, Suspended, BankAccount, Item, Item2 As String
+        Public Bank, Warehouse, ItemNo, ItemNo2 As Integer
     End Class
 
     ''' <summary>
     ''' A customer type, a salesman, a current liability account with a 6% and a 10% tax code on it,
     ''' a customer C&lt;n&gt; with the 6% tax (due in 30 days, 2% discount within 10), a suspended
-    ''' customer and a bank.
+    ''' customer, a bank, a warehouse and two items (price 100 and 50).
     ''' </summary>
     Private Function NewMasters() As Masters
         Dim M As New Masters With {.Key = S.SM.GetKey("TESTAR")}
@@ -171,6 +454,16 @@ Public Class ReceivablesTests
                      "TAX_CODE1", M.Tax, "SALES_CODE", M.Salesman, "CUSTTYPE_CODE", M.CustType)
         Next
         S.SM.SaveCSCustomerMaster(ds)
+        M.Warehouse = S.SM.GetKey("WHNO")
+        S.Exec("INSERT INTO MST_WAREHOUSE (WHNO, WH_NAME) VALUES (" & M.Warehouse & ", @P)", "Store " & M.Key)
+        M.Item = "I" & M.Key & "A"
+        M.Item2 = "I" & M.Key & "B"
+        M.ItemNo = S.SM.GetKey("ITEMNO")
+        M.ItemNo2 = S.SM.GetKey("ITEMNO")
+        For Each Item As Object() In {New Object() {M.ItemNo, M.Item, 100D}, New Object() {M.ItemNo2, M.Item2, 50D}}
+            S.Exec("INSERT INTO MST_ITEMS (ITEM_NO, ITEM_CODE, ITEM_NAME, ITEM_TYPE_NO, UNIT_PRICE, STD_COST, COGS_ACC, INV_ACC, ISACTIVE) VALUES (" &
+                   CStr(Item(0)) & ", @P, 'Item " & CStr(Item(1)) & "', 0, " & CStr(Item(2)) & ", 10, '7200', '2100', 1)", Item(1))
+        Next
         Return M
     End Function
 
