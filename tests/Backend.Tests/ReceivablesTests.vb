@@ -174,6 +174,7 @@ Public Class ReceivablesTests
         ' Mono's grid would add a line of its own from its new-row line as the imported lines come in.
         Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
         Grid.AllowUserToAddRows = False
+        AddHandler S.Member(Of BindingSource)(F, "TRN_ARINVBindingSource").ListChanged, Sub(o, e) Console.WriteLine("DBG LC " & e.ListChangedType.ToString() & " " & e.NewIndex & " pos " & S.Member(Of BindingSource)(F, "TRN_ARINVBindingSource").Position & " box=" & S.Ctl(Of TextBox)(F, "INVDESCTextBox").Text)
         S.Answer(Sub() S.Ctl(Of Button)(F, "btnImpDO").PerformClick(),
                  InDialog:=Sub(D)
                                S.Position(D, "TRN_DOBindingSource", "DONO", DoNo)
@@ -181,6 +182,19 @@ Public Class ReceivablesTests
                            End Sub)
         Grid.AllowUserToAddRows = True
         Dim Lines As BindingSource = S.Member(Of BindingSource)(F, "TRN_ARINVDBindingSource")
+        Dim HB As BindingSource = S.Member(Of BindingSource)(F, "TRN_ARINVBindingSource")
+        Dim BX As TextBox = S.Ctl(Of TextBox)(F, "INVDESCTextBox")
+        Console.WriteLine("DBG binding mgr same=" & (BX.DataBindings(0).BindingManagerBase Is F.BindingContext(HB)) & " isbinding=" & BX.DataBindings(0).IsBinding & " ds=" & (BX.DataBindings(0).DataSource Is HB) & " ctx=" & (BX.BindingContext Is F.BindingContext) & " parent=" & BX.Parent.Name & " susp=" & Convert.ToString(GetType(BindingManagerBase).GetProperty("IsSuspended", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(BX.DataBindings(0).BindingManagerBase)) & " inmgr=" & BX.DataBindings(0).BindingManagerBase.Bindings.Cast(Of Binding)().Contains(BX.DataBindings(0)) & " mgrbindings=" & BX.DataBindings(0).BindingManagerBase.Bindings.Count & " pushmgrpos=" & BX.DataBindings(0).BindingManagerBase.Position & " cnt=" & BX.DataBindings(0).BindingManagerBase.Count)
+        Try
+            GetType(BindingManagerBase).GetMethod("PushData", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, Type.EmptyTypes, Nothing).Invoke(F.BindingContext(HB), Nothing)
+            Console.WriteLine("DBG push ok box=" & BX.Text)
+        Catch ex As Exception
+            Console.WriteLine("DBG push ex " & ex.InnerException.ToString())
+        End Try
+        HB.ResetCurrentItem() : BX.DataBindings(0).ReadValue() : Console.WriteLine("DBG after read box=" & BX.Text & " count=" & F.Controls.Find("INVDESCTextBox", True).Length & " handle=" & BX.IsHandleCreated & " enabled=" & BX.Enabled & " ro=" & BX.ReadOnly)
+        Console.WriteLine("DBG after reset box=" & BX.Text)
+        Dim HV As DataRowView = CType(S.Member(Of BindingSource)(F, "TRN_ARINVBindingSource").Current, DataRowView)
+        Console.WriteLine("DBG row=" & Convert.ToString(HV("INVDESC")) & " box=" & S.Ctl(Of TextBox)(F, "INVDESCTextBox").Text & " dono=" & Convert.ToString(HV("DONO")) & " state=" & HV.Row.RowState.ToString() & " unexp " & String.Join("|", S.Unexpected))
         Assert.Equal(2, Lines.Count)
         S.Save(F)
         Assert.Equal("Imported from D.O. - {DO" & DoNo & "}", S.Scalar("SELECT INVDESC FROM TRN_ARINV WHERE ARINVNO = @P", No))
