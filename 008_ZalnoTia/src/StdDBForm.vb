@@ -191,6 +191,7 @@ Partial Public Class StdDBForm
                 RestoreDataMembers()
                 WatchDetailParents()
                 BindAsNet(Me)
+                ShowRowChanges(Me)
                 KeepValidatingCancel(Me)
             End If
             BindingNavigator1.BindingSource = InBindingSource
@@ -630,6 +631,39 @@ Partial Public Class StdDBForm
 
     Private Shared ReadOnly m_MonoDataManager As Reflection.FieldInfo = If(Type.GetType("Mono.Runtime") Is Nothing, Nothing, GetType(ListControl).GetField("data_manager", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance))
 
+    ''' <summary>
+    ''' Mono: a change that the screen's code makes to the current row shows in the bound controls
+    ''' only while Mono's list manager takes the row to be in edit; .NET Framework's always shows it.
+    ''' Here it is shown in the controls that still show what the row held (m_Shown), so that
+    ''' what the user typed and has not yet left stays.
+    ''' </summary>
+    Private Sub ShowRowChanges(ByVal InParent As Control)
+        For Each Ctl As Control In InParent.Controls
+            For Each Bound As Binding In Ctl.DataBindings
+                Dim Manager As CurrencyManager = TryCast(Bound.BindingManagerBase, CurrencyManager)
+                Dim List As System.ComponentModel.IBindingList = If(Manager Is Nothing, Nothing, TryCast(Manager.List, System.ComponentModel.IBindingList))
+                If List Is Nothing OrElse Not m_ShownLists.Add(List) Then Continue For
+                AddHandler List.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+                                                 If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemChanged OrElse e.PropertyDescriptor IsNot Nothing OrElse e.NewIndex <> Manager.Position Then Return
+                                                 For Each Other As Binding In Manager.Bindings
+                                                     Dim Shown As Object = Nothing
+                                                     If Other.Control IsNot Nothing AndAlso m_Shown.TryGetValue(Other, Shown) AndAlso Convert.ToString(Shown) = Convert.ToString(ControlValue(Other)) Then Other.ReadValue()
+                                                 Next
+                                             End Sub
+            Next
+            ShowRowChanges(Ctl)
+        Next
+    End Sub
+
+    Private ReadOnly m_ShownLists As New HashSet(Of Object)
+
+    ''' <summary>What each binding last put into its control (FormatAsNet).</summary>
+    Private Shared ReadOnly m_Shown As New System.Runtime.CompilerServices.ConditionalWeakTable(Of Binding, Object)
+
+    Private Shared Function ControlValue(ByVal InBinding As Binding) As Object
+        Return System.ComponentModel.TypeDescriptor.GetProperties(InBinding.Control)(InBinding.PropertyName).GetValue(InBinding.Control)
+    End Function
+
     Private Shared Function AllGrids(ByVal InParent As Control) As IEnumerable(Of DataGridView)
         Return InParent.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is DataGridView, {CType(c, DataGridView)}, AllGrids(c)))
     End Function
@@ -660,9 +694,14 @@ Partial Public Class StdDBForm
         If TypeOf e.Value Is CheckState AndAlso e.DesiredType Is GetType(Boolean) Then e.Value = If(CType(e.Value, CheckState) = CheckState.Indeterminate, CObj(DBNull.Value), CType(e.Value, CheckState) = CheckState.Checked)
     End Sub
 
-    ''' <summary>Mono: a Boolean shown as a CheckState, as .NET Framework's Binding shows it (DBNull indeterminate).</summary>
+    ''' <summary>
+    ''' Mono: a Boolean shown as a CheckState, as .NET Framework's Binding shows it (DBNull
+    ''' indeterminate). What the binding shows is kept for ShowRowChanges.
+    ''' </summary>
     Private Shared Sub FormatAsNet(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If e.DesiredType Is GetType(CheckState) AndAlso (TypeOf e.Value Is Boolean OrElse IsDBNull(e.Value)) Then e.Value = If(IsDBNull(e.Value), CheckState.Indeterminate, If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked))
+        m_Shown.Remove(CType(sender, Binding))
+        m_Shown.Add(CType(sender, Binding), e.Value)
     End Sub
 
     ''' <summary>

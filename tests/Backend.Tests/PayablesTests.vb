@@ -29,7 +29,7 @@ Public Class PayablesTests
     ' transactions is deleted.
     <Fact>
     Public Sub MaintainVendors()
-        Dim Code As String = "V" & S.SM.GetKey("TESTAP")
+        Dim Code As String = "VP" & S.SM.GetKey("TESTAP")
         Dim F As StdDBForm = S.Open("Vendor Settings")
         For Each Suffix As String In {"A", "B"}
             S.Click(F, "tsbtnNew")
@@ -235,10 +235,10 @@ Public Class PayablesTests
         Dim M As Masters = NewMasters()
         Dim F As StdDBForm = S.Open("Vendor Invoice")
         Dim No As Integer = NewInvoice(F, M, "D" & M.Key, 100D)
-        Dim InvDate As DateTimePicker = S.Ctl(Of DateTimePicker)(F, "INVDATEDateTimePicker")
-        InvDate.Value = Today.AddDays(-5)
-        S.InvokeOn(InvDate, "OnValidating", New System.ComponentModel.CancelEventArgs)
-        S.InvokeOn(InvDate, "OnValidated", EventArgs.Empty)
+        S.Ctl(Of DateTimePicker)(F, "INVDATEDateTimePicker").Value = Today.AddDays(-5)
+        For Each Picker As String In {"INVDATEDateTimePicker", "DUEDATEDateTimePicker", "DISCDATEDateTimePicker"}
+            S.Leave(F, Picker)
+        Next
         AddLine(F, M.Account1, "100")
         S.Save(F)
         Dim Row As DataRow = S.Query("SELECT * FROM TRN_APINV WHERE APINVNO = @P", No).Rows(0)
@@ -255,9 +255,8 @@ Public Class PayablesTests
         Dim Inv As Integer = SaveInvoice(M, 1000D, Today.AddDays(3))
         Dim F As StdDBForm = S.Open("Cheque Payment")
         Dim No As Integer = NewCheque(F, M, "L" & M.Key)
-        Dim ChequeDate As DateTimePicker = S.Ctl(Of DateTimePicker)(F, "CHEQUE_DATEDateTimePicker")
-        ChequeDate.Value = Today.AddDays(4)
-        S.InvokeOn(ChequeDate, "OnValidating", New System.ComponentModel.CancelEventArgs)
+        S.Ctl(Of DateTimePicker)(F, "CHEQUE_DATEDateTimePicker").Value = Today.AddDays(4)
+        S.Leave(F, "CHEQUE_DATEDateTimePicker")
         Dim Line As DataRowView = S.AddLine(F, "TRN_CHEQUEDBindingSource", "TRN_CHEQUEDDataGridView")
         Assert.Equal(Inv, CInt(Line("APINVNO")))
         Assert.Equal(1000D, CDec(Line("DISC_INVAMT")))
@@ -354,12 +353,12 @@ Public Class PayablesTests
     End Class
 
     ''' <summary>
-    ''' A currency U&lt;n&gt; at 1.5, a vendor V&lt;n&gt; in it (due in 30 days, 2% discount within 10),
+    ''' A currency U&lt;n&gt; at 1.5, a vendor VP&lt;n&gt; in it (due in 30 days, 2% discount within 10),
     ''' two active expense accounts and an inactive one, and a bank.
     ''' </summary>
     Private Function NewMasters() As Masters
         Dim M As New Masters With {.Key = S.SM.GetKey("TESTAP")}
-        M.Vendor = "V" & M.Key
+        M.Vendor = "VP" & M.Key
         M.Currency = "U" & M.Key
         M.Account1 = "E" & M.Key & "1"
         M.Account2 = "E" & M.Key & "2"
@@ -387,8 +386,8 @@ Public Class PayablesTests
     Private Function NewInvoice(ByVal F As StdDBForm, ByVal M As Masters, ByVal InInvoiceNo As String, ByVal InAmount As Decimal) As Integer
         S.Position(F, "MSTVENDORBindingSource", "VENDOR_CODE", M.Vendor)
         S.Click(F, "tsbtnNew")
-        S.Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").SelectedValue = M.Vendor
-        S.Ctl(Of TextBox)(F, "INVOICENOTextBox").Text = InInvoiceNo
+        S.Choose(F, "VENDOR_CODEComboBox", M.Vendor)
+        S.Type(F, "INVOICENOTextBox", InInvoiceNo)
         S.Type(F, "TOTAL_AMTTextBox", CStr(InAmount))
         Return CInt(CType(S.Member(Of BindingSource)(F, "TRN_APINVBindingSource").Current, DataRowView)("APINVNO"))
     End Function
@@ -420,8 +419,8 @@ Public Class PayablesTests
     ''' <summary>New on the cheque screen for the masters' vendor and bank; returns the cheque's key.</summary>
     Private Function NewCheque(ByVal F As StdDBForm, ByVal M As Masters, ByVal InCode As String) As Integer
         S.Click(F, "tsbtnNew")
-        S.Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").SelectedValue = M.Vendor
-        S.Ctl(Of ComboBox)(F, "BANKNOComboBox").SelectedValue = M.Bank
+        S.Choose(F, "VENDOR_CODEComboBox", M.Vendor)
+        S.Choose(F, "BANKNOComboBox", M.Bank)
         S.Type(F, "APCHEQUE_CODETextBox", InCode)
         Return CInt(CType(S.Member(Of BindingSource)(F, "TRN_CHEQUEBindingSource").Current, DataRowView)("APCHEQUENO"))
     End Function
@@ -556,8 +555,19 @@ Friend Class ScreenSteps
 
     ''' <summary>Types InText into the box InName and leaves it, which writes the value to the row.</summary>
     Public Sub Type(ByVal F As Control, ByVal InName As String, ByVal InText As String)
+        Ctl(Of Control)(F, InName).Text = InText
+        Leave(F, InName)
+    End Sub
+
+    ''' <summary>Chooses InValue in the combo InName and leaves it, which writes the value to the row.</summary>
+    Public Sub Choose(ByVal F As Control, ByVal InName As String, ByVal InValue As Object)
+        Ctl(Of ComboBox)(F, InName).SelectedValue = InValue
+        Leave(F, InName)
+    End Sub
+
+    ''' <summary>Leaves the control InName as the user's Tab does: its Validating and Validated run.</summary>
+    Public Sub Leave(ByVal F As Control, ByVal InName As String)
         Dim Box As Control = Ctl(Of Control)(F, InName)
-        Box.Text = InText
         InvokeOn(Box, "OnValidating", New System.ComponentModel.CancelEventArgs)
         InvokeOn(Box, "OnValidated", EventArgs.Empty)
     End Sub

@@ -76,7 +76,7 @@ Public Class ReceivablesTests
         Assert.NotEqual(-1, Accounts.Find("ACC_CODE", M.TaxAccount))
         S.Ctl(Of TextBox)(F, "TAX_CODETextBox").Text = "N" & M.Key
         S.Ctl(Of TextBox)(F, "TAX_RATETextBox").Text = "5"
-        S.Ctl(Of ComboBox)(F, "TAX_ACCComboBox").SelectedValue = M.TaxAccount
+        S.Choose(F, "TAX_ACCComboBox", M.TaxAccount)
         S.Click(F, "tsbtnSave")
         Assert.Equal(FormDBStatus.NewData, F.DBStatus)
         S.Ctl(Of TextBox)(F, "TAX_NAMETextBox").Text = "Service tax"
@@ -98,10 +98,10 @@ Public Class ReceivablesTests
         S.Ctl(Of TextBox)(F, "DUEDAYTextBox").Text = "45"
         S.Ctl(Of TextBox)(F, "DISCDAYTextBox").Text = "7"
         S.Ctl(Of TextBox)(F, "DISCPTGTextBox").Text = "1.5"
-        S.Ctl(Of ComboBox)(F, "CUSTTYPE_CODEComboBox").SelectedValue = M.CustType
-        S.Ctl(Of ComboBox)(F, "SALES_CODEComboBox").SelectedValue = M.Salesman
-        S.Ctl(Of ComboBox)(F, "TAX_CODE1ComboBox").SelectedValue = M.Tax
-        S.Ctl(Of ComboBox)(F, "TAX_CODE2ComboBox").SelectedValue = M.Tax2
+        S.Choose(F, "CUSTTYPE_CODEComboBox", M.CustType)
+        S.Choose(F, "SALES_CODEComboBox", M.Salesman)
+        S.Choose(F, "TAX_CODE1ComboBox", M.Tax)
+        S.Choose(F, "TAX_CODE2ComboBox", M.Tax2)
         S.Ctl(Of TextBox)(F, "SHIPNAMETextBox").Text = "Dock 4"
         S.Ctl(Of TextBox)(F, "SHIPADDR1TextBox").Text = "4 Quay Street"
         S.Ctl(Of CheckBox)(F, "IS_CODCheckBox").Checked = True
@@ -136,7 +136,7 @@ Public Class ReceivablesTests
         Dim F As StdDBForm = S.Open("Customer Invoice")
         Dim No As Integer = NewInvoice(F, M, "AR" & M.Key)
         Assert.Equal(Today.AddDays(30), S.Ctl(Of DateTimePicker)(F, "DUEDATEDateTimePicker").Value)
-        S.Ctl(Of ComboBox)(F, "TAX_CODE2ComboBox").SelectedValue = M.Tax2
+        S.Choose(F, "TAX_CODE2ComboBox", M.Tax2)
         Dim First As DataRowView = S.AddLine(F, "TRN_ARINVDBindingSource", "TRN_ARINVDDataGridView")
         Assert.Equal(M.Tax, First("TAX_CODE1"))
         PickItem(F, 0, M.Item)
@@ -174,7 +174,6 @@ Public Class ReceivablesTests
         ' Mono's grid would add a line of its own from its new-row line as the imported lines come in.
         Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
         Grid.AllowUserToAddRows = False
-        AddHandler S.Member(Of BindingSource)(F, "TRN_ARINVBindingSource").ListChanged, Sub(o, e) Console.WriteLine("DBG LC " & e.ListChangedType.ToString() & " " & e.NewIndex & " pos " & S.Member(Of BindingSource)(F, "TRN_ARINVBindingSource").Position & " box=" & S.Ctl(Of TextBox)(F, "INVDESCTextBox").Text)
         S.Answer(Sub() S.Ctl(Of Button)(F, "btnImpDO").PerformClick(),
                  InDialog:=Sub(D)
                                S.Position(D, "TRN_DOBindingSource", "DONO", DoNo)
@@ -182,20 +181,8 @@ Public Class ReceivablesTests
                            End Sub)
         Grid.AllowUserToAddRows = True
         Dim Lines As BindingSource = S.Member(Of BindingSource)(F, "TRN_ARINVDBindingSource")
-        Dim HB As BindingSource = S.Member(Of BindingSource)(F, "TRN_ARINVBindingSource")
-        Dim BX As TextBox = S.Ctl(Of TextBox)(F, "INVDESCTextBox")
-        Console.WriteLine("DBG binding mgr same=" & (BX.DataBindings(0).BindingManagerBase Is F.BindingContext(HB)) & " isbinding=" & BX.DataBindings(0).IsBinding & " ds=" & (BX.DataBindings(0).DataSource Is HB) & " ctx=" & (BX.BindingContext Is F.BindingContext) & " parent=" & BX.Parent.Name & " susp=" & Convert.ToString(GetType(BindingManagerBase).GetProperty("IsSuspended", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(BX.DataBindings(0).BindingManagerBase)) & " inmgr=" & BX.DataBindings(0).BindingManagerBase.Bindings.Cast(Of Binding)().Contains(BX.DataBindings(0)) & " mgrbindings=" & BX.DataBindings(0).BindingManagerBase.Bindings.Count & " pushmgrpos=" & BX.DataBindings(0).BindingManagerBase.Position & " cnt=" & BX.DataBindings(0).BindingManagerBase.Count)
-        Try
-            GetType(BindingManagerBase).GetMethod("PushData", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, Type.EmptyTypes, Nothing).Invoke(F.BindingContext(HB), Nothing)
-            Console.WriteLine("DBG push ok box=" & BX.Text)
-        Catch ex As Exception
-            Console.WriteLine("DBG push ex " & ex.InnerException.ToString())
-        End Try
-        HB.ResetCurrentItem() : BX.DataBindings(0).ReadValue() : Console.WriteLine("DBG after read box=" & BX.Text & " count=" & F.Controls.Find("INVDESCTextBox", True).Length & " handle=" & BX.IsHandleCreated & " enabled=" & BX.Enabled & " ro=" & BX.ReadOnly)
-        Console.WriteLine("DBG after reset box=" & BX.Text)
-        Dim HV As DataRowView = CType(S.Member(Of BindingSource)(F, "TRN_ARINVBindingSource").Current, DataRowView)
-        Console.WriteLine("DBG row=" & Convert.ToString(HV("INVDESC")) & " box=" & S.Ctl(Of TextBox)(F, "INVDESCTextBox").Text & " dono=" & Convert.ToString(HV("DONO")) & " state=" & HV.Row.RowState.ToString() & " unexp " & String.Join("|", S.Unexpected))
         Assert.Equal(2, Lines.Count)
+        Assert.Equal("Imported from D.O. - {DO" & DoNo & "}", S.Ctl(Of TextBox)(F, "INVDESCTextBox").Text)
         S.Save(F)
         Assert.Equal("Imported from D.O. - {DO" & DoNo & "}", S.Scalar("SELECT INVDESC FROM TRN_ARINV WHERE ARINVNO = @P", No))
         Assert.Equal(3 * 100D + 50D, CDec(S.Scalar("SELECT INVAMT FROM TRN_ARINV WHERE ARINVNO = @P", No)))
@@ -333,7 +320,7 @@ Public Class ReceivablesTests
     Private Function NewInvoice(ByVal F As StdDBForm, ByVal M As Masters, ByVal InInvoiceNo As String) As Integer
         S.Position(F, "MSTCUSTOMERBindingSource", "CUSTOMER_CODE", M.Customer)
         S.Click(F, "tsbtnNew")
-        S.Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox").SelectedValue = M.Customer
+        S.Choose(F, "CUSTOMER_CODEComboBox", M.Customer)
         S.Type(F, "INVOICENOTextBox", InInvoiceNo)
         Return CInt(CType(S.Member(Of BindingSource)(F, "TRN_ARINVBindingSource").Current, DataRowView)("ARINVNO"))
     End Function
@@ -366,8 +353,8 @@ Public Class ReceivablesTests
     ''' <summary>New on the payment screen for the customer InCustomer and the masters' bank; returns the payment's key.</summary>
     Private Function NewPayment(ByVal F As StdDBForm, ByVal M As Masters, ByVal InCustomer As String, ByVal InCode As String) As Integer
         S.Click(F, "tsbtnNew")
-        S.Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox").SelectedValue = InCustomer
-        S.Ctl(Of ComboBox)(F, "BANKNOComboBox").SelectedValue = M.Bank
+        S.Choose(F, "CUSTOMER_CODEComboBox", InCustomer)
+        S.Choose(F, "BANKNOComboBox", M.Bank)
         S.Type(F, "ARCHEQUE_CODETextBox", InCode)
         Return CInt(CType(S.Member(Of BindingSource)(F, "TRN_ARCHEQUEBindingSource").Current, DataRowView)("ARCHEQUENO"))
     End Function
@@ -436,7 +423,7 @@ Public Class ReceivablesTests
 
     ''' <summary>
     ''' A customer type, a salesman, a current liability account with a 6% and a 10% tax code on it,
-    ''' a customer C&lt;n&gt; with the 6% tax (due in 30 days, 2% discount within 10), a suspended
+    ''' a customer CR&lt;n&gt; with the 6% tax (due in 30 days, 2% discount within 10), a suspended
     ''' customer, a bank, a warehouse and two items (price 100 and 50).
     ''' </summary>
     Private Function NewMasters() As Masters
@@ -445,10 +432,10 @@ Public Class ReceivablesTests
         M.Salesman = "S" & M.Key
         M.Tax = "T" & M.Key
         M.Tax2 = "U" & M.Key
-        M.TaxAccount = "X" & M.Key
-        M.Customer = "C" & M.Key
-        M.Suspended = "Z" & M.Key
-        M.BankAccount = "K" & M.Key
+        M.TaxAccount = "XR" & M.Key
+        M.Customer = "CR" & M.Key
+        M.Suspended = "ZR" & M.Key
+        M.BankAccount = "KR" & M.Key
         S.Exec("INSERT INTO MST_ACCOUNT (ACC_CODE, ACC_NAME, ACC_TYPE, RETAINED_EARNINGS, IS_ACTIVE) VALUES (@P, 'Tax payable', 4, 0, 1)", M.TaxAccount)
         S.Exec("INSERT INTO MST_ACCOUNT (ACC_CODE, ACC_NAME, ACC_TYPE, RETAINED_EARNINGS, IS_ACTIVE) VALUES (@P, 'Bank', 2, 0, 1)", M.BankAccount)
         M.Bank = S.SM.GetKey("BANKNO")

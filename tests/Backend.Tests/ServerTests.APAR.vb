@@ -150,7 +150,7 @@ Public Class ServerTestsAPAR
     <Fact>
     Public Sub ChecksAnswerFromTheStoredDocuments()
         Dim Vendors As New CSAccPayableDataset
-        Dim Vendor As String = "V" & SystemManager.GetKey("TESTVENDOR")
+        Dim Vendor As String = "SV" & SystemManager.GetKey("TESTVENDOR")
         AddRow(Vendors.MST_VENDOR, "VENDOR_CODE", Vendor, "VENDOR_NAME", "Vendor", "CURR_CODE", "RM")
         SystemManager.SaveCSAccPayableMasterDataset(Vendors)
         Assert.False(SystemManager.CheckAPTranExistsByVendor(Vendor))
