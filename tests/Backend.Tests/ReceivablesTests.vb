@@ -300,6 +300,126 @@ Public Class ReceivablesTests
 
 #End Region
 
+#Region "Rules"
+
+    ' A line's tax is its rate on the price times quantity less the line discount; a price with
+    ' tax gives the price back; the invoice's amount is the sum of its lines and its second tax
+    ' the rate on that amount. A price that is not a number is refused.
+    <Fact>
+    Public Sub LineAndHeaderTaxAndDiscount()
+        Dim M As Masters = NewMasters()
+        Dim F As StdDBForm = S.Open("Customer Invoice")
+        Dim No As Integer = NewInvoice(F, M, "TX" & M.Key)
+        S.Choose(F, "TAX_CODE2ComboBox", M.Tax2)
+        Dim Line As DataRowView = S.AddLine(F, "TRN_ARINVDBindingSource", "TRN_ARINVDDataGridView")
+        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
+        S.EditCell(Grid, 0, "ITEM_CODE", M.Item)
+        ' The screen answers "Decimal value required !"; Mono's grid refuses the text with its own message first.
+        Assert.NotEmpty(S.Answer(Sub() S.EditCell(Grid, 0, "UNIT_PRICE", "ten")))
+        Grid.CancelEdit()
+        Assert.Equal(0D, CDec(Line("UNIT_PRICE")))
+        S.EditCell(Grid, 0, "PRICEWTAX", "106")
+        Assert.Equal(100D, CDec(Line("UNIT_PRICE")))
+        Assert.Equal(6D, CDec(Line("TAX_AMT1")))
+        S.EditCell(Grid, 0, "QTY", "3")
+        S.EditCell(Grid, 0, "DISCOUNT", "10")
+        Assert.Equal(270D, CDec(Line("TOTAL_AMT")))
+        Assert.Equal(16.2D, CDec(Line("TAX_AMT1")))
+        S.Save(F)
+        Dim Row As DataRow = S.Query("SELECT * FROM TRN_ARINV WHERE ARINVNO = @P", No).Rows(0)
+        Assert.Equal(270D, CDec(Row("INVAMT")))
+        Assert.Equal(16.2D, CDec(Row("TAX_AMT1")))
+        Assert.Equal(27D, CDec(Row("TAX_AMT2")))
+        Assert.Equal(16.2D, CDec(S.Scalar("SELECT TAX_AMT1 FROM TRN_ARINVD WHERE ARINVNO = @P", No)))
+    End Sub
+
+    ' A payment dated after the invoice's discount date pays the whole amount; a line may not
+    ' bring the paid amount over the (discounted) amount; a suspended customer is refused, on the
+    ' payment and on the invoice.
+    <Fact>
+    Public Sub PaymentDiscountDateOverPaymentAndSuspendedCustomer()
+        Dim M As Masters = NewMasters()
+        Dim Inv As Integer = SaveInvoice(M, 500D, Today.AddDays(2))
+        Dim F As StdDBForm = S.Open("Customer Payment")
+        Dim No As Integer = NewPayment(F, M, M.Customer, "P" & M.Key)
+        S.Ctl(Of DateTimePicker)(F, "CHEQUE_DATEDateTimePicker").Value = Today.AddDays(3)
+        S.Leave(F, "CHEQUE_DATEDateTimePicker")
+        Dim Line As DataRowView = S.AddLine(F, "TRN_ARCHEQUEDBindingSource", "TRN_ARCHEQUEDDataGridView")
+        Assert.Equal(Inv, CInt(Line("ARINVNO")))
+        Assert.Equal(500D, CDec(Line("CHEQUEAMT")))
+        S.EditCell(S.Ctl(Of DataGridView)(F, "TRN_ARCHEQUEDDataGridView"), 0, "CHEQUEAMT", "501")
+        Assert.Contains("Invoice : I" & Inv & " pay amount exceeds bill amount, please enter amount equal or less than bill amount.", S.Answer(Sub() S.Click(F, "tsbtnSave")))
+        Assert.Equal(FormDBStatus.NewData, F.DBStatus)
+        S.EditCell(S.Ctl(Of DataGridView)(F, "TRN_ARCHEQUEDDataGridView"), 0, "CHEQUEAMT", "500")
+        S.Save(F)
+        Assert.Equal(500D, CDec(S.Scalar("SELECT PAIDAMT FROM TRN_ARINV WHERE ARINVNO = @P", Inv)))
+        Assert.Equal(0D, CDec(S.Scalar("SELECT DISCAMT FROM TRN_ARINV WHERE ARINVNO = @P", Inv)))
+        Assert.False(S.Ledger("ARCHQ", No).ContainsKey("7200"))
+
+        NewPayment(F, M, M.Suspended, "Z" & M.Key)
+        S.Click(F, "tsbtnSave")
+        Assert.Equal("Customer suspended !", S.ErrorOf(F, "CUSTOMER_CODEComboBox"))
+        Assert.Equal(FormDBStatus.NewData, F.DBStatus)
+        S.Click(F, "tsbtnCancel")
+        F = S.Open("Customer Invoice")
+        NewInvoice(F, M, "Z" & M.Key)
+        S.Choose(F, "CUSTOMER_CODEComboBox", M.Suspended)
+        S.Click(F, "tsbtnSave")
+        Assert.Equal("Customer suspended !", S.ErrorOf(F, "CUSTOMER_CODEComboBox"))
+        Assert.Equal(FormDBStatus.NewData, F.DBStatus)
+        S.Click(F, "tsbtnCancel")
+        Assert.Equal(0, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_ARINV WHERE INVOICENO = @P", "Z" & M.Key)))
+    End Sub
+
+    ' Masters in use: a customer type or salesman of a customer, a tax code on an invoice, a
+    ' customer with an invoice keep their codes and cannot be deleted; a paid invoice can be
+    ' neither edited nor deleted.
+    <Fact>
+    Public Sub InUseChecksOnDelete()
+        Dim M As Masters = NewMasters()
+        Dim Inv As Integer = SaveInvoice(M, 100D, Today)
+        SavePayment(M, Inv, 10D)
+        For Each Check As String() In {New String() {"Customer Type", "MST_CUSTTYPEBindingSource", "CUSTTYPE_CODE", M.CustType, "Cannot delete Cust. Type if data exists in customer master file !", "CUSTTYPE_CODETextBox"},
+                                        New String() {"Salesman", "MST_SALESMANBindingSource", "SALES_CODE", M.Salesman, "Cannot delete salesman if data exists in customer master file !", "SALES_CODETextBox"},
+                                        New String() {"Tax Setup", "MST_TAXBindingSource", "TAX_CODE", M.Tax, "Cannot delete tax record if transaction exists !", "TAX_ACCComboBox"},
+                                        New String() {"Customer Setup", "MST_CUSTOMERBindingSource", "CUSTOMER_CODE", M.Customer, "Cannot delete customer if transaction already exists !", "CUSTOMER_CODETextBox"}}
+            Dim F As StdDBForm = S.Open(Check(0))
+            S.Position(F, Check(1), Check(2), Check(3))
+            Assert.Contains(Check(4), S.Answer(Sub() S.Click(F, "tsbtnDelete")))
+            Assert.Equal(FormDBStatus.Browse, F.DBStatus)
+            S.Click(F, "tsbtnEdit")
+            Assert.False(S.Ctl(Of Control)(F, Check(5)).Enabled, Check(0))
+            S.Click(F, "tsbtnCancel")
+        Next
+        Assert.Equal(1, CInt(S.Scalar("SELECT COUNT(*) FROM MST_TAX WHERE TAX_CODE = @P", M.Tax)))
+        Dim Inv2 As StdDBForm = S.Open("Customer Invoice")
+        S.Position(Inv2, "TRN_ARINVBindingSource", "ARINVNO", Inv)
+        Assert.Contains("Cannot edit invoice already paid !", S.Answer(Sub() S.Click(Inv2, "tsbtnEdit")))
+        Assert.Contains("Cannot delete invoice already paid !", S.Answer(Sub() S.Click(Inv2, "tsbtnDelete")))
+        Assert.Equal(1, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_ARINV WHERE ARINVNO = @P", Inv)))
+    End Sub
+
+    ' Invoices and payments of a year other than the business year cannot be edited.
+    <Fact>
+    Public Sub EditingAClosedYearIsRefused()
+        Dim M As Masters = NewMasters()
+        Dim Inv As Integer = SaveInvoice(M, 100D, Today)
+        Dim Receipt As String = SavePayment(M, SaveInvoice(M, 50D, Today), 10D)
+        Dim LastYear As Integer = S.Login.SystemInfo.BusinessPeriod.AccYear - 1
+        S.Exec("UPDATE TRN_ARINV SET ACC_YEAR = " & LastYear & " WHERE ARINVNO = @P", Inv)
+        S.Exec("UPDATE TRN_ARCHEQUE SET ACC_YEAR = " & LastYear & " WHERE ARCHEQUE_CODE = @P", Receipt)
+        Dim F As StdDBForm = S.Open("Customer Invoice")
+        S.Position(F, "TRN_ARINVBindingSource", "ARINVNO", Inv)
+        Assert.Contains("Cannot edit closed transactions !", S.Answer(Sub() S.Click(F, "tsbtnEdit")))
+        Assert.Equal(FormDBStatus.Browse, F.DBStatus)
+        F = S.Open("Customer Payment")
+        S.Position(F, "TRN_ARCHEQUEBindingSource", "ARCHEQUE_CODE", Receipt)
+        Assert.Contains("Cannot edit closed transactions !", S.Answer(Sub() S.Click(F, "tsbtnEdit")))
+        Assert.Equal(FormDBStatus.Browse, F.DBStatus)
+    End Sub
+
+#End Region
+
 #Region "Steps"
 
     ''' <summary>The class of the screen that InAction opens (closed at once).</summary>
