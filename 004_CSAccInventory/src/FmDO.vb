@@ -437,7 +437,7 @@ Public Class FmDO
     End Sub
 
     Private Sub CUSTOMER_CODEComboBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles CUSTOMER_CODEComboBox.Validated
-        CType(TRN_DOBindingSource.Current, DataRowView).EndEdit()
+        TRN_DOBindingSource.EndEdit()
     End Sub
 
     Private Sub CUSTOMER_CODEComboBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles CUSTOMER_CODEComboBox.Enter
