@@ -370,7 +370,6 @@ Public Class FmARInv
                         ' example 100 at a 6% rate gives 106.00.
                         CurRow("PRICEWTAX") = Math.Round(CDec(e.FormattedValue) + (CDec(e.FormattedValue) * (CDec(CurRow("TAX_RATE1")) / 100)), 2)
                         CurRow("UNIT_PRICE") = Math.Round(CDec(e.FormattedValue), 2)
-                        Me.TRN_ARINVDDataGridView.EndEdit()
                         CurRow.EndEdit()
                     Else
                         CurRow("PRICEWTAX") = Math.Round(CDec(e.FormattedValue), 2)
@@ -403,7 +402,6 @@ Public Class FmARInv
                             CurRow("TAX_RATE1") = 0
                         End If
                         CurRow("TAX_AMT1") = Math.Round((CDec(CurRow("TAX_RATE1")) / 100) * ((CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) - Math.Round(((CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) * CDec(CurRow("DISCOUNT"))) / 100, 2)) * CDec(CurRowParent("CURR_RATE")), 2)
-                        Me.TRN_ARINVDDataGridView.EndEdit()
                         CurRow.EndEdit()
                     Else
                         CurRow("UNIT_PRICE") = CDec(e.FormattedValue)
@@ -616,6 +614,9 @@ Public Class FmARInv
 
                     Me.CSAccReceivableDataset.TRN_ARINVD.AcceptChanges()
 
+                    ' The grid's new-row line is off while the lines come in: on Mono the first one
+                    ' moves the grid onto that line, which adds it as a line of its own.
+                    TRN_ARINVDDataGridView.AllowUserToAddRows = False
                     For Each DOD As GarvoZaDODataset.TRN_DODRow In SelectedDODRows
                         Dim NewDetailRow As CSAccReceivableDataset.TRN_ARINVDRow = Me.CSAccReceivableDataset.TRN_ARINVD.NewTRN_ARINVDRow()
                         ' Each delivery-order line's ITEM_NO must match a row in MST_ITEMS,
@@ -633,6 +634,7 @@ Public Class FmARInv
                         Me.CSAccReceivableDataset.TRN_ARINVD.AddTRN_ARINVDRow(NewDetailRow)
 
                     Next
+                    TRN_ARINVDDataGridView.AllowUserToAddRows = True
 
                     Me.TRN_ARINVDBindingSource.EndEdit()
                     InvoiceRow.BeginEdit()

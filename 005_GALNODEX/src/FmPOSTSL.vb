@@ -343,7 +343,9 @@ Public Class FmPOSTSL
             ' Each summary row is merged into the detail line for the same posting and outlet. An
             ' existing line is overwritten and a missing one is added, so running the summary
             ' again replaces amounts instead of duplicating lines. Lines for outlets absent from
-            ' the summary keep their current amounts.
+            ' the summary keep their current amounts. The grid's new-row line is off meanwhile: on Mono
+            ' the first line moves the grid onto it, which adds it as a line of its own.
+            TRN_POSTSLDDataGridView.AllowUserToAddRows = False
             For Each DR In CSPOSPOSTDataset.TRN_POSD.Rows
                 PostDR = CSPOSPOSTDataset.TRN_POSTSLD.Select( _
                     String.Format("(POSTSLNO={0}) AND (WHNO={1})", DRV("POSTSLNO"), DR("WHNO")))
@@ -370,6 +372,7 @@ Public Class FmPOSTSL
                     CSPOSPOSTDataset.TRN_POSTSLD.AddTRN_POSTSLDRow(NewTRN_POSTSLD)
                 End If
             Next
+            TRN_POSTSLDDataGridView.AllowUserToAddRows = True
         End If
         FmMsg.Close()
         FmMsg = Nothing

@@ -480,12 +480,9 @@ Public Class POSBackOfficeTests
 
     ''' <summary>
     ''' Leaves the posting's fields (their values go into the row) and clicks "Generate Sales Summary".
-    ''' Mono's grid, when the first line of an empty list comes in, takes its new row for one the user
-    ''' started and adds a line of its own through AddNew, so the grid's new row is turned off first.
     ''' </summary>
     Private Shared Sub GenerateSummary(ByVal InScreen As StdDBForm)
         InScreen.ValidateChildren()
-        Ctl(Of DataGridView)(InScreen, "TRN_POSTSLDDataGridView").AllowUserToAddRows = False
         Ctl(Of Button)(InScreen, "btnGenSales").PerformClick()
     End Sub
 

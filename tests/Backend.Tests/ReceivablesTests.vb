@@ -171,15 +171,11 @@ Public Class ReceivablesTests
         Dim DoNo As Integer = SaveDO(M)
         Dim F As StdDBForm = S.Open("Customer Invoice")
         Dim No As Integer = NewInvoice(F, M, "DO" & M.Key)
-        ' Mono's grid would add a line of its own from its new-row line as the imported lines come in.
-        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
-        Grid.AllowUserToAddRows = False
         S.Answer(Sub() S.Ctl(Of Button)(F, "btnImpDO").PerformClick(),
                  InDialog:=Sub(D)
                                S.Position(D, "TRN_DOBindingSource", "DONO", DoNo)
                                S.Ctl(Of Button)(D, "btnOK").PerformClick()
                            End Sub)
-        Grid.AllowUserToAddRows = True
         Dim Lines As BindingSource = S.Member(Of BindingSource)(F, "TRN_ARINVDBindingSource")
         Assert.Equal(2, Lines.Count)
         Assert.Equal("Imported from D.O. - {DO" & DoNo & "}", S.Ctl(Of TextBox)(F, "INVDESCTextBox").Text)
@@ -187,6 +183,7 @@ Public Class ReceivablesTests
         Assert.Equal("Imported from D.O. - {DO" & DoNo & "}", S.Scalar("SELECT INVDESC FROM TRN_ARINV WHERE ARINVNO = @P", No))
         Assert.Equal(3 * 100D + 50D, CDec(S.Scalar("SELECT INVAMT FROM TRN_ARINV WHERE ARINVNO = @P", No)))
         Assert.Equal(DoNo, CInt(S.Scalar("SELECT DONO FROM TRN_ARINV WHERE ARINVNO = @P", No)))
+        Assert.Equal(2, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_ARINVD WHERE ARINVNO = @P", No)))
         Assert.Equal(No, CInt(S.Scalar("SELECT ARINVNO FROM TRN_DO WHERE DONO = @P", DoNo)))
         Assert.Equal(M.Item, S.Scalar("SELECT ITEM_CODE FROM TRN_ARINVD WHERE QTY = 3 AND ARINVNO = " & No, 0))
     End Sub
