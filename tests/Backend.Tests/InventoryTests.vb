@@ -178,6 +178,26 @@ Public Class InventoryTests
         Assert.Equal(4, Balance(M, M.Item)("DO_QTY"))
     End Sub
 
+    ' With no delivery order in the view window the login gave, the screen opens and closes.
+    <Fact>
+    Public Sub DeliveryOrderClosesWithNone()
+        Dim Info As JalsaLia.CSSystemInfo = Login.SystemInfo
+        Dim Span As Date() = {Info.StartDate, Info.EndDate}
+        Info.StartDate = New Date(1990, 1, 1)
+        Info.EndDate = New Date(1990, 1, 31)
+        Try
+            Dim F As StdDBForm = Open("Delivery Order")
+            Assert.Equal(0, Member(Of BindingSource)(F, "TRN_DOBindingSource").Count)
+            ' The window's close box sends WM_CLOSE, which Mono's form answers by validating its controls.
+            Dim CloseBox As Message = Message.Create(F.Handle, &H10, IntPtr.Zero, IntPtr.Zero)
+            F.GetType().GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(F, {CloseBox})
+            Assert.True(F.IsDisposed)
+        Finally
+            Info.StartDate = Span(0)
+            Info.EndDate = Span(1)
+        End Try
+    End Sub
+
     ' The delivery order as a picker (as the customer invoice opens it): OK returns the chosen
     ' order's number and code.
     <Fact>

@@ -259,6 +259,15 @@ Public Class LedgerTests
         Assert.Equal(Bank.No, CInt(Row("BANKNO")))
         Assert.Equal(Period, CInt(Row("ACC_MONTH")))
         Assert.Equal(180D, CDec(Row("CLOSE_AMT")))
+        ' Reopened, the reconciliation shows its lines, month and total.
+        F.Close()
+        F = Open("Bank Reconciliation")
+        Dim Saved As BindingSource = Member(Of BindingSource)(F, "TRN_RECONBindingSource")
+        Saved.Position = Saved.Find("RECONNO", No)
+        Settle()
+        Assert.Equal(3, Member(Of BindingSource)(F, "TRN_ACCHISTORYBindingSource").Count)
+        Assert.Equal(Period, CInt(Ctl(Of NumericUpDown)(F, "ACC_MONTHNumericUpDown").Value))
+        Assert.Equal(180D, CDec(CType(Saved.Current, DataRowView)("TOTAL_RECON")))
         Assert.Equal(New String() {"-120True", "300True", "40False"},
                      Query("SELECT ACC_AMT, RECONCILED FROM TRN_ACCHISTORY WHERE ACC_CODE = @P", Bank.Account).Rows.Cast(Of DataRow)() _
                      .Select(Function(r) CDec(r("ACC_AMT")).ToString("0") & CBool(r("RECONCILED"))).OrderBy(Function(s) s).ToArray())

@@ -157,6 +157,7 @@ Public Class ReceivablesTests
         Assert.Equal(23D, CDec(Row("TAX_AMT2")))
         Assert.Equal(M.Customer, Row("CUSTOMER_CODE"))
         Assert.Equal(2, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_ARINVD WHERE ARINVNO = @P", No)))
+        Assert.Equal(DBNull.Value, S.Scalar("SELECT TAX_CODE2 FROM TRN_ARINV WHERE ARINVNO = @P", No))
         Dim Posted As Dictionary(Of String, Decimal) = S.Ledger("ARINV", No)
         Assert.Equal(-230D, Posted("6100"))
         Assert.Equal(-36.8D, Posted(M.TaxAccount))
@@ -184,6 +185,7 @@ Public Class ReceivablesTests
         Assert.Equal(3 * 100D + 50D, CDec(S.Scalar("SELECT INVAMT FROM TRN_ARINV WHERE ARINVNO = @P", No)))
         Assert.Equal(DoNo, CInt(S.Scalar("SELECT DONO FROM TRN_ARINV WHERE ARINVNO = @P", No)))
         Assert.Equal(2, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_ARINVD WHERE ARINVNO = @P", No)))
+        Assert.Equal(DBNull.Value, S.Scalar("SELECT TAX_CODE2 FROM TRN_ARINV WHERE ARINVNO = @P", No))
         Assert.Equal(No, CInt(S.Scalar("SELECT ARINVNO FROM TRN_DO WHERE DONO = @P", DoNo)))
         Assert.Equal(M.Item, S.Scalar("SELECT ITEM_CODE FROM TRN_ARINVD WHERE QTY = 3 AND ARINVNO = " & No, 0))
     End Sub
