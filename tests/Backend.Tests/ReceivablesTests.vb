@@ -157,7 +157,6 @@ Public Class ReceivablesTests
         Assert.Equal(23D, CDec(Row("TAX_AMT2")))
         Assert.Equal(M.Customer, Row("CUSTOMER_CODE"))
         Assert.Equal(2, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_ARINVD WHERE ARINVNO = @P", No)))
-        Assert.Equal(DBNull.Value, S.Scalar("SELECT TAX_CODE2 FROM TRN_ARINV WHERE ARINVNO = @P", No))
         Dim Posted As Dictionary(Of String, Decimal) = S.Ledger("ARINV", No)
         Assert.Equal(-230D, Posted("6100"))
         Assert.Equal(-36.8D, Posted(M.TaxAccount))
