@@ -309,7 +309,17 @@ Partial Public Class StdDBForm
             If Called.m_BindingSource Is Nothing OrElse Called.m_BindingSource.Current IsNot Nothing Then CalledKeyInfo = Called.KeyInfo
             CalledDataset = Called.Dataset
             RaiseEvent AfterCallForm(Called, CalledKeyInfo, CalledDataset)
-            If InTableName <> "" Then RefreshTable(InTableName, Called.Dataset)
+            If InTableName <> "" Then
+                m_SkipValidate += 1
+                Try
+                    RefreshTable(InTableName, Called.Dataset)
+                    ' Mono: a combo whose list changed shows no item, which Save would write back;
+                    ' the current record shows its values again.
+                    If m_BindingSource IsNot Nothing Then m_BindingSource.ResetCurrentItem()
+                Finally
+                    m_SkipValidate -= 1
+                End Try
+            End If
             Return CalledKeyInfo
         Finally
             Called.Dispose()
