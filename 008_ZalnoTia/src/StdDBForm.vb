@@ -314,8 +314,12 @@ Partial Public Class StdDBForm
                 Try
                     RefreshTable(InTableName, Called.Dataset)
                     ' Mono: a combo whose list changed shows no item, which Save would write back;
-                    ' the current record shows its values again.
-                    If m_BindingSource IsNot Nothing Then m_BindingSource.ResetCurrentItem()
+                    ' the current record's combos show its values again.
+                    If m_BindingSource IsNot Nothing Then
+                        For Each Bound As Binding In BindingContext(m_BindingSource).Bindings
+                            If TypeOf Bound.Control Is ListControl Then Bound.ReadValue()
+                        Next
+                    End If
                 Finally
                     m_SkipValidate -= 1
                 End Try
