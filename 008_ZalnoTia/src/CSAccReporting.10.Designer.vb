@@ -401,8 +401,8 @@ Partial Public Class CSAccReporting
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitExpressions()
             Me.DOMESTIC_AMTColumn.Expression = "INVAMT * CURR_RATE"
-            Me.DOMESTIC_TAX1Column.Expression = "TAX_AMT1 * CURR_RATE"
-            Me.DOMESTIC_TAX2Column.Expression = "TAX_AMT2 * CURR_RATE"
+            Me.DOMESTIC_TAX1Column.Expression = "TAX_AMT1"
+            Me.DOMESTIC_TAX2Column.Expression = "TAX_AMT2"
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

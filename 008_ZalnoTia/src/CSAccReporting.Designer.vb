@@ -598,8 +598,8 @@ Partial Public Class CSAccReporting
         Me.ReportBLPL.CMPYTOTALColumn.Expression = "TOTALAMT-LTOTALAMT"
         Me.ReportBLPL.CMPMTOTALColumn.Expression = "MTH_TOTALAMT-LMTH_TOTALAMT"
         Me.InvoiceWithTax.DOMESTIC_AMTColumn.Expression = "INVAMT * CURR_RATE"
-        Me.InvoiceWithTax.DOMESTIC_TAX1Column.Expression = "TAX_AMT1 * CURR_RATE"
-        Me.InvoiceWithTax.DOMESTIC_TAX2Column.Expression = "TAX_AMT2 * CURR_RATE"
+        Me.InvoiceWithTax.DOMESTIC_TAX1Column.Expression = "TAX_AMT1"
+        Me.InvoiceWithTax.DOMESTIC_TAX2Column.Expression = "TAX_AMT2"
     End Sub
     
 End Class
