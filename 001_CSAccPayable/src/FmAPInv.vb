@@ -398,6 +398,7 @@ Public Class FmAPInv
             If Not VendorRow Is Nothing Then
                 Me.DISCDATEDateTimePicker.Value = Me.INVDATEDateTimePicker.Value.AddDays(CInt(VendorRow("DISCDAY")))
                 Me.DUEDATEDateTimePicker.Value = Me.INVDATEDateTimePicker.Value.AddDays(CInt(VendorRow("DUEDAY")))
+                Me.DISCRATETextBox.Text = Format(CDec(VendorRow("DISCPTG")), "N2")
             End If
         End If
 

@@ -696,6 +696,7 @@ Public Class FmARInv
             ' date.
             CurRowParent("DUEDATE") = CDate(CurRowParent("INVDATE")).AddDays(Customer("DUEDAY"))
             CurRowParent("DISCDATE") = CDate(CurRowParent("INVDATE")).AddDays(Customer("DISCDAY"))
+            CurRowParent("DISCRATE") = Customer("DISCPTG")
             If Not IsDBNull(Customer) Then
                 CurRowParent("TAX_CODE1") = Customer("TAX_CODE1")
                 CurRowParent("TAX_CODE2") = Customer("TAX_CODE2")
