@@ -162,22 +162,18 @@ Partial Public Class FmPOS
                 ' and TAXAMT is 0.60.
                 If PriceTax Then
                     Dim Amt, UnitAmt, Tax, TaxDisc As Decimal
-                    Dim DiscAmt As Decimal
-                    Dim TotalAmt As Decimal
                     Dim DiscUnitAmt As Decimal
                     Dim TaxableAmt As Decimal
                     Dim NonGSTAmt As Decimal
                     Dim GSTAmt As Decimal
 
                     Amt = Math.Round(CDec(POSDRowView.Item("TOTALAMT")), 2)
-                    DiscAmt = POSDRowView.Item("DISCOUNT")
                     ' The receipt-level DISCOUNT from the header row is applied to the tax base,
                     ' so TAXAMT follows both the line and the receipt discount.
                     TaxDisc = POSTRowView.Item("DISCOUNT")
                     Tax = POSTRowView.Item("GSTRate")
 
-                    TotalAmt = Math.Round((Amt * DiscAmt) / 100, 2)
-                    UnitAmt = Math.Round(Amt - TotalAmt, 2)
+                    UnitAmt = Amt
 
                     DiscUnitAmt = Math.Round((UnitAmt * TaxDisc) / 100, 2)
                     TaxableAmt = Math.Round(UnitAmt - DiscUnitAmt, 2)
@@ -187,19 +183,15 @@ Partial Public Class FmPOS
                     POSDRowView.Item("TAXAMT") = GSTAmt
                 Else
                     Dim Amt, UnitAmt, Tax, TaxDisc As Decimal
-                    Dim DiscAmt As Decimal
-                    Dim TotalAmt As Decimal
                     Dim DiscUnitAmt As Decimal
                     Dim TaxableAmt As Decimal
                     Dim GSTAmt As Decimal
 
                     Amt = Math.Round(CDec(POSDRowView.Item("TOTALAMT")), 2)
-                    DiscAmt = POSDRowView.Item("DISCOUNT")
                     TaxDisc = POSTRowView.Item("DISCOUNT")
                     Tax = POSTRowView.Item("GSTRate")
 
-                    TotalAmt = Math.Round((Amt * DiscAmt) / 100, 2)
-                    UnitAmt = Math.Round(Amt - TotalAmt, 2)
+                    UnitAmt = Amt
 
                     DiscUnitAmt = Math.Round((UnitAmt * TaxDisc) / 100, 2)
                     TaxableAmt = Math.Round(UnitAmt - DiscUnitAmt, 2)
@@ -231,20 +223,16 @@ Partial Public Class FmPOS
 
                 If PriceTax Then
                     Dim Amt, UnitAmt, Tax, TaxDisc As Decimal
-                    Dim DiscAmt As Decimal
-                    Dim TotalAmt As Decimal
                     Dim GSTAmt As Decimal
                     Dim DiscUnitAmt As Decimal
                     Dim TaxableAmt As Decimal
                     Dim NonGSTAmt As Decimal
 
                     Amt = Math.Round(CDec(POSDRowView.Item("TOTALAMT")), 2)
-                    DiscAmt = POSDRowView.Item("DISCOUNT")
                     TaxDisc = POSTRowView.Item("DISCOUNT")
                     Tax = POSTRowView.Item("GSTRate")
 
-                    TotalAmt = Math.Round((Amt * DiscAmt) / 100, 2)
-                    UnitAmt = Math.Round(Amt - TotalAmt, 2)
+                    UnitAmt = Amt
                     DiscUnitAmt = Math.Round((UnitAmt * TaxDisc) / 100, 2)
                     TaxableAmt = Math.Round(UnitAmt - DiscUnitAmt, 2)
                     NonGSTAmt = Math.Round(TaxableAmt * (100 / (100 + Tax)), 2)
@@ -252,19 +240,15 @@ Partial Public Class FmPOS
                     POSDRowView.Item("TAXAMT") = GSTAmt
                 Else
                     Dim Amt, UnitAmt, Tax, TaxDisc As Decimal
-                    Dim DiscAmt As Decimal
-                    Dim TotalAmt As Decimal
                     Dim GSTAmt As Decimal
                     Dim DiscUnitAmt As Decimal
                     Dim TaxableAmt As Decimal
 
                     Amt = Math.Round(CDec(POSDRowView.Item("TOTALAMT")), 2)
-                    DiscAmt = POSDRowView.Item("DISCOUNT")
                     TaxDisc = POSTRowView.Item("DISCOUNT")
                     Tax = POSTRowView.Item("GSTRate")
 
-                    TotalAmt = Math.Round((Amt * DiscAmt) / 100, 2)
-                    UnitAmt = Math.Round(Amt - TotalAmt, 2)
+                    UnitAmt = Amt
                     DiscUnitAmt = Math.Round((UnitAmt * TaxDisc) / 100, 2)
                     TaxableAmt = Math.Round(UnitAmt - DiscUnitAmt, 2)
                     GSTAmt = Math.Round(TaxableAmt * Tax / 100, 2)

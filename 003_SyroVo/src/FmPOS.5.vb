@@ -158,13 +158,11 @@ Partial Public Class FmPOS
                 PosDRowView("TOTALAMT") = Math.Round(Math.Round(CInt(PosDRowView("QTY")) * CDec(PosDRowView("PRICE")), 2) - Math.Round(Math.Round(CInt(PosDRowView("QTY")) * CDec(PosDRowView("PRICE")), 2) * (CDec(PosDRowView("DISCOUNT")) / 100), 2), 2)
 
                 If PriceTax Then
-                    Dim PriceBefDisc, PriceAftDisc, PriceBefTax, PriceAftTax, Discount, CustDisc, TaxRate As Decimal
+                    Dim PriceBefDisc, PriceBefTax, PriceAftTax, CustDisc, TaxRate As Decimal
                     PriceBefDisc = Math.Round(CDec(PosDRowView("TOTALAMT")), 2)
-                    Discount = CDec(PosDRowView("DISCOUNT"))
                     CustDisc = CDec(PosRowView("DISCOUNT"))
                     TaxRate = CDec(PosRowView("GSTRate"))
-                    PriceAftDisc = Math.Round(PriceBefDisc * Discount / 100, 2)
-                    PriceBefTax = Math.Round(PriceBefDisc - PriceAftDisc, 2)
+                    PriceBefTax = PriceBefDisc
 
                     Dim DiscPrice As Decimal
                     ' The sale-level discount comes off before tax is worked out. With no line
@@ -176,13 +174,11 @@ Partial Public Class FmPOS
                     PriceAftTax = Math.Round(PriceBefTax * (100 / (100 + TaxRate)), 2)
                     PosDRowView("TAXAMT") = Math.Round(PriceBefTax - PriceAftTax, 2)
                 Else
-                    Dim PriceBefDisc, PriceAftDisc, TaxRate, Discount, PriceBefTax, CustDisc As Decimal
+                    Dim PriceBefDisc, TaxRate, PriceBefTax, CustDisc As Decimal
                     PriceBefDisc = Math.Round(CDec(PosDRowView("TOTALAMT")), 2)
-                    Discount = CDec(PosDRowView("DISCOUNT"))
                     CustDisc = CDec(PosRowView("DISCOUNT"))
                     TaxRate = CDec(PosRowView("GSTRate"))
-                    PriceAftDisc = Math.Round(PriceBefDisc * Discount / 100, 2)
-                    PriceBefTax = Math.Round(PriceBefDisc - PriceAftDisc, 2)
+                    PriceBefTax = PriceBefDisc
 
                     Dim DiscPrice As Decimal
                     DiscPrice = Math.Round(PriceBefTax * CustDisc / 100, 2)
@@ -223,13 +219,11 @@ Partial Public Class FmPOS
             PosDRowView("TOTALAMT") = Math.Round(Math.Round(CInt(PosDRowView("QTY")) * CDec(PosDRowView("PRICE")), 2) - Math.Round(Math.Round(CInt(PosDRowView("QTY")) * CDec(PosDRowView("PRICE")), 2) * (CDec(PosDRowView("DISCOUNT")) / 100), 2), 2)
 
             If PriceTax Then
-                Dim PriceBefDisc, PriceAftDisc, PriceBefTax, PriceAftTax, Discount, CustDisc, TaxRate As Decimal
+                Dim PriceBefDisc, PriceBefTax, PriceAftTax, CustDisc, TaxRate As Decimal
                 PriceBefDisc = Math.Round(CDec(PosDRowView("TOTALAMT")), 2)
-                Discount = CDec(PosDRowView("DISCOUNT"))
                 CustDisc = CDec(PosRowView("DISCOUNT"))
                 TaxRate = CDec(PosRowView("GSTRate"))
-                PriceAftDisc = Math.Round(PriceBefDisc * Discount / 100, 2)
-                PriceBefTax = Math.Round(PriceBefDisc - PriceAftDisc, 2)
+                PriceBefTax = PriceBefDisc
 
                 Dim DiscPrice As Decimal
                 DiscPrice = Math.Round(PriceBefTax * CustDisc / 100, 2)
@@ -238,13 +232,11 @@ Partial Public Class FmPOS
                 PriceAftTax = Math.Round(PriceBefTax * (100 / (100 + TaxRate)), 2)
                 PosDRowView("TAXAMT") = Math.Round(PriceBefTax - PriceAftTax, 2)
             Else
-                Dim PriceBefDisc, PriceAftDisc, TaxRate, Discount, PriceBefTax, CustDisc As Decimal
+                Dim PriceBefDisc, TaxRate, PriceBefTax, CustDisc As Decimal
                 PriceBefDisc = Math.Round(CDec(PosDRowView("TOTALAMT")), 2)
-                Discount = CDec(PosDRowView("DISCOUNT"))
                 CustDisc = CDec(PosRowView("DISCOUNT"))
                 TaxRate = CDec(PosRowView("GSTRate"))
-                PriceAftDisc = Math.Round(PriceBefDisc * Discount / 100, 2)
-                PriceBefTax = Math.Round(PriceBefDisc - PriceAftDisc, 2)
+                PriceBefTax = PriceBefDisc
 
                 Dim DiscPrice As Decimal
                 DiscPrice = Math.Round(PriceBefTax * CustDisc / 100, 2)
@@ -283,13 +275,11 @@ Partial Public Class FmPOS
                 PosDRowView("TOTALAMT") = Math.Round(Math.Round(CInt(PosDRowView("QTY")) * CDec(PosDRowView("PRICE")), 2) - Math.Round(Math.Round(CInt(PosDRowView("QTY")) * CDec(PosDRowView("PRICE")), 2) * (CDec(PosDRowView("DISCOUNT")) / 100), 2), 2)
 
                 If PriceTax Then
-                    Dim PriceBefDisc, PriceAftDisc, PriceBefTax, PriceAftTax, Discount, CustDisc, TaxRate As Decimal
+                    Dim PriceBefDisc, PriceBefTax, PriceAftTax, CustDisc, TaxRate As Decimal
                     PriceBefDisc = Math.Round(CDec(PosDRowView("TOTALAMT")), 2)
-                    Discount = CDec(PosDRowView("DISCOUNT"))
                     CustDisc = CDec(PosRowView("DISCOUNT"))
                     TaxRate = CDec(PosRowView("GSTRate"))
-                    PriceAftDisc = Math.Round(PriceBefDisc * Discount / 100, 2)
-                    PriceBefTax = Math.Round(PriceBefDisc - PriceAftDisc, 2)
+                    PriceBefTax = PriceBefDisc
 
                     Dim DiscPrice As Decimal
                     DiscPrice = Math.Round(PriceBefTax * CustDisc / 100, 2)
@@ -298,13 +288,11 @@ Partial Public Class FmPOS
                     PriceAftTax = Math.Round(PriceBefTax * (100 / (100 + TaxRate)), 2)
                     PosDRowView("TAXAMT") = Math.Round(PriceBefTax - PriceAftTax, 2)
                 Else
-                    Dim PriceBefDisc, PriceAftDisc, PriceBefTax, Discount, CustDisc, TaxRate As Decimal
+                    Dim PriceBefDisc, PriceBefTax, CustDisc, TaxRate As Decimal
                     PriceBefDisc = Math.Round(CDec(PosDRowView("TOTALAMT")), 2)
-                    Discount = CDec(PosDRowView("DISCOUNT"))
                     CustDisc = CDec(PosRowView("DISCOUNT"))
                     TaxRate = CDec(PosRowView("GSTRate"))
-                    PriceAftDisc = Math.Round(PriceBefDisc * Discount / 100, 2)
-                    PriceBefTax = Math.Round(PriceBefDisc - PriceAftDisc, 2)
+                    PriceBefTax = PriceBefDisc
 
                     Dim DiscPrice As Decimal
                     DiscPrice = Math.Round(PriceBefTax * CustDisc / 100, 2)

@@ -288,7 +288,7 @@ Public Class POSTests
         Assert.Equal(2, Receipt(No).GetChildRows("FK_TRN_POSD_TRN_POS").Length)
     End Sub
 
-    ' Tax on top of the prices: line = qty x price less the line discount; subtotal, receipt
+    ' Tax on top of the prices: line = qty x price less the line discount, its tax 6% of that; subtotal, receipt
     ' discount, then 6% of the total is added to what is due.
     <Fact>
     Public Sub TotalsWithTaxExclusivePrices()
@@ -300,6 +300,7 @@ Public Class POSTests
         Press(Keys.F3) : Override(Admin, "3333") : EnterText("5")
         Dim R As DataRow = Receipt()
         Assert.Equal({6.75D, 10D}, R.GetChildRows("FK_TRN_POSD_TRN_POS").Select(Function(l) CDec(l("TOTALAMT"))))
+        Assert.Equal({0.4D, 0.6D}, R.GetChildRows("FK_TRN_POSD_TRN_POS").Select(Function(l) CDec(l("TAXAMT"))))
         Assert.Equal({16.75D, 15.91D, 0.95D}, {CDec(R("SUBTOTAL")), CDec(R("TOTALAMT")), CDec(R("GSTAMT"))})
         EnterText("16.86")
         Assert.Equal("Payed", Ctl(Of TextBox)(Pos, "txtStatus").Text)
@@ -321,7 +322,7 @@ Public Class POSTests
         Press(Keys.F3) : Override(Admin, "3333") : EnterText("5")
         Dim R As DataRow = Receipt()
         Assert.Equal({6.75D, 10D}, R.GetChildRows("FK_TRN_POSD_TRN_POS").Select(Function(l) CDec(l("TOTALAMT"))))
-        Assert.Equal({0.57D}, R.GetChildRows("FK_TRN_POSD_TRN_POS").Skip(1).Select(Function(l) CDec(l("TAXAMT"))))
+        Assert.Equal({0.38D, 0.57D}, R.GetChildRows("FK_TRN_POSD_TRN_POS").Select(Function(l) CDec(l("TAXAMT"))))
         Assert.Equal({16.75D, 15.91D, 0.9D}, {CDec(R("SUBTOTAL")), CDec(R("TOTALAMT")), CDec(R("GSTAMT"))})
         EnterText("15.91")
         Assert.Equal("Payed", Ctl(Of TextBox)(Pos, "txtStatus").Text)

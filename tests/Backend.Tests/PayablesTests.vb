@@ -348,17 +348,19 @@ Public Class PayablesTests
 
     Private Class Masters
         Public Key As Integer
-        Public Vendor, Currency, Account1, Account2, Inactive, BankAccount As String
+        Public Vendor, Other, Currency, Account1, Account2, Inactive, BankAccount As String
         Public Bank As Integer
     End Class
 
     ''' <summary>
-    ''' A currency U&lt;n&gt; at 1.5, a vendor VP&lt;n&gt; in it (due in 30 days, 2% discount within 10),
-    ''' two active expense accounts and an inactive one, and a bank.
+    ''' A currency U&lt;n&gt; at 1.5, a vendor VP&lt;n&gt; in it (due in 30 days, 2% discount within 10)
+    ''' and another VQ&lt;n&gt; (due in 45 days, 2.5% within 15), two active expense accounts and an
+    ''' inactive one, and a bank.
     ''' </summary>
     Private Function NewMasters() As Masters
         Dim M As New Masters With {.Key = S.SM.GetKey("TESTAP")}
         M.Vendor = "VP" & M.Key
+        M.Other = "VQ" & M.Key
         M.Currency = "U" & M.Key
         M.Account1 = "E" & M.Key & "1"
         M.Account2 = "E" & M.Key & "2"
@@ -374,17 +376,18 @@ Public Class PayablesTests
         S.SM.LoadCSAccPayableDataset()
         Dim Pay As CSAccPayableDataset = S.SM.GetCSAccPayableDataset()
         S.AddRow(Pay.MST_VENDOR, "VENDOR_CODE", M.Vendor, "VENDOR_NAME", "Vendor " & M.Key, "CURR_CODE", M.Currency, "DUEDAY", 30, "DISCDAY", 10, "DISCPTG", 2D)
+        S.AddRow(Pay.MST_VENDOR, "VENDOR_CODE", M.Other, "VENDOR_NAME", "Other " & M.Key, "CURR_CODE", M.Currency, "DUEDAY", 45, "DISCDAY", 15, "DISCPTG", 2.5D)
         S.SM.SaveCSAccPayableMasterDataset(Pay)
         Return M
     End Function
 
     ''' <summary>
-    ''' New on the invoice screen for the masters' vendor; returns the invoice's key. The vendor list
-    ''' stands on the vendor first (as it does on an invoice of the vendor), because New takes its
-    ''' defaults from there and the other tests' vendors have no terms.
+    ''' New on the invoice screen for the masters' vendor; returns the invoice's key. New is pressed
+    ''' with the vendor list on the other vendor (New takes its defaults from there and the other
+    ''' tests' vendors have no terms), whose terms choosing the vendor replaces.
     ''' </summary>
     Private Function NewInvoice(ByVal F As StdDBForm, ByVal M As Masters, ByVal InInvoiceNo As String, ByVal InAmount As Decimal) As Integer
-        S.Position(F, "MSTVENDORBindingSource", "VENDOR_CODE", M.Vendor)
+        S.Position(F, "MSTVENDORBindingSource", "VENDOR_CODE", M.Other)
         S.Click(F, "tsbtnNew")
         S.Choose(F, "VENDOR_CODEComboBox", M.Vendor)
         S.Type(F, "INVOICENOTextBox", InInvoiceNo)

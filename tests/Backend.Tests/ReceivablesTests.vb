@@ -156,6 +156,7 @@ Public Class ReceivablesTests
         Assert.Equal(13.8D, CDec(Row("TAX_AMT1")))
         Assert.Equal(23D, CDec(Row("TAX_AMT2")))
         Assert.Equal(M.Customer, Row("CUSTOMER_CODE"))
+        Assert.Equal(2D, CDec(Row("DISCRATE")))
         Assert.Equal(2, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_ARINVD WHERE ARINVNO = @P", No)))
         Dim Posted As Dictionary(Of String, Decimal) = S.Ledger("ARINV", No)
         Assert.Equal(-230D, Posted("6100"))
@@ -265,12 +266,14 @@ Public Class ReceivablesTests
 
     ' The maintenance screens the receivables screens open: a customer type added on its screen
     ' opened from the customer screen is in the customer's list at once; salesman, tax, currency,
-    ' customer, account and bank maintenance open from their buttons.
+    ' customer, account and bank maintenance open from their buttons. The record being edited keeps
+    ' what its combos showed.
     <Fact>
     Public Sub OpenMaintenanceFromScreens()
         Dim M As Masters = NewMasters()
         Dim F As StdDBForm = S.Open("Customer Setup")
-        S.EditPage(F)
+        S.Position(F, "MST_CUSTOMERBindingSource", "CUSTOMER_CODE", M.Customer)
+        S.Click(F, "tsbtnEdit")
         S.Answer(Sub() S.Ctl(Of Button)(F, "btnCustType").PerformClick(),
                  InDialog:=Sub(D)
                                S.Click(D, "tsbtnNew")
@@ -283,14 +286,19 @@ Public Class ReceivablesTests
         Assert.Equal("FmSalesman", Called(Sub() S.Ctl(Of Button)(F, "btnSalesman").PerformClick()))
         Assert.Equal("FmTax", Called(Sub() S.Ctl(Of Button)(F, "btnTax1").PerformClick()))
         Assert.Equal("FmCurrency", Called(Sub() S.Ctl(Of Button)(F, "btnCurrency").PerformClick()))
+        S.Save(F)
+        Dim Row As DataRow = S.Query("SELECT * FROM MST_CUSTOMER WHERE CUSTOMER_CODE = @P", M.Customer).Rows(0)
+        Assert.Equal({M.CustType, M.Salesman, M.Tax, "RM"}, {Row("CUSTTYPE_CODE"), Row("SALES_CODE"), Row("TAX_CODE1"), Row("CURR_CODE")})
         F = S.Open("Tax Setup")
         S.EditPage(F)
         Assert.Equal("FmAccount", Called(Sub() S.Ctl(Of Button)(F, "btnTax").PerformClick()))
         F = S.Open("Customer Invoice")
-        S.EditPage(F)
+        NewInvoice(F, M, "M" & M.Key)
         Assert.Equal("FmCustomer", Called(Sub() S.Ctl(Of Button)(F, "btnCustomer").PerformClick()))
         Assert.Equal("FmTax", Called(Sub() S.Ctl(Of Button)(F, "btnTax2").PerformClick()))
         Assert.Equal("FmCurrency", Called(Sub() S.Ctl(Of Button)(F, "btnCurrency").PerformClick()))
+        Assert.Equal({M.Customer, M.Tax, "RM"}, {"CUSTOMER_CODEComboBox", "TAX_CODE1ComboBox", "CURR_CODEComboBox"}.Select(Function(c) S.Ctl(Of ComboBox)(F, c).SelectedValue))
+        S.Click(F, "tsbtnCancel")
         F = S.Open("Customer Payment")
         S.EditPage(F)
         Assert.Equal("FmCustomer", Called(Sub() S.Ctl(Of Button)(F, "btnCustomer").PerformClick()))
@@ -331,6 +339,26 @@ Public Class ReceivablesTests
         Assert.Equal(16.2D, CDec(Row("TAX_AMT1")))
         Assert.Equal(27D, CDec(Row("TAX_AMT2")))
         Assert.Equal(16.2D, CDec(S.Scalar("SELECT TAX_AMT1 FROM TRN_ARINVD WHERE ARINVNO = @P", No)))
+    End Sub
+
+    ' An invoice in another currency (rate 1.5): the lines' tax is in home currency, and the
+    ' invoice's tax, the invoices-with-tax report and the ledger take it once.
+    <Fact>
+    Public Sub ForeignCurrencyInvoiceTax()
+        Dim M As Masters = NewMasters()
+        S.Exec("INSERT INTO MST_CURRENCY (CURR_CODE, CURR_NAME, CURR_RATE) VALUES (@P, 'Dollar', 1.5)", "UR" & M.Key)
+        Dim F As StdDBForm = S.Open("Customer Invoice")
+        Dim No As Integer = NewInvoice(F, M, "FX" & M.Key)
+        S.Choose(F, "CURR_CODEComboBox", "UR" & M.Key)
+        S.Choose(F, "TAX_CODE2ComboBox", M.Tax2)
+        Dim Line As DataRowView = S.AddLine(F, "TRN_ARINVDBindingSource", "TRN_ARINVDDataGridView")
+        PickItem(F, 0, M.Item)
+        Assert.Equal(9D, CDec(Line("TAX_AMT1")))
+        S.Save(F)
+        Assert.Equal({9D, 15D}, {"TAX_AMT1", "TAX_AMT2"}.Select(Function(c) CDec(S.Scalar("SELECT " & c & " FROM TRN_ARINV WHERE ARINVNO = @P", No))))
+        Dim Text As String = S.Print(Sub() S.Member(Of ToolStripMenuItem)(F, "CustomerInvoiceWithTaxToolStripMenuItem").PerformClick(), "InvoiceWithTax")
+        Assert.Matches("FX" & M.Key & " .*9\.00 .*15\.00 +1\.50 +150\.00 +9\.00 +15\.00", Text)
+        Assert.Equal(-24D, S.Ledger("ARINV", No)(M.TaxAccount))
     End Sub
 
     ' A payment dated after the invoice's discount date pays the whole amount; a line may not
@@ -433,12 +461,12 @@ Public Class ReceivablesTests
     End Function
 
     ''' <summary>
-    ''' New on the invoice screen for the masters' customer; returns the invoice's key. The customer
-    ''' list stands on the customer first (as it does on an invoice of the customer), because New
-    ''' takes its defaults from there.
+    ''' New on the invoice screen for the masters' customer; returns the invoice's key. New is
+    ''' pressed with the customer list on the other customer (no discount), whose terms choosing
+    ''' the customer replaces.
     ''' </summary>
     Private Function NewInvoice(ByVal F As StdDBForm, ByVal M As Masters, ByVal InInvoiceNo As String) As Integer
-        S.Position(F, "MSTCUSTOMERBindingSource", "CUSTOMER_CODE", M.Customer)
+        S.Position(F, "MSTCUSTOMERBindingSource", "CUSTOMER_CODE", M.Suspended)
         S.Click(F, "tsbtnNew")
         S.Choose(F, "CUSTOMER_CODEComboBox", M.Customer)
         S.Type(F, "INVOICENOTextBox", InInvoiceNo)
@@ -544,7 +572,7 @@ Public Class ReceivablesTests
     ''' <summary>
     ''' A customer type, a salesman, a current liability account with a 6% and a 10% tax code on it,
     ''' a customer CR&lt;n&gt; with the 6% tax (due in 30 days, 2% discount within 10), a suspended
-    ''' customer, a bank, a warehouse and two items (price 100 and 50).
+    ''' customer without discount, a bank, a warehouse and two items (price 100 and 50).
     ''' </summary>
     Private Function NewMasters() As Masters
         Dim M As New Masters With {.Key = S.SM.GetKey("TESTAR")}
@@ -570,7 +598,7 @@ Public Class ReceivablesTests
         S.AddRow(ds.MST_TAX, "TAX_CODE", M.Tax2, "TAX_NAME", "Levy " & M.Key, "TAX_RATE", 10.0, "TAX_ACC", M.TaxAccount)
         S.SM.SaveCSTaxMaster(ds)
         For Each Code As String In {M.Customer, M.Suspended}
-            S.AddRow(ds.MST_CUSTOMER, "CUSTOMER_CODE", Code, "CUSTOMER_NAME", "Customer " & Code, "DISCDAY", 10, "DISCPTG", 2D, "DUEDAY", 30,
+            S.AddRow(ds.MST_CUSTOMER, "CUSTOMER_CODE", Code, "CUSTOMER_NAME", "Customer " & Code, "DISCDAY", 10, "DISCPTG", If(Code = M.Suspended, 0D, 2D), "DUEDAY", 30,
                      "CURR_CODE", "RM", "IS_COD", False, "CREDIT_LIMIT", 0D, "IS_SUSPEND", Code = M.Suspended, "IS_PRINTSTM", True,
                      "TAX_CODE1", M.Tax, "SALES_CODE", M.Salesman, "CUSTTYPE_CODE", M.CustType)
         Next
