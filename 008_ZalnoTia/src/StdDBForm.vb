@@ -310,16 +310,16 @@ Partial Public Class StdDBForm
             CalledDataset = Called.Dataset
             RaiseEvent AfterCallForm(Called, CalledKeyInfo, CalledDataset)
             If InTableName <> "" Then
+                ' Mono: a combo whose list changed shows no item, which Save would write back;
+                ' the current record's combos show again what they showed.
+                Dim Combos As List(Of ListControl) = If(m_BindingSource Is Nothing, New List(Of ListControl), (From b As Binding In BindingContext(m_BindingSource).Bindings Where TypeOf b.Control Is ListControl Select CType(b.Control, ListControl)).ToList())
+                Dim Shown As List(Of Object) = Combos.Select(Function(c) c.SelectedValue).ToList()
                 m_SkipValidate += 1
                 Try
                     RefreshTable(InTableName, Called.Dataset)
-                    ' Mono: a combo whose list changed shows no item, which Save would write back;
-                    ' the current record's combos show its values again.
-                    If m_BindingSource IsNot Nothing Then
-                        For Each Bound As Binding In BindingContext(m_BindingSource).Bindings
-                            If TypeOf Bound.Control Is ListControl Then Bound.ReadValue()
-                        Next
-                    End If
+                    For i As Integer = 0 To Combos.Count - 1
+                        If Shown(i) IsNot Nothing AndAlso Not Equals(Combos(i).SelectedValue, Shown(i)) Then Combos(i).SelectedValue = Shown(i)
+                    Next
                 Finally
                     m_SkipValidate -= 1
                 End Try
