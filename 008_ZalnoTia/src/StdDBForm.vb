@@ -309,7 +309,21 @@ Partial Public Class StdDBForm
             If Called.m_BindingSource Is Nothing OrElse Called.m_BindingSource.Current IsNot Nothing Then CalledKeyInfo = Called.KeyInfo
             CalledDataset = Called.Dataset
             RaiseEvent AfterCallForm(Called, CalledKeyInfo, CalledDataset)
-            If InTableName <> "" Then RefreshTable(InTableName, Called.Dataset)
+            If InTableName <> "" Then
+                ' Mono: a combo whose list changed shows no item, which Save would write back;
+                ' the current record's combos show again what they showed.
+                Dim Combos As List(Of ListControl) = If(m_BindingSource Is Nothing, New List(Of ListControl), (From b As Binding In BindingContext(m_BindingSource).Bindings Where TypeOf b.Control Is ListControl Select CType(b.Control, ListControl)).ToList())
+                Dim Shown As List(Of Object) = Combos.Select(Function(c) c.SelectedValue).ToList()
+                m_SkipValidate += 1
+                Try
+                    RefreshTable(InTableName, Called.Dataset)
+                    For i As Integer = 0 To Combos.Count - 1
+                        If Shown(i) IsNot Nothing AndAlso Not Equals(Combos(i).SelectedValue, Shown(i)) Then Combos(i).SelectedValue = Shown(i)
+                    Next
+                Finally
+                    m_SkipValidate -= 1
+                End Try
+            End If
             Return CalledKeyInfo
         Finally
             Called.Dispose()
