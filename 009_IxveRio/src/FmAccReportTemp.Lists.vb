@@ -32,12 +32,13 @@ Partial Class FmAccReportTemp
     End Sub
 
     ''' <summary>
-    ''' As its master moves, on Mono: the list's pending edit is ended and its position set to the
-    ''' first of the rows it is about to show, or to none.
+    ''' As its master moves, on Mono: the list's pending edit is ended (not while it has lost its
+    ''' relation and lists its master, whose new row a grid is still adding) and its position set to
+    ''' the first of the rows it is about to show, or to none.
     ''' </summary>
     Private Shared Sub LeaveList(ByVal InList As BindingSource, ByVal InMaster As BindingSource, ByVal InRelation As String)
         If MonoListPosition Is Nothing Then Return
-        If InList.Position < InList.Count Then InList.EndEdit()
+        If InList.Position < InList.Count AndAlso InList.DataMember <> "" Then InList.EndEdit()
         Dim Master As DataRowView = TryCast(InMaster.Current, DataRowView)
         Dim Rows As DataView = If(Master Is Nothing, Nothing, Master.CreateChildView(InRelation))
         If Rows IsNot Nothing Then Rows.RowFilter = InList.Filter
