@@ -291,6 +291,8 @@ Public Class FmAJ
                 drv("ITEM_NO") = dlg.ItemNo
                 drv("STD_COST") = dlg.Cost
                 drv.EndEdit()
+                ' The edit box shows the picked code too, as the end of the edit writes its text back.
+                DBox.Text = dlg.ItemCode
                 ' The new-line handler copies its defaults from MST_ITEMSBindingSource.Current.
                 ' Moving it here makes the next new line start from this item.
                 MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITEM_NO", dlg.ItemNo)

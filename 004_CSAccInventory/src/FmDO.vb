@@ -341,6 +341,8 @@ Public Class FmDO
                     rDOD.Item("UNIT_PRICE") = ItemDlg.Price
                     rDOD.Item("STD_COST") = ItemDlg.Cost
                     rDOD.EndEdit()
+                    ' The edit box shows the picked code too, as the end of the edit writes its text back.
+                    SourceText.Text = ItemDlg.ItemCode
                     ' Keeps the item list on the chosen item, because a new line's AddingNew takes
                     ' its default item from MST_ITEMSBindingSource.Current.
                     MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITEM_NO", ItemDlg.ItemNo)

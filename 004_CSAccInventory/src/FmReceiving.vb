@@ -311,6 +311,8 @@ Public Class FmReceiving
                         TRN_RCDRow("ITEM_NO") = frDlg.ItemNo
                         TRN_RCDRow("UNIT_PRICE") = frDlg.Cost
                         TRN_RCDRow.EndEdit()
+                        ' The edit box shows the picked code too, as the end of the edit writes its text back.
+                        OrigText.Text = frDlg.ItemCode
                         ' Moves the item list to the chosen item. New detail lines take their
                         ' default item from this position, so the next line starts with this item.
                         MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITEM_NO", frDlg.ItemNo)
