@@ -249,9 +249,11 @@ Public Class FmDO
             Dim rDOD As DataRowView = TRN_DODBindingSource.Current
             If Not SkipItemCheck Then
                 If CStr(e.FormattedValue) = "" Then
-                    ' An empty item code deletes the line. rDOD is then re-read and may be Nothing
+                    ' An empty item code deletes the line, once the grid has ended its edit (Mono's
+                    ' grid fails on a row removed under it). rDOD is then re-read and may be Nothing
                     ' when no line is current, which the check below guards against.
-                    rDOD.Delete()
+                    BeginInvoke(New MethodInvoker(Sub() TRN_DODDataGridView.CurrentCell = Nothing))
+                    BeginInvoke(New MethodInvoker(AddressOf rDOD.Delete))
                     rDOD = TRN_DODBindingSource.Current
                 Else
                     Dim FindItemCode As String = e.FormattedValue

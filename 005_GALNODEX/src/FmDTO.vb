@@ -286,10 +286,11 @@ Public Class FmDTO
                 ' that code. It is cleared after one ITEM_CODE validation.
                 If Not SkipItemCheck Then
                     If CStr(e.FormattedValue) = "" Then
-                        ' An emptied item code removes the whole line. drv then becomes whichever
-                        ' row is current, or Nothing, which is why the duplicate check tests for
-                        ' Nothing.
-                        drv.Delete()
+                        ' An emptied item code removes the whole line, once the grid has ended its
+                        ' edit (Mono's grid fails on a row removed under it). drv is read again,
+                        ' and may be Nothing, which is why the duplicate check tests for Nothing.
+                        BeginInvoke(New MethodInvoker(Sub() TRN_DTODDataGridView.CurrentCell = Nothing))
+                        BeginInvoke(New MethodInvoker(AddressOf drv.Delete))
                         drv = TRN_DTODBindingSource.Current
                     Else
                         Dim itemcode As String = e.FormattedValue

@@ -334,9 +334,11 @@ Public Class FmPromo
                 ' When several items share the code, the first match supplies ITEM_NO.
                 Dim MyRows As DataRow() = GALNODEXPromoDataset.MST_ITEMS.Select("ITEM_CODE='" & ItemCode & "'")
                 If CStr(e.FormattedValue) = "" Then
-                    ' Deleting moves the binding position, so CurView is read again; it may now be
-                    ' Nothing, which the check below allows for.
-                    CurView.Delete()
+                    ' The line is deleted once the grid has ended its edit (Mono's grid fails on a
+                    ' row removed under it); CurView is read again and may be Nothing, which the
+                    ' check below allows for.
+                    BeginInvoke(New MethodInvoker(Sub() ItemsGridView.CurrentCell = Nothing))
+                    BeginInvoke(New MethodInvoker(AddressOf CurView.Delete))
                     CurView = TRN_PROMOITMBindingSource.Current()
                 ElseIf MyRows.Length > 0 Then
                     CurView.BeginEdit()
