@@ -250,11 +250,11 @@ Public Class FmDO
             If Not SkipItemCheck Then
                 If CStr(e.FormattedValue) = "" Then
                     ' An empty item code deletes the line, once the grid has ended its edit (Mono's
-                    ' grid fails on a row removed under it). rDOD is then re-read and may be Nothing
-                    ' when no line is current, which the check below guards against.
+                    ' grid fails on a row removed under it). rDOD is then Nothing, which the check
+                    ' below guards against.
                     BeginInvoke(New MethodInvoker(Sub() TRN_DODDataGridView.CurrentCell = Nothing))
                     BeginInvoke(New MethodInvoker(AddressOf rDOD.Delete))
-                    rDOD = TRN_DODBindingSource.Current
+                    rDOD = Nothing
                 Else
                     Dim FindItemCode As String = e.FormattedValue
                     ' Doubles single quotes so the code stays one string literal in the Select

@@ -287,11 +287,11 @@ Public Class FmDTO
                 If Not SkipItemCheck Then
                     If CStr(e.FormattedValue) = "" Then
                         ' An emptied item code removes the whole line, once the grid has ended its
-                        ' edit (Mono's grid fails on a row removed under it). drv is read again,
-                        ' and may be Nothing, which is why the duplicate check tests for Nothing.
+                        ' edit (Mono's grid fails on a row removed under it). drv is then Nothing,
+                        ' which is why the duplicate check tests for Nothing.
                         BeginInvoke(New MethodInvoker(Sub() TRN_DTODDataGridView.CurrentCell = Nothing))
                         BeginInvoke(New MethodInvoker(AddressOf drv.Delete))
-                        drv = TRN_DTODBindingSource.Current
+                        drv = Nothing
                     Else
                         Dim itemcode As String = e.FormattedValue
                         ' Doubles single quotes for the Select filter, e.g. O'Neil becomes

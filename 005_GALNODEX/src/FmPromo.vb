@@ -335,11 +335,11 @@ Public Class FmPromo
                 Dim MyRows As DataRow() = GALNODEXPromoDataset.MST_ITEMS.Select("ITEM_CODE='" & ItemCode & "'")
                 If CStr(e.FormattedValue) = "" Then
                     ' The line is deleted once the grid has ended its edit (Mono's grid fails on a
-                    ' row removed under it); CurView is read again and may be Nothing, which the
-                    ' check below allows for.
+                    ' row removed under it); CurView is then Nothing, which the check below allows
+                    ' for.
                     BeginInvoke(New MethodInvoker(Sub() ItemsGridView.CurrentCell = Nothing))
                     BeginInvoke(New MethodInvoker(AddressOf CurView.Delete))
-                    CurView = TRN_PROMOITMBindingSource.Current()
+                    CurView = Nothing
                 ElseIf MyRows.Length > 0 Then
                     CurView.BeginEdit()
                     CurView("ITEM_NO") = MyRows(0)("ITEM_NO")
