@@ -135,8 +135,9 @@ Public Class InventoryTests
         Assert.Equal("C" & Code, Row("CLASS1_CODE"))
     End Sub
 
-    ' A receipt of two items into a warehouse: its amount, its lines, its ledger rows (inventory
-    ' against payables) and the stock it adds.
+    ' A receipt of two items into a warehouse, the first picked with Space over another code typed
+    ' into the new-row line: its amount, its lines (each with its item's code), its ledger rows
+    ' (inventory against payables) and the stock it adds.
     <Fact>
     Public Sub ReceiveGoods()
         Dim M As Masters = NewMasters()
@@ -144,11 +145,13 @@ Public Class InventoryTests
         Dim F As StdDBForm = Open("Receiving")
         Dim No As Integer = NewDocument(F, "RC", "TRN_RCBindingSource", M)
         Choose(Ctl(Of ComboBox)(F, "VendorCombobox"), M.Vendor)
-        AddLine(F, "TRN_RCD", M.Item, 10)
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_RCDDataGridView")
+        PickItem(Grid, Grid.NewRowIndex, Other, M.Item)
+        EditCell(Grid, 0, "QTY", "10")
         AddLine(F, "TRN_RCD", Other, 5)
         Save(F)
         Assert.Equal(10 * 4D + 5 * 2D, CDec(Scalar("SELECT RC_AMT FROM TRN_RC WHERE RCNO = @P", No)))
-        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM TRN_RCD WHERE RCNO = @P", No)))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM TRN_RCD D INNER JOIN MST_ITEMS I ON D.ITEM_NO = I.ITEM_NO AND D.ITEM_CODE = I.ITEM_CODE WHERE RCNO = @P", No)))
         Dim Posted As Dictionary(Of String, Decimal) = Ledger("RC", No)
         Assert.Equal(50D, Posted("2100"))
         Assert.Equal(-50D, Posted("4100"))
@@ -156,19 +159,26 @@ Public Class InventoryTests
     End Sub
 
     ' A delivery order to a customer: the ship-to comes from the customer (who has no phone or fax),
-    ' the amount from the lines, the cost goes to the ledger and the stock goes down.
+    ' the amount from the lines, the cost goes to the ledger and the stock goes down. Its line's
+    ' item is picked with Space over another code typed; a second line emptied of its code is gone.
     <Fact>
     Public Sub IssueDeliveryOrder()
         Dim M As Masters = NewMasters()
         Dim Earlier As Integer = SaveDO(M, M.Item, 1)
+        Dim Other As String = NewItem(M, 1D)
         Dim F As StdDBForm = Open("Delivery Order")
         ' The customer's earlier order is on screen, so the new one starts from this customer.
         Dim Orders As BindingSource = Member(Of BindingSource)(F, "TRN_DOBindingSource")
         Orders.Position = Orders.Find("DONO", Earlier)
         Dim No As Integer = NewDocument(F, "DO", "TRN_DOBindingSource", M)
         Choose(Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox"), M.Customer)
-        AddLine(F, "TRN_DOD", M.Item, 3)
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_DODDataGridView")
+        PickItem(Grid, Grid.NewRowIndex, "X" & M.Item, M.Item)
+        EditCell(Grid, 0, "QTY", "3")
+        AddLine(F, "TRN_DOD", Other, 1)
+        Assert.Empty(Answer(Sub() EmptyItemCode(Grid, 1)))
         Save(F)
+        Assert.Equal(M.Item, Scalar("SELECT I.ITEM_CODE FROM TRN_DOD D INNER JOIN MST_ITEMS I ON D.ITEM_NO = I.ITEM_NO AND D.ITEM_CODE = I.ITEM_CODE WHERE DONO = @P", No))
         Dim Row As DataRow = Query("SELECT * FROM TRN_DO WHERE DONO = @P", No).Rows(0)
         Assert.Equal(30D, CDec(Row("DO_AMT")))
         Assert.Equal(M.Customer, Row("CUSTOMER_CODE"))
@@ -310,8 +320,6 @@ Public Class InventoryTests
                              Key(Ctl(Of TextBox)(D, "TextBox1"), Keys.Space Or Keys.Control)
                              Key(D, Keys.Enter)
                          End Sub)
-        ' The cell shows the line's new code (Mono's grid leaves the typed text until refreshed).
-        Grid.RefreshEdit()
         Grid.EndEdit()
         Assert.Equal(Other, Line("ITEM_CODE"))
         Assert.Equal(7D, CDec(Line("STD_COST")))
@@ -510,6 +518,32 @@ Public Class InventoryTests
         Grid.BeginEdit(True)
         Grid.EditingControl.Text = InText
         Grid.EndEdit()
+    End Sub
+
+    ''' <summary>
+    ''' Types InTyped into the Item# cell of line InRow (on the new-row line, a new line) and presses
+    ''' Space; the item dialog finds InItem, taken with Enter; the cell is then left.
+    ''' </summary>
+    Private Shared Sub PickItem(ByVal Grid As DataGridView, ByVal InRow As Integer, ByVal InTyped As String, ByVal InItem As String)
+        Grid.CurrentCell = Grid.Rows(InRow).Cells(Column(Grid, "ITEM_CODE").Index)
+        Grid.BeginEdit(True)
+        Grid.EditingControl.Text = InTyped
+        Answer(Sub() Key(Grid.EditingControl, Keys.Space),
+               InDialog:=Sub(D)
+                             Ctl(Of TextBox)(D, "TextBox1").Text = InItem
+                             Key(Ctl(Of TextBox)(D, "TextBox1"), Keys.Space Or Keys.Control)
+                             Key(D, Keys.Enter)
+                         End Sub)
+        Grid.EndEdit()
+    End Sub
+
+    ''' <summary>Empties the Item# cell of line InRow and leaves it with Tab, through the grid's key handling.</summary>
+    Private Shared Sub EmptyItemCode(ByVal Grid As DataGridView, ByVal InRow As Integer)
+        Grid.CurrentCell = Grid.Rows(InRow).Cells(Column(Grid, "ITEM_CODE").Index)
+        Grid.BeginEdit(True)
+        Grid.EditingControl.Text = ""
+        Grid.EditingControl.GetType().GetMethod("ProcessDialogKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Grid.EditingControl, {Keys.Tab})
+        Application.DoEvents()
     End Sub
 
     Private Shared Function Column(ByVal Grid As DataGridView, ByVal InProperty As String) As DataGridViewColumn
