@@ -146,8 +146,7 @@ Public Class InventoryTests
         Dim No As Integer = NewDocument(F, "RC", "TRN_RCBindingSource", M)
         Choose(Ctl(Of ComboBox)(F, "VendorCombobox"), M.Vendor)
         Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_RCDDataGridView")
-        PickItem(Grid, Grid.NewRowIndex, Other, M.Item)
-        EditCell(Grid, 0, "QTY", "10")
+        PickItem(Grid, Other, M.Item, "10")
         AddLine(F, "TRN_RCD", Other, 5)
         Save(F)
         Assert.Equal(10 * 4D + 5 * 2D, CDec(Scalar("SELECT RC_AMT FROM TRN_RC WHERE RCNO = @P", No)))
@@ -173,8 +172,7 @@ Public Class InventoryTests
         Dim No As Integer = NewDocument(F, "DO", "TRN_DOBindingSource", M)
         Choose(Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox"), M.Customer)
         Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_DODDataGridView")
-        PickItem(Grid, Grid.NewRowIndex, "X" & M.Item, M.Item)
-        EditCell(Grid, 0, "QTY", "3")
+        PickItem(Grid, "X" & M.Item, M.Item, "3")
         AddLine(F, "TRN_DOD", Other, 1)
         Assert.Empty(Answer(Sub() EmptyItemCode(Grid, 1)))
         Save(F)
@@ -521,29 +519,23 @@ Public Class InventoryTests
     End Sub
 
     ''' <summary>
-    ''' Types InTyped into the Item# cell of line InRow (on the new-row line, a new line) and presses
-    ''' Space; the item dialog finds InItem, taken with Enter; the cell is then left.
+    ''' A line typed into the new-row line: InTyped in its Item# cell, then Space, and the item dialog
+    ''' finds InItem, taken with Enter; then the quantity.
     ''' </summary>
-    Private Shared Sub PickItem(ByVal Grid As DataGridView, ByVal InRow As Integer, ByVal InTyped As String, ByVal InItem As String)
-        Grid.CurrentCell = Grid.Rows(InRow).Cells(Column(Grid, "ITEM_CODE").Index)
-        Grid.BeginEdit(True)
-        Grid.EditingControl.Text = InTyped
-        Answer(Sub() Key(Grid.EditingControl, Keys.Space),
+    Private Shared Sub PickItem(ByVal Grid As DataGridView, ByVal InTyped As String, ByVal InItem As String, ByVal InQty As String)
+        Answer(Sub() GridTyping.TypeLine(Grid, "ITEM_CODE", InTyped & " ", "QTY", InQty),
                InDialog:=Sub(D)
                              Ctl(Of TextBox)(D, "TextBox1").Text = InItem
                              Key(Ctl(Of TextBox)(D, "TextBox1"), Keys.Space Or Keys.Control)
                              Key(D, Keys.Enter)
                          End Sub)
-        Grid.EndEdit()
     End Sub
 
-    ''' <summary>Empties the Item# cell of line InRow and leaves it with Tab, through the grid's key handling.</summary>
+    ''' <summary>The Item# cell of line InRow emptied as a person does (F2, Backspaces) and left with Tab.</summary>
     Private Shared Sub EmptyItemCode(ByVal Grid As DataGridView, ByVal InRow As Integer)
-        Grid.CurrentCell = Grid.Rows(InRow).Cells(Column(Grid, "ITEM_CODE").Index)
-        Grid.BeginEdit(True)
-        Grid.EditingControl.Text = ""
-        Grid.EditingControl.GetType().GetMethod("ProcessDialogKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Grid.EditingControl, {Keys.Tab})
-        Application.DoEvents()
+        GridTyping.ClickCell(Grid, InRow, "ITEM_CODE")
+        GridTyping.Press(Grid, "{F2}{END}{BACKSPACE 20}")
+        GridTyping.Press(Grid, "{TAB}")
     End Sub
 
     Private Shared Function Column(ByVal Grid As DataGridView, ByVal InProperty As String) As DataGridViewColumn
