@@ -244,7 +244,7 @@ Public Class POSBackOfficeTests
     End Sub
 
     ' An order from a warehouse to two outlets with two item lines is stored with its amount,
-    ' the sum of quantity times price.
+    ' the sum of quantity times price; a third line emptied of its item code is gone, alone.
     <Fact>
     Public Sub DistributionOrderIsSaved()
         Dim Source As Integer = NewOutlet()
@@ -265,6 +265,7 @@ Public Class POSBackOfficeTests
             EditCell(Lines, Row, "DataGridViewTextBoxColumn8", Items(i))
             EditCell(Lines, Row, "DataGridViewTextBoxColumn9", CStr(3 - i))
         Next
+        EmptyItemCode(Lines, AddLine(Lines))
         Click(Screen, "tsbtnSave")
         Assert.Empty(Messages)
         Assert.Equal(FormDBStatus.Browse, Screen.DBStatus)
@@ -298,8 +299,8 @@ Public Class POSBackOfficeTests
         Click(Screen, "tsbtnCancel")
     End Sub
 
-    ' A promotion of an item with a quantity-break rule, valid a year from the business date; then
-    ' edited, a repurchase tier under the rule.
+    ' A promotion of an item with a quantity-break rule, valid a year from the business date (a
+    ' second item line emptied of its code is gone); then edited, a repurchase tier under the rule.
     <Fact>
     Public Sub PromotionIsSaved()
         Dim Item As String = NewItem(8D)
@@ -311,6 +312,7 @@ Public Class POSBackOfficeTests
         Screen.ValidateChildren()
         Dim Items As DataGridView = Ctl(Of DataGridView)(Screen, "ItemsGridView")
         EditCell(Items, AddLine(Items), "ITEMCODEDataGridViewTextBoxColumn", Item)
+        EmptyItemCode(Items, AddLine(Items))
         Dim Rules As DataGridView = Ctl(Of DataGridView)(Screen, "RulesGridView")
         Dim Rule As Integer = AddLine(Rules)
         EditCell(Rules, Rule, "DataGridViewTextBoxColumn9", "5")
@@ -471,6 +473,13 @@ Public Class POSBackOfficeTests
         Grid.EditingControl.Text = InText
         Return Grid.EndEdit()
     End Function
+
+    ''' <summary>The Item# cell of line InRow emptied as a person does (F2, Backspaces) and left with Tab.</summary>
+    Private Shared Sub EmptyItemCode(ByVal Grid As DataGridView, ByVal InRow As Integer)
+        GridTyping.ClickCell(Grid, InRow, "ITEM_CODE")
+        GridTyping.Press(Grid, "{F2}{END}{BACKSPACE 20}")
+        GridTyping.Press(Grid, "{TAB}")
+    End Sub
 
     ''' <summary>The period of an inquiry or a posting: the day before SaleDay and SaleDay.</summary>
     Private Shared Sub SetPeriod(ByVal InScreen As StdDBForm, ByVal InFrom As String, ByVal InTo As String)
