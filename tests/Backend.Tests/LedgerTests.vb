@@ -264,8 +264,8 @@ Public Class LedgerTests
                      .Select(Function(r) CDec(r("ACC_AMT")).ToString("0") & CBool(r("RECONCILED"))).OrderBy(Function(s) s).ToArray())
     End Sub
 
-    ' A balance sheet template with a detail line over an account range and a total line that the
-    ' detail adds into; then copied as a new template.
+    ' A balance sheet template with a detail line (typed into the new template's new-row line) over
+    ' an account range and a total line that the detail adds into; then copied as a new template.
     <Fact>
     Public Sub MaintainReportTemplates()
         Dim Name As String = "BS" & SM.GetKey("TESTGL")
@@ -273,9 +273,10 @@ Public Class LedgerTests
         Click(F, "tsbtnNew")
         Ctl(Of TextBox)(F, "ACCRPT_NAMETextBox").Text = Name
         Dim Lines As DataGridView = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDataGridView")
-        Dim Detail As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
-        EditCell(Lines, 0, "PRINTDESC", "Current assets")
+        GridTyping.ClickCell(Lines, Lines.NewRowIndex, "PRINTDESC")
+        GridTyping.Press(Lines, "Current assets")
         EditCell(Lines, 0, "SORTORDER", "1")
+        Dim Detail As DataRowView = CType(Member(Of BindingSource)(F, "MST_ACCREPORTDBindingSource")(0), DataRowView)
         Detail("RPTTYPE_CODE") = "DETAIL"
         Detail.EndEdit()
         Dim Total As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
