@@ -249,10 +249,12 @@ Public Class FmDO
             Dim rDOD As DataRowView = TRN_DODBindingSource.Current
             If Not SkipItemCheck Then
                 If CStr(e.FormattedValue) = "" Then
-                    ' An empty item code deletes the line. rDOD is then re-read and may be Nothing
-                    ' when no line is current, which the check below guards against.
-                    rDOD.Delete()
-                    rDOD = TRN_DODBindingSource.Current
+                    ' An empty item code deletes the line, once the grid has ended its edit (Mono's
+                    ' grid fails on a row removed under it). rDOD is then Nothing, which the check
+                    ' below guards against.
+                    BeginInvoke(New MethodInvoker(Sub() TRN_DODDataGridView.CurrentCell = Nothing))
+                    BeginInvoke(New MethodInvoker(AddressOf rDOD.Delete))
+                    rDOD = Nothing
                 Else
                     Dim FindItemCode As String = e.FormattedValue
                     ' Doubles single quotes so the code stays one string literal in the Select
@@ -341,6 +343,8 @@ Public Class FmDO
                     rDOD.Item("UNIT_PRICE") = ItemDlg.Price
                     rDOD.Item("STD_COST") = ItemDlg.Cost
                     rDOD.EndEdit()
+                    ' The edit box shows the picked code too, as the end of the edit writes its text back.
+                    SourceText.Text = ItemDlg.ItemCode
                     ' Keeps the item list on the chosen item, because a new line's AddingNew takes
                     ' its default item from MST_ITEMSBindingSource.Current.
                     MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITEM_NO", ItemDlg.ItemNo)

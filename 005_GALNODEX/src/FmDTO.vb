@@ -286,11 +286,12 @@ Public Class FmDTO
                 ' that code. It is cleared after one ITEM_CODE validation.
                 If Not SkipItemCheck Then
                     If CStr(e.FormattedValue) = "" Then
-                        ' An emptied item code removes the whole line. drv then becomes whichever
-                        ' row is current, or Nothing, which is why the duplicate check tests for
-                        ' Nothing.
-                        drv.Delete()
-                        drv = TRN_DTODBindingSource.Current
+                        ' An emptied item code removes the whole line, once the grid has ended its
+                        ' edit (Mono's grid fails on a row removed under it). drv is then Nothing,
+                        ' which is why the duplicate check tests for Nothing.
+                        BeginInvoke(New MethodInvoker(Sub() TRN_DTODDataGridView.CurrentCell = Nothing))
+                        BeginInvoke(New MethodInvoker(AddressOf drv.Delete))
+                        drv = Nothing
                     Else
                         Dim itemcode As String = e.FormattedValue
                         ' Doubles single quotes for the Select filter, e.g. O'Neil becomes
