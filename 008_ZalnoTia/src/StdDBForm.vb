@@ -747,33 +747,59 @@ Partial Public Class StdDBForm
             RemoveHandler Detail.AddingNew, AddressOf Detail_AddingNew
             AddHandler Detail.AddingNew, AddressOf Detail_AddingNew
         Next
+        For Each Grid As DataGridView In AllGrids(Me)
+            RemoveHandler Grid.RowsRemoved, AddressOf Grid_RowsRemoved
+            AddHandler Grid.RowsRemoved, AddressOf Grid_RowsRemoved
+            RemoveHandler Grid.UserAddedRow, AddressOf Grid_UserAddedRow
+            AddHandler Grid.UserAddedRow, AddressOf Grid_UserAddedRow
+        Next
     End Sub
 
-    ''' <summary>The row a grid's new-row line last made (Detail_AddingNew).</summary>
+    ''' <summary>The line a screen's AddingNew handler made for a grid's new-row line (Detail_AddingNew).</summary>
     Private m_GridRow As DataRow
 
     ''' <summary>
     ''' Mono: a grid's new-row line asks its list for a new row, and Mono's BindingSource refuses the
-    ''' row the screen's AddingNew handler has put in the table and hands back. The row goes out of
-    ''' the table again and the list makes its own new row, which takes the row's values.
+    ''' row the screen's AddingNew handler has put in the table and hands back. The row stays, and
+    ''' the list's own new row, made instead, is dropped once the grid has the line (Grid_UserAddedRow).
     ''' </summary>
     Private Sub Detail_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs)
         Dim Row As DataRow = If(TryCast(e.NewObject, DataRow), TryCast(e.NewObject, DataRowView)?.Row)
-        Dim Asks As Integer = New Diagnostics.StackTrace().GetFrames().Count(Function(f) f.GetMethod()?.DeclaringType Is GetType(DataGridView) AndAlso f.GetMethod().Name = "OnUserAddedRow")
-        If Row Is Nothing OrElse Row.RowState <> DataRowState.Added OrElse Asks = 0 Then Return
-        ' The grid, moved to the first line of an empty list, takes it for its new-row line and asks again.
-        If Asks > 1 AndAlso m_GridRow IsNot Nothing AndAlso m_GridRow.RowState = DataRowState.Added Then m_GridRow.Table.Rows.Remove(m_GridRow)
-        Dim Values As Object() = Row.ItemArray
-        Dim Table As DataTable = Row.Table
-        Table.Rows.Remove(Row)
-        Dim Fill As DataTableNewRowEventHandler = Nothing
-        Fill = Sub(s, a)
-                   RemoveHandler Table.TableNewRow, Fill
-                   a.Row.ItemArray = Values
-                   m_GridRow = a.Row
-               End Sub
-        AddHandler Table.TableNewRow, Fill
+        If Row Is Nothing OrElse Row.RowState <> DataRowState.Added OrElse Not InUserAddedRow() Then Return
+        m_GridRow = Row
         e.NewObject = Nothing
+    End Sub
+
+    Private Shared ReadOnly m_MonoNewRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+    Private Shared Function InUserAddedRow() As Boolean
+        Return New Diagnostics.StackTrace().GetFrames().Any(Function(f) f.GetMethod()?.DeclaringType Is GetType(DataGridView) AndAlso f.GetMethod().Name = "OnUserAddedRow")
+    End Function
+
+    ''' <summary>
+    ''' Mono: a grid adding the line for its new-row line first removes that line, which, holding the
+    ''' current cell, ends the adding; the list's move to the line would then ask for another line.
+    ''' </summary>
+    Private Sub Grid_RowsRemoved(ByVal sender As Object, ByVal e As DataGridViewRowsRemovedEventArgs)
+        If m_MonoNewRowEditing IsNot Nothing AndAlso InUserAddedRow() Then m_MonoNewRowEditing.SetValue(sender, True)
+    End Sub
+
+    ''' <summary>
+    ''' Mono: the line added, the list's own new row is dropped (with the new-row line off, so that
+    ''' the grid does not take the drop for leaving its new-row line) and the list moved to the line;
+    ''' the grid, which then shows no new-row line and takes the line for it (leaving a cell of it
+    ''' would add another line), is given its new-row line back.
+    ''' </summary>
+    Private Sub Grid_UserAddedRow(ByVal sender As Object, ByVal e As DataGridViewRowEventArgs)
+        Dim Grid As DataGridView = CType(sender, DataGridView)
+        Dim Lines As BindingSource = TryCast(Grid.DataSource, BindingSource)
+        If m_MonoNewRowEditing Is Nothing OrElse Lines Is Nothing OrElse m_GridRow Is Nothing Then Return
+        Grid.AllowUserToAddRows = False
+        Lines.CancelEdit()
+        Lines.Position = Enumerable.Range(0, Lines.Count).FirstOrDefault(Function(i) CType(Lines(i), DataRowView).Row Is m_GridRow)
+        m_MonoNewRowEditing.SetValue(Grid, False)
+        Grid.AllowUserToAddRows = True
+        m_GridRow = Nothing
     End Sub
 
     Private Sub DetailParent_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)

@@ -136,8 +136,9 @@ Public Class LedgerTests
         Assert.Equal(1, Cheque.Dataset.Tables("MST_BANK").Select("BANK_CODE = '" & Code & "C'").Length)
     End Sub
 
-    ' A journal in a foreign currency with a debit and a credit line: stored with its amount, and
-    ' posted to the ledger at the journal's rate.
+    ' A journal in a foreign currency with a debit and two credit lines typed into its grid: stored
+    ' with its amount, and posted to the ledger at the journal's rate; its second line changed
+    ' through Edit, then a second journal entered through New in the same window.
     <Fact>
     Public Sub EnterGeneralJournal()
         Dim Expense As String = NewAccount(7), Payable As String = NewAccount(4)
@@ -147,17 +148,36 @@ Public Class LedgerTests
         Choose(Ctl(Of ComboBox)(F, "CURR_CODEComboBox"), Currency)
         Assert.Equal(2D, CDec(Ctl(Of TextBox)(F, "CURR_RATETextBox").Text))
         AddLine(F, Expense, 150D)
+        AddLine(F, Payable, -100D)
         Dim Credit As DataRowView = AddLine(F, Payable, Nothing)
-        Assert.Equal(-150D, CDec(Credit("ACC_AMT")))
+        Assert.Equal(-50D, CDec(Credit("ACC_AMT")))
         Save(F)
         Dim Row As DataRow = Query("SELECT * FROM TRN_GNLJNL WHERE GNLJNLNO = @P", No).Rows(0)
         Assert.Equal("GJ" & No, Row("JNL_CODE"))
         Assert.Equal(150D, CDec(Row("JNL_AMT")))
         Assert.Equal(Currency, Row("CURR_CODE"))
-        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM TRN_GNLJNLD WHERE GNLJNLNO = @P", No)))
+        Assert.Equal(3, CInt(Scalar("SELECT COUNT(*) FROM TRN_GNLJNLD WHERE GNLJNLNO = @P", No)))
         Dim Posted As Dictionary(Of String, Decimal) = Ledger(No)
         Assert.Equal(300D, Posted(Expense))
         Assert.Equal(-300D, Posted(Payable))
+
+        Click(F, "tsbtnEdit")
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_GNLJNLDDataGridView")
+        Assert.Empty(Answer(Sub()
+                                GridTyping.EditCell(Grid, 1, "ACC_AMT", "-120")
+                                GridTyping.EditCell(Grid, 2, "ACC_AMT", "-30")
+                            End Sub))
+        Save(F)
+        Assert.Equal("-120|-30|150", String.Join("|", Query("SELECT ACC_AMT FROM TRN_GNLJNLD WHERE GNLJNLNO = @P ORDER BY ACC_AMT", No).Rows.Cast(Of DataRow)().Select(Function(r) CDec(r(0)).ToString("0"))))
+
+        Dim Second As Integer = NewJournal(F)
+        AddLine(F, Expense, 10D)
+        AddLine(F, Payable, Nothing)
+        Save(F)
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM TRN_GNLJNLD WHERE GNLJNLNO = @P", Second)))
+        Dim Journals As BindingSource = Member(Of BindingSource)(F, "TRN_GNLJNLBindingSource")
+        Journals.Position = Journals.Find("GNLJNLNO", No)
+        Assert.Equal("150|-120|-30", String.Join("|", Grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CDec(r.Cells(Column(Grid, "ACC_AMT").Index).Value).ToString("0"))))
     End Sub
 
     ' The history of the last four years: the filter keeps one account's rows, and a journal's
@@ -543,16 +563,13 @@ Public Class LedgerTests
         Return No
     End Function
 
-    ''' <summary>
-    ''' Adds a journal line as the grid's new-row line does, then types the account and (unless
-    ''' Nothing) the amount into its cells.
-    ''' </summary>
+    ''' <summary>Types a journal line into the grid's new-row line: the account and (unless Nothing) the amount.</summary>
     Private Shared Function AddLine(ByVal F As Form, ByVal InAccount As String, ByVal InAmount As Decimal?) As DataRowView
         Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_GNLJNLDDataGridView")
-        Dim Line As DataRowView = AddGridRow(F, "TRN_GNLJNLD", Grid)
-        EditCell(Grid, Grid.CurrentCell.RowIndex, "ACC_CODE", InAccount)
-        If InAmount.HasValue Then EditCell(Grid, Grid.CurrentCell.RowIndex, "ACC_AMT", InAmount.Value.ToString())
-        Return Line
+        Dim Row As Integer
+        Dim Messages As List(Of String) = Answer(Sub() Row = If(InAmount.HasValue, TypeLine(Grid, "ACC_CODE", InAccount, "ACC_AMT", InAmount.Value.ToString()), TypeLine(Grid, "ACC_CODE", InAccount)))
+        Assert.Empty(Messages)
+        Return CType(Grid.Rows(Row).DataBoundItem, DataRowView)
     End Function
 
     ''' <summary>A new row of the list InTable through its AddNew, as the grid's new-row line adds it.</summary>
