@@ -449,6 +449,14 @@ Partial Public Class StdDBForm
     ''' again or cancel.
     ''' </summary>
     Private Sub Save()
+        If m_UntypedLine IsNot Nothing AndAlso m_UntypedLine.RowState = DataRowState.Added Then
+            ' The new-row line is off meanwhile, else the grid, moved to it, would add the line again.
+            Dim Grids As DataGridView() = AllGrids(Me).Where(Function(g) g.AllowUserToAddRows).ToArray()
+            Array.ForEach(Grids, Sub(g) g.AllowUserToAddRows = False)
+            m_UntypedLine.Table.Rows.Remove(m_UntypedLine)
+            Array.ForEach(Grids, Sub(g) g.AllowUserToAddRows = True)
+        End If
+        m_UntypedLine = Nothing
         If m_DBStatus = FormDBStatus.NewData OrElse m_DBStatus = FormDBStatus.EDIT Then
             RaiseEvent BeforeValidateSave(Me, EventArgs.Empty)
             Dim Valid As Boolean = ValidateChildren(ValidationConstraints.Enabled)
@@ -752,6 +760,8 @@ Partial Public Class StdDBForm
             AddHandler Grid.RowsRemoved, AddressOf Grid_RowsRemoved
             RemoveHandler Grid.UserAddedRow, AddressOf Grid_UserAddedRow
             AddHandler Grid.UserAddedRow, AddressOf Grid_UserAddedRow
+            RemoveHandler Grid.CellBeginEdit, AddressOf Grid_CellBeginEdit
+            AddHandler Grid.CellBeginEdit, AddressOf Grid_CellBeginEdit
         Next
     End Sub
 
@@ -799,7 +809,18 @@ Partial Public Class StdDBForm
         Lines.Position = Enumerable.Range(0, Lines.Count).FirstOrDefault(Function(i) CType(Lines(i), DataRowView).Row Is m_GridRow)
         m_MonoNewRowEditing.SetValue(Grid, False)
         Grid.AllowUserToAddRows = True
+        m_UntypedLine = m_GridRow
         m_GridRow = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Mono: the line a grid's new-row line added as it was entered, until a cell of a grid is
+    ''' edited; .NET Framework's grid drops it when it is left untyped, so Save does (StdDBForm.Save).
+    ''' </summary>
+    Private m_UntypedLine As DataRow
+
+    Private Sub Grid_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
+        m_UntypedLine = Nothing
     End Sub
 
     Private Sub DetailParent_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
