@@ -383,7 +383,7 @@ Public Class InventoryTests
         Dim F As StdDBForm = Open("Delivery Order")
         NewDocument(F, "DO", "TRN_DOBindingSource", M)
         AddLine(F, "TRN_DOD", M.Item, 1)
-        Dim Messages As List(Of String) = Answer(Sub() AddLine(F, "TRN_DOD", M.Item, 1))
+        Dim Messages As List(Of String) = Answer(Sub() TypeLine(Ctl(Of DataGridView)(F, "TRN_DODDataGridView"), "ITEM_CODE", M.Item, "QTY", "1"))
         Assert.Contains("Item already entered !", Messages)
     End Sub
 
@@ -482,27 +482,12 @@ Public Class InventoryTests
         Return No
     End Function
 
-    ''' <summary>
-    ''' Adds a line as the grid's new-row line does, through the line list's AddNew (whose AddingNew
-    ''' handler builds the line), then types the item code and quantity into its cells.
-    ''' </summary>
+    ''' <summary>Types a line into the grid's new-row line: the item code and the quantity.</summary>
     Private Function AddLine(ByVal F As Form, ByVal InTable As String, ByVal InItemCode As String, ByVal InQty As Integer) As DataRowView
-        Dim Lines As BindingSource = Member(Of BindingSource)(F, InTable & "BindingSource")
         Dim Grid As DataGridView = Ctl(Of DataGridView)(F, InTable & "DataGridView")
-        Dim Count As Integer = Lines.Count
-        ' Mono's grid takes the position change of a first line for a step into its own new-row line
-        ' and adds a second line, so the new-row line is off meanwhile.
-        Grid.AllowUserToAddRows = False
-        Try
-            Lines.AddNew()
-        Catch ex As InvalidOperationException When Lines.Count > Count
-            ' Mono's BindingSource refuses the row that the handler has already added to the table.
-        End Try
-        Grid.AllowUserToAddRows = True
-        Dim Row As Integer = Lines.Position
-        EditCell(Grid, Row, "ITEM_CODE", InItemCode)
-        EditCell(Grid, Row, "QTY", CStr(InQty))
-        Return CType(Lines(Row), DataRowView)
+        Dim Row As Integer
+        Assert.Empty(Answer(Sub() Row = TypeLine(Grid, "ITEM_CODE", InItemCode, "QTY", CStr(InQty))))
+        Return CType(Grid.Rows(Row).DataBoundItem, DataRowView)
     End Function
 
     Private Shared Sub EditCell(ByVal Grid As DataGridView, ByVal InRow As Integer, ByVal InProperty As String, ByVal InText As String)
