@@ -261,9 +261,7 @@ Public Class POSBackOfficeTests
         Next
         Dim Lines As DataGridView = Ctl(Of DataGridView)(Screen, "TRN_DTODDataGridView")
         For i As Integer = 0 To 1
-            Dim Row As Integer = AddLine(Lines)
-            EditCell(Lines, Row, "DataGridViewTextBoxColumn8", Items(i))
-            EditCell(Lines, Row, "DataGridViewTextBoxColumn9", CStr(3 - i))
+            TypeLine(Lines, "ITEM_CODE", Items(i), "QTY", CStr(3 - i))
         Next
         Click(Screen, "tsbtnSave")
         Assert.Empty(Messages)
