@@ -710,10 +710,13 @@ Partial Public Class StdDBForm
 
     ''' <summary>
     ''' Mono: a Boolean shown as a CheckState, as .NET Framework's Binding shows it (DBNull
-    ''' indeterminate). What the binding shows is kept for ShowRowChanges.
+    ''' indeterminate), and a list's SelectedValue given DBNull shows no item (Mono's moves to the
+    ''' item its list stands on; a second -1 holds). What the binding shows is kept for ShowRowChanges.
     ''' </summary>
     Private Shared Sub FormatAsNet(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If e.DesiredType Is GetType(CheckState) AndAlso (TypeOf e.Value Is Boolean OrElse IsDBNull(e.Value)) Then e.Value = If(IsDBNull(e.Value), CheckState.Indeterminate, If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked))
+        Dim List As ListControl = TryCast(CType(sender, Binding).Control, ListControl)
+        If List IsNot Nothing AndAlso IsDBNull(e.Value) AndAlso CType(sender, Binding).PropertyName = "SelectedValue" Then List.SelectedIndex = -1 : List.SelectedIndex = -1
         m_Shown.Remove(CType(sender, Binding))
         m_Shown.Add(CType(sender, Binding), e.Value)
     End Sub
