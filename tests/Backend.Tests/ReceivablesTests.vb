@@ -165,13 +165,22 @@ Public Class ReceivablesTests
     End Sub
 
     ' A delivery order of the customer imported into a new invoice: its lines become the invoice's,
-    ' and the saved invoice is the one the delivery order points at.
+    ' and the saved invoice is the one the delivery order points at. The second tax of a customer
+    ' chosen first goes when the customer, who has none, is chosen.
     <Fact>
     Public Sub ImportDeliveryOrder()
         Dim M As Masters = NewMasters()
         Dim DoNo As Integer = SaveDO(M)
+        S.SM.LoadCSCustomerMaster()
+        Dim ds As CSMasterDataset = S.SM.GetCSMasterDataset()
+        ds.MST_CUSTOMER.FindByCUSTOMER_CODE(M.Suspended)("TAX_CODE2") = M.Tax2
+        S.SM.SaveCSCustomerMaster(ds)
         Dim F As StdDBForm = S.Open("Customer Invoice")
         Dim No As Integer = NewInvoice(F, M, "DO" & M.Key)
+        S.Choose(F, "CUSTOMER_CODEComboBox", M.Suspended)
+        Assert.Equal(M.Tax2, S.Ctl(Of ComboBox)(F, "TAX_CODE2ComboBox").SelectedValue)
+        S.Choose(F, "CUSTOMER_CODEComboBox", M.Customer)
+        Assert.Equal("", S.Ctl(Of ComboBox)(F, "TAX_CODE2ComboBox").Text)
         S.Answer(Sub() S.Ctl(Of Button)(F, "btnImpDO").PerformClick(),
                  InDialog:=Sub(D)
                                S.Position(D, "TRN_DOBindingSource", "DONO", DoNo)
