@@ -126,7 +126,8 @@ Public Class FmRecon
                 'Get the bank details for the selected bank
 
                 drv = TRN_RECONBindingSource.Current
-                rec = CSReconDataSet.MST_BANK.FindByBANKNO(BANKNOComboBox.SelectedValue)
+                ' The bank combo has no value until the edit tab is first shown; the row's bank is read then.
+                rec = CSReconDataSet.MST_BANK.FindByBANKNO(If(BANKNOComboBox.SelectedValue, drv("BANKNO")))
 
                 If Not rec Is Nothing Then
                     drv = TRN_RECONBindingSource.Current
@@ -196,6 +197,9 @@ Public Class FmRecon
                                 Rec1.AcceptChanges()
                             End If
                         Next
+                        ' The totals are sums over the details just loaded, so their labels read them again.
+                        TOTAL_AMTLabel1.DataBindings(0).ReadValue()
+                        TOTAL_RECONLabel1.DataBindings(0).ReadValue()
 
                     End If
                 End If
