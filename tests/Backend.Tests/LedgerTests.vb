@@ -268,6 +268,7 @@ Public Class LedgerTests
         Assert.Equal(3, Member(Of BindingSource)(F, "TRN_ACCHISTORYBindingSource").Count)
         Assert.Equal(Period, CInt(Ctl(Of NumericUpDown)(F, "ACC_MONTHNumericUpDown").Value))
         Assert.Equal(180D, CDec(CType(Saved.Current, DataRowView)("TOTAL_RECON")))
+        Assert.Equal(180D, CDec(Ctl(Of Label)(F, "TOTAL_RECONLabel1").Text))
         Assert.Equal(New String() {"-120True", "300True", "40False"},
                      Query("SELECT ACC_AMT, RECONCILED FROM TRN_ACCHISTORY WHERE ACC_CODE = @P", Bank.Account).Rows.Cast(Of DataRow)() _
                      .Select(Function(r) CDec(r("ACC_AMT")).ToString("0") & CBool(r("RECONCILED"))).OrderBy(Function(s) s).ToArray())
