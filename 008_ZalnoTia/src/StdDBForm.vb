@@ -621,9 +621,16 @@ Partial Public Class StdDBForm
         For Each Field As Reflection.FieldInfo In Me.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
             Dim Detail As System.ComponentModel.ISupportInitializeNotification = TryCast(Field.GetValue(Me), BindingSource)
             If Detail Is Nothing OrElse Not TypeOf CType(Detail, BindingSource).DataSource Is BindingSource OrElse Detail.IsInitialized <> InHold Then Continue For
-            If InHold Then Detail.BeginInit() Else Detail.EndInit()
+            If InHold Then Detail.BeginInit() : Continue For
+            ' While held, a list that lost its relation listed its parent's rows; the position it kept there goes as it takes its own.
+            Dim Parent As System.ComponentModel.ISupportInitializeNotification = CType(CType(Detail, BindingSource).DataSource, BindingSource)
+            Dim Reset As EventHandler = Sub() m_MonoListPosition.SetValue(CType(Detail, BindingSource).CurrencyManager, -1)
+            If Parent.IsInitialized Then Reset(Nothing, Nothing) Else AddHandler Parent.Initialized, Reset
+            Detail.EndInit()
         Next
     End Sub
+
+    Private Shared ReadOnly m_MonoListPosition As Reflection.FieldInfo = If(Type.GetType("Mono.Runtime") Is Nothing, Nothing, GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance))
 
     ''' <summary>
     ''' Mono: a control given its bindings, or a combo or list box its DataSource, before it was

@@ -293,6 +293,16 @@ Public Class LedgerTests
         Total("RPTTYPE_CODE") = "TOTAL"
         Total("SORTORDER") = 10
         Total.EndEdit()
+        Save(F)
+        F.Close()
+        F = Open("Financial Report Template")
+        Dim Templates As BindingSource = Member(Of BindingSource)(F, "MST_ACCREPORTBindingSource")
+        Templates.Position = Templates.Find("ACCRPT_NAME", Name)
+        Dim Tabs As TabControl = Ctl(Of TabControl)(F, "TabControl")
+        Tabs.SelectedTab = Tabs.TabPages("EditPage")
+        Lines = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDataGridView")
+        Assert.Equal(New String() {"Current assets", "Total assets"}, Enumerable.Range(0, 2).Select(Function(i) CStr(Lines.Rows(i).Cells("DataGridViewTextBoxColumn6").Value)).ToArray())
+        Click(F, "tsbtnEdit")
         Member(Of BindingSource)(F, "MST_ACCREPORTDBindingSource").Position = 0
         Dim Range As DataRowView = AddGridRow(F, "MST_ACCREPORTDD", Ctl(Of DataGridView)(F, "MST_ACCREPORTDDDataGridView"))
         Range("FRACC") = "2100"
