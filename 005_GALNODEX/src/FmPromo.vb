@@ -396,10 +396,10 @@ Public Class FmPromo
                     If MyRows.Length > 0 Then
                         MsgBox("Item already entered !")
                     Else
-                        TRN_PROMOITMBindingSource.AddNew()
+                        AddNewRow(TRN_PROMOITMBindingSource)
                     End If
                 Else
-                    TRN_PROMOITMBindingSource.AddNew()
+                    AddNewRow(TRN_PROMOITMBindingSource)
                 End If
                 e.IsInputKey = True
             End If
@@ -493,7 +493,7 @@ Public Class FmPromo
     Private Sub RulesGridView_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles RulesGridView.PreviewKeyDown
         If e.KeyCode = Keys.Down Then
             If (TRN_PRMRULESBindingSource.Position = (TRN_PRMRULESBindingSource.Count - 1)) Then
-                TRN_PRMRULESBindingSource.AddNew()
+                AddNewRow(TRN_PRMRULESBindingSource)
             End If
         ElseIf e.KeyCode = Keys.Delete Then
             Dim curpos As Integer = TRN_PRMRULESBindingSource.Position
@@ -507,7 +507,7 @@ Public Class FmPromo
     Private Sub RepurchaseGridView_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles RepurchaseGridView.PreviewKeyDown
         If e.KeyCode = Keys.Down Then
             If (TRN_PROMORPBindingSource.Position = (TRN_PROMORPBindingSource.Count - 1)) Then
-                TRN_PROMORPBindingSource.AddNew()
+                AddNewRow(TRN_PROMORPBindingSource)
             End If
         ElseIf e.KeyCode = Keys.Delete Then
             Dim curpos As Integer = TRN_PROMORPBindingSource.Position

@@ -441,7 +441,7 @@ Partial Public Class StdDBForm
     ''' Without a handler the list's own new row is made; Mono's BindingSource, unlike .NET's, then
     ''' stays on the row it stood on, so it is moved to the new one.
     ''' </summary>
-    Private Shared Sub AddNewRow(ByVal InSource As BindingSource)
+    Protected Shared Sub AddNewRow(ByVal InSource As BindingSource)
         Dim OldCount As Integer = InSource.Count
         Try
             Dim Added As DataRowView = TryCast(InSource.AddNew(), DataRowView)

@@ -311,7 +311,8 @@ Public Class POSBackOfficeTests
         Ctl(Of TextBox)(Screen, "PRM_NAMETextBox").Text = "Buy more of " & Item
         Screen.ValidateChildren()
         Dim Items As DataGridView = Ctl(Of DataGridView)(Screen, "ItemsGridView")
-        EditCell(Items, AddLine(Items), "ITEMCODEDataGridViewTextBoxColumn", Item)
+        GridTyping.Press(Items, "{DOWN}")
+        EditCell(Items, 0, "ITEMCODEDataGridViewTextBoxColumn", Item)
         EmptyItemCode(Items, AddLine(Items))
         Dim Rules As DataGridView = Ctl(Of DataGridView)(Screen, "RulesGridView")
         Dim Rule As Integer = AddLine(Rules)
