@@ -193,6 +193,9 @@ Partial Public Class StdDBForm
                 BindAsNet(Me)
                 ShowRowChanges(Me)
                 KeepValidatingCancel(Me)
+                For Each Grid As DataGridView In AllGrids(Me)
+                    MapComboCells(Grid)
+                Next
             End If
             BindingNavigator1.BindingSource = InBindingSource
             DBControlsEnabled(False)
@@ -681,6 +684,56 @@ Partial Public Class StdDBForm
     Private Shared Function AllGrids(ByVal InParent As Control) As IEnumerable(Of DataGridView)
         Return InParent.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is DataGridView, {CType(c, DataGridView)}, AllGrids(c)))
     End Function
+
+#Region "Mono: combo cells of a list (DisplayMember, ValueMember)"
+    ''' <summary>
+    ''' Mono: a combo cell whose list shows other text than its value shows the value, and its
+    ''' edit commits the text picked as the value (not an Int32; too long for a code): Mono's cell
+    ''' maps neither way and its grid raises no CellParsing. Here the cell shows its list's text,
+    ''' the editing combo starts on the cell's value, and the text the grid parses on commit is the
+    ''' picked item's value.
+    ''' </summary>
+    Private Shared Sub MapComboCells(ByVal InGrid As DataGridView)
+        RemoveHandler InGrid.CellFormatting, AddressOf ComboCell_Formatting
+        AddHandler InGrid.CellFormatting, AddressOf ComboCell_Formatting
+        RemoveHandler InGrid.EditingControlShowing, AddressOf ComboCell_EditingControlShowing
+        AddHandler InGrid.EditingControlShowing, AddressOf ComboCell_EditingControlShowing
+    End Sub
+
+    Private Shared Function ListColumn(ByVal InGrid As DataGridView, ByVal InColumn As Integer) As DataGridViewComboBoxColumn
+        Dim Column As DataGridViewComboBoxColumn = TryCast(InGrid.Columns(InColumn), DataGridViewComboBoxColumn)
+        Return If(Column IsNot Nothing AndAlso Column.DataSource IsNot Nothing AndAlso Column.ValueMember <> "" AndAlso Column.DisplayMember <> "", Column, Nothing)
+    End Function
+
+    Private Shared Sub ComboCell_Formatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs)
+        Dim Column As DataGridViewComboBoxColumn = ListColumn(CType(sender, DataGridView), e.ColumnIndex)
+        If Column Is Nothing OrElse e.Value Is Nothing OrElse IsDBNull(e.Value) Then Return
+        Dim Items As System.ComponentModel.PropertyDescriptorCollection = ListBindingHelper.GetListItemProperties(Column.DataSource)
+        For Each Item As Object In CType(ListBindingHelper.GetList(Column.DataSource), IEnumerable)
+            If Equals(Items(Column.ValueMember).GetValue(Item), e.Value) Then
+                e.Value = Items(Column.DisplayMember).GetValue(Item)
+                e.FormattingApplied = True
+                Return
+            End If
+        Next
+    End Sub
+
+    Private Shared Sub ComboCell_EditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs)
+        Dim Grid As DataGridView = CType(sender, DataGridView)
+        Dim Box As ComboBox = TryCast(e.Control, ComboBox)
+        If Box Is Nothing OrElse ListColumn(Grid, Grid.CurrentCell.ColumnIndex) Is Nothing Then Return
+        If Grid.CurrentCell.Value IsNot Nothing AndAlso Not IsDBNull(Grid.CurrentCell.Value) Then Box.SelectedValue = Grid.CurrentCell.Value
+        Box.FormattingEnabled = True
+        RemoveHandler Box.Format, AddressOf EditingCombo_Format
+        AddHandler Box.Format, AddressOf EditingCombo_Format
+    End Sub
+
+    ''' <summary>The picked item's text, as the grid reads it to commit the edit, is the item's value.</summary>
+    Private Shared Sub EditingCombo_Format(ByVal sender As Object, ByVal e As ListControlConvertEventArgs)
+        Dim Callers As String() = New Diagnostics.StackTrace().GetFrames().Select(Function(f) f.GetMethod()?.Name).ToArray()
+        If Callers.Contains("GetEditingControlFormattedValue") AndAlso Callers.Contains("CommitEdit") Then e.Value = System.ComponentModel.TypeDescriptor.GetProperties(e.ListItem)(CType(sender, ComboBox).ValueMember).GetValue(e.ListItem)
+    End Sub
+#End Region
 
     ''' <summary>On Mono, has each binding format and parse as .NET Framework's does.</summary>
     Private Shared Sub BindAsNet(ByVal InParent As Control)

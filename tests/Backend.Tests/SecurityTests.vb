@@ -50,8 +50,8 @@ Public Class SecurityTests
         EditCell(Users, AddLine(Users), "USERIDDataGridViewTextBoxColumn", Environment.UserName)
         Dim Rights As DataGridView = Ctl(Of DataGridView)(Security, "MST_ROLEFORMDataGridView")
         Dim Line As DataGridViewRow = Rights.Rows(AddLine(Rights))
-        Dim Screens As DataGridViewComboBoxColumn = CType(Rights.Columns("FORMNODataGridViewComboBoxColumn"), DataGridViewComboBoxColumn)
-        Line.Cells(Screens.Name).Value = CType(Screens.DataSource, BindingSource).Cast(Of DataRowView)().Single(Function(v) CStr(v("FORM_CLASS")) = "GALNODEX.FmPOSUser")("FORMNO")
+        GridTyping.PickCombo(Rights, Line.Index, "FORMNO", "POS User Setting")
+        Assert.Equal("POS User Setting", Line.Cells("FORMNODataGridViewComboBoxColumn").FormattedValue)
         Line.Cells("ALLOWDELDataGridViewCheckBoxColumn").Value = False
         Line.Cells("ALLOWPRNDataGridViewCheckBoxColumn").Value = False
         Click(Security, "tsbtnSave")
