@@ -285,9 +285,8 @@ Public Class LedgerTests
         GridTyping.ClickCell(Lines, Lines.NewRowIndex, "PRINTDESC")
         GridTyping.Press(Lines, "Current assets")
         EditCell(Lines, 0, "SORTORDER", "1")
-        Dim Detail As DataRowView = CType(Member(Of BindingSource)(F, "MST_ACCREPORTDBindingSource")(0), DataRowView)
-        Detail("RPTTYPE_CODE") = "DETAIL"
-        Detail.EndEdit()
+        GridTyping.PickCombo(Lines, 0, "RPTTYPE_CODE", "Detail")
+        Assert.Equal("Detail", Lines.Rows(0).Cells("DataGridViewTextBoxColumn7").FormattedValue)
         Dim Total As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
         Total("PRINTDESC") = "Total assets"
         Total("RPTTYPE_CODE") = "TOTAL"
