@@ -723,15 +723,25 @@ Partial Public Class StdDBForm
         Dim Box As ComboBox = TryCast(e.Control, ComboBox)
         If Box Is Nothing OrElse ListColumn(Grid, Grid.CurrentCell.ColumnIndex) Is Nothing Then Return
         If Grid.CurrentCell.Value IsNot Nothing AndAlso Not IsDBNull(Grid.CurrentCell.Value) Then Box.SelectedValue = Grid.CurrentCell.Value
+        m_ComboShownIndex = Box.SelectedIndex
         Box.FormattingEnabled = True
         RemoveHandler Box.Format, AddressOf EditingCombo_Format
         AddHandler Box.Format, AddressOf EditingCombo_Format
     End Sub
 
-    ''' <summary>The picked item's text, as the grid reads it to commit the edit, is the item's value.</summary>
+    ''' <summary>The item the editing combo started on (ComboCell_EditingControlShowing).</summary>
+    Private Shared m_ComboShownIndex As Integer
+
+    ''' <summary>
+    ''' The text the grid reads from the editing combo to commit the edit is the picked item's value;
+    ''' if no other item was picked, the cell's value (which the screen may have set meanwhile, as
+    ''' a Space picker does): like .NET Framework's, the edit then changes nothing.
+    ''' </summary>
     Private Shared Sub EditingCombo_Format(ByVal sender As Object, ByVal e As ListControlConvertEventArgs)
         Dim Callers As String() = New Diagnostics.StackTrace().GetFrames().Select(Function(f) f.GetMethod()?.Name).ToArray()
-        If Callers.Contains("GetEditingControlFormattedValue") AndAlso Callers.Contains("CommitEdit") Then e.Value = System.ComponentModel.TypeDescriptor.GetProperties(e.ListItem)(CType(sender, ComboBox).ValueMember).GetValue(e.ListItem)
+        If Not (Callers.Contains("GetEditingControlFormattedValue") AndAlso Callers.Contains("CommitEdit")) Then Return
+        Dim Box As ComboBox = CType(sender, ComboBox)
+        e.Value = If(Box.SelectedIndex = m_ComboShownIndex, CType(Box, IDataGridViewEditingControl).EditingControlDataGridView.CurrentCell.Value, System.ComponentModel.TypeDescriptor.GetProperties(e.ListItem)(Box.ValueMember).GetValue(e.ListItem))
     End Sub
 #End Region
 

@@ -430,19 +430,19 @@ Public Class PayablesTests
 
     ''' <summary>
     ''' Space on the Invoice cell of line InRow; the invoice InInvoice is chosen in the dialog with
-    ''' Enter, which writes the line. The cell's edit is then left without a commit: Mono's combo cell
-    ''' would parse the invoice number it shows as the invoice key.
+    ''' Enter, which writes the line; Tab leaves the cell, which shows the invoice's number.
     ''' </summary>
     Private Sub PickInvoice(ByVal F As StdDBForm, ByVal InRow As Integer, ByVal InInvoice As Integer)
         Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_CHEQUEDDataGridView")
-        Grid.CurrentCell = Grid.Rows(InRow).Cells(S.Column(Grid, "APINVNO").Index)
-        Grid.BeginEdit(True)
-        S.Answer(Sub() S.Key(Grid.EditingControl, Keys.Space),
+        GridTyping.ClickCell(Grid, InRow, "APINVNO")
+        If Grid.EditingControl Is Nothing Then GridTyping.Press(Grid, "{F2}")
+        S.Answer(Sub() GridTyping.Press(Grid, " "),
                  InDialog:=Sub(D)
                                S.Position(D, "TRN_APINVBindingSource", "APINVNO", InInvoice)
                                S.Key(S.Ctl(Of DataGridView)(D, "TRN_APINVDataGridView"), Keys.Enter)
                            End Sub)
-        Grid.CancelEdit()
+        GridTyping.Press(Grid, "{TAB}")
+        Assert.Equal("I" & InInvoice, Grid.Rows(InRow).Cells(S.Column(Grid, "APINVNO").Index).FormattedValue)
     End Sub
 
     ''' <summary>A distribution line of the invoice with its account and amount typed in.</summary>
