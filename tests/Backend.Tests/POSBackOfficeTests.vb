@@ -218,7 +218,7 @@ Public Class POSBackOfficeTests
                      Ledger.ToDictionary(Function(r) CStr(r("ACC_CODE")), Function(r) CDec(r("ACC_AMT"))))
     End Sub
 
-    ' Each outlet's line holds its receipts' cash, sales before discount, line plus receipt
+    ' Each outlet's line, showing the outlet's name, holds its receipts' cash, sales before discount, line plus receipt
     ' discounts and tax (a deleted receipt left out); generating again overwrites the lines.
     <Fact>
     Public Sub PostingSummaryPerOutletFromReceipts()
@@ -238,8 +238,8 @@ Public Class POSBackOfficeTests
         GenerateSummary(Screen)
         GenerateSummary(Screen)
         Dim Lines = Ctl(Of DataGridView)(Screen, "TRN_POSTSLDDataGridView").Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).
-            Select(Function(r) r.Cells("DataGridViewTextBoxColumn9").Value & " " & String.Join(" ", {"CASHAMTColumn", "DataGridViewTextBoxColumn10", "DataGridViewTextBoxColumn11", "DataGridViewTextBoxColumn12"}.Select(Function(c) CDec(r.Cells(c).Value).ToString("0.##"))))
-        Assert.Equal({Outlets(0) & " 23.32 25 3 1.32", Outlets(1) & " 12.72 12 0 0.72"}, Lines)
+            Select(Function(r) r.Cells("DataGridViewTextBoxColumn9").Value & " " & r.Cells("DataGridViewTextBoxColumn9").FormattedValue & " " & String.Join(" ", {"CASHAMTColumn", "DataGridViewTextBoxColumn10", "DataGridViewTextBoxColumn11", "DataGridViewTextBoxColumn12"}.Select(Function(c) CDec(r.Cells(c).Value).ToString("0.##"))))
+        Assert.Equal({Outlets(0) & " Outlet " & Outlets(0) & " 23.32 25 3 1.32", Outlets(1) & " Outlet " & Outlets(1) & " 12.72 12 0 0.72"}, Lines)
         Click(Screen, "tsbtnCancel")
     End Sub
 
