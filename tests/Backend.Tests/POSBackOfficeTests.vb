@@ -218,8 +218,9 @@ Public Class POSBackOfficeTests
                      Ledger.ToDictionary(Function(r) CStr(r("ACC_CODE")), Function(r) CDec(r("ACC_AMT"))))
     End Sub
 
-    ' Each outlet's line, showing the outlet's name, holds its receipts' cash, sales before discount, line plus receipt
-    ' discounts and tax (a deleted receipt left out); generating again overwrites the lines.
+    ' Each outlet's line shows the outlet's name and holds its receipts' cash, sales before
+    ' discount, line plus receipt discounts and tax (a deleted receipt left out); generating again
+    ' overwrites the lines.
     <Fact>
     Public Sub PostingSummaryPerOutletFromReceipts()
         SetPOSAccounts()
