@@ -691,13 +691,23 @@ Partial Public Class StdDBForm
     ''' edit commits the text picked as the value (not an Int32; too long for a code): Mono's cell
     ''' maps neither way and its grid raises no CellParsing. Here the cell shows its list's text,
     ''' the editing combo starts on the cell's value, and the text the grid parses on commit is the
-    ''' picked item's value.
+    ''' picked item's value. The grid's CellValidating handlers, this one first, are given the text
+    ''' picked as e.FormattedValue, as .NET Framework's grid gives it; Mono's gives the value.
     ''' </summary>
     Private Shared Sub MapComboCells(ByVal InGrid As DataGridView)
         RemoveHandler InGrid.CellFormatting, AddressOf ComboCell_Formatting
         AddHandler InGrid.CellFormatting, AddressOf ComboCell_Formatting
         RemoveHandler InGrid.EditingControlShowing, AddressOf ComboCell_EditingControlShowing
         AddHandler InGrid.EditingControlShowing, AddressOf ComboCell_EditingControlShowing
+        Dim Events As System.ComponentModel.EventHandlerList = CType(GetType(System.ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(InGrid), System.ComponentModel.EventHandlerList)
+        Dim Key As Object = GetType(DataGridView).GetField("CellValidatingEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Dim Validating As DataGridViewCellValidatingEventHandler = AddressOf ComboCell_Validating
+        Events(Key) = [Delegate].Combine(Validating, [Delegate].Remove(Events(Key), Validating))
+    End Sub
+
+    Private Shared Sub ComboCell_Validating(ByVal sender As Object, ByVal e As DataGridViewCellValidatingEventArgs)
+        Dim Grid As DataGridView = CType(sender, DataGridView)
+        If TypeOf Grid.EditingControl Is ComboBox AndAlso ListColumn(Grid, e.ColumnIndex) IsNot Nothing Then GetType(DataGridViewCellValidatingEventArgs).GetField("formattedValue", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(e, Grid.EditingControl.Text)
     End Sub
 
     Private Shared Function ListColumn(ByVal InGrid As DataGridView, ByVal InColumn As Integer) As DataGridViewComboBoxColumn
