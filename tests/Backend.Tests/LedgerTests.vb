@@ -415,8 +415,9 @@ Public Class LedgerTests
     End Sub
 
     ' A template with a name needs a line; a detail line needs an account range; a line that a
-    ' total adds into can neither be deleted nor stop being a total; a line's name has at most 40
-    ' characters and its print order is a whole number.
+    ' total adds into can neither be deleted nor stop being a total (its type picked in the line's
+    ' drop-down; another total type passes); a line's name has at most 40 characters and its
+    ' print order is a whole number.
     <Fact>
     Public Sub TemplateLineChecks()
         Dim F As StdDBForm = Open("Financial Report Template")
@@ -445,10 +446,11 @@ Public Class LedgerTests
         Dim Deleting As New DataGridViewRowCancelEventArgs(TotalRow)
         Assert.Contains("Cannot delete row if data exists in "" Add to Total "" !", Answer(Sub() InvokeOn(Lines, "OnUserDeletingRow", Deleting)))
         Assert.True(Deleting.Cancel)
-        Dim TypeColumn As DataGridViewColumn = Column(Lines, "RPTTYPE_CODE")
-        Dim Changing As DataGridViewCellValidatingEventArgs = CellValidating(TypeColumn.Index, 1, "Detail")
-        Assert.Contains("Only Type ""Total"" allowed to change if data exists in "" Add to Total "" !", Answer(Sub() InvokeOn(Lines, "OnCellValidating", Changing)))
-        Assert.True(Changing.Cancel)
+        Assert.Contains("Only Type ""Total"" allowed to change if data exists in "" Add to Total "" !", Answer(Sub() GridTyping.PickCombo(Lines, 1, "RPTTYPE_CODE", "Detail")))
+        Assert.Equal("TOTAL", Total("RPTTYPE_CODE"))
+        ' The refused pick stays in the cell's drop-down, where another type is picked.
+        Assert.Empty(Answer(Sub() GridTyping.Press(Lines, "{HOME}{DOWN}{DOWN}{DOWN}{TAB}")))
+        Assert.Equal("TOTALR", Total("RPTTYPE_CODE"))
         Dim Checks As New List(Of String)
         For Each Entry As String() In {New String() {"PRINTDESC", New String("x"c, 41)}, New String() {"SORTORDER", "first"}}
             Dim Args As DataGridViewCellValidatingEventArgs = CellValidating(Column(Lines, Entry(0)).Index, 1, Entry(1))
