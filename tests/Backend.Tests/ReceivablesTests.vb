@@ -510,19 +510,19 @@ Public Class ReceivablesTests
 
     ''' <summary>
     ''' Space on the Invoice cell of line InRow; the invoice InInvoice is chosen in the dialog with
-    ''' Enter, which writes the line. The cell's edit is then left without a commit: Mono's combo cell
-    ''' would parse the invoice number it shows as the invoice key.
+    ''' Enter, which writes the line; Tab leaves the cell, which shows the invoice's number.
     ''' </summary>
     Private Sub PickInvoice(ByVal F As StdDBForm, ByVal InRow As Integer, ByVal InInvoice As Integer)
         Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARCHEQUEDDataGridView")
-        Grid.CurrentCell = Grid.Rows(InRow).Cells(S.Column(Grid, "ARINVNO").Index)
-        Grid.BeginEdit(True)
-        S.Answer(Sub() S.Key(Grid.EditingControl, Keys.Space),
+        GridTyping.ClickCell(Grid, InRow, "ARINVNO")
+        If Grid.EditingControl Is Nothing Then GridTyping.Press(Grid, "{F2}")
+        S.Answer(Sub() GridTyping.Press(Grid, " "),
                  InDialog:=Sub(D)
                                S.Position(D, "TRN_ARINVBindingSource", "ARINVNO", InInvoice)
                                S.Key(S.Ctl(Of DataGridView)(D, "TRN_ARINVDataGridView"), Keys.Enter)
                            End Sub)
-        Grid.CancelEdit()
+        GridTyping.Press(Grid, "{TAB}")
+        Assert.Equal("I" & InInvoice, Grid.Rows(InRow).Cells(S.Column(Grid, "ARINVNO").Index).FormattedValue)
     End Sub
 
     ''' <summary>An invoice of the masters' customer: one line of the item at InAmount with the 6% tax, 2% discount until InDiscDate; returns its key.</summary>
