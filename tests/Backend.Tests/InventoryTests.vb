@@ -148,13 +148,29 @@ Public Class InventoryTests
         Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_RCDDataGridView")
         PickItem(Grid, Other, M.Item, "10")
         AddLine(F, "TRN_RCD", Other, 5)
+        AddLine(F, "TRN_RCD", M.Item, 1)
         Save(F)
-        Assert.Equal(10 * 4D + 5 * 2D, CDec(Scalar("SELECT RC_AMT FROM TRN_RC WHERE RCNO = @P", No)))
-        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM TRN_RCD D INNER JOIN MST_ITEMS I ON D.ITEM_NO = I.ITEM_NO AND D.ITEM_CODE = I.ITEM_CODE WHERE RCNO = @P", No)))
+        Assert.Equal(11 * 4D + 5 * 2D, CDec(Scalar("SELECT RC_AMT FROM TRN_RC WHERE RCNO = @P", No)))
+        Assert.Equal(3, CInt(Scalar("SELECT COUNT(*) FROM TRN_RCD D INNER JOIN MST_ITEMS I ON D.ITEM_NO = I.ITEM_NO AND D.ITEM_CODE = I.ITEM_CODE WHERE RCNO = @P", No)))
         Dim Posted As Dictionary(Of String, Decimal) = Ledger("RC", No)
-        Assert.Equal(50D, Posted("2100"))
-        Assert.Equal(-50D, Posted("4100"))
-        Assert.Equal(10, Balance(M, M.Item)("RC_QTY"))
+        Assert.Equal(54D, Posted("2100"))
+        Assert.Equal(-54D, Posted("4100"))
+        Assert.Equal(11, Balance(M, M.Item)("RC_QTY"))
+        ' Away and back, its three lines; the second takes a change through Edit.
+        Dim Receipts As BindingSource = Member(Of BindingSource)(F, "TRN_RCBindingSource")
+        Receipts.Position = 0
+        Receipts.Position = Receipts.Find("RCNO", No)
+        Assert.Equal("5", Grid.Rows(1).Cells(Column(Grid, "QTY").Index).FormattedValue)
+        Click(F, "tsbtnEdit")
+        GridTyping.EditCell(Grid, 1, "QTY", "6")
+        Save(F)
+        Assert.Equal(17, CInt(Scalar("SELECT SUM(QTY) FROM TRN_RCD WHERE RCNO = @P", No)))
+        ' New right after the save takes its line in the same window.
+        Dim Later As Integer = NewDocument(F, "RC", "TRN_RCBindingSource", M)
+        Choose(Ctl(Of ComboBox)(F, "VendorCombobox"), M.Vendor)
+        AddLine(F, "TRN_RCD", Other, 2)
+        Save(F)
+        Assert.Equal(2, CInt(Scalar("SELECT SUM(QTY) FROM TRN_RCD WHERE RCNO = @P", Later)))
     End Sub
 
     ' A delivery order to a customer: the ship-to comes from the customer (who has no phone or fax),
