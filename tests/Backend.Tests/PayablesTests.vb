@@ -70,13 +70,8 @@ Public Class PayablesTests
         Assert.Equal(Today.AddDays(30), S.Ctl(Of DateTimePicker)(F, "DUEDATEDateTimePicker").Value)
         Assert.Equal(Today.AddDays(10), S.Ctl(Of DateTimePicker)(F, "DISCDATEDateTimePicker").Value)
         AddLine(F, M.Account1, "600")
-        Dim Line As DataRowView = S.AddLine(F, "TRN_APINVDBindingSource", "TRN_APINVDDataGridView")
-        Assert.Equal(400D, CDec(Line("ACC_AMT")))
         Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView")
-        Grid.CurrentCell = Grid.Rows(1).Cells(S.Column(Grid, "ACC_CODE").Index)
-        Grid.BeginEdit(True)
-        Grid.EditingControl.Text = "E" & M.Key
-        S.Answer(Sub() S.Key(Grid.EditingControl, Keys.Space),
+        S.Answer(Sub() GridTyping.TypeLine(Grid, "ACC_CODE", "E" & M.Key & " "),
                  InDialog:=Sub(D)
                                Dim Accounts As BindingSource = S.Member(Of BindingSource)(D, "MST_ACCOUNTBindingSource")
                                Assert.Equal(M.Account1, CType(Accounts.Current, DataRowView)("ACC_CODE"))
@@ -84,6 +79,8 @@ Public Class PayablesTests
                                Accounts.MoveNext()
                                S.Key(S.Ctl(Of DataGridView)(D, "MST_ACCOUNTDataGridView"), Keys.Enter)
                            End Sub)
+        Dim Line As DataRowView = CType(Grid.Rows(1).DataBoundItem, DataRowView)
+        Assert.Equal(400D, CDec(Line("ACC_AMT")))
         Assert.Equal(M.Account2, Line("ACC_CODE"))
         S.Save(F)
 
@@ -98,14 +95,23 @@ Public Class PayablesTests
         Assert.Equal(600D, Posted(M.Account2))
         Assert.Equal(-1500D, Posted("4100"))
 
+        ' New right after the save: its line starts from the last account and the amount left.
         Dim Other As Integer = NewInvoice(F, M, "INV" & M.Key & "B", 50D)
-        Assert.Equal(M.Account2, S.AddLine(F, "TRN_APINVDBindingSource", "TRN_APINVDDataGridView")("ACC_CODE"))
+        GridTyping.TypeLine(Grid, "ACC_AMT", "50")
+        Assert.Equal(M.Account2, CType(Grid.Rows(0).DataBoundItem, DataRowView)("ACC_CODE"))
         S.Save(F)
         Assert.Equal(75D, S.Ledger("APINV", Other)(M.Account2))
         S.Click(F, "tsbtnDelete")
         Assert.Equal(0, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_APINV WHERE APINVNO = @P", Other)))
         Assert.Empty(S.Ledger("APINV", Other))
         Assert.Equal(1, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_APINV WHERE APINVNO = @P", No)))
+        ' Back on the first invoice, its second line takes another account through Edit.
+        S.Position(F, "TRN_APINVBindingSource", "APINVNO", No)
+        Assert.Equal(M.Account2, Grid.Rows(1).Cells(S.Column(Grid, "ACC_CODE").Index).Value)
+        S.Click(F, "tsbtnEdit")
+        GridTyping.EditCell(Grid, 1, "ACC_CODE", M.Account1)
+        S.Save(F)
+        Assert.Equal(2, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_APINVD WHERE ACC_CODE = '" & M.Account1 & "' AND APINVNO = @P", No)))
     End Sub
 
     ' A cheque paying two open invoices of the vendor: the first line defaults to the first open
@@ -187,8 +193,8 @@ Public Class PayablesTests
         Assert.NotEqual(-1, S.Member(Of BindingSource)(F, "MSTVENDORBindingSource").Find("VENDOR_CODE", Code))
         Assert.Equal("FmCurrency", Called(Sub() S.Ctl(Of Button)(F, "btnCurrency").PerformClick()))
         NewInvoice(F, M, "INV" & Code, 10D)
-        S.AddLine(F, "TRN_APINVDBindingSource", "TRN_APINVDDataGridView")
         Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView")
+        GridTyping.ClickCell(Grid, Grid.NewRowIndex, "ACC_CODE")
         Assert.Equal("FmAccount", Called(Sub() S.InvokeOn(Grid, "OnCellContentClick", New DataGridViewCellEventArgs(Grid.Columns("AccButtonColumn").Index, 0))))
         S.Click(F, "tsbtnCancel")
         F = S.Open("Cheque Payment")
@@ -447,11 +453,7 @@ Public Class PayablesTests
 
     ''' <summary>A distribution line of the invoice with its account and amount typed in.</summary>
     Private Sub AddLine(ByVal F As StdDBForm, ByVal InAccount As String, ByVal InAmount As String)
-        Dim Line As DataRowView = S.AddLine(F, "TRN_APINVDBindingSource", "TRN_APINVDDataGridView")
-        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView")
-        Dim Row As Integer = S.Member(Of BindingSource)(F, "TRN_APINVDBindingSource").Position
-        S.EditCell(Grid, Row, "ACC_CODE", InAccount)
-        S.EditCell(Grid, Row, "ACC_AMT", InAmount)
+        GridTyping.TypeLine(S.Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView"), "ACC_AMT", InAmount, "ACC_CODE", InAccount)
     End Sub
 
 #End Region
