@@ -137,14 +137,13 @@ Public Class ReceivablesTests
         Dim No As Integer = NewInvoice(F, M, "AR" & M.Key)
         Assert.Equal(Today.AddDays(30), S.Ctl(Of DateTimePicker)(F, "DUEDATEDateTimePicker").Value)
         S.Choose(F, "TAX_CODE2ComboBox", M.Tax2)
-        Dim First As DataRowView = S.AddLine(F, "TRN_ARINVDBindingSource", "TRN_ARINVDDataGridView")
+        Dim First As DataRowView = PickItem(F, M.Item)
         Assert.Equal(M.Tax, First("TAX_CODE1"))
-        PickItem(F, 0, M.Item)
         Assert.Equal("Item " & M.Item, First("ITEM_NAME"))
         Assert.Equal(100D, CDec(First("UNIT_PRICE")))
         Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
-        S.EditCell(Grid, 0, "QTY", "2")
-        S.EditCell(Grid, 0, "DISCOUNT", "10")
+        GridTyping.EditCell(Grid, 0, "QTY", "2")
+        GridTyping.EditCell(Grid, 0, "DISCOUNT", "10")
         Assert.Equal(180D, CDec(First("TOTAL_AMT")))
         Assert.Equal(10.8D, CDec(First("TAX_AMT1")))
         Dim Second As DataRowView = AddLine(F, M.Item2, "50")
@@ -352,8 +351,7 @@ Public Class ReceivablesTests
         Dim No As Integer = NewInvoice(F, M, "FX" & M.Key)
         S.Choose(F, "CURR_CODEComboBox", "UR" & M.Key)
         S.Choose(F, "TAX_CODE2ComboBox", M.Tax2)
-        Dim Line As DataRowView = S.AddLine(F, "TRN_ARINVDBindingSource", "TRN_ARINVDDataGridView")
-        PickItem(F, 0, M.Item)
+        Dim Line As DataRowView = PickItem(F, M.Item)
         Assert.Equal(9D, CDec(Line("TAX_AMT1")))
         S.Save(F)
         Assert.Equal({9D, 15D}, {"TAX_AMT1", "TAX_AMT2"}.Select(Function(c) CDec(S.Scalar("SELECT " & c & " FROM TRN_ARINV WHERE ARINVNO = @P", No))))
@@ -476,28 +474,22 @@ Public Class ReceivablesTests
 
     ''' <summary>An item line with its code and price typed in.</summary>
     Private Function AddLine(ByVal F As StdDBForm, ByVal InItem As String, ByVal InPrice As String) As DataRowView
-        Dim Line As DataRowView = S.AddLine(F, "TRN_ARINVDBindingSource", "TRN_ARINVDDataGridView")
         Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
-        Dim Row As Integer = S.Member(Of BindingSource)(F, "TRN_ARINVDBindingSource").Position
-        S.EditCell(Grid, Row, "ITEM_CODE", InItem)
-        S.EditCell(Grid, Row, "UNIT_PRICE", InPrice)
-        Return Line
+        Return CType(Grid.Rows(GridTyping.TypeLine(Grid, "ITEM_CODE", InItem, "UNIT_PRICE", InPrice)).DataBoundItem, DataRowView)
     End Function
 
-    ''' <summary>Space on the Item# cell of line InRow; the item is found in the dialog by its code and taken with Enter.</summary>
-    Private Sub PickItem(ByVal F As StdDBForm, ByVal InRow As Integer, ByVal InItem As String)
+    ''' <summary>A line typed into the new-row line: Space on its Item# cell; the item is found in the dialog by its code and taken with Enter.</summary>
+    Private Function PickItem(ByVal F As StdDBForm, ByVal InItem As String) As DataRowView
         Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
-        Grid.CurrentCell = Grid.Rows(InRow).Cells(S.Column(Grid, "ITEM_CODE").Index)
-        Grid.BeginEdit(True)
-        Grid.EditingControl.Text = InItem
-        S.Answer(Sub() S.Key(Grid.EditingControl, Keys.Space),
+        Dim Row As Integer
+        S.Answer(Sub() Row = GridTyping.TypeLine(Grid, "ITEM_CODE", InItem & " "),
                  InDialog:=Sub(D)
                                S.Ctl(Of TextBox)(D, "TextBox1").Text = InItem
                                S.Key(S.Ctl(Of TextBox)(D, "TextBox1"), Keys.Space Or Keys.Control)
                                S.Key(D, Keys.Enter)
                            End Sub)
-        Grid.EndEdit()
-    End Sub
+        Return CType(Grid.Rows(Row).DataBoundItem, DataRowView)
+    End Function
 
     ''' <summary>New on the payment screen for the customer InCustomer and the masters' bank; returns the payment's key.</summary>
     Private Function NewPayment(ByVal F As StdDBForm, ByVal M As Masters, ByVal InCustomer As String, ByVal InCode As String) As Integer
