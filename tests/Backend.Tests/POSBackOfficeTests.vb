@@ -263,7 +263,7 @@ Public Class POSBackOfficeTests
         For i As Integer = 0 To 1
             TypeLine(Lines, "ITEM_CODE", Items(i), "QTY", CStr(3 - i))
         Next
-        EmptyItemCode(Lines, AddLine(Lines))
+        EmptyItemCode(Lines, Lines.NewRowIndex)
         Click(Screen, "tsbtnSave")
         Assert.Empty(Messages)
         Assert.Equal(FormDBStatus.Browse, Screen.DBStatus)
