@@ -768,6 +768,16 @@ Partial Public Class StdDBForm
             AddHandler Parent.ListChanged, AddressOf DetailParent_ListChanged
             RemoveHandler Detail.AddingNew, AddressOf Detail_AddingNew
             AddHandler Detail.AddingNew, AddressOf Detail_AddingNew
+            ' Mono: a grid given the lines of its parent's new row keeps the line its list stood on,
+            ' which those lines may not have, and throws; out of New and Edit, the list is first put
+            ' on its first line.
+            If m_MonoNewRowEditing IsNot Nothing AndAlso m_FirstLineLists.Add(Detail) Then
+                Dim ToFirstLine As EventHandler = Sub(sender As Object, e As EventArgs)
+                                                      If Detail.Count > 0 AndAlso Not IsEditing() Then Detail.Position = 0
+                                                  End Sub
+                Dim Handlers As Reflection.FieldInfo = GetType(BindingManagerBase).GetField("onCurrentChangedHandler", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Handlers.SetValue(Parent.CurrencyManager, [Delegate].Combine(ToFirstLine, CType(Handlers.GetValue(Parent.CurrencyManager), [Delegate])))
+            End If
         Next
         For Each Grid As DataGridView In AllGrids(Me)
             RemoveHandler Grid.RowsRemoved, AddressOf Grid_RowsRemoved
@@ -778,6 +788,8 @@ Partial Public Class StdDBForm
             AddHandler Grid.CellBeginEdit, AddressOf Grid_CellBeginEdit
         Next
     End Sub
+
+    Private ReadOnly m_FirstLineLists As New HashSet(Of BindingSource)
 
     ''' <summary>The line a screen's AddingNew handler made for a grid's new-row line (Detail_AddingNew).</summary>
     Private m_GridRow As DataRow

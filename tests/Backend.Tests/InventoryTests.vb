@@ -135,9 +135,10 @@ Public Class InventoryTests
         Assert.Equal("C" & Code, Row("CLASS1_CODE"))
     End Sub
 
-    ' A receipt of two items into a warehouse, the first picked with Space over another code typed
-    ' into the new-row line: its amount, its lines (each with its item's code), its ledger rows
-    ' (inventory against payables) and the stock it adds.
+    ' A receipt of three lines of two items into a warehouse, the first picked with Space over
+    ' another code typed into the new-row line: its amount, its lines (each with its item's code),
+    ' its ledger rows (inventory against payables) and the stock it adds; a second receipt right
+    ' after it in the same window, and the first one's second line changed through Edit.
     <Fact>
     Public Sub ReceiveGoods()
         Dim M As Masters = NewMasters()
@@ -156,21 +157,25 @@ Public Class InventoryTests
         Assert.Equal(54D, Posted("2100"))
         Assert.Equal(-54D, Posted("4100"))
         Assert.Equal(11, Balance(M, M.Item)("RC_QTY"))
-        ' Away and back, its three lines; the second takes a change through Edit.
-        Dim Receipts As BindingSource = Member(Of BindingSource)(F, "TRN_RCBindingSource")
-        Receipts.Position = 0
-        Receipts.Position = Receipts.Find("RCNO", No)
-        Assert.Equal("5", Grid.Rows(1).Cells(Column(Grid, "QTY").Index).FormattedValue)
-        Click(F, "tsbtnEdit")
-        GridTyping.EditCell(Grid, 1, "QTY", "6")
-        Save(F)
-        Assert.Equal(17, CInt(Scalar("SELECT SUM(QTY) FROM TRN_RCD WHERE RCNO = @P", No)))
         ' New right after the save takes its line in the same window.
         Dim Later As Integer = NewDocument(F, "RC", "TRN_RCBindingSource", M)
         Choose(Ctl(Of ComboBox)(F, "VendorCombobox"), M.Vendor)
         AddLine(F, "TRN_RCD", Other, 2)
         Save(F)
         Assert.Equal(2, CInt(Scalar("SELECT SUM(QTY) FROM TRN_RCD WHERE RCNO = @P", Later)))
+        ' From the first receipt's third line to the one line of the second and back; the second
+        ' line takes a change through Edit.
+        Dim Receipts As BindingSource = Member(Of BindingSource)(F, "TRN_RCBindingSource")
+        Receipts.Position = Receipts.Find("RCNO", No)
+        GridTyping.ClickCell(Grid, 2, "QTY")
+        Receipts.Position = Receipts.Find("RCNO", Later)
+        Assert.Equal(Other, Grid.Rows(0).Cells(Column(Grid, "ITEM_CODE").Index).FormattedValue)
+        Receipts.Position = Receipts.Find("RCNO", No)
+        Assert.Equal("5", Grid.Rows(1).Cells(Column(Grid, "QTY").Index).FormattedValue)
+        Click(F, "tsbtnEdit")
+        GridTyping.EditCell(Grid, 1, "QTY", "6")
+        Save(F)
+        Assert.Equal(17, CInt(Scalar("SELECT SUM(QTY) FROM TRN_RCD WHERE RCNO = @P", No)))
     End Sub
 
     ' A delivery order to a customer: the ship-to comes from the customer (who has no phone or fax),
