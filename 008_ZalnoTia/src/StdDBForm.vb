@@ -768,15 +768,17 @@ Partial Public Class StdDBForm
             AddHandler Parent.ListChanged, AddressOf DetailParent_ListChanged
             RemoveHandler Detail.AddingNew, AddressOf Detail_AddingNew
             AddHandler Detail.AddingNew, AddressOf Detail_AddingNew
-            ' Mono: a grid given the lines of its parent's new row keeps the line its list stood on,
-            ' which those lines may not have, and throws; out of New and Edit, the list is first put
-            ' on its first line.
+            ' Mono: a grid given the lines of its parent's new row (or of its parent's new list) keeps
+            ' the line its list stood on, which those lines may not have, and throws; out of New and
+            ' Edit, the list is first put on its first line.
             If m_MonoNewRowEditing IsNot Nothing AndAlso m_FirstLineLists.Add(Detail) Then
                 Dim ToFirstLine As EventHandler = Sub(sender As Object, e As EventArgs)
                                                       If Detail.Count > 0 AndAlso Not IsEditing() Then Detail.Position = 0
                                                   End Sub
-                Dim Handlers As Reflection.FieldInfo = GetType(BindingManagerBase).GetField("onCurrentChangedHandler", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                Handlers.SetValue(Parent.CurrencyManager, [Delegate].Combine(ToFirstLine, CType(Handlers.GetValue(Parent.CurrencyManager), [Delegate])))
+                For Each Handlers As Reflection.FieldInfo In {GetType(BindingManagerBase).GetField("onCurrentChangedHandler", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance),
+                                                              GetType(CurrencyManager).GetField("MetaDataChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)}
+                    Handlers.SetValue(Parent.CurrencyManager, [Delegate].Combine(ToFirstLine, CType(Handlers.GetValue(Parent.CurrencyManager), [Delegate])))
+                Next
             End If
         Next
         For Each Grid As DataGridView In AllGrids(Me)
@@ -809,7 +811,11 @@ Partial Public Class StdDBForm
     Private Shared ReadOnly m_MonoNewRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
     Private Shared Function InUserAddedRow() As Boolean
-        Return New Diagnostics.StackTrace().GetFrames().Any(Function(f) f.GetMethod()?.DeclaringType Is GetType(DataGridView) AndAlso f.GetMethod().Name = "OnUserAddedRow")
+        Return InGridMethod("OnUserAddedRow")
+    End Function
+
+    Private Shared Function InGridMethod(ByVal InName As String) As Boolean
+        Return New Diagnostics.StackTrace().GetFrames().Any(Function(f) f.GetMethod()?.DeclaringType Is GetType(DataGridView) AndAlso f.GetMethod().Name = InName)
     End Function
 
     ''' <summary>
@@ -832,6 +838,8 @@ Partial Public Class StdDBForm
         If m_MonoNewRowEditing Is Nothing OrElse Lines Is Nothing OrElse m_GridRow Is Nothing Then Return
         Grid.AllowUserToAddRows = False
         Lines.CancelEdit()
+        ' A grid clearing its lines for a reset of its list passes its new-row line: no line is kept.
+        If InGridMethod("ResetRows") Then m_GridRow.Table.Rows.Remove(m_GridRow)
         Lines.Position = Enumerable.Range(0, Lines.Count).FirstOrDefault(Function(i) CType(Lines(i), DataRowView).Row Is m_GridRow)
         m_MonoNewRowEditing.SetValue(Grid, False)
         Grid.AllowUserToAddRows = True
