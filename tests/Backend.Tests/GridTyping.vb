@@ -57,6 +57,13 @@ Public Module GridTyping
         Press(Grid, "{TAB}")
     End Sub
 
+    ''' <summary>The Item# cell of line InRow emptied as a person does (F2, Backspaces) and left with Tab.</summary>
+    Public Sub EmptyItemCode(ByVal Grid As DataGridView, ByVal InRow As Integer)
+        ClickCell(Grid, InRow, "ITEM_CODE")
+        Press(Grid, "{F2}{END}{BACKSPACE 20}")
+        Press(Grid, "{TAB}")
+    End Sub
+
     ''' <summary>A left click on the cell, through the grid's mouse handling.</summary>
     Public Sub ClickCell(ByVal Grid As DataGridView, ByVal InRow As Integer, ByVal InProperty As String)
         Focus(Grid)

@@ -195,7 +195,7 @@ Public Class InventoryTests
         Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_DODDataGridView")
         PickItem(Grid, "X" & M.Item, M.Item, "3")
         AddLine(F, "TRN_DOD", Other, 1)
-        Assert.Empty(Answer(Sub() EmptyItemCode(Grid, 1)))
+        Assert.Empty(Answer(Sub() GridTyping.EmptyItemCode(Grid, 1)))
         Save(F)
         Assert.Equal(M.Item, Scalar("SELECT I.ITEM_CODE FROM TRN_DOD D INNER JOIN MST_ITEMS I ON D.ITEM_NO = I.ITEM_NO AND D.ITEM_CODE = I.ITEM_CODE WHERE DONO = @P", No))
         Dim Row As DataRow = Query("SELECT * FROM TRN_DO WHERE DONO = @P", No).Rows(0)
@@ -555,13 +555,6 @@ Public Class InventoryTests
                              Key(Ctl(Of TextBox)(D, "TextBox1"), Keys.Space Or Keys.Control)
                              Key(D, Keys.Enter)
                          End Sub)
-    End Sub
-
-    ''' <summary>The Item# cell of line InRow emptied as a person does (F2, Backspaces) and left with Tab.</summary>
-    Private Shared Sub EmptyItemCode(ByVal Grid As DataGridView, ByVal InRow As Integer)
-        GridTyping.ClickCell(Grid, InRow, "ITEM_CODE")
-        GridTyping.Press(Grid, "{F2}{END}{BACKSPACE 20}")
-        GridTyping.Press(Grid, "{TAB}")
     End Sub
 
     Private Shared Function Column(ByVal Grid As DataGridView, ByVal InProperty As String) As DataGridViewColumn

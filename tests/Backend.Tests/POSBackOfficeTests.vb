@@ -264,7 +264,7 @@ Public Class POSBackOfficeTests
         For i As Integer = 0 To 1
             TypeLine(Lines, "ITEM_CODE", Items(i), "QTY", CStr(3 - i))
         Next
-        EmptyItemCode(Lines, Lines.NewRowIndex)
+        GridTyping.EmptyItemCode(Lines, Lines.NewRowIndex)
         Click(Screen, "tsbtnSave")
         Assert.Empty(Messages)
         Assert.Equal(FormDBStatus.Browse, Screen.DBStatus)
@@ -312,7 +312,7 @@ Public Class POSBackOfficeTests
         Dim Items As DataGridView = Ctl(Of DataGridView)(Screen, "ItemsGridView")
         GridTyping.Press(Items, "{DOWN}")
         EditCell(Items, 0, "ITEMCODEDataGridViewTextBoxColumn", Item)
-        EmptyItemCode(Items, AddLine(Items))
+        GridTyping.EmptyItemCode(Items, AddLine(Items))
         Dim Rules As DataGridView = Ctl(Of DataGridView)(Screen, "RulesGridView")
         Dim Rule As Integer = AddLine(Rules)
         EditCell(Rules, Rule, "DataGridViewTextBoxColumn9", "5")
@@ -473,13 +473,6 @@ Public Class POSBackOfficeTests
         Grid.EditingControl.Text = InText
         Return Grid.EndEdit()
     End Function
-
-    ''' <summary>The Item# cell of line InRow emptied as a person does (F2, Backspaces) and left with Tab.</summary>
-    Private Shared Sub EmptyItemCode(ByVal Grid As DataGridView, ByVal InRow As Integer)
-        GridTyping.ClickCell(Grid, InRow, "ITEM_CODE")
-        GridTyping.Press(Grid, "{F2}{END}{BACKSPACE 20}")
-        GridTyping.Press(Grid, "{TAB}")
-    End Sub
 
     ''' <summary>The period of an inquiry or a posting: the day before SaleDay and SaleDay.</summary>
     Private Shared Sub SetPeriod(ByVal InScreen As StdDBForm, ByVal InFrom As String, ByVal InTo As String)
