@@ -129,7 +129,7 @@ Public Class PayablesTests
         Assert.Equal(Early, CInt(First("APINVNO")))
         Assert.Equal(980D, CDec(First("CHEQUEAMT")))
         Dim Second As DataRowView = S.AddLine(F, "TRN_CHEQUEDBindingSource", "TRN_CHEQUEDDataGridView")
-        PickInvoice(F, 1, Late)
+        S.PickInvoice(F, "TRN_CHEQUEDDataGridView", "APINVNO", 1, Late)
         Assert.Equal(Late, CInt(Second("APINVNO")))
         Assert.Equal(500D, CDec(Second("CHEQUEAMT")))
         Assert.False(S.Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").Enabled)
@@ -434,23 +434,6 @@ Public Class PayablesTests
         Return CInt(CType(S.Member(Of BindingSource)(F, "TRN_CHEQUEBindingSource").Current, DataRowView)("APCHEQUENO"))
     End Function
 
-    ''' <summary>
-    ''' Space on the Invoice cell of line InRow; the invoice InInvoice is chosen in the dialog with
-    ''' Enter, which writes the line; Tab leaves the cell, which shows the invoice's number.
-    ''' </summary>
-    Private Sub PickInvoice(ByVal F As StdDBForm, ByVal InRow As Integer, ByVal InInvoice As Integer)
-        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_CHEQUEDDataGridView")
-        GridTyping.ClickCell(Grid, InRow, "APINVNO")
-        If Grid.EditingControl Is Nothing Then GridTyping.Press(Grid, "{F2}")
-        S.Answer(Sub() GridTyping.Press(Grid, " "),
-                 InDialog:=Sub(D)
-                               S.Position(D, "TRN_APINVBindingSource", "APINVNO", InInvoice)
-                               S.Key(S.Ctl(Of DataGridView)(D, "TRN_APINVDataGridView"), Keys.Enter)
-                           End Sub)
-        GridTyping.Press(Grid, "{TAB}")
-        Assert.Equal("I" & InInvoice, Grid.Rows(InRow).Cells(S.Column(Grid, "APINVNO").Index).FormattedValue)
-    End Sub
-
     ''' <summary>A distribution line of the invoice with its account and amount typed in.</summary>
     Private Sub AddLine(ByVal F As StdDBForm, ByVal InAccount As String, ByVal InAmount As String)
         GridTyping.TypeLine(S.Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView"), "ACC_AMT", InAmount, "ACC_CODE", InAccount)
@@ -626,6 +609,25 @@ Friend Class ScreenSteps
     End Function
 
     ''' <summary>Types InText into the cell of the grid's row InRow whose column shows InProperty.</summary>
+    ''' <summary>
+    ''' Space on the Invoice cell (InKey, e.g. APINVNO) of line InRow of InGrid; the invoice InInvoice is
+    ''' chosen in the dialog (its list and grid TRN_APINV or TRN_ARINV) with Enter, which writes the
+    ''' line; Tab leaves the cell, which shows the invoice's number.
+    ''' </summary>
+    Public Sub PickInvoice(ByVal F As StdDBForm, ByVal InGrid As String, ByVal InKey As String, ByVal InRow As Integer, ByVal InInvoice As Integer)
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, InGrid)
+        Dim Invoices As String = "TRN_" & InKey.Substring(0, 5)
+        GridTyping.ClickCell(Grid, InRow, InKey)
+        If Grid.EditingControl Is Nothing Then GridTyping.Press(Grid, "{F2}")
+        Answer(Sub() GridTyping.Press(Grid, " "),
+               InDialog:=Sub(D)
+                             Position(D, Invoices & "BindingSource", InKey, InInvoice)
+                             Key(Ctl(Of DataGridView)(D, Invoices & "DataGridView"), Keys.Enter)
+                         End Sub)
+        GridTyping.Press(Grid, "{TAB}")
+        Assert.Equal("I" & InInvoice, Grid.Rows(InRow).Cells(Column(Grid, InKey).Index).FormattedValue)
+    End Sub
+
     Public Sub EditCell(ByVal Grid As DataGridView, ByVal InRow As Integer, ByVal InProperty As String, ByVal InText As String)
         Grid.CurrentCell = Grid.Rows(InRow).Cells(Column(Grid, InProperty).Index)
         Grid.BeginEdit(True)

@@ -212,7 +212,7 @@ Public Class ReceivablesTests
         Assert.Equal(Early, CInt(First("ARINVNO")))
         Assert.Equal(980D, CDec(First("CHEQUEAMT")))
         Dim Second As DataRowView = S.AddLine(F, "TRN_ARCHEQUEDBindingSource", "TRN_ARCHEQUEDDataGridView")
-        PickInvoice(F, 1, Late)
+        S.PickInvoice(F, "TRN_ARCHEQUEDDataGridView", "ARINVNO", 1, Late)
         Assert.Equal(Late, CInt(Second("ARINVNO")))
         Assert.Equal(500D, CDec(Second("CHEQUEAMT")))
         Assert.False(S.Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox").Enabled)
@@ -508,23 +508,6 @@ Public Class ReceivablesTests
         S.Type(F, "ARCHEQUE_CODETextBox", InCode)
         Return CInt(CType(S.Member(Of BindingSource)(F, "TRN_ARCHEQUEBindingSource").Current, DataRowView)("ARCHEQUENO"))
     End Function
-
-    ''' <summary>
-    ''' Space on the Invoice cell of line InRow; the invoice InInvoice is chosen in the dialog with
-    ''' Enter, which writes the line; Tab leaves the cell, which shows the invoice's number.
-    ''' </summary>
-    Private Sub PickInvoice(ByVal F As StdDBForm, ByVal InRow As Integer, ByVal InInvoice As Integer)
-        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARCHEQUEDDataGridView")
-        GridTyping.ClickCell(Grid, InRow, "ARINVNO")
-        If Grid.EditingControl Is Nothing Then GridTyping.Press(Grid, "{F2}")
-        S.Answer(Sub() GridTyping.Press(Grid, " "),
-                 InDialog:=Sub(D)
-                               S.Position(D, "TRN_ARINVBindingSource", "ARINVNO", InInvoice)
-                               S.Key(S.Ctl(Of DataGridView)(D, "TRN_ARINVDataGridView"), Keys.Enter)
-                           End Sub)
-        GridTyping.Press(Grid, "{TAB}")
-        Assert.Equal("I" & InInvoice, Grid.Rows(InRow).Cells(S.Column(Grid, "ARINVNO").Index).FormattedValue)
-    End Sub
 
     ''' <summary>An invoice of the masters' customer: one line of the item at InAmount with the 6% tax, 2% discount until InDiscDate; returns its key.</summary>
     Private Function SaveInvoice(ByVal M As Masters, ByVal InAmount As Decimal, ByVal InDiscDate As Date) As Integer
