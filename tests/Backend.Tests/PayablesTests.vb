@@ -125,11 +125,10 @@ Public Class PayablesTests
         Dim Late As Integer = SaveInvoice(M, 500D, Today.AddDays(-1))
         Dim F As StdDBForm = S.Open("Cheque Payment")
         Dim No As Integer = NewCheque(F, M, "Q" & M.Key)
-        Dim First As DataRowView = S.AddLine(F, "TRN_CHEQUEDBindingSource", "TRN_CHEQUEDDataGridView")
+        Dim First As DataRowView = S.EnterLine(F, "TRN_CHEQUEDDataGridView", "APINVNO")
         Assert.Equal(Early, CInt(First("APINVNO")))
         Assert.Equal(980D, CDec(First("CHEQUEAMT")))
-        Dim Second As DataRowView = S.AddLine(F, "TRN_CHEQUEDBindingSource", "TRN_CHEQUEDDataGridView")
-        S.PickInvoice(F, "TRN_CHEQUEDDataGridView", "APINVNO", 1, Late)
+        Dim Second As DataRowView = S.PickInvoice(F, "TRN_CHEQUEDDataGridView", "APINVNO", 1, Late)
         Assert.Equal(Late, CInt(Second("APINVNO")))
         Assert.Equal(500D, CDec(Second("CHEQUEAMT")))
         Assert.False(S.Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").Enabled)
@@ -145,7 +144,7 @@ Public Class PayablesTests
         Assert.Equal(2250D, Posted("4100"))
 
         NewCheque(F, M, "Q" & M.Key & "B")
-        S.AddLine(F, "TRN_CHEQUEDBindingSource", "TRN_CHEQUEDDataGridView")
+        S.EnterLine(F, "TRN_CHEQUEDDataGridView", "APINVNO")
         Assert.False(S.Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").Enabled)
         S.Ctl(Of Button)(F, "btnClearDetail").PerformClick()
         Assert.Equal(0, S.Member(Of BindingSource)(F, "TRN_CHEQUEDBindingSource").Count)
@@ -263,7 +262,7 @@ Public Class PayablesTests
         Dim No As Integer = NewCheque(F, M, "L" & M.Key)
         S.Ctl(Of DateTimePicker)(F, "CHEQUE_DATEDateTimePicker").Value = Today.AddDays(4)
         S.Leave(F, "CHEQUE_DATEDateTimePicker")
-        Dim Line As DataRowView = S.AddLine(F, "TRN_CHEQUEDBindingSource", "TRN_CHEQUEDDataGridView")
+        Dim Line As DataRowView = S.PickInvoice(F, "TRN_CHEQUEDDataGridView", "APINVNO", 0, Inv)
         Assert.Equal(Inv, CInt(Line("APINVNO")))
         Assert.Equal(1000D, CDec(Line("DISC_INVAMT")))
         Assert.Equal(1000D, CDec(Line("CHEQUEAMT")))
@@ -281,7 +280,7 @@ Public Class PayablesTests
         SaveCheque(M, Inv, 300D)
         Dim F As StdDBForm = S.Open("Cheque Payment")
         Dim No As Integer = NewCheque(F, M, "O" & M.Key)
-        Dim Line As DataRowView = S.AddLine(F, "TRN_CHEQUEDBindingSource", "TRN_CHEQUEDDataGridView")
+        Dim Line As DataRowView = S.EnterLine(F, "TRN_CHEQUEDDataGridView", "APINVNO")
         Assert.Equal(200D, CDec(Line("CHEQUEAMT")))
         S.EditCell(S.Ctl(Of DataGridView)(F, "TRN_CHEQUEDDataGridView"), 0, "CHEQUEAMT", "250")
         Assert.Contains("Invoice : I" & Inv & " pay amount exceeds bill amount !", S.Answer(Sub() S.Click(F, "tsbtnSave")))
@@ -586,35 +585,24 @@ Friend Class ScreenSteps
     End Sub
 
     ''' <summary>
-    ''' Adds a line as the grid's new-row line does: through the line list's AddNew, whose AddingNew
-    ''' handler builds the line. Mono's grid would add a second line from its own new-row line while
-    ''' the handler moves to the new line, so that line is off meanwhile; and on an empty list it
-    ''' leaves the list's position on that line, which the list is first told to forget.
+    ''' Enters the grid's new-row line as a person does: a click on its cell InKey (the screen makes
+    ''' the line), then Tab; returns the line.
     ''' </summary>
-    Public Function AddLine(ByVal F As Form, ByVal InList As String, ByVal InGrid As String) As DataRowView
-        Dim Lines As BindingSource = Member(Of BindingSource)(F, InList)
+    Public Function EnterLine(ByVal F As Form, ByVal InGrid As String, ByVal InKey As String) As DataRowView
         Dim Grid As DataGridView = Ctl(Of DataGridView)(F, InGrid)
-        Dim Count As Integer = Lines.Count
-        Dim AddRows As Boolean = Grid.AllowUserToAddRows
-        Grid.AllowUserToAddRows = False
-        If Count = 0 Then Lines.ResetBindings(False)
-        Try
-            Lines.AddNew()
-        Catch ex As InvalidOperationException When Lines.Count > Count
-            ' Mono's BindingSource refuses the row the handler has already added to the table.
-        Finally
-            Grid.AllowUserToAddRows = AddRows
-        End Try
-        Return CType(Lines(Lines.Count - 1), DataRowView)
+        Dim Row As Integer = Grid.NewRowIndex
+        GridTyping.ClickCell(Grid, Row, InKey)
+        GridTyping.Press(Grid, "{TAB}")
+        Return CType(Grid.Rows(Row).DataBoundItem, DataRowView)
     End Function
 
     ''' <summary>Types InText into the cell of the grid's row InRow whose column shows InProperty.</summary>
     ''' <summary>
     ''' Space on the Invoice cell (InKey, e.g. APINVNO) of line InRow of InGrid; the invoice InInvoice is
     ''' chosen in the dialog (its list and grid TRN_APINV or TRN_ARINV) with Enter, which writes the
-    ''' line; Tab leaves the cell, which shows the invoice's number.
+    ''' line; Tab leaves the cell, which shows the invoice's number. Returns the line.
     ''' </summary>
-    Public Sub PickInvoice(ByVal F As StdDBForm, ByVal InGrid As String, ByVal InKey As String, ByVal InRow As Integer, ByVal InInvoice As Integer)
+    Public Function PickInvoice(ByVal F As StdDBForm, ByVal InGrid As String, ByVal InKey As String, ByVal InRow As Integer, ByVal InInvoice As Integer) As DataRowView
         Dim Grid As DataGridView = Ctl(Of DataGridView)(F, InGrid)
         Dim Invoices As String = "TRN_" & InKey.Substring(0, 5)
         GridTyping.ClickCell(Grid, InRow, InKey)
@@ -626,7 +614,8 @@ Friend Class ScreenSteps
                          End Sub)
         GridTyping.Press(Grid, "{TAB}")
         Assert.Equal("I" & InInvoice, Grid.Rows(InRow).Cells(Column(Grid, InKey).Index).FormattedValue)
-    End Sub
+        Return CType(Grid.Rows(InRow).DataBoundItem, DataRowView)
+    End Function
 
     Public Sub EditCell(ByVal Grid As DataGridView, ByVal InRow As Integer, ByVal InProperty As String, ByVal InText As String)
         Grid.CurrentCell = Grid.Rows(InRow).Cells(Column(Grid, InProperty).Index)
