@@ -514,6 +514,8 @@ Public Class FmCheque
                             DRV.EndEdit()
                             INVOICENOComboboxColumn.ReadOnly = True
                             INVOICENOComboboxColumn.ReadOnly = False
+                            ' Mono's grid stays in the edit, its combo on the invoice it showed; it is put on the picked one.
+                            If TypeOf TRN_CHEQUEDDataGridView.EditingControl Is ComboBox Then CType(TRN_CHEQUEDDataGridView.EditingControl, ComboBox).SelectedValue = MyDlg.APINVNO
                         Else
                             Dim TmpInvRow As DataRow = CSAPChequeDataset.TRN_APINV.FindByAPINVNO(MyDlg.APINVNO)
                             If Not TmpInvRow Is Nothing Then
@@ -564,6 +566,8 @@ Public Class FmCheque
         ' The flag is set around RefreshGridCells, so validation raised during the refresh returns
         ' at once.
         If GridRefreshing Then Return
+        ' Mono's grid keeps the focus while its combo cell is edited; .NET Framework's gives it to the editor.
+        If TypeOf TRN_CHEQUEDDataGridView.EditingControl Is ComboBox Then TRN_CHEQUEDDataGridView.EditingControl.Focus()
         If TRN_CHEQUEDDataGridView.Columns(e.ColumnIndex).DataPropertyName = "APINVNO" Then
             ' The checks run only while the grid or its combo editor has focus.
             If Me.ActiveControl Is sender Or TypeOf (Me.ActiveControl) Is DataGridViewComboBoxEditingControl Then

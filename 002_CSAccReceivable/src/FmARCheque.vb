@@ -512,6 +512,8 @@ Public Class FmARCheque
                         dvDetail.EndEdit()
                         INVOICENOComboboxColumn.ReadOnly = True
                         INVOICENOComboboxColumn.ReadOnly = False
+                        ' Mono's grid stays in the edit, its combo on the invoice it showed; it is put on the picked one.
+                        If TypeOf TRN_ARCHEQUEDDataGridView.EditingControl Is ComboBox Then CType(TRN_ARCHEQUEDDataGridView.EditingControl, ComboBox).SelectedValue = MyDlg.ARINVNO
 
                     Else
                         Dim drArInv As DataRow = CSARChequeDataset.TRN_ARINV.FindByARINVNO(MyDlg.ARINVNO)
@@ -572,6 +574,8 @@ Public Class FmARCheque
     End Sub
     Private Sub TRN_ARCHEQUEDDataGridView_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles TRN_ARCHEQUEDDataGridView.CellValidating
         If CheckSkipValidate() Then Exit Sub
+        ' Mono's grid keeps the focus while its combo cell is edited; .NET Framework's gives it to the editor.
+        If TypeOf TRN_ARCHEQUEDDataGridView.EditingControl Is ComboBox Then TRN_ARCHEQUEDDataGridView.EditingControl.Focus()
         ' Only checks while the grid or its combo editor has focus. The editor's SelectedValue is
         ' the value not yet committed; otherwise the committed cell value is used.
         If TRN_ARCHEQUEDDataGridView.Columns(e.ColumnIndex).DataPropertyName = "ARINVNO" AndAlso (ActiveControl Is sender Or TypeOf (ActiveControl) Is DataGridViewComboBoxEditingControl) Then
