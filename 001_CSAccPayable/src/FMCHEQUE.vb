@@ -238,6 +238,8 @@ Public Class FmCheque
     End Sub
 
     Private Sub FmCheque_tsbtnCancelClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.tsbtnCancelClick
+        ' Mono: the lines' list would stay on a line the rejected cheque's lines no longer have; it goes to the first.
+        TRN_CHEQUEDBindingSource.Position = 0
         TRN_CHEQUEBindingSource.CancelEdit()
         TRN_CHEQUEDBindingSource.CancelEdit()
         CSAPChequeDataset.TRN_CHEQUE.RejectChanges()

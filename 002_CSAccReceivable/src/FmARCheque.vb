@@ -244,6 +244,8 @@ Public Class FmARCheque
 
 
     Private Sub FmARCheque_tsbtnCancelClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.tsbtnCancelClick
+        ' Mono: the lines' list would stay on a line the rejected cheque's lines no longer have; it goes to the first.
+        TRN_ARCHEQUEDBindingSource.Position = 0
         TRN_ARCHEQUEBindingSource.CancelEdit()
         TRN_ARCHEQUEDBindingSource.CancelEdit()
         ' RejectChanges undoes every pending change in these tables, including the PAIDAMT
