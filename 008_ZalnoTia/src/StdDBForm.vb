@@ -853,9 +853,12 @@ Partial Public Class StdDBForm
             AddHandler Detail.AddingNew, AddressOf Detail_AddingNew
             ' Mono: a grid given the lines of its parent's new row (or of its parent's new list) keeps
             ' the line its list stood on, which those lines may not have, and throws; out of New and
-            ' Edit, the list is first put on its first line.
+            ' Edit, the list is first put on its first line. A parent list given other lines (its own
+            ' parent moved) still stands where it stood, maybe past them, and its detail reading its
+            ' line there throws; it is put on its first line first.
             If m_MonoNewRowEditing IsNot Nothing AndAlso m_FirstLineLists.Add(Detail) Then
                 Dim ToFirstLine As EventHandler = Sub(sender As Object, e As EventArgs)
+                                                      If Parent.Count > 0 AndAlso (Parent.CurrencyManager.Position < 0 OrElse Parent.CurrencyManager.Position >= Parent.Count) Then m_MonoListPosition.SetValue(Parent.CurrencyManager, 0)
                                                       If Detail.Count > 0 AndAlso Not IsEditing() Then Detail.Position = 0
                                                   End Sub
                 For Each Handlers As Reflection.FieldInfo In {GetType(BindingManagerBase).GetField("onCurrentChangedHandler", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance),
