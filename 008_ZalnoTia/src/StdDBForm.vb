@@ -865,6 +865,19 @@ Partial Public Class StdDBForm
                                                               GetType(CurrencyManager).GetField("MetaDataChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)}
                     Handlers.SetValue(Parent.CurrencyManager, [Delegate].Combine(ToFirstLine, CType(Handlers.GetValue(Parent.CurrencyManager), [Delegate])))
                 Next
+                ' Mono: a detail list also takes its lines again when a value of its parent's row changes
+                ' (a total of the lines), which throws under a grid ending the edit of a line; it takes
+                ' them when its parent stands on another row.
+                Dim ItemChanged As Reflection.FieldInfo = GetType(BindingManagerBase).GetField("onCurrentItemChangedHandler", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Dim ParentRow As Func(Of DataRow) = Function() If(Parent.Position >= 0 AndAlso Parent.Position < Parent.Count, TryCast(Parent(Parent.Position), DataRowView)?.Row, Nothing)
+                Dim Listed As DataRow = ParentRow()
+                Dim OnlyOtherRow As Func(Of [Delegate], [Delegate]) = Function(Inner) If(Inner.Target IsNot Detail, Inner, New EventHandler(Sub(sender As Object, e As EventArgs)
+                                                                                                                                            If ParentRow() IsNot Nothing AndAlso ParentRow() Is Listed Then Return
+                                                                                                                                            Listed = ParentRow()
+                                                                                                                                            CType(Inner, EventHandler)(sender, e)
+                                                                                                                                        End Sub))
+                Dim Handled As [Delegate] = CType(ItemChanged.GetValue(Parent.CurrencyManager), [Delegate])
+                If Handled IsNot Nothing Then ItemChanged.SetValue(Parent.CurrencyManager, [Delegate].Combine(Handled.GetInvocationList().Select(OnlyOtherRow).ToArray()))
             End If
         Next
         For Each Grid As DataGridView In AllGrids(Me)
