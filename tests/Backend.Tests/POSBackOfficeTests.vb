@@ -186,35 +186,48 @@ Public Class POSBackOfficeTests
         Assert.Equal({31.8D, 31.8D}, {CDec(Tender.Cells("CURRAMTDataGridViewTextBoxColumn").Value), CDec(Tender.Cells("PAYAMTDataGridViewTextBoxColumn").Value)})
     End Sub
 
-    ' The summary of an outlet's month becomes its line, and the saved posting debits cash and
-    ' discount and credits sales and tax on the POS settings' accounts, balanced.
+    ' The summary of each outlet's month becomes its line; the saved posting, its second line then
+    ' edited (cash and tax one more), debits cash and discount and credits sales and tax on the POS
+    ' settings' accounts, balanced; a new posting follows at once.
     <Fact>
     Public Sub POSSalesArePosted()
         SetPOSAccounts()
-        Dim Outlet As Integer = NewOutlet()
+        Dim Outlets() As Integer = {NewOutlet(), NewOutlet()}
         Dim ds As New GALNODEXDataset
-        AddReceipt(ds, Outlet, 1, 1D, False, {1D, 2D, 10D, 2D})
+        AddReceipt(ds, Outlets(0), 1, 1D, False, {1D, 2D, 10D, 2D})
+        AddReceipt(ds, Outlets(1), 1, 0D, False, {2D, 1D, 5D, 0D})
         SM.SaveGALNODEXDataset(ds)
         Dim Screen As StdDBForm = OpenFromMenu("POS Sales Posting")
         Click(Screen, "tsbtnNew")
-        Ctl(Of ComboBox)(Screen, "FRWHNOComboBox").SelectedValue = Outlet
-        Ctl(Of ComboBox)(Screen, "TOWHNOComboBox").SelectedValue = Outlet
+        Ctl(Of ComboBox)(Screen, "FRWHNOComboBox").SelectedValue = Outlets(0)
+        Ctl(Of ComboBox)(Screen, "TOWHNOComboBox").SelectedValue = Outlets(1)
         SetPeriod(Screen, "FRDATEDateTimePicker", "TODATEDateTimePicker")
         GenerateSummary(Screen)
         Click(Screen, "tsbtnSave")
+        Dim PostNo As Integer = CInt(Ctl(Of TextBox)(Screen, "POSTSLNOTextBox").Text)
+        Screen.Close()
+        Screen = OpenFromMenu("POS Sales Posting")
+        Click(Screen, "BindingNavigatorMoveLastItem")
+        Assert.Equal(CStr(PostNo), Ctl(Of TextBox)(Screen, "POSTSLNOTextBox").Text)
+        Click(Screen, "tsbtnEdit")
+        Dim Lines As DataGridView = Ctl(Of DataGridView)(Screen, "TRN_POSTSLDDataGridView")
+        EditCell(Lines, 1, "CASHAMT", "6.3")
+        EditCell(Lines, 1, "TAXAMT", "1.3")
+        Click(Screen, "tsbtnSave")
         Assert.Empty(Messages)
         Assert.Equal(FormDBStatus.Browse, Screen.DBStatus)
+        Click(Screen, "tsbtnNew")
+        Assert.Equal({FormDBStatus.NewData, 0}, New Object() {Screen.DBStatus, Lines.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow)})
+        Click(Screen, "tsbtnCancel")
 
-        Dim PostNo As Integer = CInt(Ctl(Of TextBox)(Screen, "POSTSLNOTextBox").Text)
         SM.LoadCSPOSPOSTDataset(Today.AddDays(-1), Today.AddDays(1))
         Dim Saved As CSPOSPOSTDataset = SM.GetCSPOSPOSTDataset()
         Dim Head As DataRow = Saved.TRN_POSTSL.Select("POSTSLNO = " & PostNo).Single()
-        Assert.Equal({18.02D, 20D, 3D, 1.02D}, {"TCASHAMT", "TSALESAMT", "TDISCAMT", "TTAXAMT"}.Select(Function(c) CDec(Head(c))))
-        Dim Line As DataRow = Saved.TRN_POSTSLD.Select("POSTSLNO = " & PostNo).Single()
-        Assert.Equal(Outlet, CInt(Line("WHNO")))
+        Assert.Equal({24.32D, 25D, 3D, 2.32D}, {"TCASHAMT", "TSALESAMT", "TDISCAMT", "TTAXAMT"}.Select(Function(c) CDec(Head(c))))
+        Assert.Equal({Outlets(0) & " 18.02", Outlets(1) & " 6.3"}, Saved.TRN_POSTSLD.Select("POSTSLNO = " & PostNo, "POSTSLDNO").Select(Function(r) r("WHNO") & " " & CDec(r("CASHAMT")).ToString("0.##")))
         SM.LoadCSSummaryDataset(Today.Year - 1, Today.Year + 1)
         Dim Ledger = SM.GetCSSummaryDataset().TRN_ACCHISTORY.Select("TRANTYPE = 'POSTSL' AND TRAN_NO = " & PostNo)
-        Assert.Equal(New Dictionary(Of String, Decimal) From {{"2100", 18.02D}, {"7200", 3D}, {"6100", -20D}, {"4100", -1.02D}},
+        Assert.Equal(New Dictionary(Of String, Decimal) From {{"2100", 24.32D}, {"7200", 3D}, {"6100", -25D}, {"4100", -2.32D}},
                      Ledger.ToDictionary(Function(r) CStr(r("ACC_CODE")), Function(r) CDec(r("ACC_AMT"))))
     End Sub
 
@@ -284,56 +297,65 @@ Public Class POSBackOfficeTests
         Dim Item As String = NewItem(1D)
         Dim Screen As StdDBForm = OpenFromMenu("Distribution Order")
         Click(Screen, "tsbtnNew")
+        Ctl(Of TextBox)(Screen, "TRAN_CODETextBox").Text = "BODTO" & SM.GetKey("POSBOTEST")
         For i As Integer = 1 To 2
             Ctl(Of ComboBox)(Screen, "WH_NAMEComboBox").SelectedValue = Outlet
             Ctl(Of Button)(Screen, "btnAdd").PerformClick()
         Next
         Assert.Single(Ctl(Of DataGridView)(Screen, "TRN_DTOWHDataGridView").Rows)
         Dim Lines As DataGridView = Ctl(Of DataGridView)(Screen, "TRN_DTODDataGridView")
-        EditCell(Lines, AddLine(Lines), "DataGridViewTextBoxColumn8", Item)
-        Assert.False(EditCell(Lines, AddLine(Lines), "DataGridViewTextBoxColumn8", Item))
+        TypeLine(Lines, "ITEM_CODE", Item)
+        TypeLine(Lines, "ITEM_CODE", Item)
         Assert.Equal(2, Messages.Count)
         Assert.Matches("^Warehouse .*already added !$", Messages(0))
         Assert.Equal("Item already entered !", Messages(1))
+        Assert.True(Lines.IsCurrentCellInEditMode)
         Click(Screen, "tsbtnCancel")
     End Sub
 
-    ' A promotion of an item with a quantity-break rule, valid a year from the business date (a
-    ' second item line emptied of its code is gone); then edited, a repurchase tier under the rule.
+    ' A promotion of two items (typed in lines the Down key adds; a third line emptied of its item
+    ' code is gone) with a quantity-break rule, valid a year from the business date; then edited, its
+    ' second item changed and a repurchase tier under the rule; a new promotion follows at once.
     <Fact>
     Public Sub PromotionIsSaved()
-        Dim Item As String = NewItem(8D)
+        Dim ItemCodes() As String = {NewItem(8D), NewItem(6D), NewItem(4D)}
         Dim Code As String = "BOPRM" & SM.GetKey("POSBOTEST")
         Dim Screen As StdDBForm = OpenFromMenu("Promotion Setting")
         Click(Screen, "tsbtnNew")
         Ctl(Of TextBox)(Screen, "PRM_CODETextBox").Text = Code
-        Ctl(Of TextBox)(Screen, "PRM_NAMETextBox").Text = "Buy more of " & Item
+        Ctl(Of TextBox)(Screen, "PRM_NAMETextBox").Text = "Buy more of " & ItemCodes(0)
         Screen.ValidateChildren()
         Dim Items As DataGridView = Ctl(Of DataGridView)(Screen, "ItemsGridView")
+        For i As Integer = 0 To 1
+            GridTyping.Press(Items, "{DOWN}")
+            GridTyping.EditCell(Items, i, "ITEM_CODE", ItemCodes(i))
+        Next
         GridTyping.Press(Items, "{DOWN}")
-        EditCell(Items, 0, "ITEMCODEDataGridViewTextBoxColumn", Item)
-        GridTyping.EmptyItemCode(Items, AddLine(Items))
+        GridTyping.EmptyItemCode(Items, 2)
         Dim Rules As DataGridView = Ctl(Of DataGridView)(Screen, "RulesGridView")
-        Dim Rule As Integer = AddLine(Rules)
-        EditCell(Rules, Rule, "DataGridViewTextBoxColumn9", "5")
-        EditCell(Rules, Rule, "DataGridViewTextBoxColumn10", "10")
+        GridTyping.Press(Rules, "{DOWN}")
+        GridTyping.EditCell(Rules, 0, "TOQTY", "5")
+        GridTyping.EditCell(Rules, 0, "DISCOUNT", "10")
         Click(Screen, "tsbtnSave")
         Click(Screen, "tsbtnEdit")
+        GridTyping.EditCell(Items, 1, "ITEM_CODE", ItemCodes(2))
         Dim Tiers As DataGridView = Ctl(Of DataGridView)(Screen, "RepurchaseGridView")
-        Dim Tier As Integer = AddLine(Tiers)
-        EditCell(Tiers, Tier, "FRQTYDataGridViewTextBoxColumn", "6")
-        EditCell(Tiers, Tier, "TOQTYDataGridViewTextBoxColumn", "10")
-        EditCell(Tiers, Tier, "PRICEDataGridViewTextBoxColumn", "7")
+        GridTyping.Press(Tiers, "{DOWN}")
+        GridTyping.EditCell(Tiers, 0, "FRQTY", "6")
+        GridTyping.EditCell(Tiers, 0, "TOQTY", "10")
+        GridTyping.EditCell(Tiers, 0, "PRICE", "7")
         Click(Screen, "tsbtnSave")
         Assert.Empty(Messages)
         Assert.Equal(FormDBStatus.Browse, Screen.DBStatus)
+        Click(Screen, "tsbtnNew")
+        Assert.Equal({FormDBStatus.NewData, 0, 0}, New Object() {Screen.DBStatus, Items.RowCount, Rules.RowCount})
+        Click(Screen, "tsbtnCancel")
 
         SM.LoadGALNODEXPromoDataset()
         Dim Saved As GALNODEXPromoDataset = SM.GetGALNODEXPromoDataset()
         Dim Promo As DataRow = Saved.TRN_PROMO.Select("PRM_CODE = '" & Code & "'").Single()
         Assert.Equal(Today.AddDays(365), CDate(Promo("ENDDATE")).Date)
-        Dim PromoItem As DataRow = Saved.TRN_PROMOITM.Select("PRMNO = " & Promo("PRMNO")).Single()
-        Assert.Equal(Item, "BOI" & CInt(PromoItem("ITEM_NO")))
+        Assert.Equal({ItemCodes(0), ItemCodes(2)}, Saved.TRN_PROMOITM.Select("PRMNO = " & Promo("PRMNO"), "PRMITMNO").Select(Function(r) "BOI" & CInt(r("ITEM_NO"))))
         Dim SavedRule As DataRow = Saved.TRN_PRMRULES.Select("PRMNO = " & Promo("PRMNO")).Single()
         Assert.Equal({1D, 5D, 10D}, {"FRQTY", "TOQTY", "DISCOUNT"}.Select(Function(c) CDec(SavedRule(c))))
         Dim SavedTier As DataRow = Saved.TRN_PROMORP.Select("PRMRULENO = " & SavedRule("PRMRULENO")).Single()
@@ -447,31 +469,6 @@ Public Class POSBackOfficeTests
         Main.MainMenuStrip.Items.Cast(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripItem)()).Single(Function(i) i.Text = InText).PerformClick()
         Application.DoEvents()
         Return CType(Main.MdiChildren.Last(), StdDBForm)
-    End Function
-
-    ''' <summary>
-    ''' Adds a line to a detail grid as its new row does, through the grid's list (AddNew, which
-    ''' runs the screen's AddingNew), and returns its index. Mono's grid adds rows of its own for
-    ''' its new row, so that is turned off; and Mono's BindingSource refuses the row that an
-    ''' AddingNew handler has already put in the table, which lets the line stand.
-    ''' </summary>
-    Private Shared Function AddLine(ByVal Grid As DataGridView) As Integer
-        Grid.AllowUserToAddRows = False
-        Dim Source As BindingSource = CType(Grid.DataSource, BindingSource)
-        Dim Count As Integer = Source.Count
-        Try
-            Source.AddNew()
-        Catch ex As InvalidOperationException When Source.Count > Count
-        End Try
-        Return Source.Count - 1
-    End Function
-
-    ''' <summary>Types InText into a grid cell and leaves it; False when the screen refuses the entry.</summary>
-    Private Shared Function EditCell(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Column As String, ByVal InText As String) As Boolean
-        Grid.CurrentCell = Grid.Rows(Row).Cells(Column)
-        Grid.BeginEdit(True)
-        Grid.EditingControl.Text = InText
-        Return Grid.EndEdit()
     End Function
 
     ''' <summary>The period of an inquiry or a posting: the day before SaleDay and SaleDay.</summary>
