@@ -343,6 +343,7 @@ Public Class FmPromo
                 ElseIf MyRows.Length > 0 Then
                     CurView.BeginEdit()
                     CurView("ITEM_NO") = MyRows(0)("ITEM_NO")
+                    CurView("ITEM_NAME") = MyRows(0)("ITEM_NAME")
                     CurView.EndEdit()
                 Else
                     MsgBox("Item not found !")

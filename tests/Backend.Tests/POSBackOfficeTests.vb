@@ -313,8 +313,8 @@ Public Class POSBackOfficeTests
         Click(Screen, "tsbtnCancel")
     End Sub
 
-    ' A promotion of two items (typed in lines the Down key adds; a third line emptied of its item
-    ' code is gone) with a quantity-break rule, valid a year from the business date; then edited, its
+    ' A promotion of two items (their codes typed in lines the Down key adds, stored with their
+    ' names; a third line emptied of its code is gone) with a quantity-break rule, valid a year from the business date; then edited, its
     ' second item changed and a repurchase tier under the rule; a new promotion follows at once.
     <Fact>
     Public Sub PromotionIsSaved()
@@ -355,7 +355,7 @@ Public Class POSBackOfficeTests
         Dim Saved As GALNODEXPromoDataset = SM.GetGALNODEXPromoDataset()
         Dim Promo As DataRow = Saved.TRN_PROMO.Select("PRM_CODE = '" & Code & "'").Single()
         Assert.Equal(Today.AddDays(365), CDate(Promo("ENDDATE")).Date)
-        Assert.Equal({ItemCodes(0), ItemCodes(2)}, Saved.TRN_PROMOITM.Select("PRMNO = " & Promo("PRMNO"), "PRMITMNO").Select(Function(r) "BOI" & CInt(r("ITEM_NO"))))
+        Assert.Equal({ItemCodes(0), ItemCodes(2)}.Select(Function(c) c & " Item " & c.Substring(3)), Saved.TRN_PROMOITM.Select("PRMNO = " & Promo("PRMNO"), "PRMITMNO").Select(Function(r) "BOI" & CInt(r("ITEM_NO")) & " " & CStr(r("ITEM_NAME"))))
         Dim SavedRule As DataRow = Saved.TRN_PRMRULES.Select("PRMNO = " & Promo("PRMNO")).Single()
         Assert.Equal({1D, 5D, 10D}, {"FRQTY", "TOQTY", "DISCOUNT"}.Select(Function(c) CDec(SavedRule(c))))
         Dim SavedTier As DataRow = Saved.TRN_PROMORP.Select("PRMRULENO = " & SavedRule("PRMRULENO")).Single()
