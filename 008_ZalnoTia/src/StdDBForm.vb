@@ -887,6 +887,8 @@ Partial Public Class StdDBForm
             AddHandler Grid.UserAddedRow, AddressOf Grid_UserAddedRow
             RemoveHandler Grid.CellBeginEdit, AddressOf Grid_CellBeginEdit
             AddHandler Grid.CellBeginEdit, AddressOf Grid_CellBeginEdit
+            RemoveHandler Grid.MouseDown, AddressOf Grid_MouseDown
+            AddHandler Grid.MouseDown, AddressOf Grid_MouseDown
         Next
     End Sub
 
@@ -954,6 +956,14 @@ Partial Public Class StdDBForm
 
     Private Sub Grid_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
         m_UntypedLine = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Mono: a grid clicked while the tab control holds the focus (a Tab out of the grid's last cell)
+    ''' does not take it, and the keys typed then go to the tab control.
+    ''' </summary>
+    Private Sub Grid_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If Not CType(sender, DataGridView).ContainsFocus Then CType(sender, DataGridView).Focus()
     End Sub
 
     Private Sub DetailParent_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
