@@ -315,7 +315,8 @@ Public Class POSBackOfficeTests
 
     ' A promotion of two items (their codes typed in lines the Down key adds, stored with their
     ' names; a third line emptied of its code is gone) with a quantity-break rule, valid a year from the business date; then edited, its
-    ' second item changed and a repurchase tier under the rule; a new promotion follows at once.
+    ' second item changed and a repurchase tier under the rule; a new promotion follows at once, and
+    ' moving back from it shows the lines again.
     <Fact>
     Public Sub PromotionIsSaved()
         Dim ItemCodes() As String = {NewItem(8D), NewItem(6D), NewItem(4D)}
@@ -350,6 +351,8 @@ Public Class POSBackOfficeTests
         Click(Screen, "tsbtnNew")
         Assert.Equal({FormDBStatus.NewData, 0, 0}, New Object() {Screen.DBStatus, Items.RowCount, Rules.RowCount})
         Click(Screen, "tsbtnCancel")
+        Click(Screen, "BindingNavigatorMoveFirstItem")
+        Assert.Equal({Code, "2 1 1"}, {Ctl(Of TextBox)(Screen, "PRM_CODETextBox").Text, Items.RowCount & " " & Rules.RowCount & " " & Tiers.RowCount})
 
         SM.LoadGALNODEXPromoDataset()
         Dim Saved As GALNODEXPromoDataset = SM.GetGALNODEXPromoDataset()
