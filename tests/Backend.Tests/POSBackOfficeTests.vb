@@ -314,9 +314,9 @@ Public Class POSBackOfficeTests
     End Sub
 
     ' A promotion of two items (their codes typed in lines the Down key adds, stored with their
-    ' names; a third line emptied of its code is gone) with a quantity-break rule, valid a year from the business date; then edited, its
-    ' second item changed and a repurchase tier under the rule; a new promotion follows at once, and
-    ' moving back from it shows the lines again.
+    ' names; a third line emptied of its code is gone) with a quantity-break rule, valid a year from
+    ' the business date; then edited, its second item changed and a repurchase tier under the rule;
+    ' a new promotion follows at once, and moving back from it shows the lines again.
     <Fact>
     Public Sub PromotionIsSaved()
         Dim ItemCodes() As String = {NewItem(8D), NewItem(6D), NewItem(4D)}
@@ -329,22 +329,22 @@ Public Class POSBackOfficeTests
         Dim Items As DataGridView = Ctl(Of DataGridView)(Screen, "ItemsGridView")
         For i As Integer = 0 To 1
             GridTyping.Press(Items, "{DOWN}")
-            GridTyping.EditCell(Items, i, "ITEM_CODE", ItemCodes(i))
+            EditCell(Items, i, "ITEM_CODE", ItemCodes(i))
         Next
         GridTyping.Press(Items, "{DOWN}")
         GridTyping.EmptyItemCode(Items, 2)
         Dim Rules As DataGridView = Ctl(Of DataGridView)(Screen, "RulesGridView")
         GridTyping.Press(Rules, "{DOWN}")
-        GridTyping.EditCell(Rules, 0, "TOQTY", "5")
-        GridTyping.EditCell(Rules, 0, "DISCOUNT", "10")
+        EditCell(Rules, 0, "TOQTY", "5")
+        EditCell(Rules, 0, "DISCOUNT", "10")
         Click(Screen, "tsbtnSave")
         Click(Screen, "tsbtnEdit")
-        GridTyping.EditCell(Items, 1, "ITEM_CODE", ItemCodes(2))
+        EditCell(Items, 1, "ITEM_CODE", ItemCodes(2))
         Dim Tiers As DataGridView = Ctl(Of DataGridView)(Screen, "RepurchaseGridView")
         GridTyping.Press(Tiers, "{DOWN}")
-        GridTyping.EditCell(Tiers, 0, "FRQTY", "6")
-        GridTyping.EditCell(Tiers, 0, "TOQTY", "10")
-        GridTyping.EditCell(Tiers, 0, "PRICE", "7")
+        EditCell(Tiers, 0, "FRQTY", "6")
+        EditCell(Tiers, 0, "TOQTY", "10")
+        EditCell(Tiers, 0, "PRICE", "7")
         Click(Screen, "tsbtnSave")
         Assert.Empty(Messages)
         Assert.Equal(FormDBStatus.Browse, Screen.DBStatus)
