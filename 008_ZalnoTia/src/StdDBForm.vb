@@ -871,11 +871,13 @@ Partial Public Class StdDBForm
                 Dim ItemChanged As Reflection.FieldInfo = GetType(BindingManagerBase).GetField("onCurrentItemChangedHandler", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Dim ParentRow As Func(Of DataRow) = Function() If(Parent.Position >= 0 AndAlso Parent.Position < Parent.Count, TryCast(Parent(Parent.Position), DataRowView)?.Row, Nothing)
                 Dim Listed As DataRow = ParentRow()
-                Dim OnlyOtherRow As Func(Of [Delegate], [Delegate]) = Function(Inner) If(Inner.Target IsNot Detail, Inner, New EventHandler(Sub(sender As Object, e As EventArgs)
-                                                                                                                                            If ParentRow() IsNot Nothing AndAlso ParentRow() Is Listed Then Return
-                                                                                                                                            Listed = ParentRow()
-                                                                                                                                            CType(Inner, EventHandler)(sender, e)
-                                                                                                                                        End Sub))
+                Dim OnlyOtherRow As Func(Of [Delegate], [Delegate]) =
+                    Function(Inner) If(Inner.Target IsNot Detail, Inner, New EventHandler(
+                        Sub(sender As Object, e As EventArgs)
+                            If ParentRow() IsNot Nothing AndAlso ParentRow() Is Listed Then Return
+                            Listed = ParentRow()
+                            CType(Inner, EventHandler)(sender, e)
+                        End Sub))
                 Dim Handled As [Delegate] = CType(ItemChanged.GetValue(Parent.CurrencyManager), [Delegate])
                 If Handled IsNot Nothing Then ItemChanged.SetValue(Parent.CurrencyManager, [Delegate].Combine(Handled.GetInvocationList().Select(OnlyOtherRow).ToArray()))
             End If
