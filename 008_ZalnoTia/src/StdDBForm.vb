@@ -853,15 +853,33 @@ Partial Public Class StdDBForm
             AddHandler Detail.AddingNew, AddressOf Detail_AddingNew
             ' Mono: a grid given the lines of its parent's new row (or of its parent's new list) keeps
             ' the line its list stood on, which those lines may not have, and throws; out of New and
-            ' Edit, the list is first put on its first line.
+            ' Edit, the list is first put on its first line. A parent list given other lines (its own
+            ' parent moved) still stands where it stood, maybe past them, and its detail reading its
+            ' line there throws; it is put on its first line first.
             If m_MonoNewRowEditing IsNot Nothing AndAlso m_FirstLineLists.Add(Detail) Then
                 Dim ToFirstLine As EventHandler = Sub(sender As Object, e As EventArgs)
+                                                      If Parent.Count > 0 AndAlso (Parent.CurrencyManager.Position < 0 OrElse Parent.CurrencyManager.Position >= Parent.Count) Then m_MonoListPosition.SetValue(Parent.CurrencyManager, 0)
                                                       If Detail.Count > 0 AndAlso Not IsEditing() Then Detail.Position = 0
                                                   End Sub
                 For Each Handlers As Reflection.FieldInfo In {GetType(BindingManagerBase).GetField("onCurrentChangedHandler", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance),
                                                               GetType(CurrencyManager).GetField("MetaDataChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)}
                     Handlers.SetValue(Parent.CurrencyManager, [Delegate].Combine(ToFirstLine, CType(Handlers.GetValue(Parent.CurrencyManager), [Delegate])))
                 Next
+                ' Mono: a detail list also takes its lines again when a value of its parent's row changes
+                ' (a total of the lines), which throws under a grid ending the edit of a line; it takes
+                ' them when its parent stands on another row.
+                Dim ItemChanged As Reflection.FieldInfo = GetType(BindingManagerBase).GetField("onCurrentItemChangedHandler", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Dim ParentRow As Func(Of DataRow) = Function() If(Parent.Position >= 0 AndAlso Parent.Position < Parent.Count, TryCast(Parent(Parent.Position), DataRowView)?.Row, Nothing)
+                Dim Listed As DataRow = ParentRow()
+                Dim OnlyOtherRow As Func(Of [Delegate], [Delegate]) =
+                    Function(Inner) If(Inner.Target IsNot Detail, Inner, New EventHandler(
+                        Sub(sender As Object, e As EventArgs)
+                            If ParentRow() IsNot Nothing AndAlso ParentRow() Is Listed Then Return
+                            Listed = ParentRow()
+                            CType(Inner, EventHandler)(sender, e)
+                        End Sub))
+                Dim Handled As [Delegate] = CType(ItemChanged.GetValue(Parent.CurrencyManager), [Delegate])
+                If Handled IsNot Nothing Then ItemChanged.SetValue(Parent.CurrencyManager, [Delegate].Combine(Handled.GetInvocationList().Select(OnlyOtherRow).ToArray()))
             End If
         Next
         For Each Grid As DataGridView In AllGrids(Me)
@@ -871,6 +889,8 @@ Partial Public Class StdDBForm
             AddHandler Grid.UserAddedRow, AddressOf Grid_UserAddedRow
             RemoveHandler Grid.CellBeginEdit, AddressOf Grid_CellBeginEdit
             AddHandler Grid.CellBeginEdit, AddressOf Grid_CellBeginEdit
+            RemoveHandler Grid.MouseDown, AddressOf Grid_MouseDown
+            AddHandler Grid.MouseDown, AddressOf Grid_MouseDown
         Next
     End Sub
 
@@ -938,6 +958,14 @@ Partial Public Class StdDBForm
 
     Private Sub Grid_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
         m_UntypedLine = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Mono: a grid clicked while the tab control holds the focus (a Tab out of the grid's last cell)
+    ''' does not take it, and the keys typed then go to the tab control.
+    ''' </summary>
+    Private Sub Grid_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If Not CType(sender, DataGridView).ContainsFocus Then CType(sender, DataGridView).Focus()
     End Sub
 
     Private Sub DetailParent_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
