@@ -474,9 +474,13 @@ Partial Public Class StdDBForm
             Array.ForEach(Grids, Sub(g) g.AllowUserToAddRows = True)
         End If
         m_UntypedLine = Nothing
+        For Each Grid As DataGridView In AllGrids(Me)
+            DropUntypedLine(Grid)
+        Next
         If m_DBStatus = FormDBStatus.NewData OrElse m_DBStatus = FormDBStatus.EDIT Then
             RaiseEvent BeforeValidateSave(Me, EventArgs.Empty)
-            Dim Valid As Boolean = ValidateChildren(ValidationConstraints.Enabled)
+            ' Mono: a grid validated does not end the edit of its cell (a check box just clicked), as .NET Framework's does.
+            Dim Valid As Boolean = AllGrids(Me).All(Function(g) g.EndEdit(DataGridViewDataErrorContexts.LeaveControl)) AndAlso ValidateChildren(ValidationConstraints.Enabled)
             RaiseEvent AfterValidateSave(Me, EventArgs.Empty)
             If Not Valid Then Return
         End If
@@ -871,6 +875,12 @@ Partial Public Class StdDBForm
             AddHandler Grid.UserAddedRow, AddressOf Grid_UserAddedRow
             RemoveHandler Grid.CellBeginEdit, AddressOf Grid_CellBeginEdit
             AddHandler Grid.CellBeginEdit, AddressOf Grid_CellBeginEdit
+            RemoveHandler Grid.RowLeave, AddressOf Grid_RowLeave
+            AddHandler Grid.RowLeave, AddressOf Grid_RowLeave
+            RemoveHandler Grid.RowEnter, AddressOf Grid_RowEnter
+            AddHandler Grid.RowEnter, AddressOf Grid_RowEnter
+            RemoveHandler Grid.Leave, AddressOf Grid_Leave
+            AddHandler Grid.Leave, AddressOf Grid_Leave
         Next
     End Sub
 
@@ -918,7 +928,16 @@ Partial Public Class StdDBForm
     Private Sub Grid_UserAddedRow(ByVal sender As Object, ByVal e As DataGridViewRowEventArgs)
         Dim Grid As DataGridView = CType(sender, DataGridView)
         Dim Lines As BindingSource = TryCast(Grid.DataSource, BindingSource)
-        If m_MonoNewRowEditing Is Nothing OrElse Lines Is Nothing OrElse m_GridRow Is Nothing Then Return
+        If m_MonoNewRowEditing Is Nothing OrElse Lines Is Nothing Then Return
+        If m_GridRow Is Nothing Then
+            ' The list's own new row (no AddingNew handler of the screen) is the line (OwnLine).
+            Dim Own As DataRowView = If(Lines.Count = 0, Nothing, TryCast(Lines(Lines.Count - 1), DataRowView))
+            If Own Is Nothing OrElse Not Own.IsNew Then Return
+            m_MonoNewRowEditing.SetValue(Grid, False)
+            Grid.AllowUserToAddRows = False
+            m_OwnLines.Add(Own.Row)
+            Return
+        End If
         Grid.AllowUserToAddRows = False
         Lines.CancelEdit()
         ' A grid clearing its lines for a reset of its list passes its new-row line: no line is kept.
@@ -938,6 +957,60 @@ Partial Public Class StdDBForm
 
     Private Sub Grid_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
         m_UntypedLine = Nothing
+        If OwnLine(CType(sender, DataGridView)) IsNot Nothing Then CType(sender, DataGridView).AllowUserToAddRows = True
+    End Sub
+
+    ''' <summary>
+    ''' Mono: a list without an AddingNew handler of the screen makes its own new row as its grid's
+    ''' new-row line is entered; Mono's grid keeps it as that line, and drops it, or fails, as the
+    ''' line is left. Here it is a line (Grid_UserAddedRow), with the grid's new-row line off until a
+    ''' cell of it is edited. Typed, it is added to its table as the grid leaves it, as .NET
+    ''' Framework's grid adds it (with its list's events held: Mono's grid would show it twice);
+    ''' left untyped, it is dropped, as there, once the grid stands on another line (Grid_RowEnter),
+    ''' or is left, or the screen saved.
+    ''' </summary>
+    Private ReadOnly m_OwnLines As New HashSet(Of DataRow)
+
+    ''' <summary>The list's own new row of InGrid's new-row line, not yet added to its table; else Nothing.</summary>
+    Private Function OwnLine(ByVal InGrid As DataGridView) As DataRowView
+        Dim Lines As BindingSource = TryCast(InGrid.DataSource, BindingSource)
+        Dim Last As DataRowView = If(Lines Is Nothing OrElse Lines.Count = 0, Nothing, TryCast(Lines(Lines.Count - 1), DataRowView))
+        Return If(Last IsNot Nothing AndAlso Last.IsNew AndAlso m_OwnLines.Contains(Last.Row), Last, Nothing)
+    End Function
+
+    Private Sub Grid_RowLeave(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+        Dim Grid As DataGridView = CType(sender, DataGridView)
+        Dim Lines As BindingSource = TryCast(Grid.DataSource, BindingSource)
+        If OwnLine(Grid) Is Nothing OrElse Lines.Position <> Lines.Count - 1 OrElse CBool(m_MonoNewRowEditing.GetValue(Grid)) Then Return
+        If Not Grid.AllowUserToAddRows Then
+            ' Untyped: off its position, the list moved to another line does not add it.
+            m_MonoListPosition.SetValue(Lines.CurrencyManager, -1)
+            Return
+        End If
+        Dim Line As DataRow = OwnLine(Grid).Row
+        Lines.RaiseListChangedEvents = False
+        Try
+            Lines.EndEdit()
+        Finally
+            Lines.RaiseListChangedEvents = True
+        End Try
+        m_OwnLines.Remove(Line)
+    End Sub
+
+    Private Sub Grid_RowEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+        If e.RowIndex <> CType(sender, DataGridView).Rows.Count - 1 Then DropUntypedLine(CType(sender, DataGridView))
+    End Sub
+
+    Private Sub Grid_Leave(ByVal sender As Object, ByVal e As EventArgs)
+        DropUntypedLine(CType(sender, DataGridView))
+    End Sub
+
+    Private Sub DropUntypedLine(ByVal InGrid As DataGridView)
+        Dim Line As DataRowView = OwnLine(InGrid)
+        If Line Is Nothing OrElse InGrid.AllowUserToAddRows Then Return
+        m_OwnLines.Remove(Line.Row)
+        Line.CancelEdit()
+        InGrid.AllowUserToAddRows = True
     End Sub
 
     Private Sub DetailParent_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
