@@ -46,14 +46,13 @@ Public Class SecurityTests
         Dim Security As StdDBForm = OpenFromMenu(LogInAsAdmin(), "Security Settings")
         Click(Security, "tsbtnNew")
         Ctl(Of TextBox)(Security, "ROLE_NAMETextBox").Text = Role
-        Dim Users As DataGridView = Ctl(Of DataGridView)(Security, "MST_USERDataGridView")
-        EditCell(Users, AddLine(Users), "USERIDDataGridViewTextBoxColumn", Environment.UserName)
+        GridTyping.TypeLine(Ctl(Of DataGridView)(Security, "MST_USERDataGridView"), "USERID", Environment.UserName)
         Dim Rights As DataGridView = Ctl(Of DataGridView)(Security, "MST_ROLEFORMDataGridView")
-        Dim Line As DataGridViewRow = Rights.Rows(AddLine(Rights))
-        GridTyping.PickCombo(Rights, Line.Index, "FORMNO", "POS User Setting")
+        Dim Line As DataGridViewRow = Rights.Rows(GridTyping.TypeLine(Rights, "FORMNO", "POS User Setting"))
         Assert.Equal("POS User Setting", Line.Cells("FORMNODataGridViewComboBoxColumn").FormattedValue)
-        Line.Cells("ALLOWDELDataGridViewCheckBoxColumn").Value = False
-        Line.Cells("ALLOWPRNDataGridViewCheckBoxColumn").Value = False
+        ' The Delete and Print boxes, ticked as the line starts, are clicked off.
+        GridTyping.ClickCell(Rights, Line.Index, "ALLOW_DEL")
+        GridTyping.ClickCell(Rights, Line.Index, "ALLOW_PRN")
         Click(Security, "tsbtnSave")
         Assert.Empty(Messages)
         Assert.Equal(FormDBStatus.Browse, Security.DBStatus)
@@ -72,15 +71,14 @@ Public Class SecurityTests
         RemoveWindowsUser()
     End Sub
 
-    ' A user line without a user ID is refused on save, and nothing of the role is stored.
+    ' A user line without a user ID (a blank typed) is refused on save, and nothing of the role is stored.
     <Fact>
     Public Sub EmptyUserIdIsRefused()
         Dim Role As String = "Nobody " & Server.SystemManager.GetKey("SECTEST")
         Dim Security As StdDBForm = OpenFromMenu(LogInAsAdmin(), "Security Settings")
         Click(Security, "tsbtnNew")
         Ctl(Of TextBox)(Security, "ROLE_NAMETextBox").Text = Role
-        Dim Users As DataGridView = Ctl(Of DataGridView)(Security, "MST_USERDataGridView")
-        EditCell(Users, AddLine(Users), "USERIDDataGridViewTextBoxColumn", "")
+        GridTyping.TypeLine(Ctl(Of DataGridView)(Security, "MST_USERDataGridView"), "USERID", " ")
         Click(Security, "tsbtnSave")
         Assert.Equal({"User ID required !"}, Messages)
         Assert.Equal(FormDBStatus.NewData, Security.DBStatus)
@@ -131,25 +129,6 @@ Public Class SecurityTests
         Application.DoEvents()
         Return CType(InMain.MdiChildren.Last(), StdDBForm)
     End Function
-
-    ''' <summary>
-    ''' Adds a line to a detail grid as its new row does, through the grid's list (AddNew), and
-    ''' returns its index. Mono's grid adds rows of its own for its new row, so that is turned off.
-    ''' </summary>
-    Private Shared Function AddLine(ByVal Grid As DataGridView) As Integer
-        Grid.AllowUserToAddRows = False
-        Dim Source As BindingSource = CType(Grid.DataSource, BindingSource)
-        Source.AddNew()
-        Return Source.Count - 1
-    End Function
-
-    ''' <summary>Types InText into a grid cell and leaves it.</summary>
-    Private Shared Sub EditCell(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Column As String, ByVal InText As String)
-        Grid.CurrentCell = Grid.Rows(Row).Cells(Column)
-        Grid.BeginEdit(True)
-        Grid.EditingControl.Text = InText
-        Grid.EndEdit()
-    End Sub
 
     Private Shared Sub Click(ByVal F As Form, ByVal InName As String)
         Ctl(Of ToolStrip)(F, "BindingNavigator1").Items(InName).PerformClick()
