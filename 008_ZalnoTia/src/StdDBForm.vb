@@ -474,9 +474,6 @@ Partial Public Class StdDBForm
             Array.ForEach(Grids, Sub(g) g.AllowUserToAddRows = True)
         End If
         m_UntypedLine = Nothing
-        For Each Grid As DataGridView In AllGrids(Me)
-            DropUntypedLine(Grid)
-        Next
         If m_DBStatus = FormDBStatus.NewData OrElse m_DBStatus = FormDBStatus.EDIT Then
             RaiseEvent BeforeValidateSave(Me, EventArgs.Empty)
             ' Mono: a grid validated does not end the edit of its cell (a check box just clicked), as .NET Framework's does.
@@ -484,6 +481,14 @@ Partial Public Class StdDBForm
             RaiseEvent AfterValidateSave(Me, EventArgs.Empty)
             If Not Valid Then Return
         End If
+        For Each Grid As DataGridView In AllGrids(Me)
+            DropUntypedLine(Grid)
+            Try
+                AddOwnLine(Grid)
+            Catch ex As DataException
+                ' A line that cannot be added yet is left to the screen's save, which tells why.
+            End Try
+        Next
         Dim ce As New System.ComponentModel.CancelEventArgs
         RaiseEvent BeforesbtnSaveclick(Me, ce)
         If ce.Cancel Then Return
@@ -981,20 +986,26 @@ Partial Public Class StdDBForm
     Private Sub Grid_RowLeave(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
         Dim Grid As DataGridView = CType(sender, DataGridView)
         Dim Lines As BindingSource = TryCast(Grid.DataSource, BindingSource)
-        If OwnLine(Grid) Is Nothing OrElse Lines.Position <> Lines.Count - 1 OrElse CBool(m_MonoNewRowEditing.GetValue(Grid)) Then Return
-        If Not Grid.AllowUserToAddRows Then
+        If OwnLine(Grid) IsNot Nothing AndAlso Not Grid.AllowUserToAddRows AndAlso Lines.Position = Lines.Count - 1 AndAlso Not CBool(m_MonoNewRowEditing.GetValue(Grid)) Then
             ' Untyped: off its position, the list moved to another line does not add it.
             m_MonoListPosition.SetValue(Lines.CurrencyManager, -1)
-            Return
+        Else
+            AddOwnLine(Grid)
         End If
-        Dim Line As DataRow = OwnLine(Grid).Row
+    End Sub
+
+    ''' <summary>Adds InGrid's own line, typed and current, to its table.</summary>
+    Private Sub AddOwnLine(ByVal InGrid As DataGridView)
+        Dim Lines As BindingSource = TryCast(InGrid.DataSource, BindingSource)
+        Dim Line As DataRowView = OwnLine(InGrid)
+        If Line Is Nothing OrElse Not InGrid.AllowUserToAddRows OrElse Lines.Position <> Lines.Count - 1 OrElse CBool(m_MonoNewRowEditing.GetValue(InGrid)) Then Return
         Lines.RaiseListChangedEvents = False
         Try
             Lines.EndEdit()
         Finally
             Lines.RaiseListChangedEvents = True
         End Try
-        m_OwnLines.Remove(Line)
+        m_OwnLines.Remove(Line.Row)
     End Sub
 
     Private Sub Grid_RowEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
