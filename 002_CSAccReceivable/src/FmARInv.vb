@@ -732,7 +732,8 @@ Public Class FmARInv
     ''' 10 puts DISCDATE 10 days after the new date.
     ''' </summary>
     Private Sub INVDATEDateTimePicker_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles INVDATEDateTimePicker.ValueChanged
-        If SkipAssignTaxCode Then
+        ' In browse the binding's own setting of the date changes nothing.
+        If CheckSkipValidate() OrElse SkipAssignTaxCode Then
             Exit Sub
         End If
         Dim CurRow As DataRowView = TRN_ARINVBindingSource.Current
@@ -819,6 +820,8 @@ Public Class FmARInv
                             CurRowChild("PRICEWTAX") = CDec(CurRowChild("UNIT_PRICE")) + CDec(CurRowChild("TAX_AMT1"))
 
                             TRN_ARINVDDataGridView.CurrentCell.Value = dlg.ItemCode
+                            ' The edit box shows the picked code too, as the end of the edit writes its text back.
+                            txt.Text = dlg.ItemCode
                             TRN_ARINVDDataGridView.EndEdit()
                             CurRowChild.EndEdit()
                         End If
