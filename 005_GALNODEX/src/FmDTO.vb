@@ -301,9 +301,10 @@ Public Class FmDTO
                         If dr.Length > 0 Then
                             drv.BeginEdit()
                             drv("ITEM_NO") = dr(0)("ITEM_NO")
+                            drv("ITEM_NAME") = dr(0)("ITEM_NAME")
                             drv("UNIT_PRICE") = dr(0)("UNIT_PRICE")
-                            ' The found item's number, price and cost overwrite the line's; the
-                            ' code typed stays as entered.
+                            ' The found item's number, name, price and cost overwrite the line's;
+                            ' the code typed stays as entered.
                             drv("STD_COST") = dr(0)("STD_COST")
                             drv.EndEdit()
                         Else
@@ -370,9 +371,12 @@ Public Class FmDTO
                             drv.BeginEdit()
                             drv("ITEM_CODE") = f.ItemCode
                             drv("ITEM_NO") = f.ItemNo
+                            drv("ITEM_NAME") = f.ItemName
                             drv("UNIT_PRICE") = f.Price
                             drv("STD_COST") = f.Cost
                             drv.EndEdit()
+                            ' The edit box shows the picked code too, as the end of the edit writes its text back.
+                            txt.Text = f.ItemCode
                             ' New lines start from MST_ITEMSBindingSource.Current, so the next
                             ' added line defaults to the item just picked.
                             MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITEM_NO", f.ItemNo)
