@@ -906,7 +906,23 @@ Partial Public Class StdDBForm
     ''' current cell, ends the adding; the list's move to the line would then ask for another line.
     ''' </summary>
     Private Sub Grid_RowsRemoved(ByVal sender As Object, ByVal e As DataGridViewRowsRemovedEventArgs)
-        If m_MonoNewRowEditing IsNot Nothing AndAlso InUserAddedRow() Then m_MonoNewRowEditing.SetValue(sender, True)
+        If m_MonoNewRowEditing IsNot Nothing AndAlso InUserAddedRow() Then m_MonoNewRowEditing.SetValue(sender, True) : m_ClearedGrids.Add(CType(sender, DataGridView))
+    End Sub
+
+    ''' <summary>The grids that lost their lines while a grid added a line (Grid_RowsRemoved).</summary>
+    Private ReadOnly m_ClearedGrids As New HashSet(Of DataGridView)
+
+    ''' <summary>
+    ''' Mono: another grid, whose lines went as its list followed the added line, is given its
+    ''' new-row line back (taken for an adding grid, it would show none).
+    ''' </summary>
+    Private Sub GiveBackNewRowLines(ByVal InAdding As DataGridView)
+        m_ClearedGrids.Remove(InAdding)
+        For Each Other As DataGridView In m_ClearedGrids
+            m_MonoNewRowEditing.SetValue(Other, False)
+            If Other.AllowUserToAddRows Then Other.AllowUserToAddRows = False : Other.AllowUserToAddRows = True
+        Next
+        m_ClearedGrids.Clear()
     End Sub
 
     ''' <summary>
@@ -928,6 +944,7 @@ Partial Public Class StdDBForm
         Grid.AllowUserToAddRows = True
         m_UntypedLine = m_GridRow
         m_GridRow = Nothing
+        GiveBackNewRowLines(Grid)
     End Sub
 
     ''' <summary>
