@@ -139,6 +139,7 @@ Public Class ReceivablesTests
         S.Choose(F, "TAX_CODE2ComboBox", M.Tax2)
         Dim First As DataRowView = PickItem(F, M.Item)
         Assert.Equal(M.Tax, First("TAX_CODE1"))
+        Assert.Equal(M.Item, First("ITEM_CODE"))
         Assert.Equal("Item " & M.Item, First("ITEM_NAME"))
         Assert.Equal(100D, CDec(First("UNIT_PRICE")))
         Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
@@ -487,11 +488,11 @@ Public Class ReceivablesTests
         Return CType(Grid.Rows(GridTyping.TypeLine(Grid, "ITEM_CODE", InItem, "UNIT_PRICE", InPrice)).DataBoundItem, DataRowView)
     End Function
 
-    ''' <summary>A line typed into the new-row line: Space on its Item# cell; the item is found in the dialog by its code and taken with Enter.</summary>
+    ''' <summary>A line typed into the new-row line: the code but its last letter, then Space on its Item# cell; the item is found in the dialog by its code and taken with Enter.</summary>
     Private Function PickItem(ByVal F As StdDBForm, ByVal InItem As String) As DataRowView
         Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
         Dim Row As Integer
-        S.Answer(Sub() Row = GridTyping.TypeLine(Grid, "ITEM_CODE", InItem & " "),
+        S.Answer(Sub() Row = GridTyping.TypeLine(Grid, "ITEM_CODE", InItem.Remove(InItem.Length - 1) & " "),
                  InDialog:=Sub(D)
                                S.Ctl(Of TextBox)(D, "TextBox1").Text = InItem
                                S.Key(S.Ctl(Of TextBox)(D, "TextBox1"), Keys.Space Or Keys.Control)
