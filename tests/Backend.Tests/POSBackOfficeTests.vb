@@ -244,8 +244,9 @@ Public Class POSBackOfficeTests
         Click(Screen, "tsbtnCancel")
     End Sub
 
-    ' An order from a warehouse to two outlets with two item lines is stored with its amount,
-    ' the sum of quantity times price; a third line emptied of its item code is gone, alone.
+    ' An order from a warehouse to two outlets with two item lines (each with its item's name) is
+    ' stored with its amount, the sum of quantity times price; a third line emptied of its item code
+    ' is gone, alone.
     <Fact>
     Public Sub DistributionOrderIsSaved()
         Dim Source As Integer = NewOutlet()
@@ -274,7 +275,8 @@ Public Class POSBackOfficeTests
         Dim Order As DataRow = Saved.TRN_DTO.Select("TRAN_CODE = '" & Code & "'").Single()
         Assert.Equal({Source, 17}, {CInt(Order("WHNO")), CInt(Order("DTO_AMT"))})
         Assert.Equal(Targets, Saved.TRN_DTOWH.Select("DTONO = " & Order("DTONO"), "WHNO").Select(Function(r) CInt(r("WHNO"))))
-        Assert.Equal({Items(0) & " 3", Items(1) & " 2"}, Saved.TRN_DTOD.Select("DTONO = " & Order("DTONO"), "DTODNO").Select(Function(r) r("ITEM_CODE") & " " & r("QTY")))
+        Assert.Equal({Items(0) & " Item " & Items(0).Substring(3) & " 3", Items(1) & " Item " & Items(1).Substring(3) & " 2"},
+                     Saved.TRN_DTOD.Select("DTONO = " & Order("DTONO"), "DTODNO").Select(Function(r) r("ITEM_CODE") & " " & r("ITEM_NAME") & " " & r("QTY")))
     End Sub
 
     ' An order takes an outlet and an item once: the same outlet or item again is refused.
