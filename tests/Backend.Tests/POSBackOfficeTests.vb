@@ -16,7 +16,7 @@ Public Class POSBackOfficeTests
     Private ReadOnly Opened As New List(Of Form)
     ''' <summary>The texts of the message boxes shown (each closed at once, as if OK were clicked).</summary>
     Private ReadOnly Messages As New List(Of String)
-    Private ReadOnly MessageWatch As New Timer With {.Interval = 100}
+    Private ReadOnly MessageWatch As Timer
     ''' <summary>The day of the test receipts: away from today, whose receipts the terminal's tests download.</summary>
     Private Shared ReadOnly SaleDay As New Date(2031, 5, 12)
 
@@ -24,14 +24,7 @@ Public Class POSBackOfficeTests
         Server = InServer
         SM = InServer.SystemManager
         SM.SetConnectionStr(TestServer.CompanyDB)
-        AddHandler MessageWatch.Tick,
-            Sub()
-                For Each Box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                    Messages.Add(CStr(Box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box)))
-                    Box.Close()
-                Next
-            End Sub
-        MessageWatch.Start()
+        MessageWatch = WatchMessages(Messages)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -493,14 +486,6 @@ Public Class POSBackOfficeTests
     ''' <summary>The error the screen shows beside InControl.</summary>
     Private Shared Function ScreenError(ByVal InScreen As StdDBForm, ByVal InControl As Control) As String
         Return CType(GetType(StdDBForm).GetProperty("ErrorProvider1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(InScreen), ErrorProvider).GetError(InControl)
-    End Function
-
-    Private Shared Sub Click(ByVal F As Form, ByVal InName As String)
-        Ctl(Of ToolStrip)(F, "BindingNavigator1").Items(InName).PerformClick()
-    End Sub
-
-    Private Shared Function Ctl(Of T As Control)(ByVal F As Control, ByVal InName As String) As T
-        Return CType(F.Controls.Find(InName, True)(0), T)
     End Function
 #End Region
 End Class

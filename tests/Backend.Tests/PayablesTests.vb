@@ -32,13 +32,13 @@ Public Class PayablesTests
         Dim Code As String = "VP" & S.SM.GetKey("TESTAP")
         Dim F As StdDBForm = S.Open("Vendor Settings")
         For Each Suffix As String In {"A", "B"}
-            S.Click(F, "tsbtnNew")
-            S.Ctl(Of TextBox)(F, "VENDOR_CODETextBox").Text = Code & Suffix
-            S.Ctl(Of TextBox)(F, "VENDOR_NAMETextBox").Text = "Vendor " & Code & Suffix
-            S.Ctl(Of TextBox)(F, "DUEDAYTextBox").Text = "30"
-            S.Ctl(Of TextBox)(F, "DISCDAYTextBox").Text = "10"
-            S.Ctl(Of TextBox)(F, "DISCPTGTextBox").Text = "2"
-            S.Ctl(Of TextBox)(F, "ADDR1TextBox").Text = "1 Mill Road"
+            Click(F, "tsbtnNew")
+            Ctl(Of TextBox)(F, "VENDOR_CODETextBox").Text = Code & Suffix
+            Ctl(Of TextBox)(F, "VENDOR_NAMETextBox").Text = "Vendor " & Code & Suffix
+            Ctl(Of TextBox)(F, "DUEDAYTextBox").Text = "30"
+            Ctl(Of TextBox)(F, "DISCDAYTextBox").Text = "10"
+            Ctl(Of TextBox)(F, "DISCPTGTextBox").Text = "2"
+            Ctl(Of TextBox)(F, "ADDR1TextBox").Text = "1 Mill Road"
             S.Save(F)
         Next
         Dim Row As DataRow = S.Query("SELECT * FROM MST_VENDOR WHERE VENDOR_CODE = @P", Code & "B").Rows(0)
@@ -47,14 +47,14 @@ Public Class PayablesTests
         Assert.Equal(2D, CDec(Row("DISCPTG")))
         Assert.Equal("RM", Row("CURR_CODE"))
 
-        S.Click(F, "tsbtnNew")
-        S.Ctl(Of TextBox)(F, "VENDOR_CODETextBox").Text = Code & "C"
-        S.Click(F, "tsbtnSave")
-        Assert.Equal("Vendor Name required !", S.ErrorOf(F, "VENDOR_NAMETextBox"))
-        S.Click(F, "tsbtnCancel")
+        Click(F, "tsbtnNew")
+        Ctl(Of TextBox)(F, "VENDOR_CODETextBox").Text = Code & "C"
+        Click(F, "tsbtnSave")
+        Assert.Equal("Vendor Name required !", ErrorOf(F, "VENDOR_NAMETextBox"))
+        Click(F, "tsbtnCancel")
 
         S.Position(F, "MST_VENDORBindingSource", "VENDOR_CODE", Code & "A")
-        S.Click(F, "tsbtnDelete")
+        Click(F, "tsbtnDelete")
         Assert.Equal(0, CInt(S.Scalar("SELECT COUNT(*) FROM MST_VENDOR WHERE VENDOR_CODE = @P", Code & "A")))
         Assert.Equal(1, CInt(S.Scalar("SELECT COUNT(*) FROM MST_VENDOR WHERE VENDOR_CODE = @P", Code & "B")))
     End Sub
@@ -67,17 +67,17 @@ Public Class PayablesTests
         Dim M As Masters = NewMasters()
         Dim F As StdDBForm = S.Open("Vendor Invoice")
         Dim No As Integer = NewInvoice(F, M, "INV" & M.Key, 1000D)
-        Assert.Equal(Today.AddDays(30), S.Ctl(Of DateTimePicker)(F, "DUEDATEDateTimePicker").Value)
-        Assert.Equal(Today.AddDays(10), S.Ctl(Of DateTimePicker)(F, "DISCDATEDateTimePicker").Value)
+        Assert.Equal(Today.AddDays(30), Ctl(Of DateTimePicker)(F, "DUEDATEDateTimePicker").Value)
+        Assert.Equal(Today.AddDays(10), Ctl(Of DateTimePicker)(F, "DISCDATEDateTimePicker").Value)
         AddLine(F, M.Account1, "600")
-        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView")
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView")
         S.Answer(Sub() GridTyping.TypeLine(Grid, "ACC_CODE", "E" & M.Key & " "),
                  InDialog:=Sub(D)
-                               Dim Accounts As BindingSource = S.Member(Of BindingSource)(D, "MST_ACCOUNTBindingSource")
+                               Dim Accounts As BindingSource = Member(Of BindingSource)(D, "MST_ACCOUNTBindingSource")
                                Assert.Equal(M.Account1, CType(Accounts.Current, DataRowView)("ACC_CODE"))
                                Assert.Equal(-1, Accounts.Find("ACC_CODE", M.Inactive))
                                Accounts.MoveNext()
-                               S.Key(S.Ctl(Of DataGridView)(D, "MST_ACCOUNTDataGridView"), Keys.Enter)
+                               Key(Ctl(Of DataGridView)(D, "MST_ACCOUNTDataGridView"), Keys.Enter)
                            End Sub)
         Dim Line As DataRowView = CType(Grid.Rows(1).DataBoundItem, DataRowView)
         Assert.Equal(400D, CDec(Line("ACC_AMT")))
@@ -101,14 +101,14 @@ Public Class PayablesTests
         Assert.Equal(M.Account2, CType(Grid.Rows(0).DataBoundItem, DataRowView)("ACC_CODE"))
         S.Save(F)
         Assert.Equal(75D, S.Ledger("APINV", Other)(M.Account2))
-        S.Click(F, "tsbtnDelete")
+        Click(F, "tsbtnDelete")
         Assert.Equal(0, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_APINV WHERE APINVNO = @P", Other)))
         Assert.Empty(S.Ledger("APINV", Other))
         Assert.Equal(1, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_APINV WHERE APINVNO = @P", No)))
         ' Back on the first invoice, its second line takes another account through Edit.
         S.Position(F, "TRN_APINVBindingSource", "APINVNO", No)
         Assert.Equal(M.Account2, Grid.Rows(1).Cells(S.Column(Grid, "ACC_CODE").Index).Value)
-        S.Click(F, "tsbtnEdit")
+        Click(F, "tsbtnEdit")
         GridTyping.EditCell(Grid, 1, "ACC_CODE", M.Account1)
         S.Save(F)
         Assert.Equal(2, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_APINVD WHERE ACC_CODE = '" & M.Account1 & "' AND APINVNO = @P", No)))
@@ -131,7 +131,7 @@ Public Class PayablesTests
         Dim Second As DataRowView = S.PickInvoice(F, "TRN_CHEQUEDDataGridView", "APINVNO", 1, Late)
         Assert.Equal(Late, CInt(Second("APINVNO")))
         Assert.Equal(500D, CDec(Second("CHEQUEAMT")))
-        Assert.False(S.Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").Enabled)
+        Assert.False(Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").Enabled)
         S.Save(F)
 
         Assert.Equal(1480D, CDec(S.Scalar("SELECT CHEQUE_AMT FROM TRN_CHEQUE WHERE APCHEQUENO = @P", No)))
@@ -145,11 +145,11 @@ Public Class PayablesTests
 
         NewCheque(F, M, "Q" & M.Key & "B")
         S.EnterLine(F, "TRN_CHEQUEDDataGridView", "APINVNO")
-        Assert.False(S.Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").Enabled)
-        S.Ctl(Of Button)(F, "btnClearDetail").PerformClick()
-        Assert.Equal(0, S.Member(Of BindingSource)(F, "TRN_CHEQUEDBindingSource").Count)
-        Assert.True(S.Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").Enabled)
-        S.Click(F, "tsbtnCancel")
+        Assert.False(Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").Enabled)
+        Ctl(Of Button)(F, "btnClearDetail").PerformClick()
+        Assert.Equal(0, Member(Of BindingSource)(F, "TRN_CHEQUEDBindingSource").Count)
+        Assert.True(Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").Enabled)
+        Click(F, "tsbtnCancel")
     End Sub
 
     ' The vendor listing, the invoices and the cheques from the Print buttons of their screens.
@@ -159,15 +159,15 @@ Public Class PayablesTests
         Dim Inv As Integer = SaveInvoice(M, 700D, Today)
         Dim ChequeCode As String = SaveCheque(M, Inv, 200D)
         Dim F As StdDBForm = S.Open("Vendor Settings")
-        Dim Text As String = S.Print(Sub() S.Click(F, "tsbtnPrint"), "VendorListing")
+        Dim Text As String = S.Print(Sub() Click(F, "tsbtnPrint"), "VendorListing")
         Assert.Contains(M.Vendor, Text)
         Assert.Contains("Vendor " & M.Key, Text)
         F = S.Open("Vendor Invoice")
-        Text = S.Print(Sub() S.Click(F, "tsbtnPrint"), "VendorInvoices")
+        Text = S.Print(Sub() Click(F, "tsbtnPrint"), "VendorInvoices")
         Assert.Contains("I" & Inv, Text)
         Assert.Contains("700", Text)
         F = S.Open("Cheque Payment")
-        Text = S.Print(Sub() S.Click(F, "tsbtnPrint"), "VendorCheques")
+        Text = S.Print(Sub() Click(F, "tsbtnPrint"), "VendorCheques")
         Assert.Contains(ChequeCode, Text)
         Assert.Contains("Vendor " & M.Key, Text)
     End Sub
@@ -181,29 +181,29 @@ Public Class PayablesTests
         Dim Code As String = M.Vendor & "M"
         Dim F As StdDBForm = S.Open("Vendor Invoice")
         S.EditPage(F)
-        S.Answer(Sub() S.Ctl(Of Button)(F, "btnVendor").PerformClick(),
+        S.Answer(Sub() Ctl(Of Button)(F, "btnVendor").PerformClick(),
                  InDialog:=Sub(D)
-                               S.Click(D, "tsbtnNew")
-                               S.Ctl(Of TextBox)(D, "VENDOR_CODETextBox").Text = Code
-                               S.Ctl(Of TextBox)(D, "VENDOR_NAMETextBox").Text = "Vendor " & Code
+                               Click(D, "tsbtnNew")
+                               Ctl(Of TextBox)(D, "VENDOR_CODETextBox").Text = Code
+                               Ctl(Of TextBox)(D, "VENDOR_NAMETextBox").Text = "Vendor " & Code
                                S.Save(CType(D, StdDBForm))
                                D.Close()
                            End Sub)
-        Assert.NotEqual(-1, S.Member(Of BindingSource)(F, "MSTVENDORBindingSource").Find("VENDOR_CODE", Code))
-        Assert.Equal("FmCurrency", Called(Sub() S.Ctl(Of Button)(F, "btnCurrency").PerformClick()))
+        Assert.NotEqual(-1, Member(Of BindingSource)(F, "MSTVENDORBindingSource").Find("VENDOR_CODE", Code))
+        Assert.Equal("FmCurrency", Called(Sub() Ctl(Of Button)(F, "btnCurrency").PerformClick()))
         NewInvoice(F, M, "INV" & Code, 10D)
-        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView")
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView")
         GridTyping.ClickCell(Grid, Grid.NewRowIndex, "ACC_CODE")
-        Assert.Equal("FmAccount", Called(Sub() S.InvokeOn(Grid, "OnCellContentClick", New DataGridViewCellEventArgs(Grid.Columns("AccButtonColumn").Index, 0))))
-        S.Click(F, "tsbtnCancel")
+        Assert.Equal("FmAccount", Called(Sub() InvokeOn(Grid, "OnCellContentClick", New DataGridViewCellEventArgs(Grid.Columns("AccButtonColumn").Index, 0))))
+        Click(F, "tsbtnCancel")
         F = S.Open("Cheque Payment")
         S.EditPage(F)
-        Assert.Equal("FmVendor", Called(Sub() S.Ctl(Of Button)(F, "btnVendor").PerformClick()))
-        Assert.Equal("FmBank", Called(Sub() S.Ctl(Of Button)(F, "BtnBank").PerformClick()))
-        Assert.Equal("FmCurrency", Called(Sub() S.Ctl(Of Button)(F, "BtnCurrency").PerformClick()))
+        Assert.Equal("FmVendor", Called(Sub() Ctl(Of Button)(F, "btnVendor").PerformClick()))
+        Assert.Equal("FmBank", Called(Sub() Ctl(Of Button)(F, "BtnBank").PerformClick()))
+        Assert.Equal("FmCurrency", Called(Sub() Ctl(Of Button)(F, "BtnCurrency").PerformClick()))
         F = S.Open("Vendor Settings")
         S.EditPage(F)
-        Assert.Equal("FmCurrency", Called(Sub() S.Ctl(Of Button)(F, "btnCurrency").PerformClick()))
+        Assert.Equal("FmCurrency", Called(Sub() Ctl(Of Button)(F, "btnCurrency").PerformClick()))
     End Sub
 
 #End Region
@@ -217,15 +217,15 @@ Public Class PayablesTests
         Dim M As Masters = NewMasters()
         Dim F As StdDBForm = S.Open("Vendor Invoice")
         Dim No As Integer = NewInvoice(F, M, "T" & M.Key, 1000D)
-        Assert.Contains("Total Amount is not tally !", S.Answer(Sub() S.Click(F, "tsbtnSave")))
+        Assert.Contains("Total Amount is not tally !", S.Answer(Sub() Click(F, "tsbtnSave")))
         AddLine(F, M.Account1, "600")
-        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView")
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView")
         Assert.Contains("Account is not active !", S.Answer(Sub() S.EditCell(Grid, 0, "ACC_CODE", M.Inactive)))
         Grid.CancelEdit()
         Assert.Contains("Incorrect Acc# !", S.Answer(Sub() S.EditCell(Grid, 0, "ACC_CODE", "NONE" & M.Key)))
         Grid.CancelEdit()
         AddLine(F, M.Account2, "300")
-        Assert.Contains("Total Amount is not tally !", S.Answer(Sub() S.Click(F, "tsbtnSave")))
+        Assert.Contains("Total Amount is not tally !", S.Answer(Sub() Click(F, "tsbtnSave")))
         Assert.Equal(FormDBStatus.NewData, F.DBStatus)
         S.EditCell(Grid, 1, "ACC_AMT", "400")
         S.Save(F)
@@ -240,7 +240,7 @@ Public Class PayablesTests
         Dim M As Masters = NewMasters()
         Dim F As StdDBForm = S.Open("Vendor Invoice")
         Dim No As Integer = NewInvoice(F, M, "D" & M.Key, 100D)
-        S.Ctl(Of DateTimePicker)(F, "INVDATEDateTimePicker").Value = Today.AddDays(-5)
+        Ctl(Of DateTimePicker)(F, "INVDATEDateTimePicker").Value = Today.AddDays(-5)
         For Each Picker As String In {"INVDATEDateTimePicker", "DUEDATEDateTimePicker", "DISCDATEDateTimePicker"}
             S.Leave(F, Picker)
         Next
@@ -260,7 +260,7 @@ Public Class PayablesTests
         Dim Inv As Integer = SaveInvoice(M, 1000D, Today.AddDays(3))
         Dim F As StdDBForm = S.Open("Cheque Payment")
         Dim No As Integer = NewCheque(F, M, "L" & M.Key)
-        S.Ctl(Of DateTimePicker)(F, "CHEQUE_DATEDateTimePicker").Value = Today.AddDays(4)
+        Ctl(Of DateTimePicker)(F, "CHEQUE_DATEDateTimePicker").Value = Today.AddDays(4)
         S.Leave(F, "CHEQUE_DATEDateTimePicker")
         Dim Line As DataRowView = S.PickInvoice(F, "TRN_CHEQUEDDataGridView", "APINVNO", 0, Inv)
         Assert.Equal(Inv, CInt(Line("APINVNO")))
@@ -282,11 +282,11 @@ Public Class PayablesTests
         Dim No As Integer = NewCheque(F, M, "O" & M.Key)
         Dim Line As DataRowView = S.EnterLine(F, "TRN_CHEQUEDDataGridView", "APINVNO")
         Assert.Equal(200D, CDec(Line("CHEQUEAMT")))
-        S.EditCell(S.Ctl(Of DataGridView)(F, "TRN_CHEQUEDDataGridView"), 0, "CHEQUEAMT", "250")
-        Assert.Contains("Invoice : I" & Inv & " pay amount exceeds bill amount !", S.Answer(Sub() S.Click(F, "tsbtnSave")))
+        S.EditCell(Ctl(Of DataGridView)(F, "TRN_CHEQUEDDataGridView"), 0, "CHEQUEAMT", "250")
+        Assert.Contains("Invoice : I" & Inv & " pay amount exceeds bill amount !", S.Answer(Sub() Click(F, "tsbtnSave")))
         Assert.Equal(FormDBStatus.NewData, F.DBStatus)
         Assert.Equal(0, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_CHEQUE WHERE APCHEQUENO = @P", No)))
-        S.EditCell(S.Ctl(Of DataGridView)(F, "TRN_CHEQUEDDataGridView"), 0, "CHEQUEAMT", "200")
+        S.EditCell(Ctl(Of DataGridView)(F, "TRN_CHEQUEDDataGridView"), 0, "CHEQUEAMT", "200")
         S.Save(F)
         Assert.Equal(500D, CDec(S.Scalar("SELECT PAIDAMT FROM TRN_APINV WHERE APINVNO = @P", Inv)))
     End Sub
@@ -302,11 +302,11 @@ Public Class PayablesTests
         S.Exec("UPDATE TRN_CHEQUE SET ACC_YEAR = " & LastYear & " WHERE APCHEQUE_CODE = @P", Chq)
         Dim F As StdDBForm = S.Open("Vendor Invoice")
         S.Position(F, "TRN_APINVBindingSource", "APINVNO", Inv)
-        Assert.Contains("Cannot edit closed transactions !", S.Answer(Sub() S.Click(F, "tsbtnEdit")))
+        Assert.Contains("Cannot edit closed transactions !", S.Answer(Sub() Click(F, "tsbtnEdit")))
         Assert.Equal(FormDBStatus.Browse, F.DBStatus)
         F = S.Open("Cheque Payment")
         S.Position(F, "TRN_CHEQUEBindingSource", "APCHEQUE_CODE", Chq)
-        Assert.Contains("Cannot edit closed transactions !", S.Answer(Sub() S.Click(F, "tsbtnEdit")))
+        Assert.Contains("Cannot edit closed transactions !", S.Answer(Sub() Click(F, "tsbtnEdit")))
         Assert.Equal(FormDBStatus.Browse, F.DBStatus)
     End Sub
 
@@ -319,21 +319,21 @@ Public Class PayablesTests
         SaveCheque(M, Inv, 10D)
         Dim F As StdDBForm = S.Open("Vendor Settings")
         S.Position(F, "MST_VENDORBindingSource", "VENDOR_CODE", M.Vendor)
-        Assert.Contains("Cannot delete Vendor if transaction already exists !", S.Answer(Sub() S.Click(F, "tsbtnDelete")))
-        S.Click(F, "tsbtnEdit")
-        Assert.False(S.Ctl(Of TextBox)(F, "VENDOR_CODETextBox").Enabled)
-        S.Click(F, "tsbtnCancel")
-        S.Click(F, "tsbtnNew")
-        S.Ctl(Of TextBox)(F, "VENDOR_CODETextBox").Text = M.Vendor
-        S.Ctl(Of TextBox)(F, "VENDOR_NAMETextBox").Text = "Twin"
-        Assert.Contains("Vendor# already exists !", S.Answer(Sub() S.Click(F, "tsbtnSave")))
-        S.Click(F, "tsbtnCancel")
+        Assert.Contains("Cannot delete Vendor if transaction already exists !", S.Answer(Sub() Click(F, "tsbtnDelete")))
+        Click(F, "tsbtnEdit")
+        Assert.False(Ctl(Of TextBox)(F, "VENDOR_CODETextBox").Enabled)
+        Click(F, "tsbtnCancel")
+        Click(F, "tsbtnNew")
+        Ctl(Of TextBox)(F, "VENDOR_CODETextBox").Text = M.Vendor
+        Ctl(Of TextBox)(F, "VENDOR_NAMETextBox").Text = "Twin"
+        Assert.Contains("Vendor# already exists !", S.Answer(Sub() Click(F, "tsbtnSave")))
+        Click(F, "tsbtnCancel")
         Assert.Equal(1, CInt(S.Scalar("SELECT COUNT(*) FROM MST_VENDOR WHERE VENDOR_CODE = @P", M.Vendor)))
 
         F = S.Open("Vendor Invoice")
         S.Position(F, "TRN_APINVBindingSource", "APINVNO", Inv)
-        Assert.Contains("Cannot edit invoice already paid !", S.Answer(Sub() S.Click(F, "tsbtnEdit")))
-        Assert.Contains("Cannot delete invoice already paid !", S.Answer(Sub() S.Click(F, "tsbtnDelete")))
+        Assert.Contains("Cannot edit invoice already paid !", S.Answer(Sub() Click(F, "tsbtnEdit")))
+        Assert.Contains("Cannot delete invoice already paid !", S.Answer(Sub() Click(F, "tsbtnDelete")))
         Assert.Equal(1, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_APINV WHERE APINVNO = @P", Inv)))
     End Sub
 
@@ -393,11 +393,11 @@ Public Class PayablesTests
     ''' </summary>
     Private Function NewInvoice(ByVal F As StdDBForm, ByVal M As Masters, ByVal InInvoiceNo As String, ByVal InAmount As Decimal) As Integer
         S.Position(F, "MSTVENDORBindingSource", "VENDOR_CODE", M.Other)
-        S.Click(F, "tsbtnNew")
+        Click(F, "tsbtnNew")
         S.Choose(F, "VENDOR_CODEComboBox", M.Vendor)
         S.Type(F, "INVOICENOTextBox", InInvoiceNo)
         S.Type(F, "TOTAL_AMTTextBox", CStr(InAmount))
-        Return CInt(CType(S.Member(Of BindingSource)(F, "TRN_APINVBindingSource").Current, DataRowView)("APINVNO"))
+        Return CInt(CType(Member(Of BindingSource)(F, "TRN_APINVBindingSource").Current, DataRowView)("APINVNO"))
     End Function
 
     ''' <summary>An invoice of the masters' vendor in its currency, due in 30 days, 2% discount until InDiscDate; returns its key.</summary>
@@ -426,16 +426,16 @@ Public Class PayablesTests
 
     ''' <summary>New on the cheque screen for the masters' vendor and bank; returns the cheque's key.</summary>
     Private Function NewCheque(ByVal F As StdDBForm, ByVal M As Masters, ByVal InCode As String) As Integer
-        S.Click(F, "tsbtnNew")
+        Click(F, "tsbtnNew")
         S.Choose(F, "VENDOR_CODEComboBox", M.Vendor)
         S.Choose(F, "BANKNOComboBox", M.Bank)
         S.Type(F, "APCHEQUE_CODETextBox", InCode)
-        Return CInt(CType(S.Member(Of BindingSource)(F, "TRN_CHEQUEBindingSource").Current, DataRowView)("APCHEQUENO"))
+        Return CInt(CType(Member(Of BindingSource)(F, "TRN_CHEQUEBindingSource").Current, DataRowView)("APCHEQUENO"))
     End Function
 
     ''' <summary>A distribution line of the invoice with its account and amount typed in.</summary>
     Private Sub AddLine(ByVal F As StdDBForm, ByVal InAccount As String, ByVal InAmount As String)
-        GridTyping.TypeLine(S.Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView"), "ACC_AMT", InAmount, "ACC_CODE", InAccount)
+        GridTyping.TypeLine(Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView"), "ACC_AMT", InAmount, "ACC_CODE", InAccount)
     End Sub
 
 #End Region
@@ -465,15 +465,7 @@ Friend Class ScreenSteps
         SM = InServer.SystemManager
         SM.SetConnectionStr(TestServer.CompanyDB)
         ModuleName = InModule
-        Dim Crypto As New JalsaLia.CSSimpleCrypto
-        Dim Admin As CompsDBs.AdminDataRow = SM.GetCompsDBs().AdminData(0)
-        Login = New Backend.FmLogin With {.SystemManager = SM}
-        Login.InitControls()
-        Login.Show()
-        Ctl(Of TextBox)(Login, "UserID").Text = Crypto.Decrypt(Admin.AdminName)
-        Ctl(Of TextBox)(Login, "UserPasswd").Text = Crypto.Decrypt(Admin.AdminPass)
-        Ctl(Of Button)(Login, "OK_Button").PerformClick()
-        Login.Hide()
+        Login = AdminLogin(SM)
         Main = New Backend.FmMain(Login)
         Main.Show()
         AddHandler Watch.Tick,
@@ -510,10 +502,6 @@ Friend Class ScreenSteps
     Public Sub EditPage(ByVal F As Form)
         Dim Tabs As TabControl = Ctl(Of TabControl)(F, "TabControl")
         Tabs.SelectedTab = Tabs.TabPages("EditPage")
-    End Sub
-
-    Public Sub Click(ByVal F As Form, ByVal InName As String)
-        CType(F.Controls("BindingNavigator1"), ToolStrip).Items(InName).PerformClick()
     End Sub
 
     ''' <summary>Saves and expects the screen back in browse; returns the messages shown.</summary>
@@ -557,31 +545,6 @@ Friend Class ScreenSteps
         Dim Box As Control = Ctl(Of Control)(F, InName)
         InvokeOn(Box, "OnValidating", New System.ComponentModel.CancelEventArgs)
         InvokeOn(Box, "OnValidated", EventArgs.Empty)
-    End Sub
-
-    Public Function Ctl(Of T As Control)(ByVal F As Control, ByVal InName As String) As T
-        Return CType(F.Controls.Find(InName, True)(0), T)
-    End Function
-
-    ''' <summary>A Friend member (designer field or property) of a screen.</summary>
-    Public Function Member(Of T)(ByVal InObject As Object, ByVal InName As String) As T
-        Dim Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
-        Dim Prop As PropertyInfo = InObject.GetType().GetProperty(InName, Flags)
-        If Prop IsNot Nothing Then Return CType(Prop.GetValue(InObject), T)
-        Return CType(InObject.GetType().GetField(InName, Flags).GetValue(InObject), T)
-    End Function
-
-    Public Function ErrorOf(ByVal F As StdDBForm, ByVal InControl As String) As String
-        Return Member(Of ErrorProvider)(F, "ErrorProvider1").GetError(Ctl(Of Control)(F, InControl))
-    End Function
-
-    ''' <summary>Calls a protected On... method of a control, as the control does on user input.</summary>
-    Public Sub InvokeOn(ByVal InControl As Control, ByVal InMethod As String, ByVal InArgs As EventArgs)
-        InControl.GetType().GetMethod(InMethod, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {InArgs.GetType()}, Nothing).Invoke(InControl, {InArgs})
-    End Sub
-
-    Public Sub Key(ByVal InControl As Control, ByVal InKey As Keys)
-        InvokeOn(InControl, "OnKeyDown", New KeyEventArgs(InKey))
     End Sub
 
     ''' <summary>
@@ -641,34 +604,12 @@ Friend Class ScreenSteps
     ''' InReply and its text returned; any other window is handed to InDialog, which closes it.
     ''' </summary>
     Public Function Answer(ByVal InAction As Action, Optional ByVal InReply As DialogResult = DialogResult.OK, Optional ByVal InDialog As Action(Of Form) = Nothing) As List(Of String)
-        Dim Messages As New List(Of String)
-        Dim Known As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
-        Dim Ticker As New Timer With {.Interval = 50}
-        AddHandler Ticker.Tick,
-            Sub()
-                For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If Known.Contains(F) OrElse Not F.Visible OrElse Not F.Modal Then Continue For
-                    Known.Add(F)
-                    Dim Text As FieldInfo = F.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-                    If Text IsNot Nothing Then
-                        Messages.Add(CStr(Text.GetValue(F)))
-                        F.DialogResult = InReply
-                    ElseIf InDialog IsNot Nothing Then
-                        InDialog(F)
-                    Else
-                        F.Close()
-                    End If
-                Next
-            End Sub
-        Ticker.Start()
         Answering = True
         Try
-            InAction()
+            Return Screens.Answer(InAction, InReply, InDialog)
         Finally
             Answering = False
-            Ticker.Dispose()
         End Try
-        Return Messages
     End Function
 
     Public Sub AddRow(ByVal InTable As DataTable, ByVal ParamArray InValues() As Object)
@@ -706,3 +647,98 @@ Friend Class ScreenSteps
         End Using
     End Function
 End Class
+
+''' <summary>
+''' The steps every screen test takes: log in as the administrator, find a screen's controls and
+''' members, press its toolbar and keys, and answer the modal windows a step opens.
+''' </summary>
+Public Module Screens
+
+    ''' <summary>The back office's login window, logged in as the company's administrator.</summary>
+    Public Function AdminLogin(ByVal SM As IZalnoTia) As Backend.FmLogin
+        Dim Crypto As New JalsaLia.CSSimpleCrypto
+        Dim Admin As CompsDBs.AdminDataRow = SM.GetCompsDBs().AdminData(0)
+        AdminLogin = New Backend.FmLogin With {.SystemManager = SM}
+        AdminLogin.InitControls()
+        AdminLogin.Show()
+        Ctl(Of TextBox)(AdminLogin, "UserID").Text = Crypto.Decrypt(Admin.AdminName)
+        Ctl(Of TextBox)(AdminLogin, "UserPasswd").Text = Crypto.Decrypt(Admin.AdminPass)
+        Ctl(Of Button)(AdminLogin, "OK_Button").PerformClick()
+        AdminLogin.Hide()
+    End Function
+
+    ''' <summary>A timer that closes each message box at once, as if OK were clicked, its text added to InMessages.</summary>
+    Public Function WatchMessages(ByVal InMessages As List(Of String)) As Timer
+        WatchMessages = New Timer With {.Interval = 100}
+        AddHandler WatchMessages.Tick,
+            Sub()
+                For Each Box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                    InMessages.Add(CStr(Box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box)))
+                    Box.Close()
+                Next
+            End Sub
+        WatchMessages.Start()
+    End Function
+
+    Public Sub Click(ByVal F As Form, ByVal InName As String)
+        CType(F.Controls("BindingNavigator1"), ToolStrip).Items(InName).PerformClick()
+    End Sub
+
+    Public Function Ctl(Of T As Control)(ByVal F As Control, ByVal InName As String) As T
+        Return CType(F.Controls.Find(InName, True)(0), T)
+    End Function
+
+    ''' <summary>A Friend member (designer field or property) of a screen.</summary>
+    Public Function Member(Of T)(ByVal InObject As Object, ByVal InName As String) As T
+        Dim Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+        Dim Prop As PropertyInfo = InObject.GetType().GetProperty(InName, Flags)
+        If Prop IsNot Nothing Then Return CType(Prop.GetValue(InObject), T)
+        Return CType(InObject.GetType().GetField(InName, Flags).GetValue(InObject), T)
+    End Function
+
+    Public Function ErrorOf(ByVal F As StdDBForm, ByVal InControl As String) As String
+        Return Member(Of ErrorProvider)(F, "ErrorProvider1").GetError(Ctl(Of Control)(F, InControl))
+    End Function
+
+    ''' <summary>Calls a protected On... method of a control, as the control does on user input.</summary>
+    Public Sub InvokeOn(ByVal InControl As Control, ByVal InMethod As String, ByVal InArgs As EventArgs)
+        InControl.GetType().GetMethod(InMethod, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {InArgs.GetType()}, Nothing).Invoke(InControl, {InArgs})
+    End Sub
+
+    Public Sub Key(ByVal InControl As Control, ByVal InKey As Keys)
+        InvokeOn(InControl, "OnKeyDown", New KeyEventArgs(InKey))
+    End Sub
+
+    ''' <summary>
+    ''' Runs InAction while a timer answers the modal windows it opens: a message box is closed with
+    ''' InReply and its text returned; any other window is handed to InDialog, which closes it.
+    ''' </summary>
+    Public Function Answer(ByVal InAction As Action, Optional ByVal InReply As DialogResult = DialogResult.OK, Optional ByVal InDialog As Action(Of Form) = Nothing) As List(Of String)
+        Dim Messages As New List(Of String)
+        Dim Known As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim Ticker As New Timer With {.Interval = 50}
+        AddHandler Ticker.Tick,
+            Sub()
+                For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If Known.Contains(F) OrElse Not F.Visible OrElse Not F.Modal Then Continue For
+                    Known.Add(F)
+                    Dim Text As FieldInfo = F.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                    If Text IsNot Nothing Then
+                        Messages.Add(CStr(Text.GetValue(F)))
+                        F.DialogResult = InReply
+                    ElseIf InDialog IsNot Nothing Then
+                        InDialog(F)
+                    Else
+                        F.Close()
+                    End If
+                Next
+            End Sub
+        Ticker.Start()
+        Try
+            InAction()
+        Finally
+            Ticker.Dispose()
+        End Try
+        Return Messages
+    End Function
+End Module

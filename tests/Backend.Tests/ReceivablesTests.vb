@@ -31,36 +31,36 @@ Public Class ReceivablesTests
         Dim Key As Integer = S.SM.GetKey("TESTAR")
         Dim F As StdDBForm = S.Open("Customer Type")
         For Each Suffix As String In {"A", "B"}
-            S.Click(F, "tsbtnNew")
-            S.Ctl(Of TextBox)(F, "CUSTTYPE_CODETextBox").Text = "CT" & Key & Suffix
-            S.Ctl(Of TextBox)(F, "CUSTTYPE_NAMETextBox").Text = "Type " & Suffix
+            Click(F, "tsbtnNew")
+            Ctl(Of TextBox)(F, "CUSTTYPE_CODETextBox").Text = "CT" & Key & Suffix
+            Ctl(Of TextBox)(F, "CUSTTYPE_NAMETextBox").Text = "Type " & Suffix
             S.Save(F)
         Next
         Assert.Equal("Type B", S.Scalar("SELECT CUSTTYPE_NAME FROM MST_CUSTTYPE WHERE CUSTTYPE_CODE = @P", "CT" & Key & "B"))
-        S.Click(F, "tsbtnNew")
-        S.Click(F, "tsbtnSave")
-        Assert.Equal("Cust Type Code required !", S.ErrorOf(F, "CUSTTYPE_CODETextBox"))
-        S.Click(F, "tsbtnCancel")
+        Click(F, "tsbtnNew")
+        Click(F, "tsbtnSave")
+        Assert.Equal("Cust Type Code required !", ErrorOf(F, "CUSTTYPE_CODETextBox"))
+        Click(F, "tsbtnCancel")
         S.Position(F, "MST_CUSTTYPEBindingSource", "CUSTTYPE_CODE", "CT" & Key & "A")
-        S.Click(F, "tsbtnDelete")
+        Click(F, "tsbtnDelete")
         Assert.Equal(0, CInt(S.Scalar("SELECT COUNT(*) FROM MST_CUSTTYPE WHERE CUSTTYPE_CODE = @P", "CT" & Key & "A")))
 
         F = S.Open("Salesman")
         For Each Suffix As String In {"A", "B"}
-            S.Click(F, "tsbtnNew")
-            S.Ctl(Of TextBox)(F, "SALES_CODETextBox").Text = "S" & Key & Suffix
-            S.Ctl(Of TextBox)(F, "LAST_NAMETextBox").Text = "Lee"
-            S.Ctl(Of TextBox)(F, "FIRST_NAMETextBox").Text = "Ann" & Suffix
-            S.Ctl(Of TextBox)(F, "JOBTITLETextBox").Text = "Sales"
+            Click(F, "tsbtnNew")
+            Ctl(Of TextBox)(F, "SALES_CODETextBox").Text = "S" & Key & Suffix
+            Ctl(Of TextBox)(F, "LAST_NAMETextBox").Text = "Lee"
+            Ctl(Of TextBox)(F, "FIRST_NAMETextBox").Text = "Ann" & Suffix
+            Ctl(Of TextBox)(F, "JOBTITLETextBox").Text = "Sales"
             S.Save(F)
         Next
         Assert.Equal("AnnB", S.Scalar("SELECT FIRST_NAME FROM MST_SALESMAN WHERE SALES_CODE = @P", "S" & Key & "B"))
-        S.Click(F, "tsbtnNew")
-        S.Click(F, "tsbtnSave")
-        Assert.Equal("Salesman Code required !", S.ErrorOf(F, "SALES_CODETextBox"))
-        S.Click(F, "tsbtnCancel")
+        Click(F, "tsbtnNew")
+        Click(F, "tsbtnSave")
+        Assert.Equal("Salesman Code required !", ErrorOf(F, "SALES_CODETextBox"))
+        Click(F, "tsbtnCancel")
         S.Position(F, "MST_SALESMANBindingSource", "SALES_CODE", "S" & Key & "A")
-        S.Click(F, "tsbtnDelete")
+        Click(F, "tsbtnDelete")
         Assert.Equal(0, CInt(S.Scalar("SELECT COUNT(*) FROM MST_SALESMAN WHERE SALES_CODE = @P", "S" & Key & "A")))
     End Sub
 
@@ -70,16 +70,16 @@ Public Class ReceivablesTests
     Public Sub MaintainTaxCodes()
         Dim M As Masters = NewMasters()
         Dim F As StdDBForm = S.Open("Tax Setup")
-        S.Click(F, "tsbtnNew")
-        Dim Accounts As BindingSource = S.Member(Of BindingSource)(F, "MSTACCOUNTBindingSource")
+        Click(F, "tsbtnNew")
+        Dim Accounts As BindingSource = Member(Of BindingSource)(F, "MSTACCOUNTBindingSource")
         Assert.True(Accounts.Cast(Of DataRowView)().All(Function(a) CInt(a("ACC_TYPE")) = 4))
         Assert.NotEqual(-1, Accounts.Find("ACC_CODE", M.TaxAccount))
-        S.Ctl(Of TextBox)(F, "TAX_CODETextBox").Text = "N" & M.Key
-        S.Ctl(Of TextBox)(F, "TAX_RATETextBox").Text = "5"
+        Ctl(Of TextBox)(F, "TAX_CODETextBox").Text = "N" & M.Key
+        Ctl(Of TextBox)(F, "TAX_RATETextBox").Text = "5"
         S.Choose(F, "TAX_ACCComboBox", M.TaxAccount)
-        S.Click(F, "tsbtnSave")
+        Click(F, "tsbtnSave")
         Assert.Equal(FormDBStatus.NewData, F.DBStatus)
-        S.Ctl(Of TextBox)(F, "TAX_NAMETextBox").Text = "Service tax"
+        Ctl(Of TextBox)(F, "TAX_NAMETextBox").Text = "Service tax"
         S.Save(F)
         Dim Row As DataRow = S.Query("SELECT * FROM MST_TAX WHERE TAX_CODE = @P", "N" & M.Key).Rows(0)
         Assert.Equal(5.0, CDbl(Row("TAX_RATE")))
@@ -92,19 +92,19 @@ Public Class ReceivablesTests
     Public Sub MaintainCustomers()
         Dim M As Masters = NewMasters()
         Dim F As StdDBForm = S.Open("Customer Setup")
-        S.Click(F, "tsbtnNew")
-        S.Ctl(Of TextBox)(F, "CUSTOMER_CODETextBox").Text = "N" & M.Key
-        S.Ctl(Of TextBox)(F, "CUSTOMER_NAMETextBox").Text = "Customer N" & M.Key
-        S.Ctl(Of TextBox)(F, "DUEDAYTextBox").Text = "45"
-        S.Ctl(Of TextBox)(F, "DISCDAYTextBox").Text = "7"
-        S.Ctl(Of TextBox)(F, "DISCPTGTextBox").Text = "1.5"
+        Click(F, "tsbtnNew")
+        Ctl(Of TextBox)(F, "CUSTOMER_CODETextBox").Text = "N" & M.Key
+        Ctl(Of TextBox)(F, "CUSTOMER_NAMETextBox").Text = "Customer N" & M.Key
+        Ctl(Of TextBox)(F, "DUEDAYTextBox").Text = "45"
+        Ctl(Of TextBox)(F, "DISCDAYTextBox").Text = "7"
+        Ctl(Of TextBox)(F, "DISCPTGTextBox").Text = "1.5"
         S.Choose(F, "CUSTTYPE_CODEComboBox", M.CustType)
         S.Choose(F, "SALES_CODEComboBox", M.Salesman)
         S.Choose(F, "TAX_CODE1ComboBox", M.Tax)
         S.Choose(F, "TAX_CODE2ComboBox", M.Tax2)
-        S.Ctl(Of TextBox)(F, "SHIPNAMETextBox").Text = "Dock 4"
-        S.Ctl(Of TextBox)(F, "SHIPADDR1TextBox").Text = "4 Quay Street"
-        S.Ctl(Of CheckBox)(F, "IS_CODCheckBox").Checked = True
+        Ctl(Of TextBox)(F, "SHIPNAMETextBox").Text = "Dock 4"
+        Ctl(Of TextBox)(F, "SHIPADDR1TextBox").Text = "4 Quay Street"
+        Ctl(Of CheckBox)(F, "IS_CODCheckBox").Checked = True
         S.Save(F)
         Dim Row As DataRow = S.Query("SELECT * FROM MST_CUSTOMER WHERE CUSTOMER_CODE = @P", "N" & M.Key).Rows(0)
         Assert.Equal("RM", Row("CURR_CODE"))
@@ -119,11 +119,11 @@ Public Class ReceivablesTests
         Assert.False(CBool(Row("IS_SUSPEND")))
         Assert.True(CBool(Row("IS_PRINTSTM")))
 
-        S.Click(F, "tsbtnNew")
-        S.Ctl(Of TextBox)(F, "CUSTOMER_CODETextBox").Text = "O" & M.Key
-        S.Click(F, "tsbtnSave")
-        Assert.Equal("Value required !", S.ErrorOf(F, "CUSTOMER_NAMETextBox"))
-        S.Click(F, "tsbtnCancel")
+        Click(F, "tsbtnNew")
+        Ctl(Of TextBox)(F, "CUSTOMER_CODETextBox").Text = "O" & M.Key
+        Click(F, "tsbtnSave")
+        Assert.Equal("Value required !", ErrorOf(F, "CUSTOMER_NAMETextBox"))
+        Click(F, "tsbtnCancel")
         Assert.Equal(0, CInt(S.Scalar("SELECT COUNT(*) FROM MST_CUSTOMER WHERE CUSTOMER_CODE = @P", "O" & M.Key)))
     End Sub
 
@@ -135,14 +135,14 @@ Public Class ReceivablesTests
         Dim M As Masters = NewMasters()
         Dim F As StdDBForm = S.Open("Customer Invoice")
         Dim No As Integer = NewInvoice(F, M, "AR" & M.Key)
-        Assert.Equal(Today.AddDays(30), S.Ctl(Of DateTimePicker)(F, "DUEDATEDateTimePicker").Value)
+        Assert.Equal(Today.AddDays(30), Ctl(Of DateTimePicker)(F, "DUEDATEDateTimePicker").Value)
         S.Choose(F, "TAX_CODE2ComboBox", M.Tax2)
         Dim First As DataRowView = PickItem(F, M.Item)
         Assert.Equal(M.Tax, First("TAX_CODE1"))
         Assert.Equal(M.Item, First("ITEM_CODE"))
         Assert.Equal("Item " & M.Item, First("ITEM_NAME"))
         Assert.Equal(100D, CDec(First("UNIT_PRICE")))
-        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
         GridTyping.EditCell(Grid, 0, "QTY", "2")
         GridTyping.EditCell(Grid, 0, "DISCOUNT", "10")
         Assert.Equal(180D, CDec(First("TOTAL_AMT")))
@@ -178,17 +178,17 @@ Public Class ReceivablesTests
         Dim F As StdDBForm = S.Open("Customer Invoice")
         Dim No As Integer = NewInvoice(F, M, "DO" & M.Key)
         S.Choose(F, "CUSTOMER_CODEComboBox", M.Suspended)
-        Assert.Equal(M.Tax2, S.Ctl(Of ComboBox)(F, "TAX_CODE2ComboBox").SelectedValue)
+        Assert.Equal(M.Tax2, Ctl(Of ComboBox)(F, "TAX_CODE2ComboBox").SelectedValue)
         S.Choose(F, "CUSTOMER_CODEComboBox", M.Customer)
-        Assert.Equal("", S.Ctl(Of ComboBox)(F, "TAX_CODE2ComboBox").Text)
-        S.Answer(Sub() S.Ctl(Of Button)(F, "btnImpDO").PerformClick(),
+        Assert.Equal("", Ctl(Of ComboBox)(F, "TAX_CODE2ComboBox").Text)
+        S.Answer(Sub() Ctl(Of Button)(F, "btnImpDO").PerformClick(),
                  InDialog:=Sub(D)
                                S.Position(D, "TRN_DOBindingSource", "DONO", DoNo)
-                               S.Ctl(Of Button)(D, "btnOK").PerformClick()
+                               Ctl(Of Button)(D, "btnOK").PerformClick()
                            End Sub)
-        Dim Lines As BindingSource = S.Member(Of BindingSource)(F, "TRN_ARINVDBindingSource")
+        Dim Lines As BindingSource = Member(Of BindingSource)(F, "TRN_ARINVDBindingSource")
         Assert.Equal(2, Lines.Count)
-        Assert.Equal("Imported from D.O. - {DO" & DoNo & "}", S.Ctl(Of TextBox)(F, "INVDESCTextBox").Text)
+        Assert.Equal("Imported from D.O. - {DO" & DoNo & "}", Ctl(Of TextBox)(F, "INVDESCTextBox").Text)
         S.Save(F)
         Assert.Equal("Imported from D.O. - {DO" & DoNo & "}", S.Scalar("SELECT INVDESC FROM TRN_ARINV WHERE ARINVNO = @P", No))
         Assert.Equal(3 * 100D + 50D, CDec(S.Scalar("SELECT INVAMT FROM TRN_ARINV WHERE ARINVNO = @P", No)))
@@ -215,7 +215,7 @@ Public Class ReceivablesTests
         Dim Second As DataRowView = S.PickInvoice(F, "TRN_ARCHEQUEDDataGridView", "ARINVNO", 1, Late)
         Assert.Equal(Late, CInt(Second("ARINVNO")))
         Assert.Equal(500D, CDec(Second("CHEQUEAMT")))
-        Assert.False(S.Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox").Enabled)
+        Assert.False(Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox").Enabled)
         S.Save(F)
 
         Assert.Equal(1480D, CDec(S.Scalar("SELECT CHEQUE_AMT FROM TRN_ARCHEQUE WHERE ARCHEQUENO = @P", No)))
@@ -229,11 +229,11 @@ Public Class ReceivablesTests
 
         NewPayment(F, M, M.Customer, "R" & M.Key & "B")
         S.EnterLine(F, "TRN_ARCHEQUEDDataGridView", "ARINVNO")
-        Assert.False(S.Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox").Enabled)
-        S.Ctl(Of Button)(F, "btnClearDetail").PerformClick()
-        Assert.Equal(0, S.Member(Of BindingSource)(F, "TRN_ARCHEQUEDBindingSource").Count)
-        Assert.True(S.Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox").Enabled)
-        S.Click(F, "tsbtnCancel")
+        Assert.False(Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox").Enabled)
+        Ctl(Of Button)(F, "btnClearDetail").PerformClick()
+        Assert.Equal(0, Member(Of BindingSource)(F, "TRN_ARCHEQUEDBindingSource").Count)
+        Assert.True(Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox").Enabled)
+        Click(F, "tsbtnCancel")
     End Sub
 
     ' The customer listing, the invoices listing, one invoice, the invoices with their taxes, the
@@ -245,26 +245,26 @@ Public Class ReceivablesTests
         Dim Other As Integer = SaveInvoice(M, 300D, Today)
         Dim Receipt As String = SavePayment(M, Inv, 200D)
         Dim F As StdDBForm = S.Open("Customer Setup")
-        Dim Text As String = S.Print(Sub() S.Click(F, "tsbtnPrint"), "CustomerListing")
+        Dim Text As String = S.Print(Sub() Click(F, "tsbtnPrint"), "CustomerListing")
         Assert.Contains(M.Customer, Text)
         Assert.Contains("Customer " & M.Customer, Text)
         F = S.Open("Customer Invoice")
-        Text = S.Print(Sub() S.Member(Of ToolStripMenuItem)(F, "CustomerInvoiceListingToolStripMenuItem").PerformClick(), "CustomerInvoices")
+        Text = S.Print(Sub() Member(Of ToolStripMenuItem)(F, "CustomerInvoiceListingToolStripMenuItem").PerformClick(), "CustomerInvoices")
         Assert.Contains("I" & Inv, Text)
         Assert.Contains("I" & Other, Text)
         S.Position(F, "TRN_ARINVBindingSource", "ARINVNO", Inv)
-        Text = S.Print(Sub() S.Member(Of ToolStripMenuItem)(F, "CustomerInvoiceToolStripMenuItem").PerformClick(), "CustomerInvoice")
+        Text = S.Print(Sub() Member(Of ToolStripMenuItem)(F, "CustomerInvoiceToolStripMenuItem").PerformClick(), "CustomerInvoice")
         Assert.Contains("I" & Inv, Text)
         Assert.DoesNotContain("I" & Other, Text)
         Assert.Contains(M.Item, Text)
-        Text = S.Print(Sub() S.Member(Of ToolStripMenuItem)(F, "CustomerInvoiceWithTaxToolStripMenuItem").PerformClick(), "InvoiceWithTax")
+        Text = S.Print(Sub() Member(Of ToolStripMenuItem)(F, "CustomerInvoiceWithTaxToolStripMenuItem").PerformClick(), "InvoiceWithTax")
         Assert.Contains("I" & Inv, Text)
         Assert.Contains("Sales tax " & M.Key, Text)
         F = S.Open("Customer Payment")
-        Text = S.Print(Sub() S.Member(Of ToolStripMenuItem)(F, "CustomerReceiptListingToolStripMenuItem").PerformClick(), "CustomerPayments")
+        Text = S.Print(Sub() Member(Of ToolStripMenuItem)(F, "CustomerReceiptListingToolStripMenuItem").PerformClick(), "CustomerPayments")
         Assert.Contains(Receipt, Text)
         S.Position(F, "TRN_ARCHEQUEBindingSource", "ARCHEQUE_CODE", Receipt)
-        Text = S.Print(Sub() S.Member(Of ToolStripMenuItem)(F, "CustomerReceiptToolStripMenuItem").PerformClick(), "CustomerReceipt")
+        Text = S.Print(Sub() Member(Of ToolStripMenuItem)(F, "CustomerReceiptToolStripMenuItem").PerformClick(), "CustomerReceipt")
         Assert.Contains(Receipt, Text)
         Assert.Contains("I" & Inv, Text)
         Assert.Contains("200", Text)
@@ -279,37 +279,37 @@ Public Class ReceivablesTests
         Dim M As Masters = NewMasters()
         Dim F As StdDBForm = S.Open("Customer Setup")
         S.Position(F, "MST_CUSTOMERBindingSource", "CUSTOMER_CODE", M.Customer)
-        S.Click(F, "tsbtnEdit")
-        S.Answer(Sub() S.Ctl(Of Button)(F, "btnCustType").PerformClick(),
+        Click(F, "tsbtnEdit")
+        S.Answer(Sub() Ctl(Of Button)(F, "btnCustType").PerformClick(),
                  InDialog:=Sub(D)
-                               S.Click(D, "tsbtnNew")
-                               S.Ctl(Of TextBox)(D, "CUSTTYPE_CODETextBox").Text = "W" & M.Key
-                               S.Ctl(Of TextBox)(D, "CUSTTYPE_NAMETextBox").Text = "Wholesale"
+                               Click(D, "tsbtnNew")
+                               Ctl(Of TextBox)(D, "CUSTTYPE_CODETextBox").Text = "W" & M.Key
+                               Ctl(Of TextBox)(D, "CUSTTYPE_NAMETextBox").Text = "Wholesale"
                                S.Save(CType(D, StdDBForm))
                                D.Close()
                            End Sub)
-        Assert.NotEqual(-1, S.Member(Of BindingSource)(F, "MSTCUSTTYPEBindingSource").Find("CUSTTYPE_CODE", "W" & M.Key))
-        Assert.Equal("FmSalesman", Called(Sub() S.Ctl(Of Button)(F, "btnSalesman").PerformClick()))
-        Assert.Equal("FmTax", Called(Sub() S.Ctl(Of Button)(F, "btnTax1").PerformClick()))
-        Assert.Equal("FmCurrency", Called(Sub() S.Ctl(Of Button)(F, "btnCurrency").PerformClick()))
+        Assert.NotEqual(-1, Member(Of BindingSource)(F, "MSTCUSTTYPEBindingSource").Find("CUSTTYPE_CODE", "W" & M.Key))
+        Assert.Equal("FmSalesman", Called(Sub() Ctl(Of Button)(F, "btnSalesman").PerformClick()))
+        Assert.Equal("FmTax", Called(Sub() Ctl(Of Button)(F, "btnTax1").PerformClick()))
+        Assert.Equal("FmCurrency", Called(Sub() Ctl(Of Button)(F, "btnCurrency").PerformClick()))
         S.Save(F)
         Dim Row As DataRow = S.Query("SELECT * FROM MST_CUSTOMER WHERE CUSTOMER_CODE = @P", M.Customer).Rows(0)
         Assert.Equal({M.CustType, M.Salesman, M.Tax, "RM"}, {Row("CUSTTYPE_CODE"), Row("SALES_CODE"), Row("TAX_CODE1"), Row("CURR_CODE")})
         F = S.Open("Tax Setup")
         S.EditPage(F)
-        Assert.Equal("FmAccount", Called(Sub() S.Ctl(Of Button)(F, "btnTax").PerformClick()))
+        Assert.Equal("FmAccount", Called(Sub() Ctl(Of Button)(F, "btnTax").PerformClick()))
         F = S.Open("Customer Invoice")
         NewInvoice(F, M, "M" & M.Key)
-        Assert.Equal("FmCustomer", Called(Sub() S.Ctl(Of Button)(F, "btnCustomer").PerformClick()))
-        Assert.Equal("FmTax", Called(Sub() S.Ctl(Of Button)(F, "btnTax2").PerformClick()))
-        Assert.Equal("FmCurrency", Called(Sub() S.Ctl(Of Button)(F, "btnCurrency").PerformClick()))
-        Assert.Equal({M.Customer, M.Tax, "RM"}, {"CUSTOMER_CODEComboBox", "TAX_CODE1ComboBox", "CURR_CODEComboBox"}.Select(Function(c) S.Ctl(Of ComboBox)(F, c).SelectedValue))
-        S.Click(F, "tsbtnCancel")
+        Assert.Equal("FmCustomer", Called(Sub() Ctl(Of Button)(F, "btnCustomer").PerformClick()))
+        Assert.Equal("FmTax", Called(Sub() Ctl(Of Button)(F, "btnTax2").PerformClick()))
+        Assert.Equal("FmCurrency", Called(Sub() Ctl(Of Button)(F, "btnCurrency").PerformClick()))
+        Assert.Equal({M.Customer, M.Tax, "RM"}, {"CUSTOMER_CODEComboBox", "TAX_CODE1ComboBox", "CURR_CODEComboBox"}.Select(Function(c) Ctl(Of ComboBox)(F, c).SelectedValue))
+        Click(F, "tsbtnCancel")
         F = S.Open("Customer Payment")
         S.EditPage(F)
-        Assert.Equal("FmCustomer", Called(Sub() S.Ctl(Of Button)(F, "btnCustomer").PerformClick()))
-        Assert.Equal("FmBank", Called(Sub() S.Ctl(Of Button)(F, "BtnBank").PerformClick()))
-        Assert.Equal("FmCurrency", Called(Sub() S.Ctl(Of Button)(F, "BtnCurrency").PerformClick()))
+        Assert.Equal("FmCustomer", Called(Sub() Ctl(Of Button)(F, "btnCustomer").PerformClick()))
+        Assert.Equal("FmBank", Called(Sub() Ctl(Of Button)(F, "BtnBank").PerformClick()))
+        Assert.Equal("FmCurrency", Called(Sub() Ctl(Of Button)(F, "BtnCurrency").PerformClick()))
     End Sub
 
 #End Region
@@ -325,10 +325,10 @@ Public Class ReceivablesTests
         Dim F As StdDBForm = S.Open("Customer Invoice")
         Dim No As Integer = NewInvoice(F, M, "TX" & M.Key)
         S.Choose(F, "TAX_CODE2ComboBox", M.Tax2)
-        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
         ' The price typed on the taxed line, left with Tab, gives its tax and the price with tax.
         GridTyping.TypeLine(Grid, "ITEM_CODE", M.Item, "UNIT_PRICE", "100")
-        Dim Line As DataRowView = CType(S.Member(Of BindingSource)(F, "TRN_ARINVDBindingSource")(0), DataRowView)
+        Dim Line As DataRowView = CType(Member(Of BindingSource)(F, "TRN_ARINVDBindingSource")(0), DataRowView)
         Assert.Equal(6D, CDec(Line("TAX_AMT1")))
         Assert.Equal(106D, CDec(Line("PRICEWTAX")))
         ' The screen answers "Decimal value required !"; Mono's grid refuses the text with its own message first.
@@ -364,7 +364,7 @@ Public Class ReceivablesTests
         Assert.Equal(9D, CDec(Line("TAX_AMT1")))
         S.Save(F)
         Assert.Equal({9D, 15D}, {"TAX_AMT1", "TAX_AMT2"}.Select(Function(c) CDec(S.Scalar("SELECT " & c & " FROM TRN_ARINV WHERE ARINVNO = @P", No))))
-        Dim Text As String = S.Print(Sub() S.Member(Of ToolStripMenuItem)(F, "CustomerInvoiceWithTaxToolStripMenuItem").PerformClick(), "InvoiceWithTax")
+        Dim Text As String = S.Print(Sub() Member(Of ToolStripMenuItem)(F, "CustomerInvoiceWithTaxToolStripMenuItem").PerformClick(), "InvoiceWithTax")
         Assert.Matches("FX" & M.Key & " .*9\.00 .*15\.00 +1\.50 +150\.00 +9\.00 +15\.00", Text)
         Assert.Equal(-24D, S.Ledger("ARINV", No)(M.TaxAccount))
     End Sub
@@ -378,32 +378,32 @@ Public Class ReceivablesTests
         Dim Inv As Integer = SaveInvoice(M, 500D, Today.AddDays(2))
         Dim F As StdDBForm = S.Open("Customer Payment")
         Dim No As Integer = NewPayment(F, M, M.Customer, "P" & M.Key)
-        S.Ctl(Of DateTimePicker)(F, "CHEQUE_DATEDateTimePicker").Value = Today.AddDays(3)
+        Ctl(Of DateTimePicker)(F, "CHEQUE_DATEDateTimePicker").Value = Today.AddDays(3)
         S.Leave(F, "CHEQUE_DATEDateTimePicker")
         Dim Line As DataRowView = S.EnterLine(F, "TRN_ARCHEQUEDDataGridView", "ARINVNO")
         Assert.Equal(Inv, CInt(Line("ARINVNO")))
         Assert.Equal(500D, CDec(Line("CHEQUEAMT")))
-        S.EditCell(S.Ctl(Of DataGridView)(F, "TRN_ARCHEQUEDDataGridView"), 0, "CHEQUEAMT", "501")
-        Assert.Contains("Invoice : I" & Inv & " pay amount exceeds bill amount, please enter amount equal or less than bill amount.", S.Answer(Sub() S.Click(F, "tsbtnSave")))
+        S.EditCell(Ctl(Of DataGridView)(F, "TRN_ARCHEQUEDDataGridView"), 0, "CHEQUEAMT", "501")
+        Assert.Contains("Invoice : I" & Inv & " pay amount exceeds bill amount, please enter amount equal or less than bill amount.", S.Answer(Sub() Click(F, "tsbtnSave")))
         Assert.Equal(FormDBStatus.NewData, F.DBStatus)
-        S.EditCell(S.Ctl(Of DataGridView)(F, "TRN_ARCHEQUEDDataGridView"), 0, "CHEQUEAMT", "500")
+        S.EditCell(Ctl(Of DataGridView)(F, "TRN_ARCHEQUEDDataGridView"), 0, "CHEQUEAMT", "500")
         S.Save(F)
         Assert.Equal(500D, CDec(S.Scalar("SELECT PAIDAMT FROM TRN_ARINV WHERE ARINVNO = @P", Inv)))
         Assert.Equal(0D, CDec(S.Scalar("SELECT DISCAMT FROM TRN_ARINV WHERE ARINVNO = @P", Inv)))
         Assert.False(S.Ledger("ARCHQ", No).ContainsKey("7200"))
 
         NewPayment(F, M, M.Suspended, "Z" & M.Key)
-        S.Click(F, "tsbtnSave")
-        Assert.Equal("Customer suspended !", S.ErrorOf(F, "CUSTOMER_CODEComboBox"))
+        Click(F, "tsbtnSave")
+        Assert.Equal("Customer suspended !", ErrorOf(F, "CUSTOMER_CODEComboBox"))
         Assert.Equal(FormDBStatus.NewData, F.DBStatus)
-        S.Click(F, "tsbtnCancel")
+        Click(F, "tsbtnCancel")
         F = S.Open("Customer Invoice")
         NewInvoice(F, M, "Z" & M.Key)
         S.Choose(F, "CUSTOMER_CODEComboBox", M.Suspended)
-        S.Click(F, "tsbtnSave")
-        Assert.Equal("Customer suspended !", S.ErrorOf(F, "CUSTOMER_CODEComboBox"))
+        Click(F, "tsbtnSave")
+        Assert.Equal("Customer suspended !", ErrorOf(F, "CUSTOMER_CODEComboBox"))
         Assert.Equal(FormDBStatus.NewData, F.DBStatus)
-        S.Click(F, "tsbtnCancel")
+        Click(F, "tsbtnCancel")
         Assert.Equal(0, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_ARINV WHERE INVOICENO = @P", "Z" & M.Key)))
     End Sub
 
@@ -421,17 +421,17 @@ Public Class ReceivablesTests
                                         New String() {"Customer Setup", "MST_CUSTOMERBindingSource", "CUSTOMER_CODE", M.Customer, "Cannot delete customer if transaction already exists !", "CUSTOMER_CODETextBox"}}
             Dim F As StdDBForm = S.Open(Check(0))
             S.Position(F, Check(1), Check(2), Check(3))
-            Assert.Contains(Check(4), S.Answer(Sub() S.Click(F, "tsbtnDelete")))
+            Assert.Contains(Check(4), S.Answer(Sub() Click(F, "tsbtnDelete")))
             Assert.Equal(FormDBStatus.Browse, F.DBStatus)
-            S.Click(F, "tsbtnEdit")
-            Assert.False(S.Ctl(Of Control)(F, Check(5)).Enabled, Check(0))
-            S.Click(F, "tsbtnCancel")
+            Click(F, "tsbtnEdit")
+            Assert.False(Ctl(Of Control)(F, Check(5)).Enabled, Check(0))
+            Click(F, "tsbtnCancel")
         Next
         Assert.Equal(1, CInt(S.Scalar("SELECT COUNT(*) FROM MST_TAX WHERE TAX_CODE = @P", M.Tax)))
         Dim Inv2 As StdDBForm = S.Open("Customer Invoice")
         S.Position(Inv2, "TRN_ARINVBindingSource", "ARINVNO", Inv)
-        Assert.Contains("Cannot edit invoice already paid !", S.Answer(Sub() S.Click(Inv2, "tsbtnEdit")))
-        Assert.Contains("Cannot delete invoice already paid !", S.Answer(Sub() S.Click(Inv2, "tsbtnDelete")))
+        Assert.Contains("Cannot edit invoice already paid !", S.Answer(Sub() Click(Inv2, "tsbtnEdit")))
+        Assert.Contains("Cannot delete invoice already paid !", S.Answer(Sub() Click(Inv2, "tsbtnDelete")))
         Assert.Equal(1, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_ARINV WHERE ARINVNO = @P", Inv)))
     End Sub
 
@@ -446,11 +446,11 @@ Public Class ReceivablesTests
         S.Exec("UPDATE TRN_ARCHEQUE SET ACC_YEAR = " & LastYear & " WHERE ARCHEQUE_CODE = @P", Receipt)
         Dim F As StdDBForm = S.Open("Customer Invoice")
         S.Position(F, "TRN_ARINVBindingSource", "ARINVNO", Inv)
-        Assert.Contains("Cannot edit closed transactions !", S.Answer(Sub() S.Click(F, "tsbtnEdit")))
+        Assert.Contains("Cannot edit closed transactions !", S.Answer(Sub() Click(F, "tsbtnEdit")))
         Assert.Equal(FormDBStatus.Browse, F.DBStatus)
         F = S.Open("Customer Payment")
         S.Position(F, "TRN_ARCHEQUEBindingSource", "ARCHEQUE_CODE", Receipt)
-        Assert.Contains("Cannot edit closed transactions !", S.Answer(Sub() S.Click(F, "tsbtnEdit")))
+        Assert.Contains("Cannot edit closed transactions !", S.Answer(Sub() Click(F, "tsbtnEdit")))
         Assert.Equal(FormDBStatus.Browse, F.DBStatus)
     End Sub
 
@@ -475,38 +475,38 @@ Public Class ReceivablesTests
     ''' </summary>
     Private Function NewInvoice(ByVal F As StdDBForm, ByVal M As Masters, ByVal InInvoiceNo As String) As Integer
         S.Position(F, "MSTCUSTOMERBindingSource", "CUSTOMER_CODE", M.Suspended)
-        S.Click(F, "tsbtnNew")
+        Click(F, "tsbtnNew")
         S.Choose(F, "CUSTOMER_CODEComboBox", M.Customer)
         S.Type(F, "INVOICENOTextBox", InInvoiceNo)
-        Return CInt(CType(S.Member(Of BindingSource)(F, "TRN_ARINVBindingSource").Current, DataRowView)("ARINVNO"))
+        Return CInt(CType(Member(Of BindingSource)(F, "TRN_ARINVBindingSource").Current, DataRowView)("ARINVNO"))
     End Function
 
     ''' <summary>An item line with its code and price typed in.</summary>
     Private Function AddLine(ByVal F As StdDBForm, ByVal InItem As String, ByVal InPrice As String) As DataRowView
-        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
         Return CType(Grid.Rows(GridTyping.TypeLine(Grid, "ITEM_CODE", InItem, "UNIT_PRICE", InPrice)).DataBoundItem, DataRowView)
     End Function
 
     ''' <summary>A line typed into the new-row line: the code but its last letter, then Space on its Item# cell; the item is found in the dialog by its code and taken with Enter.</summary>
     Private Function PickItem(ByVal F As StdDBForm, ByVal InItem As String) As DataRowView
-        Dim Grid As DataGridView = S.Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView")
         Dim Row As Integer
         S.Answer(Sub() Row = GridTyping.TypeLine(Grid, "ITEM_CODE", InItem.Remove(InItem.Length - 1) & " "),
                  InDialog:=Sub(D)
-                               S.Ctl(Of TextBox)(D, "TextBox1").Text = InItem
-                               S.Key(S.Ctl(Of TextBox)(D, "TextBox1"), Keys.Space Or Keys.Control)
-                               S.Key(D, Keys.Enter)
+                               Ctl(Of TextBox)(D, "TextBox1").Text = InItem
+                               Key(Ctl(Of TextBox)(D, "TextBox1"), Keys.Space Or Keys.Control)
+                               Key(D, Keys.Enter)
                            End Sub)
         Return CType(Grid.Rows(Row).DataBoundItem, DataRowView)
     End Function
 
     ''' <summary>New on the payment screen for the customer InCustomer and the masters' bank; returns the payment's key.</summary>
     Private Function NewPayment(ByVal F As StdDBForm, ByVal M As Masters, ByVal InCustomer As String, ByVal InCode As String) As Integer
-        S.Click(F, "tsbtnNew")
+        Click(F, "tsbtnNew")
         S.Choose(F, "CUSTOMER_CODEComboBox", InCustomer)
         S.Choose(F, "BANKNOComboBox", M.Bank)
         S.Type(F, "ARCHEQUE_CODETextBox", InCode)
-        Return CInt(CType(S.Member(Of BindingSource)(F, "TRN_ARCHEQUEBindingSource").Current, DataRowView)("ARCHEQUENO"))
+        Return CInt(CType(Member(Of BindingSource)(F, "TRN_ARCHEQUEBindingSource").Current, DataRowView)("ARCHEQUENO"))
     End Function
 
     ''' <summary>An invoice of the masters' customer: one line of the item at InAmount with the 6% tax, 2% discount until InDiscDate; returns its key.</summary>

@@ -14,19 +14,12 @@ Public Class SecurityTests
     Private ReadOnly Opened As New List(Of Form)
     ''' <summary>The texts of the message boxes shown (each closed at once, as if OK were clicked).</summary>
     Private ReadOnly Messages As New List(Of String)
-    Private ReadOnly MessageWatch As New Timer With {.Interval = 100}
+    Private ReadOnly MessageWatch As Timer
 
     Public Sub New(ByVal InServer As TestServer)
         Server = InServer
         InServer.SystemManager.SetConnectionStr(TestServer.CompanyDB)
-        AddHandler MessageWatch.Tick,
-            Sub()
-                For Each Box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                    Messages.Add(CStr(Box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box)))
-                    Box.Close()
-                Next
-            End Sub
-        MessageWatch.Start()
+        MessageWatch = WatchMessages(Messages)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -128,13 +121,5 @@ Public Class SecurityTests
         InMain.MainMenuStrip.Items.Cast(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripItem)()).Single(Function(i) i.Text = InText).PerformClick()
         Application.DoEvents()
         Return CType(InMain.MdiChildren.Last(), StdDBForm)
-    End Function
-
-    Private Shared Sub Click(ByVal F As Form, ByVal InName As String)
-        Ctl(Of ToolStrip)(F, "BindingNavigator1").Items(InName).PerformClick()
-    End Sub
-
-    Private Shared Function Ctl(Of T As Control)(ByVal F As Control, ByVal InName As String) As T
-        Return CType(F.Controls.Find(InName, True)(0), T)
     End Function
 End Class
