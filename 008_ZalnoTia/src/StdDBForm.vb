@@ -755,12 +755,27 @@ Partial Public Class StdDBForm
     Private Shared Sub ComboCell_EditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs)
         Dim Grid As DataGridView = CType(sender, DataGridView)
         Dim Box As ComboBox = TryCast(e.Control, ComboBox)
-        If Box Is Nothing OrElse ListColumn(Grid, Grid.CurrentCell.ColumnIndex) Is Nothing Then Return
-        If Grid.CurrentCell.Value IsNot Nothing AndAlso Not IsDBNull(Grid.CurrentCell.Value) Then Box.SelectedValue = Grid.CurrentCell.Value
+        If Box Is Nothing Then Return
+        RemoveHandler Box.VisibleChanged, AddressOf EditingCombo_VisibleChanged
+        AddHandler Box.VisibleChanged, AddressOf EditingCombo_VisibleChanged
+        If ListColumn(Grid, Grid.CurrentCell.ColumnIndex) Is Nothing Then Return
+        ' An empty cell starts on no item, as on .NET Framework (not on the item its list was last on).
+        If Grid.CurrentCell.Value IsNot Nothing AndAlso Not IsDBNull(Grid.CurrentCell.Value) Then Box.SelectedValue = Grid.CurrentCell.Value Else Box.SelectedIndex = -1
         m_ComboShownIndex = Box.SelectedIndex
         Box.FormattingEnabled = True
         RemoveHandler Box.Format, AddressOf EditingCombo_Format
         AddHandler Box.Format, AddressOf EditingCombo_Format
+    End Sub
+
+    ''' <summary>
+    ''' Mono: the grid focuses its editing text box but not its editing combo, so a person's keys
+    ''' reach the grid, which hands them to the combo and then acts on them too (Down moves to the
+    ''' next line). Focused as on .NET Framework, the combo keeps the keys it wants (arrows) and the
+    ''' grid's key preview takes the others (Tab, Return, Escape).
+    ''' </summary>
+    Private Shared Sub EditingCombo_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Box As ComboBox = CType(sender, ComboBox)
+        If Box.Visible Then Box.Focus()
     End Sub
 
     ''' <summary>The item the editing combo started on (ComboCell_EditingControlShowing).</summary>
