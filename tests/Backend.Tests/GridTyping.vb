@@ -52,9 +52,7 @@ Public Module GridTyping
         Dim Index As Integer = Enumerable.Range(0, Box.Items.Count).First(Function(i) Box.GetItemText(Box.Items(i)) = InDisplayText)
         Press(Grid, "{HOME}")
         For i As Integer = 1 To Index
-            ' Mono's grid, focused while its cell is edited, hands an arrow to the editing combo and
-            ' then takes it too, moving to the next line; the combo takes it alone, as on .NET.
-            If Type.GetType("Mono.Runtime") Is Nothing Then Press(Grid, "{DOWN}") Else Raise(Box, "OnKeyDown", New KeyEventArgs(Keys.Down))
+            Press(Grid, "{DOWN}")
         Next
         Press(Grid, "{TAB}")
     End Sub

@@ -36,9 +36,10 @@ Public Class SecurityTests
         Next
     End Sub
 
-    ' A role allowed only the POS users screen, without delete and print, and the Windows login
-    ' as its user: logged in as that user, the menu offers that screen alone, and the screen
-    ' opens with New and Edit on, Delete and Print off.
+    ' A role allowed the vendors screen (the first item of a new rights line's drop-down) and the
+    ' POS users screen, this one without delete and print, and the Windows login as its user:
+    ' logged in as that user, the menu offers these screens alone, and the POS users screen opens
+    ' with New and Edit on, Delete and Print off.
     <Fact>
     Public Sub RoleAndUserSavedRuleTheMenuAndTheScreen()
         RemoveWindowsUser()
@@ -48,6 +49,8 @@ Public Class SecurityTests
         Ctl(Of TextBox)(Security, "ROLE_NAMETextBox").Text = Role
         GridTyping.TypeLine(Ctl(Of DataGridView)(Security, "MST_USERDataGridView"), "USERID", Environment.UserName)
         Dim Rights As DataGridView = Ctl(Of DataGridView)(Security, "MST_ROLEFORMDataGridView")
+        Dim First As DataGridViewRow = Rights.Rows(GridTyping.TypeLine(Rights, "FORMNO", "Vendor Settings"))
+        Assert.Equal("Vendor Settings", First.Cells("FORMNODataGridViewComboBoxColumn").FormattedValue)
         Dim Line As DataGridViewRow = Rights.Rows(GridTyping.TypeLine(Rights, "FORMNO", "POS User Setting"))
         Assert.Equal("POS User Setting", Line.Cells("FORMNODataGridViewComboBoxColumn").FormattedValue)
         ' The Delete and Print boxes, ticked as the line starts, are clicked off.
@@ -60,11 +63,13 @@ Public Class SecurityTests
         Dim Saved As CSSystemDBDataset = SystemDB()
         Dim SavedRole As CSSystemDBDataset.MST_ROLESRow = Saved.MST_ROLES.Cast(Of CSSystemDBDataset.MST_ROLESRow)().Single(Function(r) r.ROLE_NAME = Role)
         Assert.Equal(Environment.UserName, SavedRole.GetMST_USERRows().Single().USERID)
-        Dim Right As CSSystemDBDataset.MST_ROLEFORMRow = SavedRole.GetMST_ROLEFORMRows().Single()
+        Dim SavedRights As CSSystemDBDataset.MST_ROLEFORMRow() = SavedRole.GetMST_ROLEFORMRows()
+        Assert.Equal(2, SavedRights.Length)
+        Dim Right As CSSystemDBDataset.MST_ROLEFORMRow = SavedRights.Single(Function(r) Not r.ALLOW_DEL)
         Assert.Equal({True, True, False, False}, {Right.ALLOW_ADD, Right.ALLOW_EDT, Right.ALLOW_DEL, Right.ALLOW_PRN})
 
         Dim Main As Backend.FmMain = LogIn(Environment.UserName, "")
-        Assert.Equal({"POS User Setting"}, Main.MainMenuStrip.Items.Cast(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripItem)()).Select(Function(i) i.Text))
+        Assert.Equal({"Vendor Settings", "POS User Setting"}, Main.MainMenuStrip.Items.Cast(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripItem)()).Select(Function(i) i.Text))
         Dim POSUsers As StdDBForm = OpenFromMenu(Main, "POS User Setting")
         Dim Toolbar As ToolStrip = Ctl(Of ToolStrip)(POSUsers, "BindingNavigator1")
         Assert.Equal({True, True, False, False}, {"tsbtnNew", "tsbtnEdit", "tsbtnDelete", "tsbtnPrint"}.Select(Function(b) Toolbar.Items(b).Enabled))
