@@ -842,6 +842,10 @@ Partial Public Class StdDBForm
                 If Members.Count = 1 Then
                     List.DataMember = Members(0)
                     If List.DataMember <> "" Then Restored = True
+                    ' Mono: a grid maps its columns to its list's fields only as it is bound; it is bound again.
+                    For Each Grid As DataGridView In AllGrids(Me).Where(Function(g) g.DataSource Is List)
+                        GetType(DataGridView).GetMethod("ReBind", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.Invoke(Grid, Nothing)
+                    Next
                 End If
             Next
         End While
