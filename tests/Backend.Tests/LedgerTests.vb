@@ -303,16 +303,10 @@ Public Class LedgerTests
         Click(F, "tsbtnNew")
         Ctl(Of TextBox)(F, "ACCRPT_NAMETextBox").Text = Name
         Dim Lines As DataGridView = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDataGridView")
-        GridTyping.ClickCell(Lines, Lines.NewRowIndex, "PRINTDESC")
-        GridTyping.Press(Lines, "Current assets")
-        EditCell(Lines, 0, "SORTORDER", "1")
-        GridTyping.PickCombo(Lines, 0, "RPTTYPE_CODE", "Detail")
+        TypeTemplateLine(F, "Current assets", "1", "Detail", "Accounts Receivable", "Accounts Payable")
         Assert.Equal("Detail", Lines.Rows(0).Cells("DataGridViewTextBoxColumn7").FormattedValue)
-        Dim Total As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
-        Total("PRINTDESC") = "Total assets"
-        Total("RPTTYPE_CODE") = "TOTAL"
-        Total("SORTORDER") = 10
-        Total.EndEdit()
+        Dim Total As DataRowView = TypeTemplateLine(F, "Total assets", "10", "Total")
+        Assert.Equal("TOTAL", Total("RPTTYPE_CODE"))
         Save(F)
         F.Close()
         F = Open("Financial Report Template")
@@ -323,16 +317,12 @@ Public Class LedgerTests
         Lines = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDataGridView")
         Assert.Equal(New String() {"Current assets", "Total assets"}, Enumerable.Range(0, 2).Select(Function(i) CStr(Lines.Rows(i).Cells("DataGridViewTextBoxColumn6").Value)).ToArray())
         Click(F, "tsbtnEdit")
-        Member(Of BindingSource)(F, "MST_ACCREPORTDBindingSource").Position = 0
-        Dim Range As DataRowView = AddGridRow(F, "MST_ACCREPORTDD", Ctl(Of DataGridView)(F, "MST_ACCREPORTDDDataGridView"))
-        Range("FRACC") = "2100"
-        Range("TOACC") = "2100"
-        Dim Link As DataRowView = AddGridRow(F, "MST_ACCTOTAL", Ctl(Of DataGridView)(F, "MST_ACCTOTALDataGridView"))
-        Link("ADDTOTALNO") = Total("ACCRPTDNO")
+        GridTyping.ClickCell(Lines, 0, "PRINTDESC")
+        GridTyping.TypeLine(Ctl(Of DataGridView)(F, "MST_ACCTOTALDataGridView"), "ADDTOTALNO", "Total assets")
         Save(F)
         Dim No As Integer = CInt(Scalar("SELECT ACCRPTNO FROM MST_ACCREPORT WHERE ACCRPT_NAME = @P", Name))
         Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM MST_ACCREPORTD WHERE ACCRPTNO = @P", No)))
-        Assert.Equal("2100", Scalar("SELECT D.FRACC FROM MST_ACCREPORTDD D INNER JOIN MST_ACCREPORTD L ON D.ACCRPTDNO = L.ACCRPTDNO WHERE L.ACCRPTNO = @P", No))
+        Assert.Equal("2100 4100", Query("SELECT D.FRACC, D.TOACC FROM MST_ACCREPORTDD D INNER JOIN MST_ACCREPORTD L ON D.ACCRPTDNO = L.ACCRPTDNO WHERE L.ACCRPTNO = @P", No).Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & r(1)).Single())
         Assert.Equal(CInt(Total("ACCRPTDNO")), CInt(Scalar("SELECT T.ADDTOTALNO FROM MST_ACCTOTAL T INNER JOIN MST_ACCREPORTD L ON T.ACCRPTDNO = L.ACCRPTDNO WHERE L.ACCRPTNO = @P", No)))
 
         Assert.Contains("New template generated successfully !", Answer(Sub() Ctl(Of Button)(F, "btnCopyNew").PerformClick()))
@@ -456,23 +446,13 @@ Public Class LedgerTests
         Ctl(Of TextBox)(F, "ACCRPT_NAMETextBox").Text = "PL" & SM.GetKey("TESTGL")
         Dim Lines As DataGridView = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDataGridView")
         Assert.Contains("Detail Name required !", Answer(Sub() Validate(Lines)))
-        Dim Detail As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
-        Detail("PRINTDESC") = "Sales"
-        Detail("RPTTYPE_CODE") = "DETAIL"
-        Detail("SORTORDER") = 1
-        Detail.EndEdit()
         Dim Ranges As DataGridView = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDDataGridView")
-        Assert.Contains("Please setup account range to add up for current detail name !", Answer(Sub() Validate(Ranges)))
-        Dim Total As DataRowView = AddGridRow(F, "MST_ACCREPORTD", Lines)
-        Total("PRINTDESC") = "Net"
-        Total("RPTTYPE_CODE") = "TOTAL"
-        Total("SORTORDER") = 2
-        Total.EndEdit()
-        Member(Of BindingSource)(F, "MST_ACCREPORTDBindingSource").Position = 0
-        Dim Link As DataRowView = AddGridRow(F, "MST_ACCTOTAL", Ctl(Of DataGridView)(F, "MST_ACCTOTALDataGridView"))
-        Link("ADDTOTALNO") = Total("ACCRPTDNO")
-        Link.EndEdit()
-        Member(Of BindingSource)(F, "MST_ACCREPORTDBindingSource").Position = 1
+        TypeTemplateLine(F, "Sales", "1", "Detail", "Sales", "Sales",
+                         Sub() Assert.Contains("Please setup account range to add up for current detail name !", Answer(Sub() Validate(Ranges))))
+        Dim Total As DataRowView = TypeTemplateLine(F, "Net", "2", "Total")
+        GridTyping.ClickCell(Lines, 0, "PRINTDESC")
+        GridTyping.TypeLine(Ctl(Of DataGridView)(F, "MST_ACCTOTALDataGridView"), "ADDTOTALNO", "Net")
+        GridTyping.ClickCell(Lines, 1, "PRINTDESC")
         Dim TotalRow As DataGridViewRow = Lines.Rows(1)
         Dim Deleting As New DataGridViewRowCancelEventArgs(TotalRow)
         Assert.Contains("Cannot delete row if data exists in "" Add to Total "" !", Answer(Sub() InvokeOn(Lines, "OnUserDeletingRow", Deleting)))
@@ -594,24 +574,31 @@ Public Class LedgerTests
         Return CType(Grid.Rows(Row).DataBoundItem, DataRowView)
     End Function
 
-    ''' <summary>A new row of the list InTable through its AddNew, as the grid's new-row line adds it.</summary>
-    Private Shared Function AddGridRow(ByVal F As Form, ByVal InTable As String, ByVal Grid As DataGridView) As DataRowView
-        Dim Lines As BindingSource = Member(Of BindingSource)(F, InTable & "BindingSource")
-        Dim Count As Integer = Lines.Count
-        ' Mono's grid takes the position change of a first line for a step into its own new-row line
-        ' and adds a second line, so the new-row line is off meanwhile.
-        Dim Adding As Boolean = Grid.AllowUserToAddRows
-        Grid.AllowUserToAddRows = False
-        Try
-            Lines.AddNew()
-        Catch ex As InvalidOperationException When Lines.Count > Count
-            ' Mono's BindingSource refuses the row that the handler has already added to the table.
-        End Try
-        Grid.AllowUserToAddRows = Adding
-        Dim Row As Integer = Lines.Count - 1
-        Lines.Position = Row
-        Grid.CurrentCell = Grid.Rows(Row).Cells(Grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index)
-        Return CType(Lines(Row), DataRowView)
+    ''' <summary>
+    ''' A report template line typed into the lines grid's new-row line as a person does: its name;
+    ''' a detail line's account range (From InFrom To InTo, after InOnRanges) picked into the range
+    ''' grid's new-row line, as a detail line leaves that grid only with a range; its print order;
+    ''' its type picked.
+    ''' </summary>
+    Private Shared Function TypeTemplateLine(ByVal F As Form, ByVal InName As String, ByVal InOrder As String, ByVal InType As String,
+                                             Optional ByVal InFrom As String = Nothing, Optional ByVal InTo As String = Nothing, Optional ByVal InOnRanges As Action = Nothing) As DataRowView
+        Dim Lines As DataGridView = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDataGridView")
+        Dim Row As Integer = Lines.NewRowIndex
+        Dim Messages As List(Of String) = Answer(Sub()
+                                                     GridTyping.ClickCell(Lines, Row, "PRINTDESC")
+                                                     GridTyping.Press(Lines, InName)
+                                                 End Sub)
+        If InFrom IsNot Nothing Then
+            If InOnRanges IsNot Nothing Then InOnRanges()
+            Messages.AddRange(Answer(Sub() GridTyping.TypeLine(Ctl(Of DataGridView)(F, "MST_ACCREPORTDDDataGridView"), "FRACC", InFrom, "TOACC", InTo)))
+        End If
+        Messages.AddRange(Answer(Sub()
+                                     GridTyping.ClickCell(Lines, Row, "SORTORDER")
+                                     GridTyping.Press(Lines, InOrder)
+                                     GridTyping.PickCombo(Lines, Row, "RPTTYPE_CODE", InType)
+                                 End Sub))
+        Assert.Empty(Messages)
+        Return CType(Lines.Rows(Row).DataBoundItem, DataRowView)
     End Function
 
     Private Shared Sub EditCell(ByVal Grid As DataGridView, ByVal InRow As Integer, ByVal InProperty As String, ByVal InText As String)
