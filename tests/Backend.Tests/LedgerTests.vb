@@ -24,15 +24,7 @@ Public Class LedgerTests
         Server = InServer
         SM = InServer.SystemManager
         SM.SetConnectionStr(TestServer.CompanyDB)
-        Dim Crypto As New JalsaLia.CSSimpleCrypto
-        Dim Admin As CompsDBs.AdminDataRow = SM.GetCompsDBs().AdminData(0)
-        Login = New Backend.FmLogin With {.SystemManager = SM}
-        Login.InitControls()
-        Login.Show()
-        Ctl(Of TextBox)(Login, "UserID").Text = Crypto.Decrypt(Admin.AdminName)
-        Ctl(Of TextBox)(Login, "UserPasswd").Text = Crypto.Decrypt(Admin.AdminPass)
-        Ctl(Of Button)(Login, "OK_Button").PerformClick()
-        Login.Hide()
+        Login = AdminLogin(SM)
         Main = New Backend.FmMain(Login)
         Main.Show()
     End Sub
@@ -546,10 +538,6 @@ Public Class LedgerTests
         InvokeOn(InBox, "OnValidated", EventArgs.Empty)
     End Sub
 
-    Private Shared Sub Click(ByVal F As Form, ByVal InName As String)
-        CType(F.Controls("BindingNavigator1"), ToolStrip).Items(InName).PerformClick()
-    End Sub
-
     ''' <summary>Saves and expects the screen back in browse.</summary>
     Private Shared Sub Save(ByVal F As StdDBForm)
         Dim Messages As List(Of String) = Answer(Sub() Click(F, "tsbtnSave"))
@@ -655,57 +643,6 @@ Public Class LedgerTests
     Private Shared Sub Validate(ByVal InControl As Control)
         InvokeOn(InControl, "OnValidating", New System.ComponentModel.CancelEventArgs)
     End Sub
-
-    Private Shared Function Ctl(Of T As Control)(ByVal F As Control, ByVal InName As String) As T
-        Return CType(F.Controls.Find(InName, True)(0), T)
-    End Function
-
-    ''' <summary>A Friend member (designer field or property) of a screen.</summary>
-    Private Shared Function Member(Of T)(ByVal InObject As Object, ByVal InName As String) As T
-        Return CType(InObject.GetType().GetProperty(InName, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(InObject), T)
-    End Function
-
-    Private Shared Function ErrorOf(ByVal F As StdDBForm, ByVal InControl As String) As String
-        Return Member(Of ErrorProvider)(F, "ErrorProvider1").GetError(Ctl(Of Control)(F, InControl))
-    End Function
-
-    ''' <summary>Calls a protected On... method of a control, as the control does on user input.</summary>
-    Private Shared Sub InvokeOn(ByVal InControl As Control, ByVal InMethod As String, ByVal InArgs As EventArgs)
-        InControl.GetType().GetMethod(InMethod, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {InArgs.GetType()}, Nothing).Invoke(InControl, {InArgs})
-    End Sub
-
-    ''' <summary>
-    ''' Runs InAction while a timer answers the modal windows it opens: a message box is closed with
-    ''' OK and its text returned; any other window is handed to InDialog, which closes it.
-    ''' </summary>
-    Private Shared Function Answer(ByVal InAction As Action, Optional ByVal InDialog As Action(Of Form) = Nothing) As List(Of String)
-        Dim Messages As New List(Of String)
-        Dim Known As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
-        Dim Ticker As New Timer With {.Interval = 50}
-        AddHandler Ticker.Tick,
-            Sub()
-                For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If Known.Contains(F) OrElse Not F.Visible OrElse Not F.Modal Then Continue For
-                    Known.Add(F)
-                    Dim Text As FieldInfo = F.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-                    If Text IsNot Nothing Then
-                        Messages.Add(CStr(Text.GetValue(F)))
-                        F.DialogResult = DialogResult.OK
-                    ElseIf InDialog IsNot Nothing Then
-                        InDialog(F)
-                    Else
-                        F.Close()
-                    End If
-                Next
-            End Sub
-        Ticker.Start()
-        Try
-            InAction()
-        Finally
-            Ticker.Dispose()
-        End Try
-        Return Messages
-    End Function
 
 #End Region
 
