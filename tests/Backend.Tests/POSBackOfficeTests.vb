@@ -451,16 +451,8 @@ Public Class POSBackOfficeTests
 #Region "Driving the back office"
     ''' <summary>Logs in as the administrator and clicks the menu entry InText; returns the screen it opened.</summary>
     Private Function OpenFromMenu(ByVal InText As String) As StdDBForm
-        Dim Crypto As New JalsaLia.CSSimpleCrypto
-        Dim Admin As CompsDBs.AdminDataRow = SM.GetCompsDBs().AdminData(0)
-        Dim Dlg As New Backend.FmLogin With {.SystemManager = SM}
+        Dim Dlg As Backend.FmLogin = AdminLogin(SM)
         Opened.Add(Dlg)
-        Dlg.InitControls()
-        Dlg.Show()
-        Ctl(Of TextBox)(Dlg, "UserID").Text = Crypto.Decrypt(Admin.AdminName)
-        Ctl(Of TextBox)(Dlg, "UserPasswd").Text = Crypto.Decrypt(Admin.AdminPass)
-        Ctl(Of Button)(Dlg, "OK_Button").PerformClick()
-        Dlg.Hide()
         Dim Main As New Backend.FmMain(Dlg)
         Opened.Insert(0, Main)
         Main.Show()
