@@ -144,6 +144,12 @@ Partial Public Class ZalnoTiaServer
         ServerDB.RunInTransaction(
             Sub(Conn, Tran)
                 ServerDB.SaveTables(Conn, Tran, InDataset.TRN_ARINV, InDataset.TRN_ARINVD)
+                ' An edited invoice keeps only the lines the dataset holds (Import D.O. accepts its deletes of the cleared ones).
+                For Each Inv As DataRow In InDataset.TRN_ARINV.Select("", "", DataViewRowState.ModifiedCurrent)
+                    For Each Line As DataRow In ServerDB.QueryTable(Conn, Tran, "SELECT [ARINVDNO] FROM [TRN_ARINVD] WHERE [ARINVNO] = @NO", "@NO", Inv("ARINVNO")).Rows
+                        If InDataset.TRN_ARINVD.FindByARINVDNO(CInt(Line("ARINVDNO"))) Is Nothing Then ServerDB.Execute(Conn, Tran, "DELETE FROM [TRN_ARINVD] WHERE [ARINVDNO] = @NO", "@NO", Line("ARINVDNO"))
+                    Next
+                Next
                 For Each InvNo As Integer In Invoices
                     ServerDB.ReverseLedger(Conn, Tran, "ARINV", InvNo)
                     APARPostARInvoice(Conn, Tran, InvNo)

@@ -166,7 +166,8 @@ Public Class ReceivablesTests
 
     ' A delivery order of the customer imported into a new invoice: its lines become the invoice's,
     ' and the saved invoice is the one the delivery order points at. The second tax of a customer
-    ' chosen first goes when the customer, who has none, is chosen.
+    ' chosen first goes when the customer, who has none, is chosen. Imported again into the saved
+    ' invoice, with a taxed line typed in since, the cleared lines go from the database and the ledger.
     <Fact>
     Public Sub ImportDeliveryOrder()
         Dim M As Masters = NewMasters()
@@ -197,6 +198,25 @@ Public Class ReceivablesTests
         Assert.Equal(DBNull.Value, S.Scalar("SELECT TAX_CODE2 FROM TRN_ARINV WHERE ARINVNO = @P", No))
         Assert.Equal(No, CInt(S.Scalar("SELECT ARINVNO FROM TRN_DO WHERE DONO = @P", DoNo)))
         Assert.Equal(M.Item, S.Scalar("SELECT ITEM_CODE FROM TRN_ARINVD WHERE QTY = 3 AND ARINVNO = " & No, 0))
+        Click(F, "tsbtnEdit")
+        AddLine(F, M.Item2, "50")
+        S.Save(F)
+        Assert.Equal(3D, CDec(S.Scalar("SELECT TAX_AMT1 FROM TRN_ARINV WHERE ARINVNO = @P", No)))
+        Click(F, "tsbtnEdit")
+        Assert.Contains("Need to clear details before importing D.O, please confirm to clear details",
+                        S.Answer(Sub() Ctl(Of Button)(F, "btnImpDO").PerformClick(),
+                                 InDialog:=Sub(D)
+                                               S.Position(D, "TRN_DOBindingSource", "DONO", DoNo)
+                                               Ctl(Of Button)(D, "btnOK").PerformClick()
+                                           End Sub))
+        S.Save(F)
+        Assert.Equal(Lines.Cast(Of DataRowView)().Select(Function(l) CInt(l("ARINVDNO"))).OrderBy(Function(k) k),
+                     S.Query("SELECT ARINVDNO FROM TRN_ARINVD WHERE ARINVNO = @P ORDER BY ARINVDNO", No).Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(0))))
+        Assert.Equal(2, Lines.Count)
+        Assert.Equal(0D, CDec(S.Scalar("SELECT TAX_AMT1 FROM TRN_ARINV WHERE ARINVNO = @P", No)))
+        Dim Posted As Dictionary(Of String, Decimal) = S.Ledger("ARINV", No)
+        Assert.False(Posted.ContainsKey(M.TaxAccount))
+        Assert.Equal(350D, Posted("2100"))
     End Sub
 
     ' A payment of the customer allocated to two open invoices, the first by default less its
