@@ -1090,6 +1090,12 @@ Partial Public Class StdDBForm
 
     Private Sub DetailParent_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then RestoreDataMembers()
+        ' Mono: a grid bound (its handle made) while its list's parent had no row maps no column to the
+        ' list's fields; it is bound again as the parent's first row is added (AddNewRow).
+        If e.ListChangedType <> System.ComponentModel.ListChangedType.PropertyDescriptorChanged Then Return
+        For Each Grid As DataGridView In AllGrids(Me).Where(Function(g) TypeOf g.DataSource Is BindingSource AndAlso CType(g.DataSource, BindingSource).DataSource Is sender)
+            GetType(DataGridView).GetMethod("ReBind", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.Invoke(Grid, Nothing)
+        Next
     End Sub
 
     ''' <summary>
