@@ -114,6 +114,59 @@ Public Class PayablesTests
         Assert.Equal(2, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_APINVD WHERE ACC_CODE = '" & M.Account1 & "' AND APINVNO = @P", No)))
     End Sub
 
+    ' The first documents of screens opened on empty lists (nothing in the view window the login
+    ' gave), their edit page looked at first: an invoice's three typed lines, one account picked with
+    ' Space, are stored as typed, so are those of the next New and of an Edit in that window; a
+    ' cheque pays three invoices, the first as its line comes, one picked in the drop-down, one with
+    ' Space.
+    <Fact>
+    Public Sub FirstDocumentsOnEmptyLists()
+        Dim M As Masters = NewMasters()
+        Dim Info As JalsaLia.CSSystemInfo = S.Login.SystemInfo
+        Dim Span As Date() = {Info.StartDate, Info.EndDate}
+        Info.StartDate = New Date(1990, 1, 1)
+        Info.EndDate = New Date(1990, 1, 31)
+        Try
+            Dim F As StdDBForm = S.Open("Vendor Invoice")
+            Assert.Equal(0, Member(Of BindingSource)(F, "TRN_APINVBindingSource").Count)
+            S.EditPage(F)
+            Application.DoEvents()
+            Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_APINVDDataGridView")
+            Dim Lines As Func(Of String, Integer, String) = Function(InSql, InNo) String.Join("|", S.Query(InSql, InNo).Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & CDec(r(1)).ToString("0")))
+            Dim InvoiceLines As String = "SELECT ACC_CODE, ACC_AMT FROM TRN_APINVD WHERE APINVNO = @P ORDER BY APINVDNO"
+            Dim Invoices As New List(Of Integer)
+            For Each Suffix As String In {"A", "B"}
+                Invoices.Add(NewInvoice(F, M, "INV" & M.Key & Suffix, 1000D))
+                AddLine(F, M.Account1, "500")
+                S.Answer(Sub() GridTyping.TypeLine(Grid, "ACC_AMT", "300", "ACC_CODE", "E" & M.Key & "2 "),
+                         InDialog:=Sub(D) Key(Ctl(Of DataGridView)(D, "MST_ACCOUNTDataGridView"), Keys.Enter))
+                AddLine(F, M.Account1, "200")
+                S.Save(F)
+                Assert.Equal(M.Account1 & " 500|" & M.Account2 & " 300|" & M.Account1 & " 200", Lines(InvoiceLines, Invoices.Last()))
+                Assert.Equal(1050D, S.Ledger("APINV", Invoices.Last())(M.Account1))
+            Next
+            Click(F, "tsbtnEdit")
+            GridTyping.EditCell(Grid, 0, "ACC_CODE", M.Account2)
+            S.Save(F)
+            Assert.Equal(M.Account2 & " 500|" & M.Account2 & " 300|" & M.Account1 & " 200", Lines(InvoiceLines, Invoices.Last()))
+
+            Dim Third As Integer = SaveInvoice(M, 500D, Today.AddDays(-1))
+            F = S.Open("Cheque Payment")
+            Assert.Equal(0, Member(Of BindingSource)(F, "TRN_CHEQUEBindingSource").Count)
+            S.EditPage(F)
+            Application.DoEvents()
+            Dim No As Integer = NewCheque(F, M, "Q" & M.Key)
+            S.EnterLine(F, "TRN_CHEQUEDDataGridView", "APINVNO")
+            GridTyping.TypeLine(Ctl(Of DataGridView)(F, "TRN_CHEQUEDDataGridView"), "APINVNO", "INV" & M.Key & "B", "CHEQUEAMT", "500")
+            S.PickInvoice(F, "TRN_CHEQUEDDataGridView", "APINVNO", 2, Third)
+            S.Save(F)
+            Assert.Equal(Invoices(0) & " 980|" & Invoices(1) & " 500|" & Third & " 500", Lines("SELECT APINVNO, CHEQUEAMT FROM TRN_CHEQUED WHERE APCHEQUENO = @P ORDER BY APCHEQUEDNO", No))
+        Finally
+            Info.StartDate = Span(0)
+            Info.EndDate = Span(1)
+        End Try
+    End Sub
+
     ' A cheque paying two open invoices of the vendor: the first line defaults to the first open
     ' invoice less its early-payment discount, the second invoice (discount date passed) is picked
     ' with Space; the invoices' paid amounts and the cheque's ledger rows follow. On another cheque
