@@ -67,6 +67,9 @@ Partial Public Class StdDBForm
                 WatchDataMembers()
                 BindAsNet(Me)
                 ConnectControls(Me)
+                For Each Grid As DataGridView In AllGrids(Me)
+                    MapComboCells(Grid)
+                Next
             End If
         End Set
     End Property
@@ -193,9 +196,6 @@ Partial Public Class StdDBForm
                 BindAsNet(Me)
                 ShowRowChanges(Me)
                 KeepValidatingCancel(Me)
-                For Each Grid As DataGridView In AllGrids(Me)
-                    MapComboCells(Grid)
-                Next
             End If
             BindingNavigator1.BindingSource = InBindingSource
             DBControlsEnabled(False)
@@ -656,7 +656,8 @@ Partial Public Class StdDBForm
     ''' Mono: a control given its bindings, or a combo or list box its DataSource, before it was
     ''' placed in a container that had not yet taken the form's BindingContext (a group box, in the
     ''' designer's order) is never connected to its lists, so it shows nothing and writes nothing;
-    ''' it is connected here.
+    ''' it is connected here. A combo without bindings whose list comes anew (filled, filtered) then
+    ''' stands on the list's current item, as on .NET Framework; Mono's keeps its text but no item.
     ''' </summary>
     Private Sub ConnectControls(ByVal InParent As Control)
         For Each Ctl As Control In InParent.Controls
@@ -666,6 +667,8 @@ Partial Public Class StdDBForm
                 Ctl.BindingContext = Nothing
                 Ctl.BindingContext = BindingContext
             End If
+            Dim Manager As CurrencyManager = If(List Is Nothing OrElse Ctl.DataBindings.Count > 0, Nothing, CType(m_MonoDataManager.GetValue(List), CurrencyManager))
+            If Manager IsNot Nothing Then AddHandler Manager.ItemChanged, Sub(sender As Object, e As ItemChangedEventArgs) If e.Index = -1 Then List.SelectedIndex = Manager.Position
             ConnectControls(Ctl)
         Next
     End Sub
