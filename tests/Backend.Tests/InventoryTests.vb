@@ -273,15 +273,19 @@ Public Class InventoryTests
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM TRN_AJD WHERE AJNO = @P", No)))
     End Sub
 
-    ' The yearly balances of a warehouse after a receipt, a delivery and an adjustment; a total
-    ' column opens its months, another column the item's history, whose rows open their document.
+    ' The yearly balances of a warehouse after a receipt, a delivery and an adjustment (the screen
+    ' opens holding the warehouse it shows, one of two or more); a total column opens its months,
+    ' another column the item's history, whose rows open their document.
     <Fact>
     Public Sub InquireStockBalancesAndHistory()
         Dim M As Masters = NewMasters()
         Dim RcNo As Integer = SaveRC(M, 10)
         SaveDO(M, M.Item, 4)
         SaveAJ(M, -1)
+        NewMasters()
         Dim F As StdDBForm = Open("Inventory Total")
+        Dim Warehouses As ComboBox = Ctl(Of ComboBox)(F, "WHCombobox")
+        Assert.Equal(CInt(Scalar("SELECT WHNO FROM MST_WAREHOUSE WHERE WH_NAME = @P", Warehouses.Text)), CInt(Warehouses.SelectedValue))
         Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "YearGrid")
         Dim Row As DataGridViewRow = Retrieve(F, M, M.Item)
         Dim Month As String = Today.Month.ToString("00")

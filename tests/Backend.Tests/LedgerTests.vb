@@ -193,6 +193,7 @@ Public Class LedgerTests
         Assert.Equal((Year - 3) & "-" & Year, Years)
         Assert.Equal(1, Rows.Count)
         Assert.Equal(80D, CDec(CType(Rows(0), DataRowView)("ACC_AMT")))
+        Assert.Equal("Ledger " & Expense, Ctl(Of DataGridView)(F, "TRN_ACCHISTORYDataGridView").Rows(0).Cells("Column1").FormattedValue)
         Dim Opened As Object = Nothing
         Answer(Sub() InvokeOn(Ctl(Of DataGridView)(F, "TRN_ACCHISTORYDataGridView"), "OnDoubleClick", EventArgs.Empty),
                InDialog:=Sub(Journal)
@@ -219,6 +220,7 @@ Public Class LedgerTests
         Assert.All(Totals.Cast(Of DataRowView)(), Sub(r) Assert.Equal(7, CInt(r("ACC_TYPE"))))
         Totals.Position = Totals.Find("ACC_CODE", Expense)
         Dim Row As DataRowView = CType(Totals.Current, DataRowView)
+        Assert.Equal("Ledger " & Expense, Ctl(Of DataGridView)(F, "TRN_ACCPERIODDataGridView").Rows(Totals.Position).Cells("Column1").FormattedValue)
         Assert.Equal(75D, CDec(Row("ACC_PERIOD" & Period.ToString("00"))))
         Assert.Equal(75D, CDec(Row("ACC_TOTAL")))
         Dim Shown As New List(Of String)
