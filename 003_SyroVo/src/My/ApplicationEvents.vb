@@ -9,6 +9,8 @@ Namespace My
         ''' there first: a missing one is created from POSDB.sql beside the program.
         ''' </summary>
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As ApplicationServices.StartupEventArgs) Handles Me.Startup
+            ' Mono, whose UserInteractive is False, ends the program on an error that a screen raises; this shows it and goes on, as .NET Framework does.
+            AddHandler Windows.Forms.Application.ThreadException, Sub(s, ex) If New ThreadExceptionDialog(ex.Exception).ShowDialog() = DialogResult.Abort Then Windows.Forms.Application.Exit()
             Try
                 Using Conn As New SqlConnection(My.Settings.POSDBConnectionString)
                     Conn.Open()
