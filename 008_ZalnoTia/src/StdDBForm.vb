@@ -477,7 +477,13 @@ Partial Public Class StdDBForm
         If m_DBStatus = FormDBStatus.NewData OrElse m_DBStatus = FormDBStatus.EDIT Then
             RaiseEvent BeforeValidateSave(Me, EventArgs.Empty)
             ' Mono: a grid validated does not end the edit of its cell (a check box just clicked), as .NET Framework's does.
-            Dim Valid As Boolean = AllGrids(Me).All(Function(g) g.EndEdit(DataGridViewDataErrorContexts.LeaveControl)) AndAlso ValidateChildren(ValidationConstraints.Enabled)
+            Dim Valid As Boolean
+            Try
+                Valid = AllGrids(Me).All(Function(g) g.EndEdit(DataGridViewDataErrorContexts.LeaveControl)) AndAlso ValidateChildren(ValidationConstraints.Enabled)
+            Catch ex As DataException
+                ' Mono: a grid whose cell refuses its edit ends the edit of the line, which may be refused.
+                MsgBox(ex.Message)
+            End Try
             RaiseEvent AfterValidateSave(Me, EventArgs.Empty)
             If Not Valid Then Return
         End If
@@ -518,6 +524,13 @@ Partial Public Class StdDBForm
         If ce.Cancel Then Return
         m_SkipValidate += 1
         Try
+            ' Mono: a grid standing on a line the cancel takes away fails as the screen turns its
+            ' new-row line off (DBControlsEnabled); the grids leave their lines first, adding none.
+            m_OwnLines.Clear()
+            For Each Grid As DataGridView In If(m_MonoValidatingKey Is Nothing, {}, AllGrids(Me).Where(Function(g) g.AllowUserToAddRows))
+                Grid.CancelEdit()
+                Grid.CurrentCell = Nothing
+            Next
             RaiseEvent tsbtnCancelClick(Me, EventArgs.Empty)
             DBControlsEnabled(False)
         Finally
@@ -1046,7 +1059,19 @@ Partial Public Class StdDBForm
             ' Untyped: off its position, the list moved to another line does not add it.
             m_MonoListPosition.SetValue(Lines.CurrencyManager, -1)
         Else
-            AddOwnLine(Grid)
+            Try
+                AddOwnLine(Grid)
+            Catch ex As DataException
+                ' Refused (no screen, a screen twice): the list keeps the line unchanged as the grid
+                ' moves; Mono's grid leaves the line at each cell, so once it is on another line, the
+                ' message and the grid back on the line, as .NET Framework's grid keeps it.
+                m_MonoListPosition.SetValue(Lines.CurrencyManager, -1)
+                BeginInvoke(New MethodInvoker(Sub()
+                                                  If Grid.CurrentCellAddress.Y = e.RowIndex Then Return
+                                                  MsgBox(ex.Message)
+                                                  Grid.CurrentCell = Grid(e.ColumnIndex, e.RowIndex)
+                                              End Sub))
+            End Try
         End If
     End Sub
 
