@@ -283,6 +283,10 @@ Public Class POSBackOfficeTests
         Assert.Equal(Targets, Saved.TRN_DTOWH.Select("DTONO = " & Order("DTONO"), "WHNO").Select(Function(r) CInt(r("WHNO"))))
         Assert.Equal({Items(0) & " Item " & Items(0).Substring(3) & " 3", Items(1) & " Item " & Items(1).Substring(3) & " 2"},
                      Saved.TRN_DTOD.Select("DTONO = " & Order("DTONO"), "DTODNO").Select(Function(r) r("ITEM_CODE") & " " & r("ITEM_NAME") & " " & r("QTY")))
+        Click(Screen, "tsbtnEdit")
+        TypeLine(Lines, "ITEM_CODE", NewItem(1D))
+        Click(Screen, "tsbtnCancel")
+        Assert.Equal(2, Lines.Rows.Count)
     End Sub
 
     ' An order takes an outlet and an item once: the same outlet or item again is refused.
