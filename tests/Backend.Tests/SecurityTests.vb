@@ -84,11 +84,13 @@ Public Class SecurityTests
         Click(Security, "tsbtnCancel")
     End Sub
 
-    ' A rights line with only a check box clicked (no screen), saved, is refused with the message
-    ' .NET Framework's grid gives, and stays; nothing of the role is stored.
+    ' Slips in a new rights line: only a check box clicked (no screen), saved, is refused with the
+    ' message .NET Framework's grid gives, and the line stays; Cancel then, that line current, leaves
+    ' no role and no message. A screen the role has, left for another line, is refused with the
+    ' grid's message and the grid back on it; Cancel again leaves no role.
     <Fact>
-    Public Sub RightsLineWithoutScreenIsRefused()
-        Dim Role As String = "Noscreen " & Server.SystemManager.GetKey("SECTEST")
+    Public Sub RightsLineSlipsAreRefused()
+        Dim Role As String = "Slips " & Server.SystemManager.GetKey("SECTEST")
         Dim Security As StdDBForm = OpenFromMenu(LogInAsAdmin(), "Security Settings")
         Click(Security, "tsbtnNew")
         Ctl(Of TextBox)(Security, "ROLE_NAMETextBox").Text = Role
@@ -98,19 +100,13 @@ Public Class SecurityTests
         Assert.Contains("Column 'FORMNO' does not allow nulls.", Messages)
         Assert.Equal(FormDBStatus.NewData, Security.DBStatus)
         Assert.Equal(1, CType(Rights.DataSource, BindingSource).Count)
-        Assert.Empty(SystemDB().MST_ROLES.Select("ROLE_NAME = '" & Role & "'"))
+        Messages.Clear()
         Click(Security, "tsbtnCancel")
-    End Sub
+        Assert.Empty(Messages)
+        Assert.Empty(SystemDB().MST_ROLES.Select("ROLE_NAME = '" & Role & "'"))
 
-    ' A rights line with a screen the role has, left for another line, is refused with the grid's
-    ' message and the grid back on it; Cancel then, that line current, leaves no role.
-    <Fact>
-    Public Sub RightsLineLeftWrongIsRefused()
-        Dim Role As String = "Twice " & Server.SystemManager.GetKey("SECTEST")
-        Dim Security As StdDBForm = OpenFromMenu(LogInAsAdmin(), "Security Settings")
         Click(Security, "tsbtnNew")
         Ctl(Of TextBox)(Security, "ROLE_NAMETextBox").Text = Role
-        Dim Rights As DataGridView = Ctl(Of DataGridView)(Security, "MST_ROLEFORMDataGridView")
         GridTyping.TypeLine(Rights, "FORMNO", "Vendor Settings")
         Dim Row As Integer = GridTyping.TypeLine(Rights, "FORMNO", "Vendor Settings")
         GridTyping.ClickCell(Rights, 0, "ALLOW_PRN")
@@ -119,19 +115,6 @@ Public Class SecurityTests
         Assert.Equal(Row, Rights.CurrentCell.RowIndex)
         Click(Security, "tsbtnCancel")
         Assert.Empty(SystemDB().MST_ROLES.Select("ROLE_NAME = '" & Role & "'"))
-    End Sub
-
-    ' Cancel while a new rights line is current (its check box clicked) leaves no line.
-    <Fact>
-    Public Sub CancelOnNewRightsLine()
-        Dim Security As StdDBForm = OpenFromMenu(LogInAsAdmin(), "Security Settings")
-        Click(Security, "tsbtnNew")
-        Ctl(Of TextBox)(Security, "ROLE_NAMETextBox").Text = "Cancelled"
-        Dim Rights As DataGridView = Ctl(Of DataGridView)(Security, "MST_ROLEFORMDataGridView")
-        GridTyping.ClickCell(Rights, Rights.NewRowIndex, "ALLOW_ADD")
-        Click(Security, "tsbtnCancel")
-        Assert.Empty(Messages)
-        Assert.Empty(SystemDB().MST_ROLES.Select("ROLE_NAME = 'Cancelled'"))
     End Sub
 
     Private Function SystemDB() As CSSystemDBDataset
