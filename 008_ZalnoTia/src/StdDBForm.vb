@@ -875,7 +875,7 @@ Partial Public Class StdDBForm
                     If List.DataMember <> "" Then Restored = True
                     ' Mono: a grid maps its columns to its list's fields only as it is bound; it is bound again.
                     For Each Grid As DataGridView In AllGrids(Me).Where(Function(g) g.DataSource Is List)
-                        GetType(DataGridView).GetMethod("ReBind", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.Invoke(Grid, Nothing)
+                        m_MonoReBind?.Invoke(Grid, Nothing)
                     Next
                 End If
             Next
@@ -962,6 +962,9 @@ Partial Public Class StdDBForm
     End Sub
 
     Private Shared ReadOnly m_MonoNewRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+    ''' <summary>Mono: binds a grid again, so that it maps its columns to its list's fields (RestoreDataMembers, DetailParent_ListChanged).</summary>
+    Private Shared ReadOnly m_MonoReBind As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ReBind", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
     Private Shared Function InUserAddedRow() As Boolean
         Return InGridMethod("OnUserAddedRow")
@@ -1122,7 +1125,7 @@ Partial Public Class StdDBForm
         ' list's fields; it is bound again as the parent's first row is added (AddNewRow).
         If e.ListChangedType <> System.ComponentModel.ListChangedType.PropertyDescriptorChanged Then Return
         For Each Grid As DataGridView In AllGrids(Me).Where(Function(g) TypeOf g.DataSource Is BindingSource AndAlso CType(g.DataSource, BindingSource).DataSource Is sender)
-            GetType(DataGridView).GetMethod("ReBind", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.Invoke(Grid, Nothing)
+            m_MonoReBind?.Invoke(Grid, Nothing)
         Next
     End Sub
 
