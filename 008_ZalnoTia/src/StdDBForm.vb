@@ -691,8 +691,9 @@ Partial Public Class StdDBForm
     ''' <summary>
     ''' Mono: a change that the screen's code makes to the current row shows in the bound controls
     ''' only while Mono's list manager takes the row to be in edit; .NET Framework's always shows it.
-    ''' Here it is shown in the controls that still show what the row held (m_Shown), so that
-    ''' what the user typed and has not yet left stays.
+    ''' Here it is shown, as the row ends its edit or (outside an edit) as each column is set, in
+    ''' the controls that still show what the row held (m_Shown), so that what the user typed and
+    ''' has not yet left stays.
     ''' </summary>
     Private Sub ShowRowChanges(ByVal InParent As Control)
         For Each Ctl As Control In InParent.Controls
@@ -701,7 +702,7 @@ Partial Public Class StdDBForm
                 Dim List As System.ComponentModel.IBindingList = If(Manager Is Nothing, Nothing, TryCast(Manager.List, System.ComponentModel.IBindingList))
                 If List Is Nothing OrElse Not m_ShownLists.Add(List) Then Continue For
                 AddHandler List.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
-                                                 If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemChanged OrElse e.PropertyDescriptor IsNot Nothing OrElse e.NewIndex <> Manager.Position Then Return
+                                                 If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemChanged OrElse e.NewIndex <> Manager.Position Then Return
                                                  For Each Other As Binding In Manager.Bindings
                                                      Dim Shown As Object = Nothing
                                                      If Other.Control IsNot Nothing AndAlso m_Shown.TryGetValue(Other, Shown) AndAlso Convert.ToString(Shown) = Convert.ToString(ControlValue(Other)) Then Other.ReadValue()
