@@ -166,8 +166,10 @@ Public Class ReceivablesTests
 
     ' A delivery order of the customer imported into a new invoice: its lines become the invoice's,
     ' and the saved invoice is the one the delivery order points at. The second tax of a customer
-    ' chosen first goes when the customer, who has none, is chosen. Imported again into the saved
-    ' invoice, with a taxed line typed in since, the cleared lines go from the database and the ledger.
+    ' chosen first goes when the customer, who has none, is chosen (both in the open list). Imported
+    ' again into the saved invoice, with a taxed line typed in since, the cleared lines go from the
+    ' database and the ledger. A line change that an import answered Cancel kept is stored on the
+    ' next save, with the header and the ledger.
     <Fact>
     Public Sub ImportDeliveryOrder()
         Dim M As Masters = NewMasters()
@@ -178,7 +180,7 @@ Public Class ReceivablesTests
         S.SM.SaveCSCustomerMaster(ds)
         Dim F As StdDBForm = S.Open("Customer Invoice")
         Dim No As Integer = NewInvoice(F, M, "DO" & M.Key)
-        S.Choose(F, "CUSTOMER_CODEComboBox", M.Suspended)
+        Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox").SelectedValue = M.Suspended
         Assert.Equal(M.Tax2, Ctl(Of ComboBox)(F, "TAX_CODE2ComboBox").SelectedValue)
         S.Choose(F, "CUSTOMER_CODEComboBox", M.Customer)
         Assert.Equal("", Ctl(Of ComboBox)(F, "TAX_CODE2ComboBox").Text)
@@ -217,6 +219,19 @@ Public Class ReceivablesTests
         Dim Posted As Dictionary(Of String, Decimal) = S.Ledger("ARINV", No)
         Assert.False(Posted.ContainsKey(M.TaxAccount))
         Assert.Equal(350D, Posted("2100"))
+        Click(F, "tsbtnEdit")
+        GridTyping.EditCell(Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView"), 0, "QTY", "5")
+        S.Answer(Sub() Ctl(Of Button)(F, "btnImpDO").PerformClick(), InReply:=DialogResult.Cancel,
+                 InDialog:=Sub(D)
+                               S.Position(D, "TRN_DOBindingSource", "DONO", DoNo)
+                               Ctl(Of Button)(D, "btnOK").PerformClick()
+                           End Sub)
+        Click(F, "tsbtnCancel")
+        Click(F, "tsbtnEdit")
+        S.Save(F)
+        Dim Total As Decimal = CDec(S.Scalar("SELECT SUM(UNIT_PRICE * QTY) FROM TRN_ARINVD WHERE ARINVNO = @P", No))
+        Assert.Equal(CDec(S.Scalar("SELECT INVAMT FROM TRN_ARINV WHERE ARINVNO = @P", No)), Total)
+        Assert.Equal(-Total, S.Ledger("ARINV", No)("6100"))
     End Sub
 
     ' A payment of the customer allocated to two open invoices, the first by default less its
