@@ -480,6 +480,10 @@ Partial Public Class StdDBForm
             Dim Valid As Boolean
             Try
                 Valid = AllGrids(Me).All(Function(g) g.EndEdit(DataGridViewDataErrorContexts.LeaveControl)) AndAlso ValidateChildren(ValidationConstraints.Enabled)
+                ' Mono: nor does it commit its line, as .NET Framework's does (the screens' save sums the lines).
+                For Each Line As DataRowView In AllGrids(Me).Where(Function(g) Valid AndAlso g.DataSource IsNot m_BindingSource).Select(Function(g) TryCast(TryCast(g.DataSource, BindingSource)?.Current, DataRowView))
+                    If Line IsNot Nothing AndAlso Line.IsEdit AndAlso Not Line.IsNew Then Line.EndEdit()
+                Next
             Catch ex As DataException
                 ' Mono: a grid whose cell refuses its edit ends the edit of the line, which may be refused.
                 MsgBox(ex.Message)

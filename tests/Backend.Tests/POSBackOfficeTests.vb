@@ -179,9 +179,10 @@ Public Class POSBackOfficeTests
         Assert.Equal({31.8D, 31.8D}, {CDec(Tender.Cells("CURRAMTDataGridViewTextBoxColumn").Value), CDec(Tender.Cells("PAYAMTDataGridViewTextBoxColumn").Value)})
     End Sub
 
-    ' The summary of each outlet's month becomes its line; the saved posting, its second line then
-    ' edited (cash and tax one more), debits cash and discount and credits sales and tax on the POS
-    ' settings' accounts, balanced; a new posting follows at once.
+    ' The summary of each outlet's month becomes its line; the saved posting, its first line then
+    ' edited (cash and tax one more, Save clicked with the tax still in edit), debits cash and
+    ' discount and credits sales and tax on the POS settings' accounts, balanced, and its totals
+    ' count the line; a new posting follows at once.
     <Fact>
     Public Sub POSSalesArePosted()
         SetPOSAccounts()
@@ -204,8 +205,9 @@ Public Class POSBackOfficeTests
         Assert.Equal(CStr(PostNo), Ctl(Of TextBox)(Screen, "POSTSLNOTextBox").Text)
         Click(Screen, "tsbtnEdit")
         Dim Lines As DataGridView = Ctl(Of DataGridView)(Screen, "TRN_POSTSLDDataGridView")
-        EditCell(Lines, 1, "CASHAMT", "6.3")
-        EditCell(Lines, 1, "TAXAMT", "1.3")
+        EditCell(Lines, 0, "CASHAMT", "19.02")
+        ClickCell(Lines, 0, "TAXAMT")
+        Press(Lines, "2.02")
         Click(Screen, "tsbtnSave")
         Assert.Empty(Messages)
         Assert.Equal(FormDBStatus.Browse, Screen.DBStatus)
@@ -217,7 +219,7 @@ Public Class POSBackOfficeTests
         Dim Saved As CSPOSPOSTDataset = SM.GetCSPOSPOSTDataset()
         Dim Head As DataRow = Saved.TRN_POSTSL.Select("POSTSLNO = " & PostNo).Single()
         Assert.Equal({24.32D, 25D, 3D, 2.32D}, {"TCASHAMT", "TSALESAMT", "TDISCAMT", "TTAXAMT"}.Select(Function(c) CDec(Head(c))))
-        Assert.Equal({Outlets(0) & " 18.02", Outlets(1) & " 6.3"}, Saved.TRN_POSTSLD.Select("POSTSLNO = " & PostNo, "POSTSLDNO").Select(Function(r) r("WHNO") & " " & CDec(r("CASHAMT")).ToString("0.##")))
+        Assert.Equal({Outlets(0) & " 19.02", Outlets(1) & " 5.3"}, Saved.TRN_POSTSLD.Select("POSTSLNO = " & PostNo, "POSTSLDNO").Select(Function(r) r("WHNO") & " " & CDec(r("CASHAMT")).ToString("0.##")))
         SM.LoadCSSummaryDataset(Today.Year - 1, Today.Year + 1)
         Dim Ledger = SM.GetCSSummaryDataset().TRN_ACCHISTORY.Select("TRANTYPE = 'POSTSL' AND TRAN_NO = " & PostNo)
         Assert.Equal(New Dictionary(Of String, Decimal) From {{"2100", 24.32D}, {"7200", 3D}, {"6100", -25D}, {"4100", -2.32D}},
