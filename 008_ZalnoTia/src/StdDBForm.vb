@@ -466,14 +466,7 @@ Partial Public Class StdDBForm
     ''' again or cancel.
     ''' </summary>
     Private Sub Save()
-        If m_UntypedLine IsNot Nothing AndAlso m_UntypedLine.RowState = DataRowState.Added Then
-            ' The new-row line is off meanwhile, else the grid, moved to it, would add the line again.
-            Dim Grids As DataGridView() = AllGrids(Me).Where(Function(g) g.AllowUserToAddRows).ToArray()
-            Array.ForEach(Grids, Sub(g) g.AllowUserToAddRows = False)
-            m_UntypedLine.Table.Rows.Remove(m_UntypedLine)
-            Array.ForEach(Grids, Sub(g) g.AllowUserToAddRows = True)
-        End If
-        m_UntypedLine = Nothing
+        DropAddedLines(m_UntypedLine)
         If m_DBStatus = FormDBStatus.NewData OrElse m_DBStatus = FormDBStatus.EDIT Then
             RaiseEvent BeforeValidateSave(Me, EventArgs.Empty)
             ' Mono: a grid validated does not end the edit of its cell (a check box just clicked), as .NET Framework's does.
@@ -941,6 +934,8 @@ Partial Public Class StdDBForm
             AddHandler Grid.RowEnter, AddressOf Grid_RowEnter
             RemoveHandler Grid.Leave, AddressOf Grid_Leave
             AddHandler Grid.Leave, AddressOf Grid_Leave
+            RemoveHandler Grid.KeyDown, AddressOf Grid_KeyDown
+            AddHandler Grid.KeyDown, AddressOf Grid_KeyDown
         Next
     End Sub
 
@@ -1024,6 +1019,11 @@ Partial Public Class StdDBForm
         Lines.Position = Enumerable.Range(0, Lines.Count).FirstOrDefault(Function(i) CType(Lines(i), DataRowView).Row Is m_GridRow)
         m_MonoNewRowEditing.SetValue(Grid, False)
         Grid.AllowUserToAddRows = True
+        ' Moved by keys from an untyped line, the grid leaves it: both lines go, as Escape (Grid_KeyDown).
+        If m_UntypedLine IsNot Nothing AndAlso m_UntypedLine.Table Is m_GridRow.Table AndAlso Not InGridMethod("OnMouseDown") Then
+            Dim Untyped As DataRow() = {m_UntypedLine, m_GridRow}
+            BeginInvoke(New MethodInvoker(Sub() DropAddedLines(Untyped)))
+        End If
         m_UntypedLine = m_GridRow
         m_GridRow = Nothing
         GiveBackNewRowLines(Grid)
@@ -1031,9 +1031,28 @@ Partial Public Class StdDBForm
 
     ''' <summary>
     ''' Mono: the line a grid's new-row line added as it was entered, until a cell of a grid is
-    ''' edited; .NET Framework's grid drops it when it is left untyped, so Save does (StdDBForm.Save).
+    ''' edited. .NET Framework's grid drops it when it is left untyped: so do Escape (Grid_KeyDown),
+    ''' the grid moving to another line (Grid_RowEnter; to its new-row line by keys, Grid_UserAddedRow)
+    ''' and Save (StdDBForm.Save). Mono's new-row line under it, clicked, leaves it standing as it came.
     ''' </summary>
     Private m_UntypedLine As DataRow
+
+    ''' <summary>Removes the lines if untyped still, with the new-row lines off meanwhile, else a grid moved to it would add the line again.</summary>
+    Private Sub DropAddedLines(ByVal ParamArray InLines() As DataRow)
+        If m_UntypedLine Is Nothing OrElse Not InLines.Contains(m_UntypedLine) Then Return
+        m_UntypedLine = Nothing
+        Dim Added As DataRow() = InLines.Where(Function(r) r IsNot Nothing AndAlso r.RowState = DataRowState.Added).ToArray()
+        If Added.Length = 0 Then Return
+        Dim Grids As DataGridView() = AllGrids(Me).Where(Function(g) g.AllowUserToAddRows).ToArray()
+        Array.ForEach(Grids, Sub(g) g.AllowUserToAddRows = False)
+        Array.ForEach(Added, Sub(r) r.Table.Rows.Remove(r))
+        Array.ForEach(Grids, Sub(g) g.AllowUserToAddRows = True)
+    End Sub
+
+    Private Sub Grid_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+        Dim Line As DataRowView = TryCast(CType(sender, DataGridView).CurrentRow?.DataBoundItem, DataRowView)
+        If e.KeyCode = Keys.Escape AndAlso Line IsNot Nothing AndAlso Line.Row Is m_UntypedLine Then DropAddedLines(m_UntypedLine)
+    End Sub
 
     Private Sub Grid_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
         m_UntypedLine = Nothing
@@ -1097,6 +1116,11 @@ Partial Public Class StdDBForm
 
     Private Sub Grid_RowEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
         If e.RowIndex <> CType(sender, DataGridView).Rows.Count - 1 Then DropUntypedLine(CType(sender, DataGridView))
+        Dim Line As DataRowView = TryCast(CType(sender, DataGridView).Rows(e.RowIndex).DataBoundItem, DataRowView)
+        If m_UntypedLine IsNot Nothing AndAlso Line IsNot Nothing AndAlso Line.Row IsNot m_UntypedLine AndAlso Line.Row.Table Is m_UntypedLine.Table AndAlso Not InUserAddedRow() Then
+            Dim Left As DataRow = m_UntypedLine
+            BeginInvoke(New MethodInvoker(Sub() DropAddedLines(Left)))
+        End If
     End Sub
 
     Private Sub Grid_Leave(ByVal sender As Object, ByVal e As EventArgs)
