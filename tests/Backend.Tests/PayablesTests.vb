@@ -169,8 +169,9 @@ Public Class PayablesTests
 
     ' A cheque paying two open invoices of the vendor: the first line defaults to the first open
     ' invoice less its early-payment discount, the second invoice (discount date passed) is picked
-    ' with Space; the invoices' paid amounts and the cheque's ledger rows follow. On another cheque
-    ' the allocations are cleared.
+    ' with Space; a third line left untyped goes on Escape, and as the grid leaves it (Down); the
+    ' invoices' paid amounts and the cheque's ledger rows follow. On another cheque the allocations
+    ' are cleared.
     <Fact>
     Public Sub PayInvoicesByCheque()
         Dim M As Masters = NewMasters()
@@ -184,6 +185,12 @@ Public Class PayablesTests
         Dim Second As DataRowView = S.PickInvoice(F, "TRN_CHEQUEDDataGridView", "APINVNO", 1, Late)
         Assert.Equal(Late, CInt(Second("APINVNO")))
         Assert.Equal(500D, CDec(Second("CHEQUEAMT")))
+        Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_CHEQUEDDataGridView")
+        For Each Leave As Action In {Sub() Key(Grid, Keys.Escape), Sub() GridTyping.Press(Grid, "{DOWN}")}
+            S.EnterLine(F, "TRN_CHEQUEDDataGridView", "APINVNO")
+            Leave()
+            Assert.Equal(2, Member(Of BindingSource)(F, "TRN_CHEQUEDBindingSource").Count)
+        Next
         Assert.False(Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").Enabled)
         S.Save(F)
 
