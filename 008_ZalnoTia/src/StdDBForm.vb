@@ -893,6 +893,8 @@ Partial Public Class StdDBForm
             If Parent Is Nothing Then Continue For
             RemoveHandler Parent.ListChanged, AddressOf DetailParent_ListChanged
             AddHandler Parent.ListChanged, AddressOf DetailParent_ListChanged
+            RemoveHandler Detail.ListChanged, AddressOf Detail_ListChanged
+            AddHandler Detail.ListChanged, AddressOf Detail_ListChanged
             RemoveHandler Detail.AddingNew, AddressOf Detail_AddingNew
             AddHandler Detail.AddingNew, AddressOf Detail_AddingNew
             ' Mono: a grid given the lines of its parent's new row (or of its parent's new list) keeps
@@ -963,7 +965,7 @@ Partial Public Class StdDBForm
 
     Private Shared ReadOnly m_MonoNewRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
-    ''' <summary>Mono: binds a grid again, so that it maps its columns to its list's fields (RestoreDataMembers, DetailParent_ListChanged).</summary>
+    ''' <summary>Mono: binds a grid again, so that it maps its columns to its list's fields (RestoreDataMembers, Detail_ListChanged).</summary>
     Private Shared ReadOnly m_MonoReBind As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ReBind", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
     Private Shared Function InUserAddedRow() As Boolean
@@ -1121,10 +1123,18 @@ Partial Public Class StdDBForm
 
     Private Sub DetailParent_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then RestoreDataMembers()
-        ' Mono: a grid bound (its handle made) while its list's parent had no row maps no column to the
-        ' list's fields; it is bound again as the parent's first row is added (AddNewRow).
+    End Sub
+
+    ''' <summary>
+    ''' Mono: a grid maps its columns to its list's fields only as it is bound; .NET Framework's maps
+    ''' them again as its list's fields change (PropertyDescriptorChanged), as a detail list raises it
+    ''' on taking its parent's row's lines. A grid bound while its list had none of its fields (its
+    ''' handle made while the parent had no row: a first document's lines, a new template's account
+    ''' ranges and total links) is so bound again once the list has them.
+    ''' </summary>
+    Private Sub Detail_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
         If e.ListChangedType <> System.ComponentModel.ListChangedType.PropertyDescriptorChanged Then Return
-        For Each Grid As DataGridView In AllGrids(Me).Where(Function(g) TypeOf g.DataSource Is BindingSource AndAlso CType(g.DataSource, BindingSource).DataSource Is sender)
+        For Each Grid As DataGridView In AllGrids(Me).Where(Function(g) g.DataSource Is sender)
             m_MonoReBind?.Invoke(Grid, Nothing)
         Next
     End Sub
