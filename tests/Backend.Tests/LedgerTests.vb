@@ -302,6 +302,13 @@ Public Class LedgerTests
         Dim Total As DataRowView = TypeTemplateLine(F, "Total assets", "10", "Total")
         Assert.Equal("TOTAL", Total("RPTTYPE_CODE"))
         Save(F)
+        ' New after a Save in the same window: its lines keep the ranges picked.
+        Click(F, "tsbtnNew")
+        Ctl(Of TextBox)(F, "ACCRPT_NAMETextBox").Text = Name & "B"
+        TypeTemplateLine(F, "Sales", "1", "Detail", "Sales", "Sales")
+        TypeTemplateLine(F, "Discounts", "2", "Detail", "Discount Received", "Discount Allowed")
+        Save(F)
+        Assert.Equal(New String() {"6100 6100", "6200 7200"}, Query("SELECT D.FRACC, D.TOACC FROM MST_ACCREPORTDD D INNER JOIN MST_ACCREPORTD L ON D.ACCRPTDNO = L.ACCRPTDNO INNER JOIN MST_ACCREPORT R ON L.ACCRPTNO = R.ACCRPTNO WHERE R.ACCRPT_NAME = @P ORDER BY L.SORTORDER", Name & "B").Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & r(1)).ToArray())
         F.Close()
         F = Open("Financial Report Template")
         Dim Templates As BindingSource = Member(Of BindingSource)(F, "MST_ACCREPORTBindingSource")
