@@ -1064,7 +1064,8 @@ Partial Public Class StdDBForm
         If OwnLine(Grid) IsNot Nothing AndAlso Not Grid.AllowUserToAddRows AndAlso Lines.Position = Lines.Count - 1 AndAlso Not CBool(m_MonoNewRowEditing.GetValue(Grid)) Then
             ' Untyped: off its position, the list moved to another line does not add it.
             m_MonoListPosition.SetValue(Lines.CurrencyManager, -1)
-        Else
+        ElseIf e.RowIndex < Lines.Count Then
+            ' A line of the list: Mono's grid also leaves its new-row line as it adds a line there.
             Try
                 AddOwnLine(Grid)
             Catch ex As DataException
@@ -1110,6 +1111,38 @@ Partial Public Class StdDBForm
         Line.CancelEdit()
         InGrid.AllowUserToAddRows = True
     End Sub
+
+    ''' <summary>
+    ''' Mono: a key the grid takes (Tab, Return) raises the list's refusal of the line it commits (or
+    ''' of its own line, as the grid adds a line after it) out of the grid's key handling, which no
+    ''' handler reaches (the program ends). .NET Framework's grid reports it (DataError) and keeps
+    ''' the line; so the key goes to the grid here, as Mono's message loop would hand it, and a
+    ''' refusal leaves the message and the grid on the line, with its new-row line.
+    ''' </summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        If MyBase.ProcessCmdKey(msg, keyData) Then Return True
+        Dim Target As Control = Control.FromHandle(msg.HWnd)
+        Dim Grid As DataGridView = If(m_MonoValidatingKey Is Nothing OrElse Target Is Nothing, Nothing, AllGrids(Me).FirstOrDefault(Function(g) g Is Target OrElse g.Contains(Target)))
+        If Grid Is Nothing OrElse Not {Keys.Tab, Keys.Enter}.Contains(keyData And Keys.KeyCode) Then Return False
+        Dim Input As Boolean = CBool(m_MonoKeys(0).Invoke(Target, {keyData}))
+        If Input AndAlso Target IsNot Grid Then Return False
+        Dim Column As Integer = Grid.CurrentCellAddress.X
+        Try
+            ' A key the grid takes as input (Return on a cell not in edit) is its key message.
+            If Input Then m_MonoKeys(2).Invoke(Grid, {msg}) : Return True
+            Return CBool(m_MonoKeys(1).Invoke(Target, {keyData}))
+        Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is DataException
+            m_MonoNewRowEditing.SetValue(Grid, False)
+            If Grid.AllowUserToAddRows Then Grid.AllowUserToAddRows = False : Grid.AllowUserToAddRows = True
+            Dim Line As Integer = If(TryCast(Grid.DataSource, BindingSource)?.Position, -1)
+            If Line >= 0 AndAlso Grid.CurrentCellAddress.Y <> Line Then Grid.CurrentCell = Grid(Math.Max(Column, 0), Line)
+            MsgBox(ex.InnerException.Message)
+            Return True
+        End Try
+    End Function
+
+    ''' <summary>Control's IsInputKey, ProcessDialogKey and ProcessKeyMessage (ProcessCmdKey).</summary>
+    Private Shared ReadOnly m_MonoKeys As Reflection.MethodInfo() = {"IsInputKey", "ProcessDialogKey", "ProcessKeyMessage"}.Select(Function(n) GetType(Control).GetMethod(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)).ToArray()
 
     ''' <summary>
     ''' Mono: a grid clicked while the tab control holds the focus (a Tab out of the grid's last cell)
