@@ -115,6 +115,19 @@ Public Class SecurityTests
         Assert.Equal(Row, Rights.CurrentCell.RowIndex)
         Click(Security, "tsbtnCancel")
         Assert.Empty(SystemDB().MST_ROLES.Select("ROLE_NAME = '" & Role & "'"))
+
+        ' By keys: Return on a new line without a screen reports it and keeps the line; Cancel leaves no line.
+        Click(Security, "tsbtnNew")
+        Ctl(Of TextBox)(Security, "ROLE_NAMETextBox").Text = Role
+        GridTyping.TypeLine(Rights, "FORMNO", "Vendor Settings")
+        GridTyping.ClickCell(Rights, Rights.NewRowIndex, "ALLOW_ADD")
+        Messages.Clear()
+        GridTyping.Press(Rights, "{ENTER}")
+        Assert.Equal({"Column 'FORMNO' does not allow nulls."}, Messages)
+        Assert.Equal(1, Rights.CurrentCell.RowIndex)
+        Click(Security, "tsbtnCancel")
+        Assert.Equal(CType(Rights.DataSource, BindingSource).Count, Rights.Rows.Count)
+        Assert.Empty(SystemDB().MST_ROLES.Select("ROLE_NAME = '" & Role & "'"))
     End Sub
 
     Private Function SystemDB() As CSSystemDBDataset
