@@ -943,6 +943,8 @@ Partial Public Class StdDBForm
             AddHandler Grid.Leave, AddressOf Grid_Leave
             RemoveHandler Grid.KeyDown, AddressOf Grid_KeyDown
             AddHandler Grid.KeyDown, AddressOf Grid_KeyDown
+            RemoveHandler Grid.CurrentCellChanged, AddressOf Grid_CurrentCellChanged
+            AddHandler Grid.CurrentCellChanged, AddressOf Grid_CurrentCellChanged
         Next
     End Sub
 
@@ -1061,10 +1063,24 @@ Partial Public Class StdDBForm
         If e.KeyCode = Keys.Escape AndAlso Line IsNot Nothing AndAlso Line.Row Is m_UntypedLine Then DropAddedLines(m_UntypedLine)
     End Sub
 
+    ''' <summary>
+    ''' Mono: a cell's edit goes straight into its line, which a sorted list moves at once, under
+    ''' the grid still editing it. As .NET Framework's grid, the line is kept in edit until the grid
+    ''' leaves it (Grid_RowLeave).
+    ''' </summary>
     Private Sub Grid_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
         m_UntypedLine = Nothing
         If OwnLine(CType(sender, DataGridView)) IsNot Nothing Then CType(sender, DataGridView).AllowUserToAddRows = True
+        Dim Line As DataRowView = TryCast(CType(sender, DataGridView).Rows(e.RowIndex).DataBoundItem, DataRowView)
+        If TryCast(CType(sender, DataGridView).DataSource, BindingSource)?.IsSorted AndAlso Line IsNot Nothing AndAlso Not Line.IsNew Then Line.BeginEdit()
     End Sub
+
+    ''' <summary>
+    ''' The line of a sorted list in edit that a grid leaves (Grid_RowLeave): its list moves it as
+    ''' the grid moves, which Mono's grid, told of it then, fails; the list holds its events until
+    ''' the grid stands on its next cell (ReleaseSortedLine).
+    ''' </summary>
+    Private m_SortedLine As DataRowView
 
     ''' <summary>
     ''' Mono: a list without an AddingNew handler of the screen makes its own new row as its grid's
@@ -1087,6 +1103,12 @@ Partial Public Class StdDBForm
     Private Sub Grid_RowLeave(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
         Dim Grid As DataGridView = CType(sender, DataGridView)
         Dim Lines As BindingSource = TryCast(Grid.DataSource, BindingSource)
+        Dim Left As DataRowView = If(m_MonoNewRowEditing IsNot Nothing AndAlso Lines.IsSorted AndAlso e.RowIndex < Lines.Count AndAlso m_SortedLine Is Nothing, TryCast(Lines(e.RowIndex), DataRowView), Nothing)
+        If Left IsNot Nothing AndAlso Left.IsEdit AndAlso Not Left.IsNew Then
+            m_SortedLine = Left
+            Lines.RaiseListChangedEvents = False
+            BeginInvoke(New MethodInvoker(Sub() ReleaseSortedLine(Grid, False)))
+        End If
         If OwnLine(Grid) IsNot Nothing AndAlso Not Grid.AllowUserToAddRows AndAlso Lines.Position = Lines.Count - 1 AndAlso Not CBool(m_MonoNewRowEditing.GetValue(Grid)) Then
             ' Untyped: off its position, the list moved to another line does not add it.
             m_MonoListPosition.SetValue(Lines.CurrencyManager, -1)
@@ -1129,6 +1151,24 @@ Partial Public Class StdDBForm
             Dim Left As DataRow = m_UntypedLine
             BeginInvoke(New MethodInvoker(Sub() DropAddedLines(Left)))
         End If
+    End Sub
+
+    Private Sub Grid_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs)
+        ReleaseSortedLine(CType(sender, DataGridView), True)
+    End Sub
+
+    ''' <summary>
+    ''' The list of the line a grid left (m_SortedLine) raises its events again, the grid showing
+    ''' the lines as they now stand. With InEndEdit, the grid on another line, the line ends its
+    ''' edit, if its list did not as the grid moved; else (a move that failed) it stays in edit.
+    ''' </summary>
+    Private Sub ReleaseSortedLine(ByVal InGrid As DataGridView, ByVal InEndEdit As Boolean)
+        Dim Lines As BindingSource = TryCast(InGrid.DataSource, BindingSource)
+        If m_SortedLine Is Nothing OrElse Lines Is Nothing OrElse Lines.List IsNot m_SortedLine.DataView Then Return
+        If InEndEdit AndAlso InGrid.CurrentRow IsNot Nothing AndAlso InGrid.CurrentRow.DataBoundItem IsNot m_SortedLine Then m_SortedLine.EndEdit()
+        m_SortedLine = Nothing
+        Lines.RaiseListChangedEvents = True
+        InGrid.Invalidate()
     End Sub
 
     Private Sub Grid_Leave(ByVal sender As Object, ByVal e As EventArgs)
