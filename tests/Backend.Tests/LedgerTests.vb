@@ -130,10 +130,13 @@ Public Class LedgerTests
 
     ' A journal in a foreign currency with a debit and two credit lines typed into its grid: stored
     ' with its amount, and posted to the ledger at the journal's rate; its second line changed
-    ' through Edit, then a second journal entered through New in the same window.
+    ' through Edit, then a second journal entered through New in the same window; a third with its
+    ' grid sorted by a click on the Account# header, where a line typed into the new-row line takes
+    ' its place as it is left (its default account's before the last line; its typed one's after it).
     <Fact>
     Public Sub EnterGeneralJournal()
         Dim Expense As String = NewAccount(7), Payable As String = NewAccount(4)
+        Dim Before As String = NewAccount(4, "Y"), After As String = NewAccount(7, "Z")
         Dim Currency As String = NewCurrency(2D)
         Dim F As StdDBForm = Open("General Journal")
         Dim No As Integer = NewJournal(F)
@@ -170,6 +173,20 @@ Public Class LedgerTests
         Dim Journals As BindingSource = Member(Of BindingSource)(F, "TRN_GNLJNLBindingSource")
         Journals.Position = Journals.Find("GNLJNLNO", No)
         Assert.Equal("150|-120|-30", String.Join("|", Grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CDec(r.Cells(Column(Grid, "ACC_AMT").Index).Value).ToString("0"))))
+
+        Dim Third As Integer = NewJournal(F)
+        AddLine(F, Expense, 10D)
+        AddLine(F, Before, Nothing)
+        GridTyping.ClickCell(Grid, -1, "ACC_CODE")
+        Assert.Empty(Answer(Sub()
+                                GridTyping.ClickCell(Grid, Grid.NewRowIndex, "ACC_CODE")
+                                GridTyping.Press(Grid, After)
+                                GridTyping.Press(Grid, "{TAB}")
+                                GridTyping.ClickCell(Grid, 1, "ACC_MEMO")
+                            End Sub))
+        Save(F)
+        Assert.Equal(Expense & " 10|" & After & " 0|" & Before & " -10", String.Join("|", Query("SELECT ACC_CODE, ACC_AMT FROM TRN_GNLJNLD WHERE GNLJNLNO = @P ORDER BY ACC_AMT DESC, ACC_CODE", Third).Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & CDec(r(1)).ToString("0"))))
+        Assert.Equal({Expense, Before, After}, Grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(Column(Grid, "ACC_CODE").Index).Value)).ToArray())
     End Sub
 
     ' The history of the last four years: the filter keeps one account's rows, and a journal's
@@ -663,10 +680,10 @@ Public Class LedgerTests
         Public Account As String
     End Class
 
-    ''' <summary>A new active account of the type, stored through the server; returns its code.</summary>
-    Private Function NewAccount(ByVal InType As Byte) As String
+    ''' <summary>A new active account of the type (its code starting with InPrefix), stored through the server; returns its code.</summary>
+    Private Function NewAccount(ByVal InType As Byte, Optional ByVal InPrefix As String = "L") As String
         Dim ds As New CSMasterDataset
-        Dim Code As String = "L" & SM.GetKey("TESTGL")
+        Dim Code As String = InPrefix & SM.GetKey("TESTGL")
         AddRow(ds.MST_ACCOUNT, "ACC_CODE", Code, "ACC_NAME", "Ledger " & Code, "ACC_TYPE", InType, "RETAINED_EARNINGS", False, "IS_ACTIVE", True)
         SM.SaveCSMasterDataset(ds)
         Return Code
