@@ -996,10 +996,15 @@ Partial Public Class StdDBForm
     Private Sub GiveBackNewRowLines(ByVal InAdding As DataGridView)
         m_ClearedGrids.Remove(InAdding)
         For Each Other As DataGridView In m_ClearedGrids
-            m_MonoNewRowEditing.SetValue(Other, False)
-            If Other.AllowUserToAddRows Then Other.AllowUserToAddRows = False : Other.AllowUserToAddRows = True
+            GiveBackNewRowLine(Other)
         Next
         m_ClearedGrids.Clear()
+    End Sub
+
+    ''' <summary>Mono: gives InGrid its new-row line back (GiveBackNewRowLines, ProcessCmdKey).</summary>
+    Private Shared Sub GiveBackNewRowLine(ByVal InGrid As DataGridView)
+        m_MonoNewRowEditing.SetValue(InGrid, False)
+        If InGrid.AllowUserToAddRows Then InGrid.AllowUserToAddRows = False : InGrid.AllowUserToAddRows = True
     End Sub
 
     ''' <summary>
@@ -1103,7 +1108,7 @@ Partial Public Class StdDBForm
     Private Sub Grid_RowLeave(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
         Dim Grid As DataGridView = CType(sender, DataGridView)
         Dim Lines As BindingSource = TryCast(Grid.DataSource, BindingSource)
-        Dim Left As DataRowView = If(m_MonoNewRowEditing IsNot Nothing AndAlso Lines.IsSorted AndAlso e.RowIndex < Lines.Count AndAlso m_SortedLine Is Nothing, TryCast(Lines(e.RowIndex), DataRowView), Nothing)
+        Dim Left As DataRowView = If(Lines.IsSorted AndAlso e.RowIndex < Lines.Count AndAlso m_SortedLine Is Nothing, TryCast(Lines(e.RowIndex), DataRowView), Nothing)
         If Left IsNot Nothing AndAlso Left.IsEdit AndAlso Not Left.IsNew Then
             m_SortedLine = Left
             Lines.RaiseListChangedEvents = False
@@ -1203,8 +1208,7 @@ Partial Public Class StdDBForm
             If Input Then m_MonoKeys(2).Invoke(Grid, {msg}) : Return True
             Return CBool(m_MonoKeys(1).Invoke(Target, {keyData}))
         Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is DataException
-            m_MonoNewRowEditing.SetValue(Grid, False)
-            If Grid.AllowUserToAddRows Then Grid.AllowUserToAddRows = False : Grid.AllowUserToAddRows = True
+            GiveBackNewRowLine(Grid)
             Dim Line As Integer = If(TryCast(Grid.DataSource, BindingSource)?.Position, -1)
             If Line >= 0 AndAlso Grid.CurrentCellAddress.Y <> Line Then Grid.CurrentCell = Grid(Math.Max(Column, 0), Line)
             MsgBox(ex.InnerException.Message)
