@@ -1044,7 +1044,7 @@ Partial Public Class StdDBForm
     End Sub
 
     ''' <summary>
-    ''' Mono: the line a grid's new-row line added as it was entered, until a cell of a grid is
+    ''' Mono: the line a grid's new-row line added as it was entered, until a cell of it is
     ''' edited. .NET Framework's grid drops it when it is left untyped: so do Escape (Grid_KeyDown),
     ''' the grid moving to another line (Grid_RowEnter; to its new-row line by keys, Grid_UserAddedRow)
     ''' and Save (StdDBForm.Save). Mono's new-row line under it, clicked, leaves it standing as it came.
@@ -1074,9 +1074,9 @@ Partial Public Class StdDBForm
     ''' leaves it (Grid_RowLeave).
     ''' </summary>
     Private Sub Grid_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
-        m_UntypedLine = Nothing
         If OwnLine(CType(sender, DataGridView)) IsNot Nothing Then CType(sender, DataGridView).AllowUserToAddRows = True
         Dim Line As DataRowView = TryCast(CType(sender, DataGridView).Rows(e.RowIndex).DataBoundItem, DataRowView)
+        If Line IsNot Nothing AndAlso Line.Row Is m_UntypedLine Then m_UntypedLine = Nothing
         If TryCast(CType(sender, DataGridView).DataSource, BindingSource)?.IsSorted AndAlso Line IsNot Nothing AndAlso Not Line.IsNew Then Line.BeginEdit()
     End Sub
 
