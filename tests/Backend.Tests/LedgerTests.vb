@@ -324,6 +324,9 @@ Public Class LedgerTests
         Ctl(Of TextBox)(F, "ACCRPT_NAMETextBox").Text = Name & "B"
         TypeTemplateLine(F, "Sales", "1", "Detail", "Sales", "Sales")
         TypeTemplateLine(F, "Discounts", "2", "Detail", "Discount Received", "Discount Allowed")
+        ' A range line entered by a click and left untouched is not stored by an edit in the lines grid.
+        GridTyping.ClickCell(Ctl(Of DataGridView)(F, "MST_ACCREPORTDDDataGridView"), 1, "FRACC")
+        GridTyping.EditCell(Lines, 1, "SORTORDER", "20")
         Save(F)
         Assert.Equal(New String() {"6100 6100", "6200 7200"}, Query("SELECT D.FRACC, D.TOACC FROM MST_ACCREPORTDD D INNER JOIN MST_ACCREPORTD L ON D.ACCRPTDNO = L.ACCRPTDNO INNER JOIN MST_ACCREPORT R ON L.ACCRPTNO = R.ACCRPTNO WHERE R.ACCRPT_NAME = @P ORDER BY L.SORTORDER", Name & "B").Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & r(1)).ToArray())
         F.Close()
