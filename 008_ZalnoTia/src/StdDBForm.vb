@@ -808,7 +808,7 @@ Partial Public Class StdDBForm
     End Sub
 #End Region
 
-    ''' <summary>On Mono, has each binding format and parse as .NET Framework's does.</summary>
+    ''' <summary>On Mono, has each binding format and parse as .NET Framework's does, and each combo keep its item on Escape and Return (ComboKey_KeyPress).</summary>
     Private Shared Sub BindAsNet(ByVal InParent As Control)
         For Each Ctl As Control In InParent.Controls
             For Each Bound As Binding In Ctl.DataBindings
@@ -817,8 +817,19 @@ Partial Public Class StdDBForm
                 RemoveHandler Bound.Format, AddressOf FormatAsNet
                 AddHandler Bound.Format, AddressOf FormatAsNet
             Next
+            If TypeOf Ctl Is ComboBox Then RemoveHandler Ctl.KeyPress, AddressOf ComboKey_KeyPress : AddHandler Ctl.KeyPress, AddressOf ComboKey_KeyPress
             BindAsNet(Ctl)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Mono: a combo hands the character of Escape or Return (its list dropped down or not) to its
+    ''' text box, which takes any character as typed text and so drops the combo's item (SelectedIndex
+    ''' -1, without SelectedIndexChanged) while its text stays; the binding then writes no value.
+    ''' .NET Framework's combo keeps its item; handled here, the character goes no further.
+    ''' </summary>
+    Private Shared Sub ComboKey_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+        If e.KeyChar = ChrW(Keys.Escape) OrElse e.KeyChar = ChrW(Keys.Return) Then e.Handled = True
     End Sub
 
     ''' <summary>
