@@ -1193,12 +1193,16 @@ Partial Public Class StdDBForm
     ''' of its own line, as the grid adds a line after it) out of the grid's key handling, which no
     ''' handler reaches (the program ends). .NET Framework's grid reports it (DataError) and keeps
     ''' the line; so the key goes to the grid here, as Mono's message loop would hand it, and a
-    ''' refusal leaves the message and the grid on the line, with its new-row line.
+    ''' refusal leaves the message and the grid on the line, with its new-row line. Return and Escape
+    ''' on a combo cell's open drop-down close the list with the pick and go no further, as .NET
+    ''' Framework's combo takes them as input keys while dropped down; Mono's does not, and the grid
+    ''' took them as its dialog keys (Return: to the next line, from the last one a line added).
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If MyBase.ProcessCmdKey(msg, keyData) Then Return True
         Dim Target As Control = Control.FromHandle(msg.HWnd)
         Dim Grid As DataGridView = If(m_MonoValidatingKey Is Nothing OrElse Target Is Nothing, Nothing, AllGrids(Me).FirstOrDefault(Function(g) g Is Target OrElse g.Contains(Target)))
+        If Grid IsNot Nothing AndAlso {Keys.Enter, Keys.Escape}.Contains(keyData) AndAlso If(TryCast(Target, ComboBox)?.DroppedDown, False) Then CType(Target, ComboBox).DroppedDown = False : Return True
         If Grid Is Nothing OrElse Not {Keys.Tab, Keys.Enter}.Contains(keyData And Keys.KeyCode) Then Return False
         Dim Input As Boolean = CBool(m_MonoKeys(0).Invoke(Target, {keyData}))
         If Input AndAlso Target IsNot Grid Then Return False

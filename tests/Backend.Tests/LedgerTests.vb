@@ -314,8 +314,13 @@ Public Class LedgerTests
         Click(F, "tsbtnNew")
         Ctl(Of TextBox)(F, "ACCRPT_NAMETextBox").Text = Name
         Dim Lines As DataGridView = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDataGridView")
-        TypeTemplateLine(F, "Current assets", "1", "Detail", "Accounts Receivable", "Accounts Payable")
+        TypeTemplateLine(F, "Current assets", "1", "Detail", "Accounts Receivable", "Accounts Receivable")
         Assert.Equal("Detail", Lines.Rows(0).Cells("DataGridViewTextBoxColumn7").FormattedValue)
+        ' Its To account picked in the drop-down by keys: Return closes the list with the pick, the grid on the line.
+        Dim Ranges As DataGridView = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDDataGridView")
+        GridTyping.ClickCell(Ranges, 0, "TOACC")
+        GridTyping.Press(Ranges, "%{DOWN}{HOME}{DOWN}{ENTER}")
+        Assert.Equal({"0", "2", "False", "Accounts Payable"}, {CStr(Ranges.CurrentCellAddress.Y), CStr(Ranges.Rows.Count), CStr(TryCast(Ranges.EditingControl, ComboBox)?.DroppedDown), Ranges.EditingControl?.Text})
         Dim Total As DataRowView = TypeTemplateLine(F, "Total assets", "10", "Total")
         Assert.Equal("TOTAL", Total("RPTTYPE_CODE"))
         Save(F)
