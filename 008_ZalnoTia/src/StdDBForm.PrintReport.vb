@@ -9,10 +9,13 @@ Partial Public Class StdDBForm
         Dim Viewer As New Microsoft.Reporting.WinForms.ReportViewer With {.Dock = DockStyle.Fill}
         Viewer.LocalReport.ReportPath = IO.Path.Combine(IO.Path.GetDirectoryName(Me.GetType().Assembly.Location), "Reports", InReportName)
 
+        ' Views on the screen's own tables would keep their indexes there, and Mono's System.Data corrupts
+        ' those as the screen goes on editing the tables (a customer picked in another currency).
+        Dim Data As DataSet = InDataset.Copy()
         Dim Key As String = Convert.ToString(InFilter)
         Dim KeyColumn As String = Nothing
         For Each Name As String In Viewer.LocalReport.GetDataSourceNames()
-            Dim View As New DataView(InDataset.Tables(Name))
+            Dim View As New DataView(Data.Tables(Name))
             If Key <> "" Then
                 If KeyColumn Is Nothing Then KeyColumn = View.Table.PrimaryKey(0).ColumnName
                 If View.Table.Columns.Contains(KeyColumn) Then
