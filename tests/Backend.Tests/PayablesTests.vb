@@ -651,12 +651,12 @@ Friend Class ScreenSteps
         Return Grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = InProperty AndAlso c.Visible)
     End Function
 
-    ''' <summary>Prints through InAction (the Print button or a menu item); returns the text the report shows.</summary>
-    Public Function Print(ByVal InAction As Action, ByVal InReport As String) As String
+    ''' <summary>Prints through InAction (the Print button or a menu item); returns the text the report shows, whose window stays open with InLeaveOpen.</summary>
+    Public Function Print(ByVal InAction As Action, ByVal InReport As String, Optional ByVal InLeaveOpen As Boolean = False) As String
         InAction()
         Dim Report As Form = Application.OpenForms.Cast(Of Form)().Last(Function(r) r.Text = InReport)
         Print = Report.Controls(0).Controls.OfType(Of TextBox)().First().Text
-        Report.Close()
+        If Not InLeaveOpen Then Report.Close()
     End Function
 
     ''' <summary>

@@ -271,30 +271,40 @@ Public Class ReceivablesTests
         Click(F, "tsbtnCancel")
     End Sub
 
-    ' The customer listing, the invoices listing, one invoice, the invoices with their taxes, the
-    ' receipts listing and one receipt.
+    ' The customer listing, one invoice, the invoices listing, the invoices with their taxes, the
+    ' receipts listing and one receipt. With the invoice and the listing still shown, a new invoice
+    ' begun for the suspended customer, here in another currency, and moved to the customer is
+    ' typed and stored.
     <Fact>
     Public Sub PrintReceivables()
         Dim M As Masters = NewMasters()
         Dim Inv As Integer = SaveInvoice(M, 700D, Today)
         Dim Other As Integer = SaveInvoice(M, 300D, Today)
         Dim Receipt As String = SavePayment(M, Inv, 200D)
+        S.Exec("INSERT INTO MST_CURRENCY (CURR_CODE, CURR_NAME, CURR_RATE) VALUES (@P, 'Dollar', 4.5)", "UP" & M.Key)
+        S.Exec("UPDATE MST_CUSTOMER SET CURR_CODE = 'UP" & M.Key & "' WHERE CUSTOMER_CODE = @P", M.Suspended)
         Dim F As StdDBForm = S.Open("Customer Setup")
         Dim Text As String = S.Print(Sub() Click(F, "tsbtnPrint"), "CustomerListing")
         Assert.Contains(M.Customer, Text)
         Assert.Contains("Customer " & M.Customer, Text)
         F = S.Open("Customer Invoice")
-        Text = S.Print(Sub() Member(Of ToolStripMenuItem)(F, "CustomerInvoiceListingToolStripMenuItem").PerformClick(), "CustomerInvoices")
-        Assert.Contains("I" & Inv, Text)
-        Assert.Contains("I" & Other, Text)
         S.Position(F, "TRN_ARINVBindingSource", "ARINVNO", Inv)
-        Text = S.Print(Sub() Member(Of ToolStripMenuItem)(F, "CustomerInvoiceToolStripMenuItem").PerformClick(), "CustomerInvoice")
+        Text = S.Print(Sub() Member(Of ToolStripMenuItem)(F, "CustomerInvoiceToolStripMenuItem").PerformClick(), "CustomerInvoice", True)
         Assert.Contains("I" & Inv, Text)
         Assert.DoesNotContain("I" & Other, Text)
         Assert.Contains(M.Item, Text)
+        Text = S.Print(Sub() Member(Of ToolStripMenuItem)(F, "CustomerInvoiceListingToolStripMenuItem").PerformClick(), "CustomerInvoices", True)
+        Assert.Contains("I" & Inv, Text)
+        Assert.Contains("I" & Other, Text)
         Text = S.Print(Sub() Member(Of ToolStripMenuItem)(F, "CustomerInvoiceWithTaxToolStripMenuItem").PerformClick(), "InvoiceWithTax")
         Assert.Contains("I" & Inv, Text)
         Assert.Contains("Sales tax " & M.Key, Text)
+        Dim No As Integer = NewInvoice(F, M, "PR" & M.Key)
+        AddLine(F, M.Item2, "50")
+        S.Save(F)
+        Assert.Equal(M.Customer, S.Scalar("SELECT CUSTOMER_CODE FROM TRN_ARINV WHERE ARINVNO = @P", No))
+        Assert.Equal(50D, CDec(S.Scalar("SELECT INVAMT FROM TRN_ARINV WHERE ARINVNO = @P", No)))
+        Assert.Equal(M.Item2, S.Scalar("SELECT ITEM_CODE FROM TRN_ARINVD WHERE ARINVNO = @P", No))
         F = S.Open("Customer Payment")
         Text = S.Print(Sub() Member(Of ToolStripMenuItem)(F, "CustomerReceiptListingToolStripMenuItem").PerformClick(), "CustomerPayments")
         Assert.Contains(Receipt, Text)
