@@ -38,8 +38,7 @@ Public Class SecurityTests
         RemoveWindowsUser()
         Dim Role As String = "Cashier " & Server.SystemManager.GetKey("SECTEST")
         Dim Security As StdDBForm = OpenFromMenu(LogInAsAdmin(), "Security Settings")
-        Click(Security, "tsbtnNew")
-        Ctl(Of TextBox)(Security, "ROLE_NAMETextBox").Text = Role
+        NewRole(Security, Role)
         GridTyping.TypeLine(Ctl(Of DataGridView)(Security, "MST_USERDataGridView"), "USERID", Environment.UserName)
         Dim Rights As DataGridView = Ctl(Of DataGridView)(Security, "MST_ROLEFORMDataGridView")
         Dim First As DataGridViewRow = Rights.Rows(GridTyping.TypeLine(Rights, "FORMNO", "Vendor Settings"))
@@ -74,8 +73,7 @@ Public Class SecurityTests
     Public Sub EmptyUserIdIsRefused()
         Dim Role As String = "Nobody " & Server.SystemManager.GetKey("SECTEST")
         Dim Security As StdDBForm = OpenFromMenu(LogInAsAdmin(), "Security Settings")
-        Click(Security, "tsbtnNew")
-        Ctl(Of TextBox)(Security, "ROLE_NAMETextBox").Text = Role
+        NewRole(Security, Role)
         GridTyping.TypeLine(Ctl(Of DataGridView)(Security, "MST_USERDataGridView"), "USERID", " ")
         Click(Security, "tsbtnSave")
         Assert.Equal({"User ID required !"}, Messages)
@@ -92,8 +90,7 @@ Public Class SecurityTests
     Public Sub RightsLineSlipsAreRefused()
         Dim Role As String = "Slips " & Server.SystemManager.GetKey("SECTEST")
         Dim Security As StdDBForm = OpenFromMenu(LogInAsAdmin(), "Security Settings")
-        Click(Security, "tsbtnNew")
-        Ctl(Of TextBox)(Security, "ROLE_NAMETextBox").Text = Role
+        NewRole(Security, Role)
         Dim Rights As DataGridView = Ctl(Of DataGridView)(Security, "MST_ROLEFORMDataGridView")
         GridTyping.ClickCell(Rights, Rights.NewRowIndex, "ALLOW_ADD")
         Click(Security, "tsbtnSave")
@@ -105,8 +102,7 @@ Public Class SecurityTests
         Assert.Empty(Messages)
         Assert.Empty(SystemDB().MST_ROLES.Select("ROLE_NAME = '" & Role & "'"))
 
-        Click(Security, "tsbtnNew")
-        Ctl(Of TextBox)(Security, "ROLE_NAMETextBox").Text = Role
+        NewRole(Security, Role)
         GridTyping.TypeLine(Rights, "FORMNO", "Vendor Settings")
         Dim Row As Integer = GridTyping.TypeLine(Rights, "FORMNO", "Vendor Settings")
         GridTyping.ClickCell(Rights, 0, "ALLOW_PRN")
@@ -117,8 +113,7 @@ Public Class SecurityTests
         Assert.Empty(SystemDB().MST_ROLES.Select("ROLE_NAME = '" & Role & "'"))
 
         ' By keys: Return on a new line without a screen reports it and keeps the line; Cancel leaves no line.
-        Click(Security, "tsbtnNew")
-        Ctl(Of TextBox)(Security, "ROLE_NAMETextBox").Text = Role
+        NewRole(Security, Role)
         GridTyping.TypeLine(Rights, "FORMNO", "Vendor Settings")
         GridTyping.ClickCell(Rights, Rights.NewRowIndex, "ALLOW_ADD")
         Messages.Clear()
@@ -128,6 +123,12 @@ Public Class SecurityTests
         Click(Security, "tsbtnCancel")
         Assert.Equal(CType(Rights.DataSource, BindingSource).Count, Rights.Rows.Count)
         Assert.Empty(SystemDB().MST_ROLES.Select("ROLE_NAME = '" & Role & "'"))
+    End Sub
+
+    ''' <summary>New on Security Settings, and the role's name typed.</summary>
+    Private Sub NewRole(ByVal InSecurity As StdDBForm, ByVal InRole As String)
+        Click(InSecurity, "tsbtnNew")
+        Ctl(Of TextBox)(InSecurity, "ROLE_NAMETextBox").Text = InRole
     End Sub
 
     Private Function SystemDB() As CSSystemDBDataset
