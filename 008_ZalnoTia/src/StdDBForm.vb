@@ -826,9 +826,10 @@ Partial Public Class StdDBForm
     ''' Mono: a combo hands the character of Escape or Return (its list dropped down or not) to its
     ''' text box, which takes any character as typed text and so drops the combo's item (SelectedIndex
     ''' -1, without SelectedIndexChanged) while its text stays; the binding then writes no value.
-    ''' .NET Framework's combo keeps its item; handled here, the character goes no further.
+    ''' .NET Framework's combo keeps its item; handled here, the character goes no further. Forms
+    ''' that are no StdDBForm (the POS terminal's) hook it on their combos themselves.
     ''' </summary>
-    Private Shared Sub ComboKey_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Public Shared Sub ComboKey_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
         If e.KeyChar = ChrW(Keys.Escape) OrElse e.KeyChar = ChrW(Keys.Return) Then e.Handled = True
     End Sub
 
