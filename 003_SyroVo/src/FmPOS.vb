@@ -104,6 +104,7 @@ Partial Public Class FmPOS
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
+        AddHandler WHNOComboBox.KeyPress, AddressOf StdDBForm.ComboKey_KeyPress
     End Sub
 #Region "   Global Variables"
 
