@@ -91,17 +91,7 @@ Public Class InventoryTests
         Ctl(Of ComboBox)(F, "ITEM_TYPE_NOComboBox").SelectedValue = M.ItemType
         Dim Cogs As ComboBox = Ctl(Of ComboBox)(F, "COGS_ACCComboBox")
         Cogs.SelectedValue = "7200"
-        Dim Arrow As New MouseEventArgs(MouseButtons.Left, 1, Cogs.Width - 8, Cogs.Height \ 2, 0)
-        Cogs.Focus()
-        InvokeOn(Cogs, "OnMouseDown", Arrow)
-        InvokeOn(Cogs, "OnMouseUp", Arrow)
-        Assert.True(Cogs.DroppedDown)
-        ' Escape's key down and character, as Mono's message loop hands them to the focused combo
-        ' (Mono's SendKeys finds no X key for Escape).
-        For Each Msg As Message In {Message.Create(Cogs.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero), Message.Create(Cogs.Handle, &H102, New IntPtr(27), IntPtr.Zero)}
-            If Cogs.PreProcessControlMessage(Msg) <> PreProcessControlState.MessageProcessed Then GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Cogs, {Msg})
-        Next
-        Assert.False(Cogs.DroppedDown)
+        DropDownKeys(Cogs, Keys.Escape)
         Ctl(Of ComboBox)(F, "INV_ACCComboBox").SelectedValue = "2100"
         For Each Pick As String In {"COLOR", "SIZE", "CLASS2"}
             Ctl(Of ComboBox)(F, Pick & "_CODEComboBox").SelectedValue = M.Code

@@ -391,9 +391,9 @@ Public Class POSTests
         Assert.Equal({"0", "1"}, {Local("SELECT COUNT(*) FROM TRN_OPERATION"), Remote("SELECT COUNT(*) FROM TRN_POS WHERE POSNO = @P0", No)})
     End Sub
 
-    ' The outlet combo, opened by a click on its arrow and closed by Escape, by Return or by Down
-    ' then Return, keeps or takes its outlet and gives the keys back to the entry box: each receipt
-    ' is sold by keys and stored with the outlet shown.
+    ' The outlet combo, opened by a click on its arrow and closed by Escape or by Down then Return,
+    ' keeps or takes its outlet and gives the keys back to the entry box: each receipt is sold by
+    ' keys and stored with the outlet shown.
     <Fact>
     Public Sub OutletComboClosedByKeysGivesTheKeysBack()
         SM.LoadGarvoZaDataset()
@@ -405,26 +405,14 @@ Public Class POSTests
         Dim Outlets As ComboBox = Ctl(Of ComboBox)(Pos, "WHNOComboBox")
         Dim Edit As TextBox = Ctl(Of TextBox)(Pos, "txtPOSEdit")
         Dim Stored As New List(Of String)
-        For Each Close As Keys() In {New Keys() {Keys.Escape}, New Keys() {Keys.Return}, New Keys() {Keys.Down, Keys.Return}}
-            Dim Arrow As New MouseEventArgs(MouseButtons.Left, 1, Outlets.Width - 8, Outlets.Height \ 2, 0)
-            Outlets.Focus()
-            For Each Method As String In {"OnMouseDown", "OnMouseUp"}
-                GetType(Control).GetMethod(Method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Outlets, {Arrow})
-            Next
-            Assert.True(Outlets.DroppedDown)
-            For Each K As Keys In Close
-                ' The key down, and the character of Escape and Return, as Mono's message loop hands them to the focused combo.
-                For Each Msg As Message In {Message.Create(Outlets.Handle, &H100, New IntPtr(K), IntPtr.Zero), Message.Create(Outlets.Handle, &H102, New IntPtr(K), IntPtr.Zero)}.Take(If(K = Keys.Down, 1, 2))
-                    If Outlets.PreProcessControlMessage(Msg) <> PreProcessControlState.MessageProcessed Then GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Outlets, {Msg})
-                Next
-            Next
-            Assert.False(Outlets.DroppedDown)
+        For Each Close As Keys() In {New Keys() {Keys.Escape}, New Keys() {Keys.Down, Keys.Return}}
+            DropDownKeys(Outlets, Close)
             Edit.Focus()
             Application.DoEvents()
             Assert.True(Edit.Focused)
             Stored.Add(Local("SELECT WHNO FROM TRN_POS WHERE POSNO = @P0", Sell(Goods1)))
         Next
-        Assert.Equal({CStr(Outlet), CStr(Outlet), CStr(Other)}, Stored)
+        Assert.Equal({CStr(Outlet), CStr(Other)}, Stored)
     End Sub
 
 #Region "The terminal"

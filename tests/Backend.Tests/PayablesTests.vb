@@ -765,6 +765,25 @@ Public Module Screens
         InControl.GetType().GetMethod(InMethod, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {InArgs.GetType()}, Nothing).Invoke(InControl, {InArgs})
     End Sub
 
+    ''' <summary>
+    ''' Opens a combo's list by a click on its arrow, then hands it the keys InKeys, each key down
+    ''' (and the character of Escape and Return) as Mono's message loop hands them to the focused
+    ''' combo (Mono's SendKeys finds no X key for Escape).
+    ''' </summary>
+    Public Sub DropDownKeys(ByVal InBox As ComboBox, ByVal ParamArray InKeys() As Keys)
+        Dim Arrow As New MouseEventArgs(MouseButtons.Left, 1, InBox.Width - 8, InBox.Height \ 2, 0)
+        InBox.Focus()
+        InvokeOn(InBox, "OnMouseDown", Arrow)
+        InvokeOn(InBox, "OnMouseUp", Arrow)
+        Assert.True(InBox.DroppedDown)
+        For Each K As Keys In InKeys
+            For Each Msg As Message In {Message.Create(InBox.Handle, &H100, New IntPtr(K), IntPtr.Zero), Message.Create(InBox.Handle, &H102, New IntPtr(K), IntPtr.Zero)}.Take(If(K = Keys.Escape OrElse K = Keys.Return, 2, 1))
+                If InBox.PreProcessControlMessage(Msg) <> PreProcessControlState.MessageProcessed Then GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(InBox, {Msg})
+            Next
+        Next
+        Assert.False(InBox.DroppedDown)
+    End Sub
+
     Public Sub Key(ByVal InControl As Control, ByVal InKey As Keys)
         InvokeOn(InControl, "OnKeyDown", New KeyEventArgs(InKey))
     End Sub
