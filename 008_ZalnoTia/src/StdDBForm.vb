@@ -1236,10 +1236,18 @@ Partial Public Class StdDBForm
 
     ''' <summary>
     ''' Mono: a grid clicked while the tab control holds the focus (a Tab out of the grid's last cell)
-    ''' does not take it, and the keys typed then go to the tab control.
+    ''' does not take it, and the keys typed then go to the tab control. Mono's grid validates the
+    ''' cell a click leaves only if it is in edit; .NET Framework's validates it anyway (CellValidating)
+    ''' and, refused, stays on it: the click then goes nowhere.
     ''' </summary>
     Private Sub Grid_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
-        If Not CType(sender, DataGridView).ContainsFocus Then CType(sender, DataGridView).Focus()
+        Dim Grid As DataGridView = CType(sender, DataGridView)
+        If Not Grid.ContainsFocus Then Grid.Focus()
+        Dim Hit As DataGridView.HitTestInfo = Grid.HitTest(e.X, e.Y)
+        If m_MonoNewRowEditing Is Nothing OrElse Grid.CurrentCell Is Nothing OrElse Grid.IsCurrentCellInEditMode OrElse Hit.Type <> DataGridViewHitTestType.Cell OrElse New Drawing.Point(Hit.ColumnIndex, Hit.RowIndex) = Grid.CurrentCellAddress Then Return
+        Dim Validating As DataGridViewCellValidatingEventArgs = CType(Activator.CreateInstance(GetType(DataGridViewCellValidatingEventArgs), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {Grid.CurrentCellAddress.X, Grid.CurrentCellAddress.Y, Grid.CurrentCell.FormattedValue}, Nothing), DataGridViewCellValidatingEventArgs)
+        GetType(DataGridView).GetMethod("OnCellValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {Validating})
+        If Validating.Cancel Then Array.ForEach({"x", "y"}, Sub(n) GetType(MouseEventArgs).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(e, -1))
     End Sub
 
     Private Sub DetailParent_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
