@@ -186,6 +186,12 @@ Public Class PayablesTests
         Assert.Equal(Late, CInt(Second("APINVNO")))
         Assert.Equal(500D, CDec(Second("CHEQUEAMT")))
         Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_CHEQUEDDataGridView")
+        ' A new line comes with the first invoice, which line 1 has: a click on its amount is refused.
+        Dim Row As Integer = Grid.NewRowIndex
+        GridTyping.ClickCell(Grid, Row, "APINVNO")
+        Assert.Equal({"Invoice I" & Early & " already exists, please select another invoice !"}, S.Answer(Sub() GridTyping.ClickCell(Grid, Row, "CHEQUEAMT")))
+        Assert.Equal(New Drawing.Point(S.Column(Grid, "APINVNO").Index, Row), Grid.CurrentCellAddress)
+        Key(Grid, Keys.Escape)
         For Each Leave As Action In {Sub() Key(Grid, Keys.Escape), Sub() GridTyping.Press(Grid, "{DOWN}")}
             S.EnterLine(F, "TRN_CHEQUEDDataGridView", "APINVNO")
             Leave()
