@@ -944,6 +944,8 @@ Partial Public Class StdDBForm
             AddHandler Grid.UserAddedRow, AddressOf Grid_UserAddedRow
             RemoveHandler Grid.CellBeginEdit, AddressOf Grid_CellBeginEdit
             AddHandler Grid.CellBeginEdit, AddressOf Grid_CellBeginEdit
+            RemoveHandler Grid.CellValueChanged, AddressOf Grid_CellValueChanged
+            AddHandler Grid.CellValueChanged, AddressOf Grid_CellValueChanged
             RemoveHandler Grid.MouseDown, AddressOf Grid_MouseDown
             AddHandler Grid.MouseDown, AddressOf Grid_MouseDown
             RemoveHandler Grid.RowLeave, AddressOf Grid_RowLeave
@@ -1035,6 +1037,7 @@ Partial Public Class StdDBForm
             m_MonoNewRowEditing.SetValue(Grid, False)
             Grid.AllowUserToAddRows = False
             m_OwnLines.Add(Own.Row)
+            m_UntypedLine = Own.Row
             Return
         End If
         Grid.AllowUserToAddRows = False
@@ -1050,13 +1053,15 @@ Partial Public Class StdDBForm
             BeginInvoke(New MethodInvoker(Sub() DropAddedLines(Untyped)))
         End If
         m_UntypedLine = m_GridRow
+        m_NewLine = m_GridRow
         m_GridRow = Nothing
         GiveBackNewRowLines(Grid)
     End Sub
 
     ''' <summary>
-    ''' Mono: the line a grid's new-row line added as it was entered, until a cell of it is
-    ''' edited. .NET Framework's grid drops it when it is left untyped: so do Escape (Grid_KeyDown),
+    ''' Mono: the line a grid's new-row line added as it was entered (or a list's own line), until a
+    ''' value is typed into it (Grid_CellValueChanged; a drop-down opened and left without a pick
+    ''' types nothing). .NET Framework's grid drops it when it is left untyped: so do Escape (Grid_KeyDown),
     ''' the grid moving to another line (Grid_RowEnter; to its new-row line by keys, Grid_UserAddedRow)
     ''' and Save (StdDBForm.Save). Mono's new-row line under it, clicked, leaves it standing as it came.
     ''' </summary>
@@ -1074,9 +1079,23 @@ Partial Public Class StdDBForm
         Array.ForEach(Grids, Sub(g) g.AllowUserToAddRows = True)
     End Sub
 
+    ''' <summary>The line a grid's new-row line added (m_UntypedLine), typed or not, until the grid stands on another line (Grid_RowEnter).</summary>
+    Private m_NewLine As DataRow
+
+    ''' <summary>
+    ''' Escape on a grid not editing a cell drops the line its new-row line added, typed or not, while
+    ''' the grid has not left it, as .NET Framework's grid cancels its new line.
+    ''' </summary>
     Private Sub Grid_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
-        Dim Line As DataRowView = TryCast(CType(sender, DataGridView).CurrentRow?.DataBoundItem, DataRowView)
-        If e.KeyCode = Keys.Escape AndAlso Line IsNot Nothing AndAlso Line.Row Is m_UntypedLine Then DropAddedLines(m_UntypedLine)
+        Dim Grid As DataGridView = CType(sender, DataGridView)
+        Dim Line As DataRowView = TryCast(Grid.CurrentRow?.DataBoundItem, DataRowView)
+        If Line Is Nothing OrElse Grid.IsCurrentCellInEditMode Then Return
+        ' Mono: its own line, deleted by its row header and Delete, would leave a blank line standing.
+        If e.KeyCode = Keys.Delete AndAlso Grid.CurrentRow.Selected AndAlso Line.Row Is OwnLine(Grid)?.Row Then DropUntypedLine(Grid, True) : e.Handled = True
+        If e.KeyCode <> Keys.Escape Then Return
+        If Line.Row Is m_NewLine Then m_UntypedLine = m_NewLine
+        If Line.Row Is m_UntypedLine Then DropAddedLines(m_UntypedLine)
+        If Line.Row Is OwnLine(Grid)?.Row Then DropUntypedLine(Grid, True)
     End Sub
 
     ''' <summary>
@@ -1087,8 +1106,13 @@ Partial Public Class StdDBForm
     Private Sub Grid_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
         If OwnLine(CType(sender, DataGridView)) IsNot Nothing Then CType(sender, DataGridView).AllowUserToAddRows = True
         Dim Line As DataRowView = TryCast(CType(sender, DataGridView).Rows(e.RowIndex).DataBoundItem, DataRowView)
-        If Line IsNot Nothing AndAlso Line.Row Is m_UntypedLine Then m_UntypedLine = Nothing
         If TryCast(CType(sender, DataGridView).DataSource, BindingSource)?.IsSorted AndAlso Line IsNot Nothing AndAlso Not Line.IsNew Then Line.BeginEdit()
+    End Sub
+
+    ''' <summary>A value typed into the untyped line (m_UntypedLine) makes it a typed line.</summary>
+    Private Sub Grid_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+        Dim Line As DataRowView = If(e.RowIndex < 0, Nothing, TryCast(CType(sender, DataGridView).Rows(e.RowIndex).DataBoundItem, DataRowView))
+        If Line IsNot Nothing AndAlso Line.Row Is m_UntypedLine Then m_UntypedLine = Nothing
     End Sub
 
     ''' <summary>
@@ -1163,6 +1187,7 @@ Partial Public Class StdDBForm
     Private Sub Grid_RowEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
         If e.RowIndex <> CType(sender, DataGridView).Rows.Count - 1 Then DropUntypedLine(CType(sender, DataGridView))
         Dim Line As DataRowView = TryCast(CType(sender, DataGridView).Rows(e.RowIndex).DataBoundItem, DataRowView)
+        If Line IsNot Nothing AndAlso Line.Row IsNot m_NewLine AndAlso Not InUserAddedRow() Then m_NewLine = Nothing
         If m_UntypedLine IsNot Nothing AndAlso Line IsNot Nothing AndAlso Line.Row IsNot m_UntypedLine AndAlso Line.Row.Table Is m_UntypedLine.Table AndAlso Not InUserAddedRow() Then
             Dim Left As DataRow = m_UntypedLine
             BeginInvoke(New MethodInvoker(Sub() DropAddedLines(Left)))
@@ -1191,9 +1216,10 @@ Partial Public Class StdDBForm
         DropUntypedLine(CType(sender, DataGridView))
     End Sub
 
-    Private Sub DropUntypedLine(ByVal InGrid As DataGridView)
+    Private Sub DropUntypedLine(ByVal InGrid As DataGridView, Optional ByVal InTyped As Boolean = False)
         Dim Line As DataRowView = OwnLine(InGrid)
-        If Line Is Nothing OrElse InGrid.AllowUserToAddRows Then Return
+        If Line Is Nothing OrElse (InGrid.AllowUserToAddRows AndAlso Not InTyped) Then Return
+        If InGrid.AllowUserToAddRows Then m_MonoNewRowEditing.SetValue(InGrid, False) : InGrid.AllowUserToAddRows = False
         m_OwnLines.Remove(Line.Row)
         Line.CancelEdit()
         InGrid.AllowUserToAddRows = True
@@ -1214,6 +1240,7 @@ Partial Public Class StdDBForm
         Dim Target As Control = Control.FromHandle(msg.HWnd)
         Dim Grid As DataGridView = If(m_MonoValidatingKey Is Nothing OrElse Target Is Nothing, Nothing, AllGrids(Me).FirstOrDefault(Function(g) g Is Target OrElse g.Contains(Target)))
         If Grid IsNot Nothing AndAlso {Keys.Enter, Keys.Escape}.Contains(keyData) AndAlso If(TryCast(Target, ComboBox)?.DroppedDown, False) Then CType(Target, ComboBox).DroppedDown = False : Return True
+        If Grid IsNot Nothing AndAlso keyData = Keys.Escape AndAlso Target IsNot Grid Then BeginInvoke(New MethodInvoker(Sub() EndedByEscape(Grid)))
         If Grid Is Nothing OrElse Not {Keys.Tab, Keys.Enter}.Contains(keyData And Keys.KeyCode) Then Return False
         Dim Input As Boolean = CBool(m_MonoKeys(0).Invoke(Target, {keyData}))
         If Input AndAlso Target IsNot Grid Then Return False
@@ -1230,6 +1257,19 @@ Partial Public Class StdDBForm
             Return True
         End Try
     End Function
+
+    ''' <summary>
+    ''' Mono: Escape ending a cell's edit leaves the grid without the focus, which .NET Framework's
+    ''' grid keeps (a further Escape drops its new line, Grid_KeyDown). Its own line, untyped still,
+    ''' is untyped again, without a new-row line under it (Grid_CellBeginEdit put it there).
+    ''' </summary>
+    Private Sub EndedByEscape(ByVal InGrid As DataGridView)
+        If InGrid.IsCurrentCellInEditMode Then Return
+        InGrid.Focus()
+        If OwnLine(InGrid) Is Nothing OrElse OwnLine(InGrid).Row IsNot m_UntypedLine OrElse Not InGrid.AllowUserToAddRows Then Return
+        m_MonoNewRowEditing.SetValue(InGrid, False)
+        InGrid.AllowUserToAddRows = False
+    End Sub
 
     ''' <summary>Control's IsInputKey, ProcessDialogKey and ProcessKeyMessage (ProcessCmdKey).</summary>
     Private Shared ReadOnly m_MonoKeys As Reflection.MethodInfo() = {"IsInputKey", "ProcessDialogKey", "ProcessKeyMessage"}.Select(Function(n) GetType(Control).GetMethod(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)).ToArray()
