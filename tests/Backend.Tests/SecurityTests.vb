@@ -123,6 +123,28 @@ Public Class SecurityTests
         Click(Security, "tsbtnCancel")
         Assert.Equal(CType(Rights.DataSource, BindingSource).Count, Rights.Rows.Count)
         Assert.Empty(SystemDB().MST_ROLES.Select("ROLE_NAME = '" & Role & "'"))
+
+        ' A new line's screen list opened by its arrow and left without a pick by Escape, Escape: Save stores the typed line alone.
+        NewRole(Security, Role)
+        GridTyping.TypeLine(Rights, "FORMNO", "Vendor Settings")
+        GridTyping.ClickCell(Rights, Rights.NewRowIndex, "FORMNO")
+        If Rights.EditingControl Is Nothing Then GridTyping.Press(Rights, "{F2}")
+        InvokeOn(Rights.EditingControl, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, Rights.EditingControl.Width - 8, 8, 0))
+        Dim Box As ComboBox = CType(Rights.EditingControl, ComboBox)
+        Assert.True(Box.DroppedDown)
+        ' Escape twice, its key down and character as Mono's message loop hands them to the focused
+        ' combo (Mono's SendKeys finds no X key for Escape): the list closes, then the edit ends.
+        For Each Msg As Message In Enumerable.Repeat({Message.Create(Box.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero), Message.Create(Box.Handle, &H102, New IntPtr(27), IntPtr.Zero)}, 2).SelectMany(Function(m) m)
+            If Box.IsDisposed Then Exit For
+            If Box.PreProcessControlMessage(Msg) <> PreProcessControlState.MessageProcessed Then GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Box, {Msg})
+        Next
+        Application.DoEvents()
+        Assert.False(Rights.IsCurrentCellInEditMode)
+        Messages.Clear()
+        Click(Security, "tsbtnSave")
+        Assert.Empty(Messages)
+        Dim Saved As CSSystemDBDataset = SystemDB()
+        Assert.Single(Saved.MST_ROLEFORM.Select("ROLENO = " & CInt(Saved.MST_ROLES.Select("ROLE_NAME = '" & Role & "'")(0)("ROLENO"))))
     End Sub
 
     ''' <summary>New on Security Settings, and the role's name typed.</summary>
