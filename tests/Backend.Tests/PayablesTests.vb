@@ -774,7 +774,7 @@ Public Module Screens
     ''' <summary>
     ''' Opens a combo's list by a click on its arrow, then hands it the keys InKeys, each key down
     ''' (and the character of Escape and Return) as Mono's message loop hands them to the focused
-    ''' combo (Mono's SendKeys finds no X key for Escape).
+    ''' combo (Mono's SendKeys finds no X key for Escape), until a grid's combo ends its edit.
     ''' </summary>
     Public Sub DropDownKeys(ByVal InBox As ComboBox, ByVal ParamArray InKeys() As Keys)
         Dim Arrow As New MouseEventArgs(MouseButtons.Left, 1, InBox.Width - 8, InBox.Height \ 2, 0)
@@ -784,10 +784,11 @@ Public Module Screens
         Assert.True(InBox.DroppedDown)
         For Each K As Keys In InKeys
             For Each Msg As Message In {Message.Create(InBox.Handle, &H100, New IntPtr(K), IntPtr.Zero), Message.Create(InBox.Handle, &H102, New IntPtr(K), IntPtr.Zero)}.Take(If(K = Keys.Escape OrElse K = Keys.Return, 2, 1))
+                If InBox.IsDisposed Then Exit For
                 If InBox.PreProcessControlMessage(Msg) <> PreProcessControlState.MessageProcessed Then GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(InBox, {Msg})
             Next
         Next
-        Assert.False(InBox.DroppedDown)
+        Assert.False(Not InBox.IsDisposed AndAlso InBox.DroppedDown)
     End Sub
 
     Public Sub Key(ByVal InControl As Control, ByVal InKey As Keys)

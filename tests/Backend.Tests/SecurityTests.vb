@@ -129,15 +129,7 @@ Public Class SecurityTests
         GridTyping.TypeLine(Rights, "FORMNO", "Vendor Settings")
         GridTyping.ClickCell(Rights, Rights.NewRowIndex, "FORMNO")
         If Rights.EditingControl Is Nothing Then GridTyping.Press(Rights, "{F2}")
-        InvokeOn(Rights.EditingControl, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, Rights.EditingControl.Width - 8, 8, 0))
-        Dim Box As ComboBox = CType(Rights.EditingControl, ComboBox)
-        Assert.True(Box.DroppedDown)
-        ' Escape twice, its key down and character as Mono's message loop hands them to the focused
-        ' combo (Mono's SendKeys finds no X key for Escape): the list closes, then the edit ends.
-        For Each Msg As Message In Enumerable.Repeat({Message.Create(Box.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero), Message.Create(Box.Handle, &H102, New IntPtr(27), IntPtr.Zero)}, 2).SelectMany(Function(m) m)
-            If Box.IsDisposed Then Exit For
-            If Box.PreProcessControlMessage(Msg) <> PreProcessControlState.MessageProcessed Then GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Box, {Msg})
-        Next
+        DropDownKeys(CType(Rights.EditingControl, ComboBox), Keys.Escape, Keys.Escape)
         Application.DoEvents()
         Assert.False(Rights.IsCurrentCellInEditMode)
         Messages.Clear()
