@@ -319,8 +319,7 @@ Public Class LedgerTests
         ' Its To account picked in the drop-down its arrow opens, by Down and Return: Return closes the list with the pick, the grid on the line.
         Dim Ranges As DataGridView = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDDataGridView")
         GridTyping.ClickCell(Ranges, 0, "TOACC")
-        InvokeOn(Ranges.EditingControl, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, Ranges.EditingControl.Width - 8, 8, 0))
-        GridTyping.Press(Ranges, "{DOWN}{ENTER}")
+        DropDownKeys(CType(Ranges.EditingControl, ComboBox), Keys.Down, Keys.Return)
         Assert.Equal({"0", "2", "False", "Accounts Payable"}, {CStr(Ranges.CurrentCellAddress.Y), CStr(Ranges.Rows.Count), CStr(TryCast(Ranges.EditingControl, ComboBox)?.DroppedDown), Ranges.EditingControl?.Text})
         Dim Total As DataRowView = TypeTemplateLine(F, "Total assets", "10", "Total")
         Assert.Equal("TOTAL", Total("RPTTYPE_CODE"))
