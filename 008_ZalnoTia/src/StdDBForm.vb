@@ -466,6 +466,12 @@ Partial Public Class StdDBForm
     ''' again or cancel.
     ''' </summary>
     Private Sub Save()
+        ' Mono: a grid still editing a cell of the untyped line, which goes here, fails as the screen
+        ' turns its new-row line off; its edit ends first, cancelled if the cell shows what the line
+        ' holds, else a value was typed into it, which the validation below commits into the line.
+        For Each Grid As DataGridView In AllGrids(Me).Where(Function(g) m_UntypedLine IsNot Nothing AndAlso g.IsCurrentCellInEditMode AndAlso TryCast(g.CurrentRow.DataBoundItem, DataRowView)?.Row Is m_UntypedLine)
+            If Equals(Grid.CurrentCell.EditedFormattedValue, Grid.CurrentCell.FormattedValue) Then Grid.CancelEdit() Else m_UntypedLine = Nothing
+        Next
         DropAddedLines(m_UntypedLine)
         If m_DBStatus = FormDBStatus.NewData OrElse m_DBStatus = FormDBStatus.EDIT Then
             RaiseEvent BeforeValidateSave(Me, EventArgs.Empty)
@@ -1054,6 +1060,8 @@ Partial Public Class StdDBForm
             BeginInvoke(New MethodInvoker(Sub() DropAddedLines(Untyped)))
         End If
         m_UntypedLine = m_GridRow
+        RemoveHandler m_GridRow.Table.ColumnChanged, AddressOf UntypedLine_ColumnChanged
+        AddHandler m_GridRow.Table.ColumnChanged, AddressOf UntypedLine_ColumnChanged
         m_NewLine = m_GridRow
         m_GridRow = Nothing
         GiveBackNewRowLines(Grid)
@@ -1062,7 +1070,8 @@ Partial Public Class StdDBForm
     ''' <summary>
     ''' Mono: the line a grid's new-row line added as it was entered (or a list's own line), until a
     ''' value is typed into it (Grid_CellValueChanged; a drop-down opened and left without a pick
-    ''' types nothing). .NET Framework's grid drops it when it is left untyped: so do Escape (Grid_KeyDown),
+    ''' types nothing) or the screen writes one (UntypedLine_ColumnChanged). .NET Framework's grid
+    ''' drops it when it is left untyped: so do Escape (Grid_KeyDown),
     ''' the grid moving to another line (Grid_RowEnter; to its new-row line by keys, Grid_UserAddedRow)
     ''' and Save (StdDBForm.Save). Mono's new-row line under it, clicked, leaves it standing as it came.
     ''' </summary>
@@ -1114,6 +1123,16 @@ Partial Public Class StdDBForm
     Private Sub Grid_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
         Dim Line As DataRowView = If(e.RowIndex < 0, Nothing, TryCast(CType(sender, DataGridView).Rows(e.RowIndex).DataBoundItem, DataRowView))
         If Line IsNot Nothing AndAlso Line.Row Is m_UntypedLine Then m_UntypedLine = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' A value the screen writes into the untyped line itself (a Space picker: no cell value
+    ''' changes) makes it a typed line, as .NET Framework's grid keeps it. What the grid writes as it
+    ''' commits or validates a cell counts only by Grid_CellValueChanged: Mono's writes a cell's
+    ''' value unchanged too.
+    ''' </summary>
+    Private Sub UntypedLine_ColumnChanged(ByVal sender As Object, ByVal e As DataColumnChangeEventArgs)
+        If e.Row Is m_UntypedLine AndAlso Not {"CommitEdit", "OnCellValidating"}.Any(AddressOf InGridMethod) Then m_UntypedLine = Nothing
     End Sub
 
     ''' <summary>
