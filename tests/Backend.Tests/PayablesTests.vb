@@ -198,7 +198,11 @@ Public Class PayablesTests
             Assert.Equal(2, Member(Of BindingSource)(F, "TRN_CHEQUEDBindingSource").Count)
         Next
         Assert.False(Ctl(Of ComboBox)(F, "VENDOR_CODEComboBox").Enabled)
-        S.Save(F)
+        ' Saved with the invoice cell of a new line still in its edit, its list opened and closed by Escape: the line goes, no message.
+        GridTyping.ClickCell(Grid, Grid.NewRowIndex, "APINVNO")
+        If Grid.EditingControl Is Nothing Then GridTyping.Press(Grid, "{F2}")
+        DropDownKeys(CType(Grid.EditingControl, ComboBox), Keys.Escape)
+        Assert.Empty(S.Save(F))
 
         Assert.Equal(1480D, CDec(S.Scalar("SELECT CHEQUE_AMT FROM TRN_CHEQUE WHERE APCHEQUENO = @P", No)))
         Assert.Equal(980D, CDec(S.Scalar("SELECT PAIDAMT FROM TRN_APINV WHERE APINVNO = @P", Early)))
@@ -320,6 +324,7 @@ Public Class PayablesTests
 
     ' A cheque dated on or before the invoice's discount date pays it less the discount rate
     ' (covered in PayInvoicesByCheque); dated after, it pays the whole amount and earns no discount.
+    ' Its one invoice is picked with Space on the new-row line and saved at once.
     <Fact>
     Public Sub DiscountOnlyOnEarlyPayment()
         Dim M As Masters = NewMasters()
@@ -328,7 +333,7 @@ Public Class PayablesTests
         Dim No As Integer = NewCheque(F, M, "L" & M.Key)
         Ctl(Of DateTimePicker)(F, "CHEQUE_DATEDateTimePicker").Value = Today.AddDays(4)
         S.Leave(F, "CHEQUE_DATEDateTimePicker")
-        Dim Line As DataRowView = S.PickInvoice(F, "TRN_CHEQUEDDataGridView", "APINVNO", 0, Inv)
+        Dim Line As DataRowView = S.PickInvoice(F, "TRN_CHEQUEDDataGridView", "APINVNO", 0, Inv, InLeave:=False)
         Assert.Equal(Inv, CInt(Line("APINVNO")))
         Assert.Equal(1000D, CDec(Line("DISC_INVAMT")))
         Assert.Equal(1000D, CDec(Line("CHEQUEAMT")))
@@ -629,9 +634,10 @@ Friend Class ScreenSteps
     ''' <summary>
     ''' Space on the Invoice cell (InKey, e.g. APINVNO) of line InRow of InGrid; the invoice InInvoice is
     ''' chosen in the dialog (its list and grid TRN_APINV or TRN_ARINV) with Enter, which writes the
-    ''' line; Tab leaves the cell, which shows the invoice's number. Returns the line.
+    ''' line; Tab leaves the cell (unless InLeave is False: the cell stays in its edit), which shows
+    ''' the invoice's number. Returns the line.
     ''' </summary>
-    Public Function PickInvoice(ByVal F As StdDBForm, ByVal InGrid As String, ByVal InKey As String, ByVal InRow As Integer, ByVal InInvoice As Integer) As DataRowView
+    Public Function PickInvoice(ByVal F As StdDBForm, ByVal InGrid As String, ByVal InKey As String, ByVal InRow As Integer, ByVal InInvoice As Integer, Optional ByVal InLeave As Boolean = True) As DataRowView
         Dim Grid As DataGridView = Ctl(Of DataGridView)(F, InGrid)
         Dim Invoices As String = "TRN_" & InKey.Substring(0, 5)
         GridTyping.ClickCell(Grid, InRow, InKey)
@@ -641,7 +647,7 @@ Friend Class ScreenSteps
                              Position(D, Invoices & "BindingSource", InKey, InInvoice)
                              Key(Ctl(Of DataGridView)(D, Invoices & "DataGridView"), Keys.Enter)
                          End Sub)
-        GridTyping.Press(Grid, "{TAB}")
+        If InLeave Then GridTyping.Press(Grid, "{TAB}")
         Assert.Equal("I" & InInvoice, Grid.Rows(InRow).Cells(Column(Grid, InKey).Index).FormattedValue)
         Return CType(Grid.Rows(InRow).DataBoundItem, DataRowView)
     End Function
