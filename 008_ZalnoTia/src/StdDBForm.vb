@@ -523,12 +523,18 @@ Partial Public Class StdDBForm
         Try
             ' Mono: a grid standing on a line the cancel takes away fails as the screen turns its
             ' new-row line off (DBControlsEnabled); the grids leave their lines first, adding none.
+            ' Their new-row lines are off while the screen cancels: Mono's list given back its first
+            ' line (a deleted line restored) tells its position before it tells of the line, and its
+            ' grid, moved there, stood on its new-row line and added a line, which the cancel kept.
             m_OwnLines.Clear()
-            For Each Grid As DataGridView In If(m_MonoValidatingKey Is Nothing, {}, AllGrids(Me).Where(Function(g) g.AllowUserToAddRows))
+            Dim Grids As DataGridView() = If(m_MonoValidatingKey Is Nothing, {}, AllGrids(Me).Where(Function(g) g.AllowUserToAddRows).ToArray())
+            For Each Grid As DataGridView In Grids
                 Grid.CancelEdit()
                 Grid.CurrentCell = Nothing
+                Grid.AllowUserToAddRows = False
             Next
             RaiseEvent tsbtnCancelClick(Me, EventArgs.Empty)
+            Array.ForEach(Grids, Sub(g) g.AllowUserToAddRows = True)
             DBControlsEnabled(False)
         Finally
             m_SkipValidate -= 1
@@ -773,8 +779,9 @@ Partial Public Class StdDBForm
         RemoveHandler Box.VisibleChanged, AddressOf EditingCombo_VisibleChanged
         AddHandler Box.VisibleChanged, AddressOf EditingCombo_VisibleChanged
         If ListColumn(Grid, Grid.CurrentCell.ColumnIndex) Is Nothing Then Return
-        ' An empty cell starts on no item, as on .NET Framework (not on the item its list was last on).
-        If Grid.CurrentCell.Value IsNot Nothing AndAlso Not IsDBNull(Grid.CurrentCell.Value) Then Box.SelectedValue = Grid.CurrentCell.Value Else Box.SelectedIndex = -1
+        ' An empty cell starts on no item, as on .NET Framework (not on the item its list was last on:
+        ' Mono's combo given -1 moves to the first item, where its list then stands; a second -1 holds).
+        If Grid.CurrentCell.Value IsNot Nothing AndAlso Not IsDBNull(Grid.CurrentCell.Value) Then Box.SelectedValue = Grid.CurrentCell.Value Else Box.SelectedIndex = -1 : Box.SelectedIndex = -1
         m_ComboShownIndex = Box.SelectedIndex
         Box.FormattingEnabled = True
         RemoveHandler Box.Format, AddressOf EditingCombo_Format
@@ -1262,7 +1269,8 @@ Partial Public Class StdDBForm
     ''' <summary>
     ''' Mono: Escape ending a cell's edit leaves the grid without the focus, which .NET Framework's
     ''' grid keeps (a further Escape drops its new line, Grid_KeyDown). Its own line, untyped still,
-    ''' is untyped again, without a new-row line under it (Grid_CellBeginEdit put it there).
+    ''' is untyped again, without a new-row line under it (Grid_CellBeginEdit put it there), also
+    ''' as a click ends a list's edit that picked nothing (Grid_MouseDown).
     ''' </summary>
     Private Sub EndedByEscape(ByVal InGrid As DataGridView)
         If InGrid.IsCurrentCellInEditMode Then Return
@@ -1284,6 +1292,10 @@ Partial Public Class StdDBForm
     Private Sub Grid_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         Dim Grid As DataGridView = CType(sender, DataGridView)
         If Not Grid.ContainsFocus Then Grid.Focus()
+        ' Mono: the grid commits the edit a click ends, changed or not, and an empty combo cell's text
+        ' fails as its value (" is not a valid value for Int32."); .NET Framework's commits only a
+        ' changed cell. A list that picked nothing ends its edit uncommitted, as by Escape.
+        If Grid.IsCurrentCellInEditMode AndAlso ListColumn(Grid, Grid.CurrentCellAddress.X) IsNot Nothing AndAlso CType(Grid.EditingControl, ComboBox).SelectedIndex = m_ComboShownIndex Then Grid.CancelEdit() : EndedByEscape(Grid)
         Dim Hit As DataGridView.HitTestInfo = Grid.HitTest(e.X, e.Y)
         If m_MonoNewRowEditing Is Nothing OrElse Grid.CurrentCell Is Nothing OrElse Grid.IsCurrentCellInEditMode OrElse Hit.Type <> DataGridViewHitTestType.Cell OrElse New Drawing.Point(Hit.ColumnIndex, Hit.RowIndex) = Grid.CurrentCellAddress Then Return
         Dim Validating As DataGridViewCellValidatingEventArgs = CType(Activator.CreateInstance(GetType(DataGridViewCellValidatingEventArgs), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {Grid.CurrentCellAddress.X, Grid.CurrentCellAddress.Y, Grid.CurrentCell.FormattedValue}, Nothing), DataGridViewCellValidatingEventArgs)
