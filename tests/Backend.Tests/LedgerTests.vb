@@ -357,6 +357,25 @@ Public Class LedgerTests
                      Query("SELECT PRINTDESC, RPTTYPE_CODE FROM MST_ACCREPORTD WHERE ACCRPTNO = @P ORDER BY SORTORDER", Copy).Rows.Cast(Of DataRow)() _
                      .Select(Function(r) r(0) & " " & r(1)).ToArray())
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM MST_ACCTOTAL T INNER JOIN MST_ACCREPORTD L ON T.ADDTOTALNO = L.ACCRPTDNO WHERE L.ACCRPTNO = @P", Copy)))
+
+        ' Edit: a range line entered by a click on the new-row line's From cell, deleted by its row
+        ' header and Delete, then line 1 the same way; Cancel leaves the template as it was, in browse.
+        Templates.Position = Templates.Find("ACCRPT_NAME", Name)
+        Click(F, "tsbtnEdit")
+        Ranges = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDDataGridView")
+        GridTyping.ClickCell(Ranges, Ranges.NewRowIndex, "FRACC")
+        For Each Line As Integer In {1, 0}
+            Dim Header As Drawing.Rectangle = Ranges.GetCellDisplayRectangle(-1, Line, False)
+            Dim HeaderClick As New MouseEventArgs(MouseButtons.Left, 1, Header.X + Header.Width \ 2, Header.Y + Header.Height \ 2, 0)
+            InvokeOn(Ranges, "OnMouseDown", HeaderClick)
+            InvokeOn(Ranges, "OnMouseUp", HeaderClick)
+            Key(Ranges, Keys.Delete)
+            Application.DoEvents()
+        Next
+        Click(F, "tsbtnCancel")
+        Assert.Equal(FormDBStatus.Browse, F.DBStatus)
+        Assert.False(F.NeedSave)
+        Assert.Equal({"2100", "4100"}, {CStr(Ranges.Rows(0).Cells(0).Value), CStr(Ranges.Rows(0).Cells(1).Value)})
     End Sub
 
     ' The account history printed: the rows that pass the filter.

@@ -137,6 +137,30 @@ Public Class SecurityTests
         Assert.Empty(Messages)
         Dim Saved As CSSystemDBDataset = SystemDB()
         Assert.Single(Saved.MST_ROLEFORM.Select("ROLENO = " & CInt(Saved.MST_ROLES.Select("ROLE_NAME = '" & Role & "'")(0)("ROLENO"))))
+
+        ' Edit: the new-row line's screen cell given F2 (as F4, Mono opens no list) and left by a
+        ' click on line 1 (the grid's mouse handling alone: ClickCell's window activation would leave
+        ' the grid first): no message, and Save stores the role's line as it was.
+        Click(Security, "tsbtnEdit")
+        GridTyping.ClickCell(Rights, Rights.NewRowIndex, "FORMNO")
+        GridTyping.Press(Rights, "{F2}")
+        Dim Line1 As Drawing.Rectangle = Rights.GetCellDisplayRectangle(0, 0, False)
+        Dim Click1 As New MouseEventArgs(MouseButtons.Left, 1, Line1.X + Line1.Width \ 2, Line1.Y + Line1.Height \ 2, 0)
+        InvokeOn(Rights, "OnMouseDown", Click1)
+        InvokeOn(Rights, "OnMouseUp", Click1)
+        Click(Security, "tsbtnSave")
+        Assert.Empty(Messages)
+        Saved = SystemDB()
+        Assert.Single(Saved.MST_ROLEFORM.Select("ROLENO = " & CInt(Saved.MST_ROLES.Select("ROLE_NAME = '" & Role & "'")(0)("ROLENO"))))
+
+        ' The first screen typed after a later one: its list starts on no item, not on the first.
+        NewRole(Security, Role & " 2")
+        GridTyping.TypeLine(Rights, "FORMNO", "POS User Setting")
+        GridTyping.TypeLine(Rights, "FORMNO", "Vendor Settings")
+        Click(Security, "tsbtnSave")
+        Assert.Empty(Messages)
+        Saved = SystemDB()
+        Assert.Equal(2, Saved.MST_ROLEFORM.Select("ROLENO = " & CInt(Saved.MST_ROLES.Select("ROLE_NAME = '" & Role & " 2'")(0)("ROLENO"))).Length)
     End Sub
 
     ''' <summary>New on Security Settings, and the role's name typed.</summary>
