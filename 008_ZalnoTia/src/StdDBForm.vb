@@ -1235,6 +1235,7 @@ Partial Public Class StdDBForm
     ''' on a combo cell's open drop-down close the list with the pick and go no further, as .NET
     ''' Framework's combo takes them as input keys while dropped down; Mono's does not, and the grid
     ''' took them as its dialog keys (Return: to the next line, from the last one a line added).
+    ''' Tab, Shift+Tab and Return on a cell not in edit first validate it (CellValidated).
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If MyBase.ProcessCmdKey(msg, keyData) Then Return True
@@ -1245,6 +1246,7 @@ Partial Public Class StdDBForm
         If Grid Is Nothing OrElse Not {Keys.Tab, Keys.Enter}.Contains(keyData And Keys.KeyCode) Then Return False
         Dim Input As Boolean = CBool(m_MonoKeys(0).Invoke(Target, {keyData}))
         If Input AndAlso Target IsNot Grid Then Return False
+        If Not CellValidated(Grid) Then Return True
         Dim Column As Integer = Grid.CurrentCellAddress.X
         Try
             ' A key the grid takes as input (Return on a cell not in edit) is its key message.
@@ -1277,19 +1279,28 @@ Partial Public Class StdDBForm
 
     ''' <summary>
     ''' Mono: a grid clicked while the tab control holds the focus (a Tab out of the grid's last cell)
-    ''' does not take it, and the keys typed then go to the tab control. Mono's grid validates the
-    ''' cell a click leaves only if it is in edit; .NET Framework's validates it anyway (CellValidating)
-    ''' and, refused, stays on it: the click then goes nowhere.
+    ''' does not take it, and the keys typed then go to the tab control. A click on another cell
+    ''' first validates the cell left (CellValidated); refused, the click goes nowhere.
     ''' </summary>
     Private Sub Grid_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         Dim Grid As DataGridView = CType(sender, DataGridView)
         If Not Grid.ContainsFocus Then Grid.Focus()
         Dim Hit As DataGridView.HitTestInfo = Grid.HitTest(e.X, e.Y)
-        If m_MonoNewRowEditing Is Nothing OrElse Grid.CurrentCell Is Nothing OrElse Grid.IsCurrentCellInEditMode OrElse Hit.Type <> DataGridViewHitTestType.Cell OrElse New Drawing.Point(Hit.ColumnIndex, Hit.RowIndex) = Grid.CurrentCellAddress Then Return
-        Dim Validating As DataGridViewCellValidatingEventArgs = CType(Activator.CreateInstance(GetType(DataGridViewCellValidatingEventArgs), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {Grid.CurrentCellAddress.X, Grid.CurrentCellAddress.Y, Grid.CurrentCell.FormattedValue}, Nothing), DataGridViewCellValidatingEventArgs)
-        GetType(DataGridView).GetMethod("OnCellValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {Validating})
-        If Validating.Cancel Then Array.ForEach({"x", "y"}, Sub(n) GetType(MouseEventArgs).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(e, -1))
+        If Hit.Type <> DataGridViewHitTestType.Cell OrElse New Drawing.Point(Hit.ColumnIndex, Hit.RowIndex) = Grid.CurrentCellAddress Then Return
+        If Not CellValidated(Grid) Then Array.ForEach({"x", "y"}, Sub(n) GetType(MouseEventArgs).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(e, -1))
     End Sub
+
+    ''' <summary>
+    ''' Mono: the grid validates the cell it leaves (by a click, Tab, Shift+Tab or Return) only if it
+    ''' is in edit; .NET Framework's validates it anyway (CellValidating) and, refused, stays on it.
+    ''' So InGrid's current cell not in edit is validated here; False if refused.
+    ''' </summary>
+    Private Shared Function CellValidated(ByVal InGrid As DataGridView) As Boolean
+        If m_MonoNewRowEditing Is Nothing OrElse InGrid.CurrentCell Is Nothing OrElse InGrid.IsCurrentCellInEditMode Then Return True
+        Dim Validating As DataGridViewCellValidatingEventArgs = CType(Activator.CreateInstance(GetType(DataGridViewCellValidatingEventArgs), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {InGrid.CurrentCellAddress.X, InGrid.CurrentCellAddress.Y, InGrid.CurrentCell.FormattedValue}, Nothing), DataGridViewCellValidatingEventArgs)
+        GetType(DataGridView).GetMethod("OnCellValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(InGrid, {Validating})
+        Return Not Validating.Cancel
+    End Function
 
     Private Sub DetailParent_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then RestoreDataMembers()
