@@ -286,7 +286,7 @@ Public Class FmAccReportTemp
                 Dim Result As Integer
 
                 ' Blank input also fails TryParse, so the print order cannot be cleared.
-                If Not Integer.TryParse(e.FormattedValue.ToString, Result) Then
+                If Not Integer.TryParse(e.FormattedValue.ToString, Globalization.NumberStyles.Integer Or Globalization.NumberStyles.AllowThousands, Nothing, Result) Then
                     MsgBox("Integer value required !")
                     e.Cancel = True
                 End If
