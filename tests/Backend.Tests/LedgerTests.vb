@@ -464,7 +464,7 @@ Public Class LedgerTests
     ' A template with a name needs a line; a detail line needs an account range; a line that a
     ' total adds into can neither be deleted nor stop being a total (its type picked in the line's
     ' drop-down; another total type passes); a line's name has at most 40 characters and its
-    ' print order is a whole number.
+    ' print order is a whole number, as is its default 9999 (shown 9,999), left by a click and by keys.
     <Fact>
     Public Sub TemplateLineChecks()
         Dim F As StdDBForm = Open("Financial Report Template")
@@ -495,6 +495,15 @@ Public Class LedgerTests
             Assert.True(Args.Cancel)
         Next
         Assert.Equal(New String() {"Detail Name exceed limit [40] char(s)", "Integer value required !"}, Checks.ToArray())
+        Dim Row As Integer = Lines.NewRowIndex
+        Assert.Empty(Answer(Sub()
+                                GridTyping.ClickCell(Lines, Row, "PRINTDESC")
+                                GridTyping.Press(Lines, "Costs")
+                                For Each Leave As Action In {Sub() GridTyping.ClickCell(Lines, Row, "PRINTDESC"), Sub() GridTyping.Press(Lines, "{TAB}")}
+                                    GridTyping.ClickCell(Lines, Row, "SORTORDER")
+                                    Leave()
+                                Next
+                            End Sub))
         Click(F, "tsbtnCancel")
     End Sub
 

@@ -186,11 +186,13 @@ Public Class PayablesTests
         Assert.Equal(Late, CInt(Second("APINVNO")))
         Assert.Equal(500D, CDec(Second("CHEQUEAMT")))
         Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_CHEQUEDDataGridView")
-        ' A new line comes with the first invoice, which line 1 has: a click on its amount is refused.
+        ' A new line comes with the first invoice, which line 1 has: a click on its amount is refused, as is Tab.
         Dim Row As Integer = Grid.NewRowIndex
         GridTyping.ClickCell(Grid, Row, "APINVNO")
-        Assert.Equal({"Invoice I" & Early & " already exists, please select another invoice !"}, S.Answer(Sub() GridTyping.ClickCell(Grid, Row, "CHEQUEAMT")))
-        Assert.Equal(New Drawing.Point(S.Column(Grid, "APINVNO").Index, Row), Grid.CurrentCellAddress)
+        For Each Leave As Action In {Sub() GridTyping.ClickCell(Grid, Row, "CHEQUEAMT"), Sub() GridTyping.Press(Grid, "{TAB}")}
+            Assert.Equal({"Invoice I" & Early & " already exists, please select another invoice !"}, S.Answer(Leave))
+            Assert.Equal(New Drawing.Point(S.Column(Grid, "APINVNO").Index, Row), Grid.CurrentCellAddress)
+        Next
         Key(Grid, Keys.Escape)
         For Each Leave As Action In {Sub() Key(Grid, Keys.Escape), Sub() GridTyping.Press(Grid, "{DOWN}")}
             S.EnterLine(F, "TRN_CHEQUEDDataGridView", "APINVNO")
