@@ -11,6 +11,8 @@ Namespace My
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As ApplicationServices.StartupEventArgs) Handles Me.Startup
             ' Mono, whose UserInteractive is False, ends the program on an error that a screen raises; this shows it and goes on, as .NET Framework does.
             AddHandler Windows.Forms.Application.ThreadException, Sub(s, ex) If New ThreadExceptionDialog(ex.Exception).ShowDialog() = DialogResult.Abort Then Windows.Forms.Application.Exit()
+            ' Mono's loop hands it no error raised while it pre-processes a key (Tab, Enter: Validating, Validated, clicks); this filter does, as .NET Framework's loop does.
+            Windows.Forms.Application.AddMessageFilter(New JalsaLia.KeyErrorFilter)
             Try
                 Using Conn As New SqlConnection(My.Settings.POSDBConnectionString)
                     Conn.Open()
