@@ -18,7 +18,8 @@ Imports System.Windows.Forms
 ''' <item>PickCombo(Grid, row, property, display text): clicks the combo cell, opens its editing
 ''' combo and moves to the item with the display text with the arrow keys, then Tab.</item>
 ''' <item>ClickCell(Grid, row, property) and Press(Grid, SendKeys text): a click on a cell, and
-''' key strokes into the focused control (e.g. "{ENTER}", "{DOWN}", " ").</item>
+''' key strokes into the focused control (e.g. "{ENTER}", "{DOWN}", " "); Press also takes another
+''' control of the form, which it focuses.</item>
 ''' </list>
 ''' </summary>
 Public Module GridTyping
@@ -79,7 +80,7 @@ Public Module GridTyping
     End Sub
 
     ''' <summary>Key strokes (SendKeys syntax) into the focused control of the grid's form.</summary>
-    Public Sub Press(ByVal Grid As DataGridView, ByVal InKeys As String)
+    Public Sub Press(ByVal Grid As Control, ByVal InKeys As String)
         If Not Grid.ContainsFocus Then Focus(Grid)
         If Type.GetType("Mono.Runtime") Is Nothing Then
             SendKeys.SendWait(InKeys)
@@ -117,7 +118,7 @@ Public Module GridTyping
         End Function
     End Class
 
-    Private Sub Focus(ByVal Grid As DataGridView)
+    Private Sub Focus(ByVal Grid As Control)
         Dim Owner As Form = Grid.FindForm()
         If Owner.IsMdiChild Then Owner.MdiParent.Activate()
         Owner.Activate()

@@ -112,6 +112,29 @@ Public Class PayablesTests
         GridTyping.EditCell(Grid, 1, "ACC_CODE", M.Account1)
         S.Save(F)
         Assert.Equal(2, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_APINVD WHERE ACC_CODE = '" & M.Account1 & "' AND APINVNO = @P", No)))
+        ' A currency not in the list left by Tab: the screen's error goes to the ThreadException
+        ' handler through the filter the back office's start adds, and the screen goes on to Cancel.
+        Dim Handled As New List(Of Exception)
+        Dim Handler As Threading.ThreadExceptionEventHandler = Sub(o, e) Handled.Add(e.Exception)
+        Dim Filter As New JalsaLia.KeyErrorFilter
+        AddHandler Application.ThreadException, Handler
+        Application.AddMessageFilter(Filter)
+        Try
+            Click(F, "tsbtnNew")
+            S.EditPage(F)
+            Dim Currency As ComboBox = Ctl(Of ComboBox)(F, "CURR_CODEComboBox")
+            GridTyping.Press(Ctl(Of TextBox)(F, "INVOICENOTextBox"), "INV" & M.Key & "C")
+            GridTyping.Press(Currency, "^aXYZ")
+            Assert.Equal("XYZ", Currency.Text)
+            S.Answer(Sub() GridTyping.Press(Currency, "{TAB}"))
+        Finally
+            Application.RemoveMessageFilter(Filter)
+            RemoveHandler Application.ThreadException, Handler
+        End Try
+        Assert.IsType(Of NoNullAllowedException)(Handled.Single())
+        Click(F, "tsbtnCancel")
+        Assert.Equal(FormDBStatus.Browse, F.DBStatus)
+        Assert.Equal(0, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_APINV WHERE INVOICENO = @P", "INV" & M.Key & "C")))
     End Sub
 
     ' The first documents of screens opened on empty lists (nothing in the view window the login
