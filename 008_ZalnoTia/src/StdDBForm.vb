@@ -419,14 +419,7 @@ Partial Public Class StdDBForm
         If InIsNew Then
             ' Mono: a grid's new-row line would move its list, which the new record empties, to a
             ' line it does not have, and fail; the line is off while the record is added.
-            Dim Grids As DataGridView() = If(m_MonoValidatingKey Is Nothing, {}, AllGrids(Me).Where(Function(g) g.AllowUserToAddRows).ToArray())
-            For Each Grid As DataGridView In Grids
-                Grid.AllowUserToAddRows = False
-            Next
-            AddNewRow(m_BindingSource)
-            For Each Grid As DataGridView In Grids
-                Grid.AllowUserToAddRows = True
-            Next
+            WithoutNewRowLines(If(m_MonoValidatingKey Is Nothing, {}, AllGrids(Me)), Sub() AddNewRow(m_BindingSource))
         End If
         SetDBStatus(If(InIsNew, FormDBStatus.NewData, FormDBStatus.EDIT))
         ShowEditPage()
@@ -537,10 +530,8 @@ Partial Public Class StdDBForm
             For Each Grid As DataGridView In Grids
                 Grid.CancelEdit()
                 Grid.CurrentCell = Nothing
-                Grid.AllowUserToAddRows = False
             Next
-            RaiseEvent tsbtnCancelClick(Me, EventArgs.Empty)
-            Array.ForEach(Grids, Sub(g) g.AllowUserToAddRows = True)
+            WithoutNewRowLines(Grids, Sub() RaiseEvent tsbtnCancelClick(Me, EventArgs.Empty))
             DBControlsEnabled(False)
         Finally
             m_SkipValidate -= 1
@@ -1090,9 +1081,14 @@ Partial Public Class StdDBForm
         m_UntypedLine = Nothing
         Dim Added As DataRow() = InLines.Where(Function(r) r IsNot Nothing AndAlso r.RowState = DataRowState.Added).ToArray()
         If Added.Length = 0 Then Return
-        Dim Grids As DataGridView() = AllGrids(Me).Where(Function(g) g.AllowUserToAddRows).ToArray()
+        WithoutNewRowLines(AllGrids(Me), Sub() Array.ForEach(Added, Sub(r) r.Table.Rows.Remove(r)))
+    End Sub
+
+    ''' <summary>Runs InAction with the new-row lines of InGrids off (those that have one), then gives them back.</summary>
+    Private Shared Sub WithoutNewRowLines(ByVal InGrids As IEnumerable(Of DataGridView), ByVal InAction As Action)
+        Dim Grids As DataGridView() = InGrids.Where(Function(g) g.AllowUserToAddRows).ToArray()
         Array.ForEach(Grids, Sub(g) g.AllowUserToAddRows = False)
-        Array.ForEach(Added, Sub(r) r.Table.Rows.Remove(r))
+        InAction()
         Array.ForEach(Grids, Sub(g) g.AllowUserToAddRows = True)
     End Sub
 
