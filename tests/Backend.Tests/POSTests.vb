@@ -144,7 +144,7 @@ Public Class POSTests
     End Sub
 
     ' Items are sold by code, by barcode (a second scan adds to the line) and by the item dialog
-    ' (Space); the customer display shows each line.
+    ' (Space, each time it opens); the customer display shows each line.
     <Fact>
     Public Sub ItemsAreSoldByCodeBarcodeAndItemDialog()
         StartPOS(Cashier, "1111")
@@ -164,6 +164,26 @@ Public Class POSTests
         Assert.Equal(15D, CDec(Receipt()("SUBTOTAL")))
         Assert.Equal({Shown(Goods1, 1), "@   2.50 00%    2.50", Shown(Goods1, 2), "@   2.50 00%    5.00", Shown(Goods1, 2), "@   2.50 00%    5.00", Shown(Goods2, 1), "@  10.00 00%   10.00"},
                      Added("display.txt", Display).Where(Function(l) l <> ""))
+        ' The Space as key messages, whose release goes to the list its press opened: the list waits
+        ' for the cashier each time it opens, also after a pick by Return (which on Mono leaves its OK
+        ' button focused) and after Escape, which adds nothing.
+        Dim Pick As Func(Of String, Action(Of Form)) =
+            Function(Code) Sub(d)
+                               Dim Items As BindingSource = Member(Of BindingSource)(d, "MST_ITEMSBindingSource")
+                               Dim Search As TextBox = Ctl(Of TextBox)(d, "TextBox1")
+                               Dim Moves As Integer = Items.Find("ITEM_CODE", Code) - Items.Position
+                               For i As Integer = 1 To Math.Abs(Moves)
+                                   Raise(Search, "OnKeyDown", If(Moves < 0, Keys.Up, Keys.Down))
+                               Next
+                               ' Return as the message loop pre-processes it.
+                               Search.PreProcessControlMessage(Message.Create(Search.Handle, &H100, New IntPtr(Keys.Return), IntPtr.Zero))
+                           End Sub
+        For Each [Step] As Action(Of Form) In {Pick(Service), Sub(d) Raise(d, "OnKeyDown", Keys.Escape), Pick(Goods1)}
+            Steps.Enqueue(Pair("FmItemDlg", [Step]))
+            GridTyping.Press(Ctl(Of TextBox)(Pos, "txtPOSEdit"), " ")
+            Assert.Empty(Steps)
+        Next
+        Assert.Equal({Goods1 & " 3 7.50", Goods2 & " 1 10.00", Service & " 1 3.00"}, Lines())
     End Sub
 
     ' The quantity (F5), the price (F4; an override unless a service item) and the line discount
