@@ -999,9 +999,20 @@ Partial Public Class StdDBForm
     ''' <summary>
     ''' Mono: a grid adding the line for its new-row line first removes that line, which, holding the
     ''' current cell, ends the adding; the list's move to the line would then ask for another line.
+    ''' A grid whose current line its list removed (Delete on its row header, a screen's Delete key)
+    ''' moved, before it dropped the line, to the line under it and put its list there by that line's
+    ''' old index, one line too far in the list that no longer has the removed line; its current cell
+    ''' address stayed at that old index. .NET Framework's grid and its list stand on the same line,
+    ''' the one that took the removed line's place: the list is put on the grid's line, and the
+    ''' address follows.
     ''' </summary>
     Private Sub Grid_RowsRemoved(ByVal sender As Object, ByVal e As DataGridViewRowsRemovedEventArgs)
         If m_MonoNewRowEditing IsNot Nothing AndAlso InUserAddedRow() Then m_MonoNewRowEditing.SetValue(sender, True) : m_ClearedGrids.Add(CType(sender, DataGridView))
+        Dim Grid As DataGridView = CType(sender, DataGridView)
+        Dim Lines As BindingSource = TryCast(Grid.DataSource, BindingSource)
+        If Lines Is Nothing OrElse Grid.CurrentCell Is Nothing OrElse Grid.CurrentCell.RowIndex = Grid.CurrentCellAddress.Y OrElse Grid.CurrentCell.RowIndex >= Lines.Count Then Return
+        Lines.Position = Grid.CurrentCell.RowIndex
+        Grid.CurrentCell = Grid.CurrentCell
     End Sub
 
     ''' <summary>The grids that lost their lines while a grid added a line (Grid_RowsRemoved).</summary>
@@ -1105,11 +1116,18 @@ Partial Public Class StdDBForm
         If Line Is Nothing OrElse Grid.IsCurrentCellInEditMode Then Return
         ' Mono: its own line, deleted by its row header and Delete, would leave a blank line standing.
         If e.KeyCode = Keys.Delete AndAlso Grid.CurrentRow.Selected AndAlso Line.Row Is OwnLine(Grid)?.Row Then DropUntypedLine(Grid, True) : e.Handled = True
+        ' Mono: deleting its current line, the grid first moves to the line under it: from its last
+        ' line to its new-row line, where it adds a line; .NET Framework's stands on the line above.
+        ' The grid deletes here, its new-row line off, so that its last line has no line under it.
+        If e.KeyCode = Keys.Delete AndAlso Grid.CurrentRow.Selected AndAlso Grid.AllowUserToDeleteRows AndAlso Line.Row IsNot OwnLine(Grid)?.Row Then WithoutNewRowLines({Grid}, Sub() m_MonoDeleteKey.Invoke(Grid, {e.KeyData}))
         If e.KeyCode <> Keys.Escape Then Return
         If Line.Row Is m_NewLine Then m_UntypedLine = m_NewLine
         If Line.Row Is m_UntypedLine Then DropAddedLines(m_UntypedLine)
         If Line.Row Is OwnLine(Grid)?.Row Then DropUntypedLine(Grid, True)
     End Sub
+
+    ''' <summary>Mono: DataGridView's ProcessDeleteKey, the grid's Delete (Grid_KeyDown).</summary>
+    Private Shared ReadOnly m_MonoDeleteKey As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
     ''' <summary>
     ''' Mono: a cell's edit goes straight into its line, which a sorted list moves at once, under
@@ -1303,7 +1321,11 @@ Partial Public Class StdDBForm
     ''' <summary>
     ''' Mono: a grid clicked while the tab control holds the focus (a Tab out of the grid's last cell)
     ''' does not take it, and the keys typed then go to the tab control. A click on another cell
-    ''' first validates the cell left (CellValidated); refused, the click goes nowhere.
+    ''' first validates the cell left (CellValidated); refused, the click goes nowhere. A click on
+    ''' another line's row header only selects the line on Mono; .NET Framework's grid also makes it
+    ''' its current line (in the column it stood in), and so its list's current item, which the
+    ''' detail lists and a screen's own Delete key follow: so it does here (not with Ctrl or Shift,
+    ''' which add to Mono's selection of lines).
     ''' </summary>
     Private Sub Grid_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         Dim Grid As DataGridView = CType(sender, DataGridView)
@@ -1313,8 +1335,10 @@ Partial Public Class StdDBForm
         ' changed cell. A list that picked nothing ends its edit uncommitted, as by Escape.
         If Grid.IsCurrentCellInEditMode AndAlso ListColumn(Grid, Grid.CurrentCellAddress.X) IsNot Nothing AndAlso CType(Grid.EditingControl, ComboBox).SelectedIndex = m_ComboShownIndex Then Grid.CancelEdit() : EndedByEscape(Grid)
         Dim Hit As DataGridView.HitTestInfo = Grid.HitTest(e.X, e.Y)
-        If Hit.Type <> DataGridViewHitTestType.Cell OrElse New Drawing.Point(Hit.ColumnIndex, Hit.RowIndex) = Grid.CurrentCellAddress Then Return
-        If Not CellValidated(Grid) Then Array.ForEach({"x", "y"}, Sub(n) GetType(MouseEventArgs).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(e, -1))
+        Dim Header As Boolean = Hit.Type = DataGridViewHitTestType.RowHeader AndAlso Hit.RowIndex <> Grid.CurrentCellAddress.Y AndAlso Control.ModifierKeys = Keys.None
+        If Not Header AndAlso (Hit.Type <> DataGridViewHitTestType.Cell OrElse New Drawing.Point(Hit.ColumnIndex, Hit.RowIndex) = Grid.CurrentCellAddress) Then Return
+        If Not CellValidated(Grid) Then Array.ForEach({"x", "y"}, Sub(n) GetType(MouseEventArgs).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(e, -1)) : Return
+        If Header Then Grid.CurrentCell = Grid(If(Grid.CurrentCellAddress.X >= 0, Grid.CurrentCellAddress.X, Grid.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index), Hit.RowIndex)
     End Sub
 
     ''' <summary>
