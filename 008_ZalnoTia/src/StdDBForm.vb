@@ -460,10 +460,10 @@ Partial Public Class StdDBForm
     ''' </summary>
     Private Sub Save()
         ' Mono: a grid still editing a cell of the untyped line, which goes here, fails as the screen
-        ' turns its new-row line off; its edit ends first, cancelled if the cell shows what the line
-        ' holds, else a value was typed into it, which the validation below commits into the line.
-        For Each Grid As DataGridView In AllGrids(Me).Where(Function(g) m_UntypedLine IsNot Nothing AndAlso g.IsCurrentCellInEditMode AndAlso TryCast(g.CurrentRow.DataBoundItem, DataRowView)?.Row Is m_UntypedLine)
-            If Equals(Grid.CurrentCell.EditedFormattedValue, Grid.CurrentCell.FormattedValue) Then Grid.CancelEdit() Else m_UntypedLine = Nothing
+        ' turns its new-row line off; its edit ends first, cancelled if it changed nothing (EditUnchanged),
+        ' else a value was typed or picked into it, which the validation below commits into the line.
+        For Each Grid As DataGridView In AllGrids(Me).Where(Function(g) g.IsCurrentCellInEditMode)
+            If EditUnchanged(Grid) Then Grid.CancelEdit() Else If TryCast(Grid.CurrentRow.DataBoundItem, DataRowView)?.Row Is m_UntypedLine Then m_UntypedLine = Nothing
         Next
         DropAddedLines(m_UntypedLine)
         If m_DBStatus = FormDBStatus.NewData OrElse m_DBStatus = FormDBStatus.EDIT Then
@@ -780,6 +780,9 @@ Partial Public Class StdDBForm
         ' Mono's combo given -1 moves to the first item, where its list then stands; a second -1 holds).
         If Grid.CurrentCell.Value IsNot Nothing AndAlso Not IsDBNull(Grid.CurrentCell.Value) Then Box.SelectedValue = Grid.CurrentCell.Value Else Box.SelectedIndex = -1 : Box.SelectedIndex = -1
         m_ComboShownIndex = Box.SelectedIndex
+        m_ComboPicked = False
+        RemoveHandler Box.SelectionChangeCommitted, AddressOf EditingCombo_Picked
+        AddHandler Box.SelectionChangeCommitted, AddressOf EditingCombo_Picked
         Box.FormattingEnabled = True
         RemoveHandler Box.Format, AddressOf EditingCombo_Format
         AddHandler Box.Format, AddressOf EditingCombo_Format
@@ -798,6 +801,17 @@ Partial Public Class StdDBForm
 
     ''' <summary>The item the editing combo started on (ComboCell_EditingControlShowing).</summary>
     Private Shared m_ComboShownIndex As Integer
+
+    ''' <summary>
+    ''' An item was picked in the editing combo since its edit began, the one it started on too: by a
+    ''' click in its list, or by keys (ProcessCmdKey); .NET Framework's grid counts the cell changed
+    ''' then (EditUnchanged).
+    ''' </summary>
+    Private Shared m_ComboPicked As Boolean
+
+    Private Shared Sub EditingCombo_Picked(ByVal sender As Object, ByVal e As EventArgs)
+        m_ComboPicked = True
+    End Sub
 
     ''' <summary>
     ''' The text the grid reads from the editing combo to commit the edit is the picked item's value;
@@ -1257,15 +1271,21 @@ Partial Public Class StdDBForm
     ''' on a combo cell's open drop-down close the list with the pick and go no further, as .NET
     ''' Framework's combo takes them as input keys while dropped down; Mono's does not, and the grid
     ''' took them as its dialog keys (Return: to the next line, from the last one a line added).
-    ''' Tab, Shift+Tab and Return on a cell not in edit first validate it (CellValidated).
+    ''' Tab, Shift+Tab and Return on a cell not in edit first validate it (CellValidated); a cell's
+    ''' edit that changed nothing they end uncommitted first (EditUnchanged).
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If MyBase.ProcessCmdKey(msg, keyData) Then Return True
         Dim Target As Control = Control.FromHandle(msg.HWnd)
         Dim Grid As DataGridView = If(m_MonoValidatingKey Is Nothing OrElse Target Is Nothing, Nothing, AllGrids(Me).FirstOrDefault(Function(g) g Is Target OrElse g.Contains(Target)))
+        ' A key that picks an item in a combo cell's list (an arrow, Home, End, a page, a letter or
+        ' digit, Return on the open list) picks it even if it is the item shown (m_ComboPicked).
+        Dim Code As Keys = keyData And Keys.KeyCode
+        If Grid IsNot Nothing AndAlso TypeOf Target Is ComboBox AndAlso (keyData And Keys.Alt) = 0 AndAlso ({Keys.Up, Keys.Down, Keys.Home, Keys.End, Keys.PageUp, Keys.PageDown}.Contains(Code) OrElse (Code >= Keys.A AndAlso Code <= Keys.Z) OrElse (Code >= Keys.D0 AndAlso Code <= Keys.D9) OrElse (keyData = Keys.Enter AndAlso CType(Target, ComboBox).DroppedDown)) Then m_ComboPicked = True
         If Grid IsNot Nothing AndAlso {Keys.Enter, Keys.Escape}.Contains(keyData) AndAlso If(TryCast(Target, ComboBox)?.DroppedDown, False) Then CType(Target, ComboBox).DroppedDown = False : Return True
         If Grid IsNot Nothing AndAlso keyData = Keys.Escape AndAlso Target IsNot Grid Then BeginInvoke(New MethodInvoker(Sub() EndedByEscape(Grid)))
         If Grid Is Nothing OrElse Not {Keys.Tab, Keys.Enter}.Contains(keyData And Keys.KeyCode) Then Return False
+        If Target IsNot Grid AndAlso EditUnchanged(Grid) Then Grid.CancelEdit() : EndedByEscape(Grid) : Target = Grid
         Dim Input As Boolean = CBool(m_MonoKeys(0).Invoke(Target, {keyData}))
         If Input AndAlso Target IsNot Grid Then Return False
         If Not CellValidated(Grid) Then Return True
@@ -1287,7 +1307,7 @@ Partial Public Class StdDBForm
     ''' Mono: Escape ending a cell's edit leaves the grid without the focus, which .NET Framework's
     ''' grid keeps (a further Escape drops its new line, Grid_KeyDown). Its own line, untyped still,
     ''' is untyped again, without a new-row line under it (Grid_CellBeginEdit put it there), also
-    ''' as a click ends a list's edit that picked nothing (Grid_MouseDown).
+    ''' as an edit that changed nothing ends (EditUnchanged).
     ''' </summary>
     Private Sub EndedByEscape(ByVal InGrid As DataGridView)
         If InGrid.IsCurrentCellInEditMode Then Return
@@ -1297,21 +1317,39 @@ Partial Public Class StdDBForm
         InGrid.AllowUserToAddRows = False
     End Sub
 
+    ''' <summary>
+    ''' Mono: the grid commits the edit a click, Tab, Return or Save ends, changed or not: it parses
+    ''' the cell's text back (a print order shown 9,999: '9,999 is not a valid value for Int32.'; an
+    ''' empty combo cell's: ' is not a valid value for Int32.') and its CellValueChanged makes an
+    ''' untouched new line a typed one. .NET Framework's commits only a changed edit (IsCurrentCellDirty):
+    ''' text typed into the editing box, or an item picked in the list, the one shown too. True if
+    ''' InGrid's edit changed nothing; a click, Tab or Return then ends it uncommitted, as Escape
+    ''' does (Grid_MouseDown, ProcessCmdKey), and Save cancels it.
+    ''' </summary>
+    Private Function EditUnchanged(ByVal InGrid As DataGridView) As Boolean
+        Dim Editing As IDataGridViewEditingControl = TryCast(InGrid.EditingControl, IDataGridViewEditingControl)
+        If m_MonoNewRowEditing Is Nothing OrElse Editing Is Nothing OrElse Not InGrid.IsCurrentCellInEditMode Then Return False
+        If TypeOf Editing Is ComboBox Then
+            If ListColumn(InGrid, InGrid.CurrentCellAddress.X) Is Nothing OrElse m_ComboPicked OrElse CType(Editing, ComboBox).SelectedIndex <> m_ComboShownIndex Then Return False
+        ElseIf Editing.EditingControlValueChanged Then
+            Return False
+        End If
+        Return True
+    End Function
+
     ''' <summary>Control's IsInputKey, ProcessDialogKey and ProcessKeyMessage (ProcessCmdKey).</summary>
     Private Shared ReadOnly m_MonoKeys As Reflection.MethodInfo() = {"IsInputKey", "ProcessDialogKey", "ProcessKeyMessage"}.Select(Function(n) GetType(Control).GetMethod(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)).ToArray()
 
     ''' <summary>
     ''' Mono: a grid clicked while the tab control holds the focus (a Tab out of the grid's last cell)
-    ''' does not take it, and the keys typed then go to the tab control. A click on another cell
-    ''' first validates the cell left (CellValidated); refused, the click goes nowhere.
+    ''' does not take it, and the keys typed then go to the tab control. A click ends an edit that
+    ''' changed nothing uncommitted (EditUnchanged); a click on another cell first validates the
+    ''' cell left (CellValidated); refused, the click goes nowhere.
     ''' </summary>
     Private Sub Grid_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         Dim Grid As DataGridView = CType(sender, DataGridView)
         If Not Grid.ContainsFocus Then Grid.Focus()
-        ' Mono: the grid commits the edit a click ends, changed or not, and an empty combo cell's text
-        ' fails as its value (" is not a valid value for Int32."); .NET Framework's commits only a
-        ' changed cell. A list that picked nothing ends its edit uncommitted, as by Escape.
-        If Grid.IsCurrentCellInEditMode AndAlso ListColumn(Grid, Grid.CurrentCellAddress.X) IsNot Nothing AndAlso CType(Grid.EditingControl, ComboBox).SelectedIndex = m_ComboShownIndex Then Grid.CancelEdit() : EndedByEscape(Grid)
+        If EditUnchanged(Grid) Then Grid.CancelEdit() : EndedByEscape(Grid)
         Dim Hit As DataGridView.HitTestInfo = Grid.HitTest(e.X, e.Y)
         If Hit.Type <> DataGridViewHitTestType.Cell OrElse New Drawing.Point(Hit.ColumnIndex, Hit.RowIndex) = Grid.CurrentCellAddress Then Return
         If Not CellValidated(Grid) Then Array.ForEach({"x", "y"}, Sub(n) GetType(MouseEventArgs).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(e, -1))
