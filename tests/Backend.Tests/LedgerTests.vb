@@ -165,11 +165,27 @@ Public Class LedgerTests
         Save(F)
         Assert.Equal("-120|-30|150", String.Join("|", Query("SELECT ACC_AMT FROM TRN_GNLJNLD WHERE GNLJNLNO = @P ORDER BY ACC_AMT", No).Rows.Cast(Of DataRow)().Select(Function(r) CDec(r(0)).ToString("0"))))
 
+        ' The second: a new line whose account cell is clicked again (its edit) and left by a click
+        ' on line 1 with nothing typed (the grid's mouse handling alone: ClickCell's window activation
+        ' would leave the grid first) goes; a new line whose account is typed as it shows it (the
+        ' balancing line), saved at once, is stored.
         Dim Second As Integer = NewJournal(F)
         AddLine(F, Expense, 10D)
-        AddLine(F, Payable, Nothing)
+        Dim Added As Integer = Grid.NewRowIndex
+        GridTyping.ClickCell(Grid, Added, "ACC_CODE")
+        GridTyping.ClickCell(Grid, Added, "ACC_CODE")
+        Assert.True(Grid.IsCurrentCellInEditMode)
+        Dim Memo As Drawing.Rectangle = Grid.GetCellDisplayRectangle(Column(Grid, "ACC_MEMO").Index, 0, False)
+        Dim MemoClick As New MouseEventArgs(MouseButtons.Left, 1, Memo.X + Memo.Width \ 2, Memo.Y + Memo.Height \ 2, 0)
+        InvokeOn(Grid, "OnMouseDown", MemoClick)
+        InvokeOn(Grid, "OnMouseUp", MemoClick)
+        Application.DoEvents()
+        Assert.Equal(1, Grid.NewRowIndex)
+        GridTyping.ClickCell(Grid, Grid.NewRowIndex, "ACC_CODE")
+        Dim Shown As String = CStr(Grid.CurrentCell.Value)
+        GridTyping.Press(Grid, Shown)
         Save(F)
-        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM TRN_GNLJNLD WHERE GNLJNLNO = @P", Second)))
+        Assert.Equal(Expense & " 10|" & Shown & " -10", String.Join("|", Query("SELECT ACC_CODE, ACC_AMT FROM TRN_GNLJNLD WHERE GNLJNLNO = @P ORDER BY ACC_AMT DESC", Second).Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & CDec(r(1)).ToString("0"))))
         Dim Journals As BindingSource = Member(Of BindingSource)(F, "TRN_GNLJNLBindingSource")
         Journals.Position = Journals.Find("GNLJNLNO", No)
         Assert.Equal("150|-120|-30", String.Join("|", Grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CDec(r.Cells(Column(Grid, "ACC_AMT").Index).Value).ToString("0"))))
@@ -342,9 +358,14 @@ Public Class LedgerTests
         Tabs.SelectedTab = Tabs.TabPages("EditPage")
         Lines = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDataGridView")
         Assert.Equal(New String() {"Current assets", "Total assets"}, Enumerable.Range(0, 2).Select(Function(i) CStr(Lines.Rows(i).Cells("DataGridViewTextBoxColumn6").Value)).ToArray())
+        ' Its detail's total picked by Return on the total its new line shows, and saved at once.
         Click(F, "tsbtnEdit")
         GridTyping.ClickCell(Lines, 0, "PRINTDESC")
-        GridTyping.TypeLine(Ctl(Of DataGridView)(F, "MST_ACCTOTALDataGridView"), "ADDTOTALNO", "Total assets")
+        Dim Totals As DataGridView = Ctl(Of DataGridView)(F, "MST_ACCTOTALDataGridView")
+        GridTyping.ClickCell(Totals, Totals.NewRowIndex, "ADDTOTALNO")
+        If Totals.EditingControl Is Nothing Then GridTyping.Press(Totals, "{F2}")
+        Assert.Equal("Total assets", Totals.EditingControl.Text)
+        DropDownKeys(CType(Totals.EditingControl, ComboBox), Keys.Return)
         Save(F)
         Dim No As Integer = CInt(Scalar("SELECT ACCRPTNO FROM MST_ACCREPORT WHERE ACCRPT_NAME = @P", Name))
         Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM MST_ACCREPORTD WHERE ACCRPTNO = @P", No)))
@@ -483,7 +504,8 @@ Public Class LedgerTests
     ' A template with a name needs a line; a detail line needs an account range; a line that a
     ' total adds into can neither be deleted nor stop being a total (its type picked in the line's
     ' drop-down; another total type passes); a line's name has at most 40 characters and its
-    ' print order is a whole number, as is its default 9999 (shown 9,999), left by a click and by keys.
+    ' print order is a whole number, as is its default 9999 (shown 9,999), left by a click and by keys,
+    ' also from its edit (a second click) with nothing typed.
     <Fact>
     Public Sub TemplateLineChecks()
         Dim F As StdDBForm = Open("Financial Report Template")
@@ -515,14 +537,22 @@ Public Class LedgerTests
         Next
         Assert.Equal(New String() {"Detail Name exceed limit [40] char(s)", "Integer value required !"}, Checks.ToArray())
         Dim Row As Integer = Lines.NewRowIndex
+        ' A click on the line's name by the grid's mouse handling alone (ClickCell's window activation would leave the grid first).
+        Dim Name As Drawing.Rectangle = Lines.GetCellDisplayRectangle(Column(Lines, "PRINTDESC").Index, Row, False)
+        Dim NameClick As New MouseEventArgs(MouseButtons.Left, 1, Name.X + Name.Width \ 2, Name.Y + Name.Height \ 2, 0)
         Assert.Empty(Answer(Sub()
                                 GridTyping.ClickCell(Lines, Row, "PRINTDESC")
                                 GridTyping.Press(Lines, "Costs")
-                                For Each Leave As Action In {Sub() GridTyping.ClickCell(Lines, Row, "PRINTDESC"), Sub() GridTyping.Press(Lines, "{TAB}")}
-                                    GridTyping.ClickCell(Lines, Row, "SORTORDER")
-                                    Leave()
+                                For Each Leave As Action In {Sub() Array.ForEach({"OnMouseDown", "OnMouseUp"}, Sub(m) InvokeOn(Lines, m, NameClick)), Sub() GridTyping.Press(Lines, "{TAB}")}
+                                    For Each InEdit As Boolean In {False, True}
+                                        GridTyping.ClickCell(Lines, Row, "SORTORDER")
+                                        If InEdit AndAlso Not Lines.IsCurrentCellInEditMode Then GridTyping.ClickCell(Lines, Row, "SORTORDER")
+                                        Assert.Equal(InEdit, Lines.IsCurrentCellInEditMode)
+                                        Leave()
+                                    Next
                                 Next
                             End Sub))
+        Assert.Equal(9999, CInt(CType(Lines.Rows(Row).DataBoundItem, DataRowView)("SORTORDER")))
         Click(F, "tsbtnCancel")
     End Sub
 
