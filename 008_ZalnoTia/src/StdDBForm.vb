@@ -841,11 +841,19 @@ Partial Public Class StdDBForm
     ''' Mono: what .NET Framework's Binding does before it writes a control's value to the row and
     ''' Mono's does not: a row of the table enters edit (the value stays proposed until EndEdit, so
     ''' checks on the table see its rows as they were), an empty text is DBNull in a column of a
-    ''' value type, and a CheckState is a Boolean (DBNull when indeterminate).
+    ''' value type, and a CheckState is a Boolean (DBNull when indeterminate). .NET Framework's
+    ''' Binding writes only a control changed since it showed the row (m_Shown); Mono's writes every
+    ''' control left, into a row whose edit Mono's list manager began as it took its rows, and a row
+    ''' in edit shows its lines' old totals (General Journal, Vendor Invoice: a line changed in Edit).
+    ''' An unchanged control's row so enters no edit, and the edit begun for it ends.
     ''' </summary>
     Private Shared Sub ParseAsNet(ByVal sender As Object, ByVal e As ConvertEventArgs)
         Dim Manager As BindingManagerBase = CType(sender, Binding).BindingManagerBase
-        If Manager IsNot Nothing AndAlso Manager.Count > 0 AndAlso TypeOf Manager.Current Is DataRowView AndAlso Not CType(Manager.Current, DataRowView).IsNew Then CType(Manager.Current, DataRowView).BeginEdit()
+        Dim Shown As Object = Nothing
+        Dim Unchanged As Boolean = m_Shown.TryGetValue(CType(sender, Binding), Shown) AndAlso Convert.ToString(Shown) = Convert.ToString(ControlValue(CType(sender, Binding)))
+        Dim Row As DataRowView = If(Manager IsNot Nothing AndAlso Manager.Count > 0, TryCast(Manager.Current, DataRowView), Nothing)
+        If Row IsNot Nothing AndAlso Not Row.IsNew AndAlso Not Unchanged Then Row.BeginEdit()
+        If Row IsNot Nothing AndAlso Not Row.IsNew AndAlso Unchanged AndAlso Not Row.Row.HasVersion(DataRowVersion.Proposed) Then Row.EndEdit()
         If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" AndAlso e.DesiredType.IsValueType Then e.Value = DBNull.Value
         If TypeOf e.Value Is CheckState AndAlso e.DesiredType Is GetType(Boolean) Then e.Value = If(CType(e.Value, CheckState) = CheckState.Indeterminate, CObj(DBNull.Value), CType(e.Value, CheckState) = CheckState.Checked)
     End Sub
@@ -853,7 +861,8 @@ Partial Public Class StdDBForm
     ''' <summary>
     ''' Mono: a Boolean shown as a CheckState, as .NET Framework's Binding shows it (DBNull
     ''' indeterminate), and a list's SelectedValue given DBNull shows no item (Mono's moves to the
-    ''' item its list stands on; a second -1 holds). What the binding shows is kept for ShowRowChanges.
+    ''' item its list stands on; a second -1 holds). What the binding shows is kept for ShowRowChanges
+    ''' and ParseAsNet.
     ''' </summary>
     Private Shared Sub FormatAsNet(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If e.DesiredType Is GetType(CheckState) AndAlso (TypeOf e.Value Is Boolean OrElse IsDBNull(e.Value)) Then e.Value = If(IsDBNull(e.Value), CheckState.Indeterminate, If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked))
