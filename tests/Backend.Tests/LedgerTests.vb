@@ -130,9 +130,10 @@ Public Class LedgerTests
 
     ' A journal in a foreign currency with a debit and two credit lines typed into its grid: stored
     ' with its amount, and posted to the ledger at the journal's rate; its second line changed
-    ' through Edit, then a second journal entered through New in the same window; a third with its
-    ' grid sorted by a click on the Account# header, where a line typed into the new-row line takes
-    ' its place as it is left (its default account's before the last line; its typed one's after it).
+    ' through Edit, the total boxes following at once, then a second journal entered through New in
+    ' the same window; a third with its grid sorted by a click on the Account# header, where a line
+    ' typed into the new-row line takes its place as it is left (its default account's before the
+    ' last line; its typed one's after it).
     <Fact>
     Public Sub EnterGeneralJournal()
         Dim Expense As String = NewAccount(7), Payable As String = NewAccount(4)
@@ -158,10 +159,10 @@ Public Class LedgerTests
 
         Click(F, "tsbtnEdit")
         Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_GNLJNLDDataGridView")
-        Assert.Empty(Answer(Sub()
-                                GridTyping.EditCell(Grid, 1, "ACC_AMT", "-120")
-                                GridTyping.EditCell(Grid, 2, "ACC_AMT", "-30")
-                            End Sub))
+        Assert.Empty(Answer(Sub() GridTyping.EditCell(Grid, 1, "ACC_AMT", "-120")))
+        Assert.Equal(170D, CDec(Ctl(Of TextBox)(F, "TOTAL_CREDITTextBox").Text))
+        Assert.Equal(20D, CDec(Ctl(Of TextBox)(F, "TOTAL_DIFFTextBox").Text))
+        Assert.Empty(Answer(Sub() GridTyping.EditCell(Grid, 2, "ACC_AMT", "-30")))
         Save(F)
         Assert.Equal("-120|-30|150", String.Join("|", Query("SELECT ACC_AMT FROM TRN_GNLJNLD WHERE GNLJNLNO = @P ORDER BY ACC_AMT", No).Rows.Cast(Of DataRow)().Select(Function(r) CDec(r(0)).ToString("0"))))
 
