@@ -19,7 +19,8 @@ Imports System.Windows.Forms
 ''' combo and moves to the item with the display text with the arrow keys, then Tab.</item>
 ''' <item>ClickCell(Grid, row, property) and Press(Grid, SendKeys text): a click on a cell, and
 ''' key strokes into the focused control (e.g. "{ENTER}", "{DOWN}", " "); Press also takes another
-''' control of the form, which it focuses.</item>
+''' control of the form, which it focuses. MouseClick(Grid, column, row): a click on a cell or row
+''' header that leaves the focus where it is.</item>
 ''' </list>
 ''' </summary>
 Public Module GridTyping
@@ -77,6 +78,14 @@ Public Module GridTyping
         Raise(Grid, "OnMouseClick", Args)
         Raise(Grid, "OnClick", Args)
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>A left click on a cell (InColumn -1: the line's row header) by the grid's mouse handling alone, the focus left where it is (ClickCell's window activation would leave the grid first).</summary>
+    Public Sub MouseClick(ByVal Grid As DataGridView, ByVal InColumn As Integer, ByVal InRow As Integer)
+        Dim Bounds As Drawing.Rectangle = Grid.GetCellDisplayRectangle(InColumn, InRow, False)
+        Dim Args As New MouseEventArgs(MouseButtons.Left, 1, Bounds.X + Bounds.Width \ 2, Bounds.Y + Bounds.Height \ 2, 0)
+        Raise(Grid, "OnMouseDown", Args)
+        Raise(Grid, "OnMouseUp", Args)
     End Sub
 
     ''' <summary>Key strokes (SendKeys syntax) into the focused control of the grid's form.</summary>

@@ -176,10 +176,7 @@ Public Class LedgerTests
         GridTyping.ClickCell(Grid, Added, "ACC_CODE")
         GridTyping.ClickCell(Grid, Added, "ACC_CODE")
         Assert.True(Grid.IsCurrentCellInEditMode)
-        Dim Memo As Drawing.Rectangle = Grid.GetCellDisplayRectangle(Column(Grid, "ACC_MEMO").Index, 0, False)
-        Dim MemoClick As New MouseEventArgs(MouseButtons.Left, 1, Memo.X + Memo.Width \ 2, Memo.Y + Memo.Height \ 2, 0)
-        InvokeOn(Grid, "OnMouseDown", MemoClick)
-        InvokeOn(Grid, "OnMouseUp", MemoClick)
+        GridTyping.MouseClick(Grid, Column(Grid, "ACC_MEMO").Index, 0)
         Application.DoEvents()
         Assert.Equal(1, Grid.NewRowIndex)
         GridTyping.ClickCell(Grid, Grid.NewRowIndex, "ACC_CODE")
@@ -356,13 +353,7 @@ Public Class LedgerTests
         Click(F, "tsbtnEdit")
         TypeTemplateLine(F, "Other", "3", "Detail", "Discount Allowed", "Discount Allowed")
         GridTyping.ClickCell(Lines, 2, "PRINTDESC")
-        Dim ClickHeader As Action(Of Integer) = Sub(Line)
-                                                    Dim Header As Drawing.Rectangle = Lines.GetCellDisplayRectangle(-1, Line, False)
-                                                    Dim HeaderClick As New MouseEventArgs(MouseButtons.Left, 1, Header.X + Header.Width \ 2, Header.Y + Header.Height \ 2, 0)
-                                                    InvokeOn(Lines, "OnMouseDown", HeaderClick)
-                                                    InvokeOn(Lines, "OnMouseUp", HeaderClick)
-                                                End Sub
-        ClickHeader(0)
+        GridTyping.MouseClick(Lines, -1, 0)
         Assert.Equal("6100 6100", Ranges.Rows(0).Cells(0).Value & " " & Ranges.Rows(0).Cells(1).Value)
         Key(Lines, Keys.Delete)
         Application.DoEvents()
@@ -372,7 +363,7 @@ Public Class LedgerTests
         Assert.Equal(New String() {"Discounts 6200 7200", "Other 7200 7200", "Discounts 4100 4100"}, Query("SELECT L.PRINTDESC, D.FRACC, D.TOACC FROM MST_ACCREPORTD L INNER JOIN MST_ACCREPORTDD D ON D.ACCRPTDNO = L.ACCRPTDNO INNER JOIN MST_ACCREPORT R ON L.ACCRPTNO = R.ACCRPTNO WHERE R.ACCRPT_NAME = @P ORDER BY D.ACCRPTDDNO", Name & "B").Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & r(1) & " " & r(2)).ToArray())
         ' The last line deleted so: the grid and its list stand on the line above, and no line is added.
         Click(F, "tsbtnEdit")
-        ClickHeader(1)
+        GridTyping.MouseClick(Lines, -1, 1)
         Key(Lines, Keys.Delete)
         Application.DoEvents()
         Assert.Equal({"Discounts", "Discounts", "2"}, {CStr(Lines.CurrentRow.Cells("DataGridViewTextBoxColumn6").Value), CStr(CType(Member(Of BindingSource)(F, "MST_ACCREPORTDBindingSource").Current, DataRowView)("PRINTDESC")), CStr(Lines.Rows.Count)})
@@ -413,10 +404,7 @@ Public Class LedgerTests
         Ranges = Ctl(Of DataGridView)(F, "MST_ACCREPORTDDDataGridView")
         GridTyping.ClickCell(Ranges, Ranges.NewRowIndex, "FRACC")
         For Each Line As Integer In {1, 0}
-            Dim Header As Drawing.Rectangle = Ranges.GetCellDisplayRectangle(-1, Line, False)
-            Dim HeaderClick As New MouseEventArgs(MouseButtons.Left, 1, Header.X + Header.Width \ 2, Header.Y + Header.Height \ 2, 0)
-            InvokeOn(Ranges, "OnMouseDown", HeaderClick)
-            InvokeOn(Ranges, "OnMouseUp", HeaderClick)
+            GridTyping.MouseClick(Ranges, -1, Line)
             Key(Ranges, Keys.Delete)
             Application.DoEvents()
         Next
@@ -564,13 +552,10 @@ Public Class LedgerTests
         Next
         Assert.Equal(New String() {"Detail Name exceed limit [40] char(s)", "Integer value required !"}, Checks.ToArray())
         Dim Row As Integer = Lines.NewRowIndex
-        ' A click on the line's name by the grid's mouse handling alone (ClickCell's window activation would leave the grid first).
-        Dim Name As Drawing.Rectangle = Lines.GetCellDisplayRectangle(Column(Lines, "PRINTDESC").Index, Row, False)
-        Dim NameClick As New MouseEventArgs(MouseButtons.Left, 1, Name.X + Name.Width \ 2, Name.Y + Name.Height \ 2, 0)
         Assert.Empty(Answer(Sub()
                                 GridTyping.ClickCell(Lines, Row, "PRINTDESC")
                                 GridTyping.Press(Lines, "Costs")
-                                For Each Leave As Action In {Sub() Array.ForEach({"OnMouseDown", "OnMouseUp"}, Sub(m) InvokeOn(Lines, m, NameClick)), Sub() GridTyping.Press(Lines, "{TAB}")}
+                                For Each Leave As Action In {Sub() GridTyping.MouseClick(Lines, Column(Lines, "PRINTDESC").Index, Row), Sub() GridTyping.Press(Lines, "{TAB}")}
                                     For Each InEdit As Boolean In {False, True}
                                         GridTyping.ClickCell(Lines, Row, "SORTORDER")
                                         If InEdit AndAlso Not Lines.IsCurrentCellInEditMode Then GridTyping.ClickCell(Lines, Row, "SORTORDER")
