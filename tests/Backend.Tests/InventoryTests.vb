@@ -433,7 +433,8 @@ Public Class InventoryTests
         Assert.Contains("Item already entered !", Messages)
     End Sub
 
-    ' The amount of a document is the sum of its lines, also after a line changes in an edit.
+    ' The amount of a document is the sum of its lines, also after a line changes in an edit; the
+    ' total shown follows a line deleted by its row header in an edit.
     <Fact>
     Public Sub DocumentTotalsAreTheSumOfTheLines()
         Dim M As Masters = NewMasters()
@@ -449,6 +450,15 @@ Public Class InventoryTests
         Save(F)
         Assert.Equal(2 * 10D + 4 * 7.5D, CDec(Scalar("SELECT DO_AMT FROM TRN_DO WHERE DONO = @P", No)))
         Assert.Equal(2 * 4D + 4 * 3D, Ledger("DO", No)("7200"))
+        ' Edit, line 1 clicked, line 2 deleted by its row header and Delete: the total shown follows.
+        Click(F, "tsbtnEdit")
+        Dim Lines As DataGridView = Ctl(Of DataGridView)(F, "TRN_DODDataGridView")
+        ClickCell(Lines, 0, "QTY")
+        GridTyping.MouseClick(Lines, -1, 1)
+        Key(Lines, Keys.Delete)
+        Application.DoEvents()
+        Assert.Equal(2 * 10D, CDec(Ctl(Of TextBox)(F, "TOTAL_PRICETextBox").Text))
+        Click(F, "tsbtnCancel")
     End Sub
 
     ' Masters in use cannot be deleted: an item with documents, its colour, size and group, a
