@@ -704,8 +704,7 @@ Partial Public Class StdDBForm
                 AddHandler List.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
                                                  If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemChanged OrElse e.NewIndex <> Manager.Position Then Return
                                                  For Each Other As Binding In Manager.Bindings
-                                                     Dim Shown As Object = Nothing
-                                                     If Other.Control IsNot Nothing AndAlso m_Shown.TryGetValue(Other, Shown) AndAlso Convert.ToString(Shown) = Convert.ToString(ControlValue(Other)) Then Other.ReadValue()
+                                                     If Other.Control IsNot Nothing AndAlso StillShown(Other) Then Other.ReadValue()
                                                  Next
                                              End Sub
             Next
@@ -718,8 +717,10 @@ Partial Public Class StdDBForm
     ''' <summary>What each binding last put into its control (FormatAsNet).</summary>
     Private Shared ReadOnly m_Shown As New System.Runtime.CompilerServices.ConditionalWeakTable(Of Binding, Object)
 
-    Private Shared Function ControlValue(ByVal InBinding As Binding) As Object
-        Return System.ComponentModel.TypeDescriptor.GetProperties(InBinding.Control)(InBinding.PropertyName).GetValue(InBinding.Control)
+    ''' <summary>True if InBinding's control holds what the binding last put into it (m_Shown): the user changed nothing there.</summary>
+    Private Shared Function StillShown(ByVal InBinding As Binding) As Boolean
+        Dim Shown As Object = Nothing
+        Return m_Shown.TryGetValue(InBinding, Shown) AndAlso Convert.ToString(Shown) = Convert.ToString(System.ComponentModel.TypeDescriptor.GetProperties(InBinding.Control)(InBinding.PropertyName).GetValue(InBinding.Control))
     End Function
 
     Private Shared Function AllGrids(ByVal InParent As Control) As IEnumerable(Of DataGridView)
@@ -863,11 +864,10 @@ Partial Public Class StdDBForm
     ''' </summary>
     Private Shared Sub ParseAsNet(ByVal sender As Object, ByVal e As ConvertEventArgs)
         Dim Manager As BindingManagerBase = CType(sender, Binding).BindingManagerBase
-        Dim Shown As Object = Nothing
-        Dim Unchanged As Boolean = m_Shown.TryGetValue(CType(sender, Binding), Shown) AndAlso Convert.ToString(Shown) = Convert.ToString(ControlValue(CType(sender, Binding)))
         Dim Row As DataRowView = If(Manager IsNot Nothing AndAlso Manager.Count > 0, TryCast(Manager.Current, DataRowView), Nothing)
-        If Row IsNot Nothing AndAlso Not Row.IsNew AndAlso Not Unchanged Then Row.BeginEdit()
-        If Row IsNot Nothing AndAlso Not Row.IsNew AndAlso Unchanged AndAlso Not Row.Row.HasVersion(DataRowVersion.Proposed) Then Row.EndEdit()
+        If Row IsNot Nothing AndAlso Not Row.IsNew Then
+            If Not StillShown(CType(sender, Binding)) Then Row.BeginEdit() Else If Not Row.Row.HasVersion(DataRowVersion.Proposed) Then Row.EndEdit()
+        End If
         If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" AndAlso e.DesiredType.IsValueType Then e.Value = DBNull.Value
         If TypeOf e.Value Is CheckState AndAlso e.DesiredType Is GetType(Boolean) Then e.Value = If(CType(e.Value, CheckState) = CheckState.Indeterminate, CObj(DBNull.Value), CType(e.Value, CheckState) = CheckState.Checked)
     End Sub
@@ -1356,12 +1356,8 @@ Partial Public Class StdDBForm
     Private Function EditUnchanged(ByVal InGrid As DataGridView) As Boolean
         Dim Editing As IDataGridViewEditingControl = TryCast(InGrid.EditingControl, IDataGridViewEditingControl)
         If m_MonoNewRowEditing Is Nothing OrElse Editing Is Nothing OrElse Not InGrid.IsCurrentCellInEditMode Then Return False
-        If TypeOf Editing Is ComboBox Then
-            If ListColumn(InGrid, InGrid.CurrentCellAddress.X) Is Nothing OrElse m_ComboPicked OrElse CType(Editing, ComboBox).SelectedIndex <> m_ComboShownIndex Then Return False
-        ElseIf Editing.EditingControlValueChanged Then
-            Return False
-        End If
-        Return True
+        If TypeOf Editing Is ComboBox Then Return ListColumn(InGrid, InGrid.CurrentCellAddress.X) IsNot Nothing AndAlso Not m_ComboPicked AndAlso CType(Editing, ComboBox).SelectedIndex = m_ComboShownIndex
+        Return Not Editing.EditingControlValueChanged
     End Function
 
     ''' <summary>Control's IsInputKey, ProcessDialogKey and ProcessKeyMessage (ProcessCmdKey).</summary>
