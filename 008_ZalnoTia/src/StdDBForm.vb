@@ -1141,16 +1141,41 @@ Partial Public Class StdDBForm
         If e.KeyCode = Keys.Delete AndAlso Grid.CurrentRow.Selected AndAlso Line.Row Is OwnLine(Grid)?.Row Then DropUntypedLine(Grid, True) : e.Handled = True
         ' Mono: deleting its current line, the grid first moves to the line under it: from its last
         ' line to its new-row line, where it adds a line; .NET Framework's stands on the line above.
-        ' The grid deletes here, its new-row line off, so that its last line has no line under it.
-        If e.KeyCode = Keys.Delete AndAlso Grid.CurrentRow.Selected AndAlso Grid.AllowUserToDeleteRows AndAlso Line.Row IsNot OwnLine(Grid)?.Row Then WithoutNewRowLines({Grid}, Sub() m_MonoDeleteKey.Invoke(Grid, {e.KeyData}))
+        ' The grid deletes here (DeleteSelectedLines), its new-row line off, so that its last line has no line under it.
+        If e.KeyCode = Keys.Delete AndAlso Grid.CurrentRow.Selected AndAlso Grid.AllowUserToDeleteRows AndAlso Line.Row IsNot OwnLine(Grid)?.Row Then DeleteSelectedLines(Grid, e.KeyData)
         If e.KeyCode <> Keys.Escape Then Return
         If Line.Row Is m_NewLine Then m_UntypedLine = m_NewLine
         If Line.Row Is m_UntypedLine Then DropAddedLines(m_UntypedLine)
         If Line.Row Is OwnLine(Grid)?.Row Then DropUntypedLine(Grid, True)
     End Sub
 
-    ''' <summary>Mono: DataGridView's ProcessDeleteKey, the grid's Delete (Grid_KeyDown).</summary>
+    ''' <summary>Mono: DataGridView's ProcessDeleteKey, the grid's Delete (DeleteSelectedLines).</summary>
     Private Shared ReadOnly m_MonoDeleteKey As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+    ''' <summary>
+    ''' Mono: DataGridView's OnUserDeletingRow and OnUserDeletedRow that its ProcessDeleteKey does not
+    ''' call: both on Mono, whose calls neither; none on .NET Framework, whose calls both.
+    ''' </summary>
+    Private Shared ReadOnly m_MonoUserDeleting As Reflection.MethodInfo() = {"OnUserDeletingRow", "OnUserDeletedRow"}.Select(Function(n) GetType(DataGridView).GetMethod(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)).Where(Function(m) m_MonoNewRowEditing IsNot Nothing AndAlso Not BitConverter.ToString(m_MonoDeleteKey.GetMethodBody().GetILAsByteArray()).Contains(BitConverter.ToString(BitConverter.GetBytes(m.MetadataToken)))).ToArray()
+
+    ''' <summary>
+    ''' Mono: the grid's Delete removes its selected lines unasked, and again those still selected
+    ''' after KeyDown; .NET Framework's raises UserDeletingRow for each, removes none whose event
+    ''' is cancelled, and raises UserDeletedRow for each removed (Financial Report Template: a line
+    ''' a total adds into; Distribution Order: a target in Edit). So it does here (Grid_KeyDown), the
+    ''' lines refused unselected until the key is done, its new-row line off as it removes the others.
+    ''' </summary>
+    Private Sub DeleteSelectedLines(ByVal InGrid As DataGridView, ByVal InKey As Keys)
+        Dim Asked As DataGridViewRowCancelEventArgs() = If(m_MonoUserDeleting.Length < 2, {}, InGrid.SelectedRows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) New DataGridViewRowCancelEventArgs(r)).ToArray())
+        For Each Deleting As DataGridViewRowCancelEventArgs In Asked
+            m_MonoUserDeleting(0).Invoke(InGrid, {Deleting})
+            Deleting.Row.Selected = Not Deleting.Cancel
+        Next
+        WithoutNewRowLines({InGrid}, Sub() m_MonoDeleteKey.Invoke(InGrid, {InKey}))
+        Dim Refused As DataGridViewRow() = Asked.Where(Function(a) a.Cancel).Select(Function(a) a.Row).ToArray()
+        If Refused.Length > 0 Then BeginInvoke(New MethodInvoker(Sub() Array.ForEach(Refused, Sub(r) r.Selected = True)))
+        Array.ForEach(Asked.Where(Function(a) Not a.Cancel).ToArray(), Sub(a) m_MonoUserDeleting(1).Invoke(InGrid, {New DataGridViewRowEventArgs(a.Row)}))
+    End Sub
 
     ''' <summary>
     ''' Mono: a cell's edit goes straight into its line, which a sorted list moves at once, under
