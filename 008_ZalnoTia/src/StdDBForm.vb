@@ -1394,9 +1394,9 @@ Partial Public Class StdDBForm
     ''' changed nothing uncommitted (EditUnchanged); a click on another cell first validates the
     ''' cell left (CellValidated); refused, the click goes nowhere. A click on another line's row
     ''' header only selects the line on Mono; .NET Framework's grid also makes it its current line
-    ''' (in the column it stood in), and so its list's current item, which the detail lists and a
-    ''' screen's own Delete key follow: so it does here (not with Ctrl or Shift, which add to Mono's
-    ''' selection of lines).
+    ''' (in the column it stood in, else its first column shown, which Mono's GetFirstColumn gives as
+    ''' Nothing), and so its list's current item, which the detail lists and a screen's own Delete
+    ''' key follow: so it does here (not with Ctrl or Shift, which add to Mono's selection of lines).
     ''' </summary>
     Private Sub Grid_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         Dim Grid As DataGridView = CType(sender, DataGridView)
@@ -1406,7 +1406,7 @@ Partial Public Class StdDBForm
         Dim Header As Boolean = Hit.Type = DataGridViewHitTestType.RowHeader AndAlso Hit.RowIndex <> Grid.CurrentCellAddress.Y AndAlso Control.ModifierKeys = Keys.None
         If Not Header AndAlso (Hit.Type <> DataGridViewHitTestType.Cell OrElse New Drawing.Point(Hit.ColumnIndex, Hit.RowIndex) = Grid.CurrentCellAddress) Then Return
         If Not CellValidated(Grid) Then Array.ForEach({"x", "y"}, Sub(n) GetType(MouseEventArgs).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(e, -1)) : Return
-        If Header Then Grid.CurrentCell = Grid(If(Grid.CurrentCellAddress.X >= 0, Grid.CurrentCellAddress.X, Grid.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index), Hit.RowIndex)
+        If Header Then Grid.CurrentCell = Grid(If(Grid.CurrentCellAddress.X >= 0, Grid.CurrentCellAddress.X, Grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).First().Index), Hit.RowIndex)
     End Sub
 
     ''' <summary>
