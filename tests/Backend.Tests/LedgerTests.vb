@@ -517,10 +517,10 @@ Public Class LedgerTests
     End Sub
 
     ' A template with a name needs a line; a detail line needs an account range; a line that a
-    ' total adds into can neither be deleted nor stop being a total (its type picked in the line's
-    ' drop-down; another total type passes); a line's name has at most 40 characters and its
-    ' print order is a whole number, as is its default 9999 (shown 9,999), left by a click and by keys,
-    ' also from its edit (a second click) with nothing typed.
+    ' total adds into can neither be deleted (by its row header and Delete: the line stays) nor stop
+    ' being a total (its type picked in the line's drop-down; another total type passes); a line's
+    ' name has at most 40 characters and its print order is a whole number, as is its default 9999
+    ' (shown 9,999), left by a click and by keys, also from its edit (a second click) with nothing typed.
     <Fact>
     Public Sub TemplateLineChecks()
         Dim F As StdDBForm = Open("Financial Report Template")
@@ -534,11 +534,9 @@ Public Class LedgerTests
         Dim Total As DataRowView = TypeTemplateLine(F, "Net", "2", "Total")
         GridTyping.ClickCell(Lines, 0, "PRINTDESC")
         GridTyping.TypeLine(Ctl(Of DataGridView)(F, "MST_ACCTOTALDataGridView"), "ADDTOTALNO", "Net")
-        GridTyping.ClickCell(Lines, 1, "PRINTDESC")
-        Dim TotalRow As DataGridViewRow = Lines.Rows(1)
-        Dim Deleting As New DataGridViewRowCancelEventArgs(TotalRow)
-        Assert.Contains("Cannot delete row if data exists in "" Add to Total "" !", Answer(Sub() InvokeOn(Lines, "OnUserDeletingRow", Deleting)))
-        Assert.True(Deleting.Cancel)
+        GridTyping.MouseClick(Lines, -1, 1)
+        Assert.Contains("Cannot delete row if data exists in "" Add to Total "" !", Answer(Sub() Key(Lines, Keys.Delete)))
+        Assert.Same(Total.Row, CType(Lines.Rows(1).DataBoundItem, DataRowView).Row)
         Assert.Contains("Only Type ""Total"" allowed to change if data exists in "" Add to Total "" !", Answer(Sub() GridTyping.PickCombo(Lines, 1, "RPTTYPE_CODE", "Detail")))
         Assert.Equal("TOTAL", Total("RPTTYPE_CODE"))
         ' The refused pick stays in the cell's drop-down, where another type is picked.
