@@ -269,6 +269,10 @@ Public Class POSBackOfficeTests
             Ctl(Of ComboBox)(Screen, "WH_NAMEComboBox").SelectedValue = Target
             Ctl(Of Button)(Screen, "btnAdd").PerformClick()
         Next
+        ' A row header clicked on the target grid never clicked makes that line current.
+        Dim Outlets As DataGridView = Ctl(Of DataGridView)(Screen, "TRN_DTOWHDataGridView")
+        GridTyping.MouseClick(Outlets, -1, 1)
+        Assert.Equal(1, Outlets.CurrentCellAddress.Y)
         Dim Lines As DataGridView = Ctl(Of DataGridView)(Screen, "TRN_DTODDataGridView")
         For i As Integer = 0 To 1
             TypeLine(Lines, "ITEM_CODE", Items(i), "QTY", CStr(3 - i))
