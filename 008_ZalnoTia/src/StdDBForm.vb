@@ -1152,11 +1152,8 @@ Partial Public Class StdDBForm
     ''' <summary>Mono: DataGridView's ProcessDeleteKey, the grid's Delete (DeleteSelectedLines).</summary>
     Private Shared ReadOnly m_MonoDeleteKey As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
-    ''' <summary>
-    ''' Mono: DataGridView's OnUserDeletingRow and OnUserDeletedRow that its ProcessDeleteKey does not
-    ''' call: both on Mono, whose calls neither; none on .NET Framework, whose calls both.
-    ''' </summary>
-    Private Shared ReadOnly m_MonoUserDeleting As Reflection.MethodInfo() = {"OnUserDeletingRow", "OnUserDeletedRow"}.Select(Function(n) GetType(DataGridView).GetMethod(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)).Where(Function(m) m_MonoNewRowEditing IsNot Nothing AndAlso Not BitConverter.ToString(m_MonoDeleteKey.GetMethodBody().GetILAsByteArray()).Contains(BitConverter.ToString(BitConverter.GetBytes(m.MetadataToken)))).ToArray()
+    ''' <summary>Mono: DataGridView's OnUserDeletingRow and OnUserDeletedRow, which its ProcessDeleteKey does not call (DeleteSelectedLines).</summary>
+    Private Shared ReadOnly m_MonoUserDeleting As Reflection.MethodInfo() = {"OnUserDeletingRow", "OnUserDeletedRow"}.Select(Function(n) GetType(DataGridView).GetMethod(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)).ToArray()
 
     ''' <summary>
     ''' Mono: the grid's Delete removes its selected lines unasked, and again those still selected
@@ -1166,7 +1163,7 @@ Partial Public Class StdDBForm
     ''' lines refused unselected until the key is done, its new-row line off as it removes the others.
     ''' </summary>
     Private Sub DeleteSelectedLines(ByVal InGrid As DataGridView, ByVal InKey As Keys)
-        Dim Asked As DataGridViewRowCancelEventArgs() = If(m_MonoUserDeleting.Length < 2, {}, InGrid.SelectedRows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) New DataGridViewRowCancelEventArgs(r)).ToArray())
+        Dim Asked As DataGridViewRowCancelEventArgs() = InGrid.SelectedRows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) New DataGridViewRowCancelEventArgs(r)).ToArray()
         For Each Deleting As DataGridViewRowCancelEventArgs In Asked
             m_MonoUserDeleting(0).Invoke(InGrid, {Deleting})
             Deleting.Row.Selected = Not Deleting.Cancel
