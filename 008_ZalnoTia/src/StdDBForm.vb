@@ -1141,16 +1141,38 @@ Partial Public Class StdDBForm
         If e.KeyCode = Keys.Delete AndAlso Grid.CurrentRow.Selected AndAlso Line.Row Is OwnLine(Grid)?.Row Then DropUntypedLine(Grid, True) : e.Handled = True
         ' Mono: deleting its current line, the grid first moves to the line under it: from its last
         ' line to its new-row line, where it adds a line; .NET Framework's stands on the line above.
-        ' The grid deletes here, its new-row line off, so that its last line has no line under it.
-        If e.KeyCode = Keys.Delete AndAlso Grid.CurrentRow.Selected AndAlso Grid.AllowUserToDeleteRows AndAlso Line.Row IsNot OwnLine(Grid)?.Row Then WithoutNewRowLines({Grid}, Sub() m_MonoDeleteKey.Invoke(Grid, {e.KeyData}))
+        ' The grid deletes here (DeleteSelectedLines), its new-row line off, so that its last line has no line under it.
+        If e.KeyCode = Keys.Delete AndAlso Grid.CurrentRow.Selected AndAlso Grid.AllowUserToDeleteRows AndAlso Line.Row IsNot OwnLine(Grid)?.Row Then DeleteSelectedLines(Grid, e.KeyData)
         If e.KeyCode <> Keys.Escape Then Return
         If Line.Row Is m_NewLine Then m_UntypedLine = m_NewLine
         If Line.Row Is m_UntypedLine Then DropAddedLines(m_UntypedLine)
         If Line.Row Is OwnLine(Grid)?.Row Then DropUntypedLine(Grid, True)
     End Sub
 
-    ''' <summary>Mono: DataGridView's ProcessDeleteKey, the grid's Delete (Grid_KeyDown).</summary>
+    ''' <summary>Mono: DataGridView's ProcessDeleteKey, the grid's Delete (DeleteSelectedLines).</summary>
     Private Shared ReadOnly m_MonoDeleteKey As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+    ''' <summary>Mono: DataGridView's OnUserDeletingRow and OnUserDeletedRow, which its ProcessDeleteKey does not call (DeleteSelectedLines).</summary>
+    Private Shared ReadOnly m_MonoUserDeleting As Reflection.MethodInfo() = {"OnUserDeletingRow", "OnUserDeletedRow"}.Select(Function(n) GetType(DataGridView).GetMethod(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)).ToArray()
+
+    ''' <summary>
+    ''' Mono: the grid's Delete removes its selected lines unasked, and again those still selected
+    ''' after KeyDown; .NET Framework's raises UserDeletingRow for each, removes none whose event
+    ''' is cancelled, and raises UserDeletedRow for each removed (Financial Report Template: a line
+    ''' a total adds into; Distribution Order: a target in Edit). So it does here (Grid_KeyDown), the
+    ''' lines refused unselected until the key is done, its new-row line off as it removes the others.
+    ''' </summary>
+    Private Sub DeleteSelectedLines(ByVal InGrid As DataGridView, ByVal InKey As Keys)
+        Dim Asked As DataGridViewRowCancelEventArgs() = InGrid.SelectedRows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) New DataGridViewRowCancelEventArgs(r)).ToArray()
+        For Each Deleting As DataGridViewRowCancelEventArgs In Asked
+            m_MonoUserDeleting(0).Invoke(InGrid, {Deleting})
+            Deleting.Row.Selected = Not Deleting.Cancel
+        Next
+        WithoutNewRowLines({InGrid}, Sub() m_MonoDeleteKey.Invoke(InGrid, {InKey}))
+        Dim Refused As DataGridViewRow() = Asked.Where(Function(a) a.Cancel).Select(Function(a) a.Row).ToArray()
+        If Refused.Length > 0 Then BeginInvoke(New MethodInvoker(Sub() Array.ForEach(Refused, Sub(r) r.Selected = True)))
+        Array.ForEach(Asked.Where(Function(a) Not a.Cancel).ToArray(), Sub(a) m_MonoUserDeleting(1).Invoke(InGrid, {New DataGridViewRowEventArgs(a.Row)}))
+    End Sub
 
     ''' <summary>
     ''' Mono: a cell's edit goes straight into its line, which a sorted list moves at once, under
@@ -1369,9 +1391,9 @@ Partial Public Class StdDBForm
     ''' changed nothing uncommitted (EditUnchanged); a click on another cell first validates the
     ''' cell left (CellValidated); refused, the click goes nowhere. A click on another line's row
     ''' header only selects the line on Mono; .NET Framework's grid also makes it its current line
-    ''' (in the column it stood in), and so its list's current item, which the detail lists and a
-    ''' screen's own Delete key follow: so it does here (not with Ctrl or Shift, which add to Mono's
-    ''' selection of lines).
+    ''' (in the column it stood in, else its first column shown, which Mono's GetFirstColumn gives as
+    ''' Nothing), and so its list's current item, which the detail lists and a screen's own Delete
+    ''' key follow: so it does here (not with Ctrl or Shift, which add to Mono's selection of lines).
     ''' </summary>
     Private Sub Grid_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         Dim Grid As DataGridView = CType(sender, DataGridView)
@@ -1381,7 +1403,7 @@ Partial Public Class StdDBForm
         Dim Header As Boolean = Hit.Type = DataGridViewHitTestType.RowHeader AndAlso Hit.RowIndex <> Grid.CurrentCellAddress.Y AndAlso Control.ModifierKeys = Keys.None
         If Not Header AndAlso (Hit.Type <> DataGridViewHitTestType.Cell OrElse New Drawing.Point(Hit.ColumnIndex, Hit.RowIndex) = Grid.CurrentCellAddress) Then Return
         If Not CellValidated(Grid) Then Array.ForEach({"x", "y"}, Sub(n) GetType(MouseEventArgs).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(e, -1)) : Return
-        If Header Then Grid.CurrentCell = Grid(If(Grid.CurrentCellAddress.X >= 0, Grid.CurrentCellAddress.X, Grid.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index), Hit.RowIndex)
+        If Header Then Grid.CurrentCell = Grid(If(Grid.CurrentCellAddress.X >= 0, Grid.CurrentCellAddress.X, Grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).First().Index), Hit.RowIndex)
     End Sub
 
     ''' <summary>
