@@ -5,6 +5,7 @@
 ''' the screen's Load calls BindDataSource with its master list.
 ''' </summary>
 Partial Public Class StdDBForm
+    Implements IContainerControl
 
     Protected m_KeyInfo As FormKeyInfo
     Private m_SystemManager As IZalnoTia
@@ -1345,19 +1346,43 @@ Partial Public Class StdDBForm
     End Sub
 
     ''' <summary>
-    ''' Mono: the grid commits the edit a click, Tab, Return or Save ends, changed or not: it parses
-    ''' the cell's text back (a print order shown 9,999: '9,999 is not a valid value for Int32.'; an
-    ''' empty combo cell's: ' is not a valid value for Int32.') and its CellValueChanged makes an
-    ''' untouched new line a typed one. .NET Framework's commits only a changed edit (IsCurrentCellDirty):
+    ''' Mono: the grid commits the edit a click, Tab, Return, Save or the focus leaving it ends, changed
+    ''' or not: it parses the cell's text back (a print order shown 9,999: '9,999 is not a valid value
+    ''' for Int32.'; an empty combo cell's: ' is not a valid value for Int32.') and its CellValueChanged
+    ''' makes an untouched new line a typed one. .NET Framework's commits only a changed edit (IsCurrentCellDirty):
     ''' text typed into the editing box, or an item picked in the list, the one shown too. True if
-    ''' InGrid's edit changed nothing; a click, Tab or Return then ends it uncommitted, as Escape
-    ''' does (Grid_MouseDown, ProcessCmdKey), and Save cancels it.
+    ''' InGrid's edit changed nothing; a click, Tab, Return or the focus leaving the grid then ends it
+    ''' uncommitted, as Escape does (Grid_MouseDown, ProcessCmdKey, ContainerActiveControl), and Save cancels it.
     ''' </summary>
     Private Function EditUnchanged(ByVal InGrid As DataGridView) As Boolean
         Dim Editing As IDataGridViewEditingControl = TryCast(InGrid.EditingControl, IDataGridViewEditingControl)
         If m_MonoNewRowEditing Is Nothing OrElse Editing Is Nothing OrElse Not InGrid.IsCurrentCellInEditMode Then Return False
         If TypeOf Editing Is ComboBox Then Return ListColumn(InGrid, InGrid.CurrentCellAddress.X) IsNot Nothing AndAlso Not m_ComboPicked AndAlso CType(Editing, ComboBox).SelectedIndex = m_ComboShownIndex
         Return Not Editing.EditingControlValueChanged
+    End Function
+
+    ''' <summary>
+    ''' Mono: a grid left for another control (a click into another grid or a box) commits its cell's
+    ''' edit as it is left (OnLeave), changed or not, before any event of the grid; .NET Framework's
+    ''' commits only a changed edit. Mono's controls take the focus through their form's
+    ''' IContainerControl.ActiveControl, set here: an edit that changed nothing (EditUnchanged) first
+    ''' ends uncommitted as on a click in the grid, which takes the focus back (EndedByEscape), and
+    ''' the grid, no longer editing, is then left.
+    ''' </summary>
+    Private Property ContainerActiveControl() As Control Implements IContainerControl.ActiveControl
+        Get
+            Return ActiveControl
+        End Get
+        Set(ByVal value As Control)
+            Dim Grid As DataGridView = AllGrids(Me).FirstOrDefault(Function(g) g.ContainsFocus AndAlso g IsNot value AndAlso Not g.Contains(value))
+            If Grid IsNot Nothing AndAlso EditUnchanged(Grid) Then Grid.CancelEdit() : EndedByEscape(Grid)
+            ActiveControl = value
+        End Set
+    End Property
+
+    ''' <summary>ContainerControl's own IContainerControl.ActivateControl.</summary>
+    Private Function ContainerActivateControl(ByVal InControl As Control) As Boolean Implements IContainerControl.ActivateControl
+        Return CBool(GetType(ContainerControl).GetInterfaceMap(GetType(IContainerControl)).TargetMethods.First(Function(m) m.Name.EndsWith(".ActivateControl")).Invoke(Me, {InControl}))
     End Function
 
     ''' <summary>Control's IsInputKey, ProcessDialogKey and ProcessKeyMessage (ProcessCmdKey).</summary>
