@@ -162,7 +162,13 @@ Public Class LedgerTests
         Assert.Empty(Answer(Sub() GridTyping.EditCell(Grid, 1, "ACC_AMT", "-120")))
         Assert.Equal(170D, CDec(Ctl(Of TextBox)(F, "TOTAL_CREDITTextBox").Text))
         Assert.Equal(20D, CDec(Ctl(Of TextBox)(F, "TOTAL_DIFFTextBox").Text))
-        Assert.Empty(Answer(Sub() GridTyping.EditCell(Grid, 2, "ACC_AMT", "-30")))
+        ' Line 3's amount is left by a click into a header box.
+        Assert.Empty(Answer(Sub()
+                                GridTyping.ClickCell(Grid, 2, "ACC_AMT")
+                                GridTyping.Press(Grid, "-30")
+                                Ctl(Of TextBox)(F, "JNL_DESCTextBox").Focus()
+                                Application.DoEvents()
+                            End Sub))
         Save(F)
         Assert.Equal("-120|-30|150", String.Join("|", Query("SELECT ACC_AMT FROM TRN_GNLJNLD WHERE GNLJNLNO = @P ORDER BY ACC_AMT", No).Rows.Cast(Of DataRow)().Select(Function(r) CDec(r(0)).ToString("0"))))
 
@@ -197,6 +203,11 @@ Public Class LedgerTests
                                 GridTyping.Press(Grid, After)
                                 GridTyping.Press(Grid, "{TAB}")
                                 GridTyping.ClickCell(Grid, 1, "ACC_MEMO")
+                                ' A new line's account in its edit (F2), nothing typed, left by a click into a header box: the line goes.
+                                GridTyping.ClickCell(Grid, Grid.NewRowIndex, "ACC_CODE")
+                                Key(Grid, Keys.F2)
+                                Ctl(Of TextBox)(F, "JNL_DESCTextBox").Focus()
+                                Application.DoEvents()
                             End Sub))
         Save(F)
         Assert.Equal(Expense & " 10|" & After & " 0|" & Before & " -10", String.Join("|", Query("SELECT ACC_CODE, ACC_AMT FROM TRN_GNLJNLD WHERE GNLJNLNO = @P ORDER BY ACC_AMT DESC, ACC_CODE", Third).Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & CDec(r(1)).ToString("0"))))
@@ -520,7 +531,8 @@ Public Class LedgerTests
     ' total adds into can neither be deleted nor stop being a total (its type picked in the line's
     ' drop-down; another total type passes); a line's name has at most 40 characters and its
     ' print order is a whole number, as is its default 9999 (shown 9,999), left by a click and by keys,
-    ' also from its edit (a second click) with nothing typed.
+    ' also from its edit (a second click) with nothing typed, and from its edit by a click into the
+    ' range grid or a box.
     <Fact>
     Public Sub TemplateLineChecks()
         Dim F As StdDBForm = Open("Financial Report Template")
@@ -562,6 +574,15 @@ Public Class LedgerTests
                                         Assert.Equal(InEdit, Lines.IsCurrentCellInEditMode)
                                         Leave()
                                     Next
+                                Next
+                                For Each Other As Control In {Ranges, Ctl(Of TextBox)(F, "ACCRPT_NAMETextBox")}
+                                    GridTyping.ClickCell(Lines, Row, "SORTORDER")
+                                    If Not Lines.IsCurrentCellInEditMode Then GridTyping.ClickCell(Lines, Row, "SORTORDER")
+                                    Assert.True(Lines.IsCurrentCellInEditMode)
+                                    Other.Focus()
+                                    If Other Is Ranges Then GridTyping.MouseClick(Ranges, Column(Ranges, "FRACC").Index, Ranges.NewRowIndex) : Assert.Equal("FRACC", Ranges.CurrentCell.OwningColumn.DataPropertyName)
+                                    Application.DoEvents()
+                                    Assert.True(Other.ContainsFocus)
                                 Next
                             End Sub))
         Assert.Equal(9999, CInt(CType(Lines.Rows(Row).DataBoundItem, DataRowView)("SORTORDER")))
