@@ -1404,8 +1404,10 @@ Partial Public Class StdDBForm
 
     ''' <summary>ContainerControl's own IContainerControl.ActivateControl.</summary>
     Private Function ContainerActivateControl(ByVal InControl As Control) As Boolean Implements IContainerControl.ActivateControl
-        Return CBool(GetType(ContainerControl).GetInterfaceMap(GetType(IContainerControl)).TargetMethods.First(Function(m) m.Name.EndsWith(".ActivateControl")).Invoke(Me, {InControl}))
+        Return CBool(m_ActivateControl.Invoke(Me, {InControl}))
     End Function
+
+    Private Shared ReadOnly m_ActivateControl As Reflection.MethodInfo = GetType(ContainerControl).GetInterfaceMap(GetType(IContainerControl)).TargetMethods.First(Function(m) m.Name.EndsWith(".ActivateControl"))
 
     ''' <summary>Control's IsInputKey, ProcessDialogKey and ProcessKeyMessage (ProcessCmdKey).</summary>
     Private Shared ReadOnly m_MonoKeys As Reflection.MethodInfo() = {"IsInputKey", "ProcessDialogKey", "ProcessKeyMessage"}.Select(Function(n) GetType(Control).GetMethod(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)).ToArray()
