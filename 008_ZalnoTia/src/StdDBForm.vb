@@ -1335,7 +1335,7 @@ Partial Public Class StdDBForm
         If Grid IsNot Nothing AndAlso {Keys.Enter, Keys.Escape}.Contains(keyData) AndAlso If(TryCast(Target, ComboBox)?.DroppedDown, False) Then CType(Target, ComboBox).DroppedDown = False : Return True
         If Grid IsNot Nothing AndAlso keyData = Keys.Escape AndAlso Target IsNot Grid Then BeginInvoke(New MethodInvoker(Sub() EndedByEscape(Grid)))
         If Grid Is Nothing OrElse Not {Keys.Tab, Keys.Enter}.Contains(keyData And Keys.KeyCode) Then Return False
-        If Target IsNot Grid AndAlso EditUnchanged(Grid) Then Grid.CancelEdit() : EndedByEscape(Grid) : Target = Grid
+        If Target IsNot Grid AndAlso EndUnchangedEdit(Grid) Then Target = Grid
         Dim Input As Boolean = CBool(m_MonoKeys(0).Invoke(Target, {keyData}))
         If Input AndAlso Target IsNot Grid Then Return False
         If Not CellValidated(Grid) Then Return True
@@ -1383,6 +1383,14 @@ Partial Public Class StdDBForm
         Return Not Editing.EditingControlValueChanged
     End Function
 
+    ''' <summary>Ends InGrid's edit uncommitted, as Escape does, if it changed nothing (EditUnchanged); True if it did.</summary>
+    Private Function EndUnchangedEdit(ByVal InGrid As DataGridView) As Boolean
+        If Not EditUnchanged(InGrid) Then Return False
+        InGrid.CancelEdit()
+        EndedByEscape(InGrid)
+        Return True
+    End Function
+
     ''' <summary>
     ''' Mono: a grid left for another control (a click into another grid or a box) commits its cell's
     ''' edit as it is left (OnLeave), changed or not, before any event of the grid; .NET Framework's
@@ -1397,7 +1405,7 @@ Partial Public Class StdDBForm
         End Get
         Set(ByVal value As Control)
             Dim Grid As DataGridView = AllGrids(Me).FirstOrDefault(Function(g) g.ContainsFocus AndAlso g IsNot value AndAlso Not g.Contains(value))
-            If Grid IsNot Nothing AndAlso EditUnchanged(Grid) Then Grid.CancelEdit() : EndedByEscape(Grid)
+            If Grid IsNot Nothing Then EndUnchangedEdit(Grid)
             ActiveControl = value
         End Set
     End Property
@@ -1425,7 +1433,7 @@ Partial Public Class StdDBForm
     Private Sub Grid_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         Dim Grid As DataGridView = CType(sender, DataGridView)
         If Not Grid.ContainsFocus Then Grid.Focus()
-        If EditUnchanged(Grid) Then Grid.CancelEdit() : EndedByEscape(Grid)
+        EndUnchangedEdit(Grid)
         Dim Hit As DataGridView.HitTestInfo = Grid.HitTest(e.X, e.Y)
         Dim Header As Boolean = Hit.Type = DataGridViewHitTestType.RowHeader AndAlso Hit.RowIndex <> Grid.CurrentCellAddress.Y AndAlso Control.ModifierKeys = Keys.None
         If Not Header AndAlso (Hit.Type <> DataGridViewHitTestType.Cell OrElse New Drawing.Point(Hit.ColumnIndex, Hit.RowIndex) = Grid.CurrentCellAddress) Then Return
