@@ -297,7 +297,7 @@ Public Class FmAccReportTemp
 
     Private Sub MST_ACCREPORTDDataGridView_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles MST_ACCREPORTDDataGridView.UserDeletingRow
         If MST_ACCREPORTDBindingSource.Count > 0 Then
-            Dim DRV As DataRowView = MST_ACCREPORTDBindingSource.Current
+            Dim DRV As DataRowView = e.Row.DataBoundItem
             ' Deleting a line that other lines add into would leave total rows pointing at a
             ' missing detail.
             Dim ACCTOTALS() As DataRow = CSAccRptDataset.MST_ACCTOTAL.Select("ADDTOTALNO = " & CStr(DRV("ACCRPTDNO")))
