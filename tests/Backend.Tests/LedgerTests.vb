@@ -584,6 +584,11 @@ Public Class LedgerTests
                                 Next
                             End Sub))
         Assert.Equal(9999, CInt(CType(Lines.Rows(Row).DataBoundItem, DataRowView)("SORTORDER")))
+        ' Sales by its row header and Net too, as a Shift+click on its row header selects it, Delete: Net alone refused, once.
+        GridTyping.MouseClick(Lines, -1, 0)
+        Lines.Rows(1).Selected = True
+        Assert.Equal({"Cannot delete row if data exists in "" Add to Total "" !"}, Answer(Sub() Key(Lines, Keys.Delete)))
+        Assert.Same(Total.Row, CType(Lines.Rows(0).DataBoundItem, DataRowView).Row)
         Click(F, "tsbtnCancel")
     End Sub
 
