@@ -861,13 +861,16 @@ Partial Public Class StdDBForm
     ''' Binding writes only a control changed since it showed the row (m_Shown); Mono's writes every
     ''' control left, into a row whose edit Mono's list manager began as it took its rows, and a row
     ''' in edit shows its lines' old totals (General Journal, Vendor Invoice: a line changed in Edit).
-    ''' An unchanged control's row so enters no edit, and the edit begun for it ends.
+    ''' An unchanged control's row so enters no edit, and the edit begun for it ends, the list
+    ''' manager's own too: one that takes its row to be in edit shows each change of the row in every
+    ''' control, so each unchanged control then written, committed at once, put the row back over a
+    ''' box typed but not yet written (Salesman, a newly opened window: Job Title typed and saved).
     ''' </summary>
     Private Shared Sub ParseAsNet(ByVal sender As Object, ByVal e As ConvertEventArgs)
         Dim Manager As BindingManagerBase = CType(sender, Binding).BindingManagerBase
         Dim Row As DataRowView = If(Manager IsNot Nothing AndAlso Manager.Count > 0, TryCast(Manager.Current, DataRowView), Nothing)
         If Row IsNot Nothing AndAlso Not Row.IsNew Then
-            If Not StillShown(CType(sender, Binding)) Then Row.BeginEdit() Else If Not Row.Row.HasVersion(DataRowVersion.Proposed) Then Row.EndEdit()
+            If Not StillShown(CType(sender, Binding)) Then Row.BeginEdit() Else If Not Row.Row.HasVersion(DataRowVersion.Proposed) Then Manager.EndCurrentEdit()
         End If
         If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" AndAlso e.DesiredType.IsValueType Then e.Value = DBNull.Value
         If TypeOf e.Value Is CheckState AndAlso e.DesiredType Is GetType(Boolean) Then e.Value = If(CType(e.Value, CheckState) = CheckState.Indeterminate, CObj(DBNull.Value), CType(e.Value, CheckState) = CheckState.Checked)
