@@ -25,7 +25,7 @@ Public Class ReceivablesTests
 #Region "Jobs"
 
     ' Two customer types and two salesmen added on their screens; a blank code is refused; an
-    ' unused one is deleted.
+    ' unused one is deleted; in a newly opened window, a Job Title typed and saved at once is stored.
     <Fact>
     Public Sub MaintainCustomerTypesAndSalesmen()
         Dim Key As Integer = S.SM.GetKey("TESTAR")
@@ -62,6 +62,12 @@ Public Class ReceivablesTests
         S.Position(F, "MST_SALESMANBindingSource", "SALES_CODE", "S" & Key & "A")
         Click(F, "tsbtnDelete")
         Assert.Equal(0, CInt(S.Scalar("SELECT COUNT(*) FROM MST_SALESMAN WHERE SALES_CODE = @P", "S" & Key & "A")))
+        F = S.Open("Salesman")
+        Click(F, "tsbtnEdit")
+        Dim Title As String = Ctl(Of TextBox)(F, "JOBTITLETextBox").Text
+        GridTyping.Press(Ctl(Of TextBox)(F, "JOBTITLETextBox"), "{END}U")
+        S.Save(F)
+        Assert.Equal(Title & "U", S.Scalar("SELECT JOBTITLE FROM MST_SALESMAN WHERE SALES_CODE = @P", Ctl(Of TextBox)(F, "SALES_CODETextBox").Text))
     End Sub
 
     ' A tax code whose account is chosen among the current liability accounts only; a blank name
