@@ -1374,7 +1374,7 @@ Partial Public Class StdDBForm
     ''' makes an untouched new line a typed one. .NET Framework's commits only a changed edit (IsCurrentCellDirty):
     ''' text typed into the editing box, or an item picked in the list, the one shown too. True if
     ''' InGrid's edit changed nothing; a click, Tab, Return or the focus leaving the grid then ends it
-    ''' uncommitted, as Escape does (Grid_MouseDown, ProcessCmdKey, ContainerActiveControl), and Save cancels it.
+    ''' uncommitted, as Escape does (Grid_MouseDown, ProcessCmdKey, ContainerActiveControl, OnDeactivate), and Save cancels it.
     ''' </summary>
     Private Function EditUnchanged(ByVal InGrid As DataGridView) As Boolean
         Dim Editing As IDataGridViewEditingControl = TryCast(InGrid.EditingControl, IDataGridViewEditingControl)
@@ -1409,6 +1409,19 @@ Partial Public Class StdDBForm
             ActiveControl = value
         End Set
     End Property
+
+    ''' <summary>
+    ''' Mono: another screen activated (the menu opening one, a click on it, Ctrl+F6) sets the main
+    ''' window's ActiveControl, not this screen's (ContainerActiveControl), and so leaves this
+    ''' screen's grid, which commits its edit (OnLeave), changed or not; .NET Framework's commits only
+    ''' a changed edit. The screen's Deactivate comes first (Mono raises it on an MDI child only as
+    ''' another screen is activated or as it closes): an edit that changed nothing ends there
+    ''' uncommitted (EndUnchangedEdit).
+    ''' </summary>
+    Protected Overrides Sub OnDeactivate(ByVal e As EventArgs)
+        If IsMdiChild Then Array.ForEach(AllGrids(Me).ToArray(), Sub(g) EndUnchangedEdit(g))
+        MyBase.OnDeactivate(e)
+    End Sub
 
     ''' <summary>ContainerControl's own IContainerControl.ActivateControl.</summary>
     Private Function ContainerActivateControl(ByVal InControl As Control) As Boolean Implements IContainerControl.ActivateControl
