@@ -532,7 +532,7 @@ Public Class LedgerTests
     ' being a total (its type picked in the line's drop-down; another total type passes); a line's
     ' name has at most 40 characters and its print order is a whole number, as is its default 9999
     ' (shown 9,999), left by a click and by keys, also from its edit (a second click) with nothing typed,
-    ' and from its edit by a click into the range grid or a box.
+    ' and from its edit by a click into the range grid or a box, or by another screen opened from the menu.
     <Fact>
     Public Sub TemplateLineChecks()
         Dim F As StdDBForm = Open("Financial Report Template")
@@ -573,10 +573,11 @@ Public Class LedgerTests
                                         Leave()
                                     Next
                                 Next
-                                For Each Other As Control In {Ranges, Ctl(Of TextBox)(F, "ACCRPT_NAMETextBox")}
+                                For Each Other As Control In {Ranges, Ctl(Of TextBox)(F, "ACCRPT_NAMETextBox"), Main}
                                     GridTyping.ClickCell(Lines, Row, "SORTORDER")
                                     If Not Lines.IsCurrentCellInEditMode Then GridTyping.ClickCell(Lines, Row, "SORTORDER")
                                     Assert.True(Lines.IsCurrentCellInEditMode)
+                                    If Other Is Main Then Open("Account Setting") : Continue For
                                     Other.Focus()
                                     If Other Is Ranges Then GridTyping.MouseClick(Ranges, Column(Ranges, "FRACC").Index, Ranges.NewRowIndex) : Assert.Equal("FRACC", Ranges.CurrentCell.OwningColumn.DataPropertyName)
                                     Application.DoEvents()
