@@ -619,7 +619,13 @@ Partial Public Class StdDBForm
     ''' </summary>
     Private Shared ReadOnly m_MonoValidatingKey As Object = If(Type.GetType("Mono.Runtime") Is Nothing, Nothing, GetType(Control).GetField("ValidatingEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)?.GetValue(Nothing))
 
-    ''' <summary>On Mono, wraps each binding's Validating handler so that a cancel set before it stands.</summary>
+    ''' <summary>
+    ''' On Mono, wraps each binding's Validating handler so that a cancel set before it stands, and so
+    ''' that it writes nothing while the base leaves editing or cancels (m_SkipValidate): the controls
+    ''' show the row as saved or restored then, and .NET Framework's Binding writes only a changed
+    ''' control; Mono's, writing every control left, made the row changed as the focus left a box
+    ''' that Save or Cancel greyed (Control_EnabledChanged).
+    ''' </summary>
     Private Sub KeepValidatingCancel(ByVal InParent As Control)
         For Each Ctl As Control In InParent.Controls
             If Ctl.DataBindings.Count > 0 Then
@@ -631,6 +637,7 @@ Partial Public Class StdDBForm
                         If TypeOf Handler.Target Is Binding Then
                             Dim Inner As System.ComponentModel.CancelEventHandler = Handler
                             Handler = Sub(sender As Object, e As System.ComponentModel.CancelEventArgs)
+                                          If m_SkipValidate > 0 Then Return
                                           Dim Cancelled As Boolean = e.Cancel
                                           Inner(sender, e)
                                           If Cancelled Then e.Cancel = True
@@ -828,7 +835,7 @@ Partial Public Class StdDBForm
     End Sub
 #End Region
 
-    ''' <summary>On Mono, has each binding format and parse as .NET Framework's does, and each combo keep its item on Escape and Return (ComboKey_KeyPress).</summary>
+    ''' <summary>On Mono, has each binding format and parse as .NET Framework's does, each combo keep its item on Escape and Return (ComboKey_KeyPress), and each control disabled with the focus give it on (Control_EnabledChanged).</summary>
     Private Shared Sub BindAsNet(ByVal InParent As Control)
         For Each Ctl As Control In InParent.Controls
             For Each Bound As Binding In Ctl.DataBindings
@@ -838,8 +845,20 @@ Partial Public Class StdDBForm
                 AddHandler Bound.Format, AddressOf FormatAsNet
             Next
             If TypeOf Ctl Is ComboBox Then RemoveHandler Ctl.KeyPress, AddressOf ComboKey_KeyPress : AddHandler Ctl.KeyPress, AddressOf ComboKey_KeyPress
+            RemoveHandler Ctl.EnabledChanged, AddressOf Control_EnabledChanged : AddHandler Ctl.EnabledChanged, AddressOf Control_EnabledChanged
             BindAsNet(Ctl)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Mono: a control disabled while it has the focus (a box that Save or Cancel greys) keeps it and
+    ''' takes the keys typed, which the next Save stores: Mono moves the focus only among the control's
+    ''' own children. .NET Framework's moves it to the next control of its container (SelectNextControl),
+    ''' and a disabled control takes no keys; so it moves here.
+    ''' </summary>
+    Private Shared Sub Control_EnabledChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Ctl As Control = CType(sender, Control)
+        If Not Ctl.Enabled AndAlso Ctl.ContainsFocus Then CType(Ctl.Parent.GetContainerControl(), Control).SelectNextControl(Ctl, True, True, True, True)
     End Sub
 
     ''' <summary>
@@ -1397,7 +1416,10 @@ Partial Public Class StdDBForm
     ''' commits only a changed edit. Mono's controls take the focus through their form's
     ''' IContainerControl.ActiveControl, set here: an edit that changed nothing (EditUnchanged) first
     ''' ends uncommitted as on a click in the grid, which takes the focus back (EndedByEscape), and
-    ''' the grid, no longer editing, is then left.
+    ''' the grid, no longer editing, is then left. Mono gives the control the focus only while the focus
+    ''' is in its top window; a combo cell's editing combo, disposed as its edit ends (Save, a click into
+    ''' a box), leaves it nowhere, so the box clicked, or New's first box, had no caret and the keys went
+    ''' nowhere. .NET Framework's active form gives the control the focus: so does this when it is nowhere.
     ''' </summary>
     Private Property ContainerActiveControl() As Control Implements IContainerControl.ActiveControl
         Get
@@ -1407,6 +1429,7 @@ Partial Public Class StdDBForm
             Dim Grid As DataGridView = AllGrids(Me).FirstOrDefault(Function(g) g.ContainsFocus AndAlso g IsNot value AndAlso Not g.Contains(value))
             If Grid IsNot Nothing Then EndUnchangedEdit(Grid)
             ActiveControl = value
+            If value IsNot Nothing AndAlso m_MonoGetFocus IsNot Nothing AndAlso CType(m_MonoGetFocus.Invoke(Nothing, Nothing), IntPtr) = IntPtr.Zero Then value.Focus()
         End Set
     End Property
 
@@ -1414,6 +1437,9 @@ Partial Public Class StdDBForm
     Private Function ContainerActivateControl(ByVal InControl As Control) As Boolean Implements IContainerControl.ActivateControl
         Return CBool(m_ActivateControl.Invoke(Me, {InControl}))
     End Function
+
+    ''' <summary>Mono: XplatUI.GetFocus, the window that has the focus (IntPtr.Zero: none).</summary>
+    Private Shared ReadOnly m_MonoGetFocus As Reflection.MethodInfo = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI")?.GetMethod("GetFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
 
     Private Shared ReadOnly m_ActivateControl As Reflection.MethodInfo = GetType(ContainerControl).GetInterfaceMap(GetType(IContainerControl)).TargetMethods.First(Function(m) m.Name.EndsWith(".ActivateControl"))
 
