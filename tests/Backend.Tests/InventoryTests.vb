@@ -61,7 +61,8 @@ Public Class InventoryTests
         Next
     End Sub
 
-    ' A warehouse with its address and contact.
+    ' A warehouse with its address and contact; a key typed after Save without a click changes no
+    ' box (the contact typed last, greyed) and leaves nothing to save, so Edit and Save store the same.
     <Fact>
     Public Sub MaintainWarehouses()
         Dim Name As String = "Depot " & SM.GetKey("TESTINV")
@@ -69,9 +70,13 @@ Public Class InventoryTests
         Click(F, "tsbtnNew")
         Ctl(Of TextBox)(F, "WH_NAMETextBox").Text = Name
         Ctl(Of TextBox)(F, "WH_ADDR1TextBox").Text = "1 Harbour Road"
-        Ctl(Of TextBox)(F, "CONTACTTextBox").Text = "Ann"
+        GridTyping.Press(Ctl(Of TextBox)(F, "CONTACTTextBox"), "Ann")
         Save(F)
-        Assert.Equal("1 Harbour Road", Scalar("SELECT WH_ADDR1 FROM MST_WAREHOUSE WHERE WH_NAME = @P", Name))
+        GridTyping.Press(F, "Q")
+        Assert.False(F.NeedSave)
+        Click(F, "tsbtnEdit")
+        Save(F)
+        Assert.Equal("Ann", Scalar("SELECT CONTACT FROM MST_WAREHOUSE WHERE WH_ADDR1 = '1 Harbour Road' AND WH_NAME = @P", Name))
     End Sub
 
     ' An item with its type, accounts (the COGS combo opened by a click on its arrow and closed by

@@ -82,6 +82,11 @@ Public Class PayablesTests
         Dim Line As DataRowView = CType(Grid.Rows(1).DataBoundItem, DataRowView)
         Assert.Equal(400D, CDec(Line("ACC_AMT")))
         Assert.Equal(M.Account2, Line("ACC_CODE"))
+        ' Its account name picked again in its list by Return and saved at once.
+        Dim Names As Integer = Grid.Columns("ACC_CODEComboBoxColumn").Index
+        GridTyping.MouseClick(Grid, Names, 1)
+        GridTyping.MouseClick(Grid, Names, 1)
+        DropDownKeys(CType(Grid.EditingControl, ComboBox), Keys.Return)
         S.Save(F)
 
         Dim Row As DataRow = S.Query("SELECT * FROM TRN_APINV WHERE APINVNO = @P", No).Rows(0)
@@ -95,8 +100,9 @@ Public Class PayablesTests
         Assert.Equal(600D, Posted(M.Account2))
         Assert.Equal(-1500D, Posted("4100"))
 
-        ' New right after the save: its line starts from the last account and the amount left.
+        ' New right after the save: the caret in Invoice#; its line starts from the last account and the amount left.
         Dim Other As Integer = NewInvoice(F, M, "INV" & M.Key & "B", 50D)
+        Assert.True(Ctl(Of TextBox)(F, "INVOICENOTextBox").Focused)
         GridTyping.TypeLine(Grid, "ACC_AMT", "50")
         Assert.Equal(M.Account2, CType(Grid.Rows(0).DataBoundItem, DataRowView)("ACC_CODE"))
         S.Save(F)
