@@ -1422,7 +1422,10 @@ Partial Public Class StdDBForm
     ''' the grid, no longer editing, is then left. Mono gives the control the focus only while the focus
     ''' is in its top window; a combo cell's editing combo, disposed as its edit ends (Save, a click into
     ''' a box), leaves it nowhere, so the box clicked, or New's first box, had no caret and the keys went
-    ''' nowhere. .NET Framework's active form gives the control the focus: so does this when it is nowhere.
+    ''' nowhere. .NET Framework's active form gives the control the focus: so does this when it is nowhere
+    ''' and the control became active; a move that a validation refused is not tried again, which would
+    ''' validate and refuse again (Financial Report Template: a detail line without a range, left by a
+    ''' click or Tab, gave its message twice).
     ''' </summary>
     Private Property ContainerActiveControl() As Control Implements IContainerControl.ActiveControl
         Get
@@ -1432,7 +1435,7 @@ Partial Public Class StdDBForm
             Dim Grid As DataGridView = AllGrids(Me).FirstOrDefault(Function(g) g.ContainsFocus AndAlso g IsNot value AndAlso Not g.Contains(value))
             If Grid IsNot Nothing Then EndUnchangedEdit(Grid)
             ActiveControl = value
-            If value IsNot Nothing AndAlso m_MonoGetFocus IsNot Nothing AndAlso CType(m_MonoGetFocus.Invoke(Nothing, Nothing), IntPtr) = IntPtr.Zero Then value.Focus()
+            If value IsNot Nothing AndAlso ActiveControl Is value AndAlso m_MonoGetFocus IsNot Nothing AndAlso CType(m_MonoGetFocus.Invoke(Nothing, Nothing), IntPtr) = IntPtr.Zero Then value.Focus()
         End Set
     End Property
 
