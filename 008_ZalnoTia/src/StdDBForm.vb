@@ -1426,13 +1426,6 @@ Partial Public Class StdDBForm
     ''' and the control became active; a move that a validation refused is not tried again, which would
     ''' validate and refuse again (Financial Report Template: a detail line without a range, left by a
     ''' click or Tab, gave its message twice).
-    ''' Mono's ContainerControl, set, also makes the main window's ActiveControl this screen, which on .NET
-    ''' Framework only the screen's activation does: Mono's MdiClient.ActivateChild, bringing a screen to
-    ''' the front (a click, Ctrl+F6), first gives its ActiveControl the focus, then finds the main window's
-    ''' ActiveControl the screen already, and so left no screen before and raised no Activated, and Mono
-    ''' raised no Deactivate as the screen was left next (OnDeactivate): its grid committed an edit that
-    ''' changed nothing (a screen clicked again after Delivery Order opened, whose Load selects its list,
-    ''' then left by the menu: the untouched new line stored). The main window's ActiveControl stays.
     ''' </summary>
     Private Property ContainerActiveControl() As Control Implements IContainerControl.ActiveControl
         Get
@@ -1441,9 +1434,7 @@ Partial Public Class StdDBForm
         Set(ByVal value As Control)
             Dim Grid As DataGridView = AllGrids(Me).FirstOrDefault(Function(g) g.ContainsFocus AndAlso g IsNot value AndAlso Not g.Contains(value))
             If Grid IsNot Nothing Then EndUnchangedEdit(Grid)
-            Dim MainActive As Control = If(IsMdiChild, MdiParent.ActiveControl, Me)
             ActiveControl = value
-            If MainActive IsNot Me Then m_MonoActiveControl?.SetValue(MdiParent, MainActive)
             If value IsNot Nothing AndAlso ActiveControl Is value AndAlso m_MonoGetFocus IsNot Nothing AndAlso CType(m_MonoGetFocus.Invoke(Nothing, Nothing), IntPtr) = IntPtr.Zero Then value.Focus()
         End Set
     End Property
@@ -1452,9 +1443,9 @@ Partial Public Class StdDBForm
     ''' Mono: another screen activated (the menu opening one, a click on it, Ctrl+F6) sets the main
     ''' window's ActiveControl, not this screen's (ContainerActiveControl), and so leaves this
     ''' screen's grid, which commits its edit (OnLeave), changed or not; .NET Framework's commits only
-    ''' a changed edit. The screen's Deactivate comes first (Mono raises it on an MDI child that it
-    ''' activated, ContainerActiveControl, only as another screen is activated or as it closes): an edit
-    ''' that changed nothing ends there uncommitted (EndUnchangedEdit).
+    ''' a changed edit. The screen's Deactivate comes first (Mono raises it on an MDI child only as
+    ''' another screen is activated or as it closes): an edit that changed nothing ends there
+    ''' uncommitted (EndUnchangedEdit).
     ''' </summary>
     Protected Overrides Sub OnDeactivate(ByVal e As EventArgs)
         If IsMdiChild Then Array.ForEach(AllGrids(Me).ToArray(), Sub(g) EndUnchangedEdit(g))
@@ -1465,9 +1456,6 @@ Partial Public Class StdDBForm
     Private Function ContainerActivateControl(ByVal InControl As Control) As Boolean Implements IContainerControl.ActivateControl
         Return CBool(m_ActivateControl.Invoke(Me, {InControl}))
     End Function
-
-    ''' <summary>Mono: ContainerControl's active_control, the main window's ActiveControl (ContainerActiveControl).</summary>
-    Private Shared ReadOnly m_MonoActiveControl As Reflection.FieldInfo = GetType(ContainerControl).GetField("active_control", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
     ''' <summary>Mono: XplatUI.GetFocus, the window that has the focus (IntPtr.Zero: none).</summary>
     Private Shared ReadOnly m_MonoGetFocus As Reflection.MethodInfo = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI")?.GetMethod("GetFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
