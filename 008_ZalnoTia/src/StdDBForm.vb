@@ -1381,9 +1381,9 @@ Partial Public Class StdDBForm
     ''' is untyped again, without a new-row line under it (Grid_CellBeginEdit put it there), also
     ''' as an edit that changed nothing ends (EditUnchanged).
     ''' </summary>
-    Private Sub EndedByEscape(ByVal InGrid As DataGridView)
+    Private Sub EndedByEscape(ByVal InGrid As DataGridView, Optional ByVal InFocus As Boolean = True)
         If InGrid.IsCurrentCellInEditMode Then Return
-        InGrid.Focus()
+        If InFocus Then InGrid.Focus()
         If OwnLine(InGrid) Is Nothing OrElse OwnLine(InGrid).Row IsNot m_UntypedLine OrElse Not InGrid.AllowUserToAddRows Then Return
         m_MonoNewRowEditing.SetValue(InGrid, False)
         InGrid.AllowUserToAddRows = False
@@ -1396,7 +1396,7 @@ Partial Public Class StdDBForm
     ''' makes an untouched new line a typed one. .NET Framework's commits only a changed edit (IsCurrentCellDirty):
     ''' text typed into the editing box, or an item picked in the list, the one shown too. True if
     ''' InGrid's edit changed nothing; a click, Tab, Return or the focus leaving the grid then ends it
-    ''' uncommitted, as Escape does (Grid_MouseDown, ProcessCmdKey, ContainerActiveControl, OnDeactivate), and Save cancels it.
+    ''' uncommitted, as Escape does (Grid_MouseDown, ProcessCmdKey, ContainerActiveControl, OnDeactivate, OnGotFocus), and Save cancels it.
     ''' </summary>
     Private Function EditUnchanged(ByVal InGrid As DataGridView) As Boolean
         Dim Editing As IDataGridViewEditingControl = TryCast(InGrid.EditingControl, IDataGridViewEditingControl)
@@ -1405,11 +1405,11 @@ Partial Public Class StdDBForm
         Return Not Editing.EditingControlValueChanged
     End Function
 
-    ''' <summary>Ends InGrid's edit uncommitted, as Escape does, if it changed nothing (EditUnchanged); True if it did.</summary>
-    Private Function EndUnchangedEdit(ByVal InGrid As DataGridView) As Boolean
+    ''' <summary>Ends InGrid's edit uncommitted, as Escape does, if it changed nothing (EditUnchanged); True if it did. InFocus False: the grid does not take the focus back.</summary>
+    Private Function EndUnchangedEdit(ByVal InGrid As DataGridView, Optional ByVal InFocus As Boolean = True) As Boolean
         If Not EditUnchanged(InGrid) Then Return False
         InGrid.CancelEdit()
-        EndedByEscape(InGrid)
+        EndedByEscape(InGrid, InFocus)
         Return True
     End Function
 
@@ -1443,13 +1443,30 @@ Partial Public Class StdDBForm
     ''' Mono: another screen activated (the menu opening one, a click on it, Ctrl+F6) sets the main
     ''' window's ActiveControl, not this screen's (ContainerActiveControl), and so leaves this
     ''' screen's grid, which commits its edit (OnLeave), changed or not; .NET Framework's commits only
-    ''' a changed edit. The screen's Deactivate comes first (Mono raises it on an MDI child only as
-    ''' another screen is activated or as it closes): an edit that changed nothing ends there
+    ''' a changed edit. The screen's Deactivate comes first (Mono raises it on an MDI child that it
+    ''' activated, only as another screen is activated or as it closes; on one it did not activate,
+    ''' OnGotFocus of the screen activated next stands in): an edit that changed nothing ends there
     ''' uncommitted (EndUnchangedEdit).
     ''' </summary>
     Protected Overrides Sub OnDeactivate(ByVal e As EventArgs)
         If IsMdiChild Then Array.ForEach(AllGrids(Me).ToArray(), Sub(g) EndUnchangedEdit(g))
         MyBase.OnDeactivate(e)
+    End Sub
+
+    ''' <summary>
+    ''' Mono: a screen brought back to the front (a click on it, Ctrl+F6) after a screen whose Load
+    ''' selects a control was opened (Delivery Order, Promotion) is not activated: a control of the
+    ''' screen taking the focus made the main window's ActiveControl the screen (ContainerControl), and
+    ''' MdiClient.ActivateChild, finding it so, raised no Activated, and so raises no Deactivate
+    ''' (OnDeactivate) as the screen is left next. .NET Framework activates it. The screen activated
+    ''' next (the menu opening it, a click, Ctrl+F6) gets the focus before the main window's
+    ''' ActiveControl becomes it, which leaves the other screen's grid: an edit of that screen that
+    ''' changed nothing ends here uncommitted, the focus staying here (EndUnchangedEdit).
+    ''' </summary>
+    Protected Overrides Sub OnGotFocus(ByVal e As EventArgs)
+        Dim Left As StdDBForm = If(IsMdiChild, TryCast(MdiParent.ActiveControl, StdDBForm), Nothing)
+        If Left IsNot Nothing AndAlso Left IsNot Me Then Array.ForEach(AllGrids(Left).ToArray(), Sub(g) Left.EndUnchangedEdit(g, False))
+        MyBase.OnGotFocus(e)
     End Sub
 
     ''' <summary>ContainerControl's own IContainerControl.ActivateControl.</summary>
