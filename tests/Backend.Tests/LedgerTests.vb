@@ -532,7 +532,8 @@ Public Class LedgerTests
     ' being a total (its type picked in the line's drop-down; another total type passes); a line's
     ' name has at most 40 characters and its print order is a whole number, as is its default 9999
     ' (shown 9,999), left by a click and by keys, also from its edit (a second click) with nothing typed,
-    ' and from its edit by a click into the range grid or a box, or by another screen opened from the menu.
+    ' and from its edit by a click into the range grid or a box, or by another screen opened from the menu,
+    ' also after a click brought the template back from Delivery Order, opened from the menu meanwhile.
     <Fact>
     Public Sub TemplateLineChecks()
         Dim F As StdDBForm = Open("Financial Report Template")
@@ -563,6 +564,7 @@ Public Class LedgerTests
         Assert.Equal(New String() {"Detail Name exceed limit [40] char(s)", "Integer value required !"}, Checks.ToArray())
         Dim Row As Integer = Lines.NewRowIndex
         Assert.Empty(Answer(Sub()
+                                Open("CSAccInventory", "Delivery Order")
                                 GridTyping.ClickCell(Lines, Row, "PRINTDESC")
                                 GridTyping.Press(Lines, "Costs")
                                 For Each Leave As Action In {Sub() GridTyping.MouseClick(Lines, Column(Lines, "PRINTDESC").Index, Row), Sub() GridTyping.Press(Lines, "{TAB}")}
