@@ -463,16 +463,21 @@ Partial Public Class StdDBForm
         ' Mono: a grid still editing a cell of the untyped line, which goes here, fails as the screen
         ' turns its new-row line off; its edit ends first, cancelled if it changed nothing (EditUnchanged),
         ' else a value was typed or picked into it, which the validation below commits into the line.
+        ' An edit so cancelled on another line than the untyped one has its cell validated below.
+        Dim Unchanged As DataGridView() = AllGrids(Me).Where(Function(g) EditUnchanged(g) AndAlso TryCast(g.CurrentRow.DataBoundItem, DataRowView)?.Row IsNot m_UntypedLine).ToArray()
         For Each Grid As DataGridView In AllGrids(Me).Where(Function(g) g.IsCurrentCellInEditMode)
             If EditUnchanged(Grid) Then Grid.CancelEdit() Else If TryCast(Grid.CurrentRow.DataBoundItem, DataRowView)?.Row Is m_UntypedLine Then m_UntypedLine = Nothing
         Next
         DropAddedLines(m_UntypedLine)
         If m_DBStatus = FormDBStatus.NewData OrElse m_DBStatus = FormDBStatus.EDIT Then
             RaiseEvent BeforeValidateSave(Me, EventArgs.Empty)
-            ' Mono: a grid validated does not end the edit of its cell (a check box just clicked), as .NET Framework's does.
+            ' Mono: a grid validated does not end the edit of its cell (a check box just clicked), as .NET Framework's does,
+            ' nor validate its cell not in edit, as .NET Framework's does: so the cell of an edit cancelled above is validated
+            ' (CellValidated) (Promotion: an Item# picked by Space and saved at once kept the pick's skip of the lookup,
+            ' which then skipped the Item# typed next, stored with the picked item's number and name).
             Dim Valid As Boolean
             Try
-                Valid = AllGrids(Me).All(Function(g) g.EndEdit(DataGridViewDataErrorContexts.LeaveControl)) AndAlso ValidateChildren(ValidationConstraints.Enabled)
+                Valid = AllGrids(Me).All(Function(g) g.EndEdit(DataGridViewDataErrorContexts.LeaveControl) AndAlso (Not Unchanged.Contains(g) OrElse CellValidated(g))) AndAlso ValidateChildren(ValidationConstraints.Enabled)
                 ' Mono: nor does it commit its line, as .NET Framework's does (the screens' save sums the lines).
                 For Each Line As DataRowView In AllGrids(Me).Where(Function(g) Valid AndAlso g.DataSource IsNot m_BindingSource).Select(Function(g) TryCast(TryCast(g.DataSource, BindingSource)?.Current, DataRowView))
                     If Line IsNot Nothing AndAlso Line.IsEdit AndAlso Not Line.IsNew Then Line.EndEdit()
@@ -526,8 +531,13 @@ Partial Public Class StdDBForm
             ' Their new-row lines are off while the screen cancels: Mono's list given back its first
             ' line (a deleted line restored) tells its position before it tells of the line, and its
             ' grid, moved there, stood on its new-row line and added a line, which the cancel kept.
+            ' A grid without one that still edits a cell ends its edit uncommitted too and leaves its line,
+            ' so that Cancel drops what was typed, as on .NET Framework: Mono's kept the edit and, left, committed
+            ' the typed value into the row the cancel gave back, or failed on the line the cancel took away
+            ' (Promotion: a rule's Qty To typed, then Cancel: Browse showed it and the next Save stored it; on
+            ' a rule line added in the Edit, 'Object reference not set ...' three times).
             m_OwnLines.Clear()
-            Dim Grids As DataGridView() = If(m_MonoValidatingKey Is Nothing, {}, AllGrids(Me).Where(Function(g) g.AllowUserToAddRows).ToArray())
+            Dim Grids As DataGridView() = If(m_MonoValidatingKey Is Nothing, {}, AllGrids(Me).Where(Function(g) g.AllowUserToAddRows OrElse g.IsCurrentCellInEditMode).ToArray())
             For Each Grid As DataGridView In Grids
                 Grid.CancelEdit()
                 Grid.CurrentCell = Nothing
@@ -1419,7 +1429,11 @@ Partial Public Class StdDBForm
     ''' commits only a changed edit. Mono's controls take the focus through their form's
     ''' IContainerControl.ActiveControl, set here: an edit that changed nothing (EditUnchanged) first
     ''' ends uncommitted as on a click in the grid, which takes the focus back (EndedByEscape), and
-    ''' the grid, no longer editing, is then left. Mono gives the control the focus only while the focus
+    ''' the grid, no longer editing, is then left. Its cell is validated first, as .NET Framework's grid
+    ''' validates the cell it leaves and Mono's only one in edit (CellValidated), unless on a line untyped
+    ''' still, which Save drops; a refusal shows its message, the control clicked having the focus by then
+    ''' (Promotion: an Item# picked by Space, left by a click into Description, kept the pick's skip of
+    ''' the lookup for the Item# typed next). Mono gives the control the focus only while the focus
     ''' is in its top window; a combo cell's editing combo, disposed as its edit ends (Save, a click into
     ''' a box), leaves it nowhere, so the box clicked, or New's first box, had no caret and the keys went
     ''' nowhere. .NET Framework's active form gives the control the focus: so does this when it is nowhere
@@ -1433,7 +1447,7 @@ Partial Public Class StdDBForm
         End Get
         Set(ByVal value As Control)
             Dim Grid As DataGridView = AllGrids(Me).FirstOrDefault(Function(g) g.ContainsFocus AndAlso g IsNot value AndAlso Not g.Contains(value))
-            If Grid IsNot Nothing Then EndUnchangedEdit(Grid)
+            If Grid IsNot Nothing AndAlso EndUnchangedEdit(Grid) AndAlso TryCast(Grid.CurrentRow.DataBoundItem, DataRowView)?.Row IsNot m_UntypedLine Then CellValidated(Grid)
             ActiveControl = value
             If value IsNot Nothing AndAlso ActiveControl Is value AndAlso m_MonoGetFocus IsNot Nothing AndAlso CType(m_MonoGetFocus.Invoke(Nothing, Nothing), IntPtr) = IntPtr.Zero Then value.Focus()
         End Set
