@@ -321,7 +321,10 @@ Public Class POSBackOfficeTests
     ' A promotion of two items (their codes typed in lines the Down key adds, stored with their
     ' names; a third line emptied of its code is gone) with a quantity-break rule, valid a year from
     ' the business date; then edited, its second item changed and a repurchase tier under the rule;
-    ' a new promotion follows at once, and moving back from it shows the lines again.
+    ' a new promotion follows at once, and moving back from it shows the lines again. An Item# picked
+    ' again by Space in its edit and saved at once: the code typed next into it is looked up (none:
+    ' refused); Cancel drops it at once, as a rule's Qty To typed into its edit, also on a rule line
+    ' added in the Edit; an Edit saved untouched then stores the promotion as it was.
     <Fact>
     Public Sub PromotionIsSaved()
         Dim ItemCodes() As String = {NewItem(8D), NewItem(6D), NewItem(4D)}
@@ -358,6 +361,27 @@ Public Class POSBackOfficeTests
         Click(Screen, "tsbtnCancel")
         Click(Screen, "BindingNavigatorMoveFirstItem")
         Assert.Equal({Code, "2 1 1"}, {Ctl(Of TextBox)(Screen, "PRM_CODETextBox").Text, Items.RowCount & " " & Rules.RowCount & " " & Tiers.RowCount})
+        Click(Screen, "tsbtnEdit")
+        ClickCell(Items, 0, "ITEM_CODE")
+        Answer(Sub() GridTyping.Press(Items, "{F2} "), InDialog:=Sub(D) Key(D, Keys.Enter))
+        Click(Screen, "tsbtnSave")
+        Click(Screen, "tsbtnEdit")
+        EditCell(Items, 0, "ITEM_CODE", "NO" & Code)
+        Click(Screen, "tsbtnCancel")
+        Assert.Equal({"Item not found !"}, Messages)
+        Click(Screen, "tsbtnEdit")
+        ClickCell(Rules, 0, "TOQTY")
+        GridTyping.Press(Rules, "{F2}{BACKSPACE}7")
+        Click(Screen, "tsbtnCancel")
+        Assert.Equal({ItemCodes(0), "5"}, {Items.Rows(0).Cells(0).FormattedValue, Rules.Rows(0).Cells(1).FormattedValue})
+        Click(Screen, "tsbtnEdit")
+        GridTyping.Press(Rules, "{DOWN}")
+        ClickCell(Rules, 1, "TOQTY")
+        GridTyping.Press(Rules, "{F2}{BACKSPACE}7")
+        Click(Screen, "tsbtnCancel")
+        Assert.Equal({"Item not found !", "1"}, {String.Join(", ", Messages), CStr(Rules.RowCount)})
+        Click(Screen, "tsbtnEdit")
+        Click(Screen, "tsbtnSave")
 
         SM.LoadGALNODEXPromoDataset()
         Dim Saved As GALNODEXPromoDataset = SM.GetGALNODEXPromoDataset()
