@@ -1396,7 +1396,7 @@ Partial Public Class StdDBForm
     ''' makes an untouched new line a typed one. .NET Framework's commits only a changed edit (IsCurrentCellDirty):
     ''' text typed into the editing box, or an item picked in the list, the one shown too. True if
     ''' InGrid's edit changed nothing; a click, Tab, Return or the focus leaving the grid then ends it
-    ''' uncommitted, as Escape does (Grid_MouseDown, ProcessCmdKey, ContainerActiveControl, OnDeactivate, OnGotFocus), and Save cancels it.
+    ''' uncommitted, as Escape does (Grid_MouseDown, ProcessCmdKey, ContainerActiveControl, WndProc), and Save cancels it.
     ''' </summary>
     Private Function EditUnchanged(ByVal InGrid As DataGridView) As Boolean
         Dim Editing As IDataGridViewEditingControl = TryCast(InGrid.EditingControl, IDataGridViewEditingControl)
@@ -1441,32 +1441,29 @@ Partial Public Class StdDBForm
 
     ''' <summary>
     ''' Mono: another screen activated (the menu opening one, a click on it, Ctrl+F6) sets the main
-    ''' window's ActiveControl, not this screen's (ContainerActiveControl), and so leaves this
-    ''' screen's grid, which commits its edit (OnLeave), changed or not; .NET Framework's commits only
-    ''' a changed edit. The screen's Deactivate comes first (Mono raises it on an MDI child that it
-    ''' activated, only as another screen is activated or as it closes; on one it did not activate,
-    ''' OnGotFocus of the screen activated next stands in): an edit that changed nothing ends there
-    ''' uncommitted (EndUnchangedEdit).
+    ''' window's ActiveControl, not the screen's (ContainerActiveControl), and so leaves the grid of
+    ''' the screen left, which commits its edit (OnLeave), changed or not; .NET Framework's commits
+    ''' only a changed edit, and deactivates the screen left. Mono raises Deactivate only on a screen
+    ''' that it activated, and a screen brought back to the front (a click on it, Ctrl+F6) after a
+    ''' screen whose Load selects a control was opened (Delivery Order, Promotion) is not activated: a
+    ''' control of the screen taking the focus made the main window's ActiveControl the screen
+    ''' (ContainerControl), and MdiClient.ActivateChild, finding it so, raised no Activated. Nor does
+    ''' Form run OnGotFocus on a screen that has an ActiveControl: it focuses that control (Adjustment:
+    ''' the new-row Qty's default line in its edit (F2), left by a click on Delivery Order or Ctrl+F6
+    ''' and brought back, was stored on Save as a third line). Every screen activated gets the focus
+    ''' (WM_SETFOCUS) before the main window's ActiveControl leaves the other screen; one whose Load
+    ''' selects a control, opened from the menu, is that ActiveControl already, and the other screen's
+    ''' grid commits as that screen comes back. So an edit of the other screens that changed nothing
+    ''' ends here uncommitted, the focus staying here (EndUnchangedEdit).
     ''' </summary>
-    Protected Overrides Sub OnDeactivate(ByVal e As EventArgs)
-        If IsMdiChild Then Array.ForEach(AllGrids(Me).ToArray(), Sub(g) EndUnchangedEdit(g))
-        MyBase.OnDeactivate(e)
-    End Sub
-
-    ''' <summary>
-    ''' Mono: a screen brought back to the front (a click on it, Ctrl+F6) after a screen whose Load
-    ''' selects a control was opened (Delivery Order, Promotion) is not activated: a control of the
-    ''' screen taking the focus made the main window's ActiveControl the screen (ContainerControl), and
-    ''' MdiClient.ActivateChild, finding it so, raised no Activated, and so raises no Deactivate
-    ''' (OnDeactivate) as the screen is left next. .NET Framework activates it. The screen activated
-    ''' next (the menu opening it, a click, Ctrl+F6) gets the focus before the main window's
-    ''' ActiveControl becomes it, which leaves the other screen's grid: an edit of that screen that
-    ''' changed nothing ends here uncommitted, the focus staying here (EndUnchangedEdit).
-    ''' </summary>
-    Protected Overrides Sub OnGotFocus(ByVal e As EventArgs)
-        Dim Left As StdDBForm = If(IsMdiChild, TryCast(MdiParent.ActiveControl, StdDBForm), Nothing)
-        If Left IsNot Nothing AndAlso Left IsNot Me Then Array.ForEach(AllGrids(Left).ToArray(), Sub(g) Left.EndUnchangedEdit(g, False))
-        MyBase.OnGotFocus(e)
+    Protected Overrides Sub WndProc(ByRef m As Message)
+        Const WM_SETFOCUS As Integer = &H7
+        If m.Msg = WM_SETFOCUS AndAlso IsMdiChild Then
+            For Each Other As StdDBForm In MdiParent.MdiChildren.OfType(Of StdDBForm)().Where(Function(f) f IsNot Me)
+                Array.ForEach(AllGrids(Other).ToArray(), Sub(g) Other.EndUnchangedEdit(g, False))
+            Next
+        End If
+        MyBase.WndProc(m)
     End Sub
 
     ''' <summary>ContainerControl's own IContainerControl.ActivateControl.</summary>
