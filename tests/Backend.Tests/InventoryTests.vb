@@ -266,7 +266,10 @@ Public Class InventoryTests
         Assert.Equal(-2, Balance(M, M.Item)("AJ_QTY"))
     End Sub
 
-    ' A line typed into the lines grid's new-row line as a user types it: one line, no error.
+    ' A line typed into the lines grid's new-row line as a user types it: one line, no error. With
+    ' Delivery Order opened and the screen brought back by a click into its lines, the new-row
+    ' line's default line in its edit (F2), left by a click on Delivery Order and brought back, is
+    ' not stored, and a quantity typed and left the same way is.
     <Fact>
     Public Sub TypeLineIntoNewRow()
         Dim M As Masters = NewMasters()
@@ -274,8 +277,15 @@ Public Class InventoryTests
         Dim No As Integer = NewDocument(F, "AJ", "TRN_AJBindingSource", M)
         Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_AJDDataGridView")
         EditCell(Grid, Grid.NewRowIndex, "ITEM_CODE", M.Item)
-        EditCell(Grid, 0, "QTY", "5")
-        Grid.CurrentCell = Grid.Rows(Grid.NewRowIndex).Cells(Column(Grid, "QTY").Index)
+        Dim Delivery As StdDBForm = Open("Delivery Order")
+        Assert.Empty(Answer(Sub()
+                                For Each Row As Integer In {Grid.NewRowIndex, 0}
+                                    GridTyping.ClickCell(Grid, Row, "QTY")
+                                    If Row = 0 Then GridTyping.Press(Grid, "5") Else Key(Grid, Keys.F2)
+                                    Delivery.Activate()
+                                Next
+                                GridTyping.ClickCell(Grid, 0, "QTY")
+                            End Sub))
         Save(F)
         Assert.Equal(5, CInt(Scalar("SELECT SUM(QTY) FROM TRN_AJD WHERE AJNO = @P", No)))
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM TRN_AJD WHERE AJNO = @P", No)))
