@@ -463,21 +463,20 @@ Partial Public Class StdDBForm
         ' Mono: a grid still editing a cell of the untyped line, which goes here, fails as the screen
         ' turns its new-row line off; its edit ends first, cancelled if it changed nothing (EditUnchanged),
         ' else a value was typed or picked into it, which the validation below commits into the line.
-        ' An edit so cancelled on another line than the untyped one has its cell validated below.
-        Dim Unchanged As DataGridView() = AllGrids(Me).Where(Function(g) EditUnchanged(g) AndAlso TryCast(g.CurrentRow.DataBoundItem, DataRowView)?.Row IsNot m_UntypedLine).ToArray()
-        For Each Grid As DataGridView In AllGrids(Me).Where(Function(g) g.IsCurrentCellInEditMode)
-            If EditUnchanged(Grid) Then Grid.CancelEdit() Else If TryCast(Grid.CurrentRow.DataBoundItem, DataRowView)?.Row Is m_UntypedLine Then m_UntypedLine = Nothing
+        ' An edit that changed nothing on another line ends below, its cell validated first.
+        For Each Grid As DataGridView In AllGrids(Me).Where(Function(g) g.IsCurrentCellInEditMode AndAlso TryCast(g.CurrentRow.DataBoundItem, DataRowView)?.Row Is m_UntypedLine)
+            If EditUnchanged(Grid) Then Grid.CancelEdit() Else m_UntypedLine = Nothing
         Next
         DropAddedLines(m_UntypedLine)
         If m_DBStatus = FormDBStatus.NewData OrElse m_DBStatus = FormDBStatus.EDIT Then
             RaiseEvent BeforeValidateSave(Me, EventArgs.Empty)
             ' Mono: a grid validated does not end the edit of its cell (a check box just clicked), as .NET Framework's does,
-            ' nor validate its cell not in edit, as .NET Framework's does: so the cell of an edit cancelled above is validated
-            ' (CellValidated) (Promotion: an Item# picked by Space and saved at once kept the pick's skip of the lookup,
-            ' which then skipped the Item# typed next, stored with the picked item's number and name).
+            ' and its edit that changed nothing ends uncommitted, its cell validated in its edit first (CellValidated), as
+            ' .NET Framework's grid validates it (Promotion, Adjustment: an Item# picked by Space and saved at once kept the
+            ' pick's skip of the lookup, which then skipped the Item# typed next, stored with the picked item's number and name).
             Dim Valid As Boolean
             Try
-                Valid = AllGrids(Me).All(Function(g) g.EndEdit(DataGridViewDataErrorContexts.LeaveControl) AndAlso (Not Unchanged.Contains(g) OrElse CellValidated(g))) AndAlso ValidateChildren(ValidationConstraints.Enabled)
+                Valid = AllGrids(Me).All(Function(g) If(EditUnchanged(g), CellValidated(g) And EndUnchangedEdit(g, False), g.EndEdit(DataGridViewDataErrorContexts.LeaveControl))) AndAlso ValidateChildren(ValidationConstraints.Enabled)
                 ' Mono: nor does it commit its line, as .NET Framework's does (the screens' save sums the lines).
                 For Each Line As DataRowView In AllGrids(Me).Where(Function(g) Valid AndAlso g.DataSource IsNot m_BindingSource).Select(Function(g) TryCast(TryCast(g.DataSource, BindingSource)?.Current, DataRowView))
                     If Line IsNot Nothing AndAlso Line.IsEdit AndAlso Not Line.IsNew Then Line.EndEdit()
@@ -1353,8 +1352,8 @@ Partial Public Class StdDBForm
     ''' on a combo cell's open drop-down close the list with the pick and go no further, as .NET
     ''' Framework's combo takes them as input keys while dropped down; Mono's does not, and the grid
     ''' took them as its dialog keys (Return: to the next line, from the last one a line added).
-    ''' Tab, Shift+Tab and Return on a cell not in edit first validate it (CellValidated); a cell's
-    ''' edit that changed nothing they end uncommitted first (EditUnchanged).
+    ''' Tab, Shift+Tab and Return on a cell not in edit, or in an edit that changed nothing, first
+    ''' validate it (CellValidated); such an edit they then end uncommitted (EditUnchanged).
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If MyBase.ProcessCmdKey(msg, keyData) Then Return True
@@ -1367,10 +1366,11 @@ Partial Public Class StdDBForm
         If Grid IsNot Nothing AndAlso {Keys.Enter, Keys.Escape}.Contains(keyData) AndAlso If(TryCast(Target, ComboBox)?.DroppedDown, False) Then CType(Target, ComboBox).DroppedDown = False : Return True
         If Grid IsNot Nothing AndAlso keyData = Keys.Escape AndAlso Target IsNot Grid Then BeginInvoke(New MethodInvoker(Sub() EndedByEscape(Grid)))
         If Grid Is Nothing OrElse Not {Keys.Tab, Keys.Enter}.Contains(keyData And Keys.KeyCode) Then Return False
+        Dim Valid As Boolean = CellValidated(Grid)
         If Target IsNot Grid AndAlso EndUnchangedEdit(Grid) Then Target = Grid
+        If Not Valid Then Return True
         Dim Input As Boolean = CBool(m_MonoKeys(0).Invoke(Target, {keyData}))
         If Input AndAlso Target IsNot Grid Then Return False
-        If Not CellValidated(Grid) Then Return True
         Dim Column As Integer = Grid.CurrentCellAddress.X
         Try
             ' A key the grid takes as input (Return on a cell not in edit) is its key message.
@@ -1429,9 +1429,9 @@ Partial Public Class StdDBForm
     ''' commits only a changed edit. Mono's controls take the focus through their form's
     ''' IContainerControl.ActiveControl, set here: an edit that changed nothing (EditUnchanged) first
     ''' ends uncommitted as on a click in the grid, which takes the focus back (EndedByEscape), and
-    ''' the grid, no longer editing, is then left. Its cell is validated first, as .NET Framework's grid
-    ''' validates the cell it leaves and Mono's only one in edit (CellValidated), unless on a line untyped
-    ''' still, which Save drops; a refusal shows its message, the control clicked having the focus by then
+    ''' the grid, no longer editing, is then left. Its cell is validated before, as .NET Framework's grid
+    ''' validates the cell it leaves and Mono's only one whose edit it commits (CellValidated), unless on a
+    ''' line untyped still, which Save drops; a refusal shows its message, the control clicked having the focus by then
     ''' (Promotion: an Item# picked by Space, left by a click into Description, kept the pick's skip of
     ''' the lookup for the Item# typed next). Mono gives the control the focus only while the focus
     ''' is in its top window; a combo cell's editing combo, disposed as its edit ends (Save, a click into
@@ -1447,7 +1447,8 @@ Partial Public Class StdDBForm
         End Get
         Set(ByVal value As Control)
             Dim Grid As DataGridView = AllGrids(Me).FirstOrDefault(Function(g) g.ContainsFocus AndAlso g IsNot value AndAlso Not g.Contains(value))
-            If Grid IsNot Nothing AndAlso EndUnchangedEdit(Grid) AndAlso TryCast(Grid.CurrentRow.DataBoundItem, DataRowView)?.Row IsNot m_UntypedLine Then CellValidated(Grid)
+            If Grid IsNot Nothing AndAlso EditUnchanged(Grid) AndAlso TryCast(Grid.CurrentRow.DataBoundItem, DataRowView)?.Row IsNot m_UntypedLine Then CellValidated(Grid)
+            If Grid IsNot Nothing Then EndUnchangedEdit(Grid)
             ActiveControl = value
             If value IsNot Nothing AndAlso ActiveControl Is value AndAlso m_MonoGetFocus IsNot Nothing AndAlso CType(m_MonoGetFocus.Invoke(Nothing, Nothing), IntPtr) = IntPtr.Zero Then value.Focus()
         End Set
@@ -1506,21 +1507,25 @@ Partial Public Class StdDBForm
     Private Sub Grid_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         Dim Grid As DataGridView = CType(sender, DataGridView)
         If Not Grid.ContainsFocus Then Grid.Focus()
-        EndUnchangedEdit(Grid)
         Dim Hit As DataGridView.HitTestInfo = Grid.HitTest(e.X, e.Y)
         Dim Header As Boolean = Hit.Type = DataGridViewHitTestType.RowHeader AndAlso Hit.RowIndex <> Grid.CurrentCellAddress.Y AndAlso Control.ModifierKeys = Keys.None
-        If Not Header AndAlso (Hit.Type <> DataGridViewHitTestType.Cell OrElse New Drawing.Point(Hit.ColumnIndex, Hit.RowIndex) = Grid.CurrentCellAddress) Then Return
-        If Not CellValidated(Grid) Then Array.ForEach({"x", "y"}, Sub(n) GetType(MouseEventArgs).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(e, -1)) : Return
+        Dim Moving As Boolean = Header OrElse (Hit.Type = DataGridViewHitTestType.Cell AndAlso New Drawing.Point(Hit.ColumnIndex, Hit.RowIndex) <> Grid.CurrentCellAddress)
+        Dim Valid As Boolean = Not Moving OrElse CellValidated(Grid)
+        EndUnchangedEdit(Grid)
+        If Not Moving Then Return
+        If Not Valid Then Array.ForEach({"x", "y"}, Sub(n) GetType(MouseEventArgs).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(e, -1)) : Return
         If Header Then Grid.CurrentCell = Grid(If(Grid.CurrentCellAddress.X >= 0, Grid.CurrentCellAddress.X, Grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).First().Index), Hit.RowIndex)
     End Sub
 
     ''' <summary>
     ''' Mono: the grid validates the cell it leaves (by a click, Tab, Shift+Tab or Return) only if it
     ''' is in edit; .NET Framework's validates it anyway (CellValidating) and, refused, stays on it.
-    ''' So InGrid's current cell not in edit is validated here; False if refused.
+    ''' So InGrid's current cell not in edit, or in an edit that changed nothing (EditUnchanged), which
+    ''' the caller then ends uncommitted, is validated here, as .NET Framework's grid validates it in its
+    ''' edit (Adjustment, Receiving look an Item# up only then); False if refused.
     ''' </summary>
-    Private Shared Function CellValidated(ByVal InGrid As DataGridView) As Boolean
-        If m_MonoNewRowEditing Is Nothing OrElse InGrid.CurrentCell Is Nothing OrElse InGrid.IsCurrentCellInEditMode Then Return True
+    Private Function CellValidated(ByVal InGrid As DataGridView) As Boolean
+        If m_MonoNewRowEditing Is Nothing OrElse InGrid.CurrentCell Is Nothing OrElse (InGrid.IsCurrentCellInEditMode AndAlso Not EditUnchanged(InGrid)) Then Return True
         Dim Validating As DataGridViewCellValidatingEventArgs = CType(Activator.CreateInstance(GetType(DataGridViewCellValidatingEventArgs), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {InGrid.CurrentCellAddress.X, InGrid.CurrentCellAddress.Y, InGrid.CurrentCell.FormattedValue}, Nothing), DataGridViewCellValidatingEventArgs)
         GetType(DataGridView).GetMethod("OnCellValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(InGrid, {Validating})
         Return Not Validating.Cancel
