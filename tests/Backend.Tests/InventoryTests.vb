@@ -356,12 +356,13 @@ Public Class InventoryTests
         Assert.Contains(M.Item, Text)
     End Sub
 
-    ' Space in a line's Item# cell opens the item dialog; the item found there fills the line.
+    ' Space in a line's Item# cell opens the item dialog; the item found there fills the line. The
+    ' item it holds picked again and saved at once, the code typed next into the cell is looked up.
     <Fact>
     Public Sub PickItemInDialog()
         Dim M As Masters = NewMasters()
         Dim F As StdDBForm = Open("Adjustment")
-        NewDocument(F, "AJ", "TRN_AJBindingSource", M)
+        Dim No As Integer = NewDocument(F, "AJ", "TRN_AJBindingSource", M)
         Dim Line As DataRowView = AddLine(F, "TRN_AJD", M.Item, 1)
         Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_AJDDataGridView")
         Dim Other As String = NewItemThroughScreen(F, M)
@@ -376,6 +377,13 @@ Public Class InventoryTests
         Grid.EndEdit()
         Assert.Equal(Other, Line("ITEM_CODE"))
         Assert.Equal(7D, CDec(Line("STD_COST")))
+        Grid.BeginEdit(True)
+        Answer(Sub() Key(Grid.EditingControl, Keys.Space), InDialog:=Sub(D) Key(D, Keys.Enter))
+        Save(F)
+        Click(F, "tsbtnEdit")
+        EditCell(Grid, 0, "ITEM_CODE", M.Item)
+        Save(F)
+        Assert.Equal(4D, CDec(Scalar("SELECT STD_COST FROM TRN_AJD WHERE AJNO = @P", No)))
     End Sub
 
 #End Region
