@@ -471,7 +471,7 @@ Partial Public Class StdDBForm
         If m_DBStatus = FormDBStatus.NewData OrElse m_DBStatus = FormDBStatus.EDIT Then
             RaiseEvent BeforeValidateSave(Me, EventArgs.Empty)
             ' Mono: a grid validated does not end the edit of its cell (a check box just clicked), as .NET Framework's does,
-            ' and its edit that changed nothing ends uncommitted, its cell validated in its edit first (CellValidated), as
+            ' and its edit that changed nothing ends uncommitted, refused or not (And), its cell validated in its edit first (CellValidated), as
             ' .NET Framework's grid validates it (Promotion, Adjustment: an Item# picked by Space and saved at once kept the
             ' pick's skip of the lookup, which then skipped the Item# typed next, stored with the picked item's number and name).
             Dim Valid As Boolean
@@ -1353,7 +1353,7 @@ Partial Public Class StdDBForm
     ''' Framework's combo takes them as input keys while dropped down; Mono's does not, and the grid
     ''' took them as its dialog keys (Return: to the next line, from the last one a line added).
     ''' Tab, Shift+Tab and Return on a cell not in edit, or in an edit that changed nothing, first
-    ''' validate it (CellValidated); such an edit they then end uncommitted (EditUnchanged).
+    ''' validate it (CellValidated); such an edit they then end uncommitted, refused or not (EditUnchanged).
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If MyBase.ProcessCmdKey(msg, keyData) Then Return True
