@@ -458,6 +458,7 @@ Public Class FmAPInv
                         e.SuppressKeyPress = True
                         e.Handled = True
                     End If
+                    DlgForm.Dispose()
                 End If
             End If
         End If
