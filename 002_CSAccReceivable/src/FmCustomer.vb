@@ -138,7 +138,7 @@ Public Class FmCustomer
 
     Private Sub btnCurrency_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCurrency.Click
         Me.CallForm("IxveRio.FmCurrency", "MST_CURRENCY", "", "")
-        Me.CUSTOMER_CODETextBox.BindingContext = Me.CUSTOMER_CODETextBox.BindingContext
+        Me.CURR_CODEComboBox.BindingContext = Me.CURR_CODEComboBox.BindingContext
 
     End Sub
 
