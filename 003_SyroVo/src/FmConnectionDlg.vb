@@ -117,9 +117,6 @@ Public Class FmConnectionDlg
     Private Function LoadMaster() As Boolean
         Try
             Dim myquery As New POSDBDatasetTableAdapters.QueriesTableAdapter
-            ' The local store is emptied first because every downloaded row is written as an
-            ' insert.
-            myquery.CLEARData()
 
             ServerSystemManager.LoadGALNODEXMasterDataset_POSSet()
             ServerSystemManager.LoadGALNODEXMasterDataset_POSUser()
@@ -134,6 +131,10 @@ Public Class FmConnectionDlg
             ServerSystemManager.LoadInvSummaryDataset_Bal(LoginDate.Year, OutletNo)
             ServerSystemManager.LoadCSMasterDataset()
             CSMasterDataset = ServerSystemManager.GetCSMasterDataset
+
+            ' The local store is emptied first because every downloaded row is written as an
+            ' insert.
+            myquery.CLEARData()
 
             ' This clears every table in the in-memory dataset, including the POS tables, before
             ' the master tables are merged in.
