@@ -69,6 +69,22 @@ Public Class FmItemDlg
     End Function
 
     ''' <summary>
+    ''' Like FilterText, and also wraps *, %, [ and ] in brackets so they match literally in a
+    ''' LIKE pattern.
+    ''' </summary>
+    Private Function LikeText(ByVal value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In FilterText(value)
+            If c = "*"c OrElse c = "%"c OrElse c = "["c OrElse c = "]"c Then
+                sb.Append("[").Append(c).Append("]")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
+
+    ''' <summary>
     ''' KeyPreview is on, so the form sees keys before the focused control. Ctrl+1 to Ctrl+4 pick
     ''' the search field.
     ''' </summary>
@@ -123,12 +139,12 @@ Public Class FmItemDlg
                         MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITEM_CODE", rows(0)("ITEM_CODE"))
 
                     Else
-                        rows = POSDBDataset.MST_ITEMS.Select(String.Format("ITEM_CODE LIKE '{0}*'", FilterText(Me.TextBox1.Text)))
+                        rows = POSDBDataset.MST_ITEMS.Select(String.Format("ITEM_CODE LIKE '{0}*'", LikeText(Me.TextBox1.Text)))
                         Dim re As String = ""
                         If rows.Length > 0 Then
                             re = rows(0)("ITEM_CODE")
+                            MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITEM_CODE", re)
                         End If
-                        MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITEM_CODE", re)
 
                     End If
                 ElseIf rbItemName.Checked Then
@@ -137,13 +153,13 @@ Public Class FmItemDlg
                         MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITEM_NAME", rows(0)("ITEM_NAME"))
 
                     Else
-                        rows = POSDBDataset.MST_ITEMS.Select(String.Format("ITEM_NAME LIKE '{0}*'", FilterText(Me.TextBox1.Text)))
+                        rows = POSDBDataset.MST_ITEMS.Select(String.Format("ITEM_NAME LIKE '{0}*'", LikeText(Me.TextBox1.Text)))
 
                         Dim re As String = ""
                         If rows.Length > 0 Then
                             re = rows(0)("ITEM_NAME")
+                            MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITEM_NAME", re)
                         End If
-                        MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITEM_NAME", re)
 
                     End If
                 ElseIf rbItemGroup.Checked Then
@@ -152,12 +168,12 @@ Public Class FmItemDlg
                         MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITMGRP_NAME", rows(0)("ITMGRP_NAME"))
 
                     Else
-                        rows = POSDBDataset.MST_ITEMS.Select(String.Format("ITMGRP_NAME LIKE '{0}*'", FilterText(Me.TextBox1.Text)))
+                        rows = POSDBDataset.MST_ITEMS.Select(String.Format("ITMGRP_NAME LIKE '{0}*'", LikeText(Me.TextBox1.Text)))
                         Dim re As String = ""
                         If rows.Length > 0 Then
                             re = rows(0)("ITMGRP_NAME")
+                            MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITMGRP_NAME", re)
                         End If
-                        MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITMGRP_NAME", re)
 
                     End If
                 ElseIf rbBarcode.Checked Then
@@ -193,15 +209,15 @@ Public Class FmItemDlg
                     If rows.Length > 0 Then
                         MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find(field, rows(0)(field))
                     Else
-                        rows = POSDBDataset.MST_ITEMS.Select(String.Format("BARCODE1 LIKE '{0}*'", FilterText(Me.TextBox1.Text)))
+                        rows = POSDBDataset.MST_ITEMS.Select(String.Format("BARCODE1 LIKE '{0}*'", LikeText(Me.TextBox1.Text)))
                         If rows.Length = 0 Then
-                            rows = POSDBDataset.MST_ITEMS.Select(String.Format("BARCODE2 LIKE '{0}*'", FilterText(Me.TextBox1.Text)))
+                            rows = POSDBDataset.MST_ITEMS.Select(String.Format("BARCODE2 LIKE '{0}*'", LikeText(Me.TextBox1.Text)))
                             If rows.Length = 0 Then
-                                rows = POSDBDataset.MST_ITEMS.Select(String.Format("BARCODE3 LIKE '{0}*'", FilterText(Me.TextBox1.Text)))
+                                rows = POSDBDataset.MST_ITEMS.Select(String.Format("BARCODE3 LIKE '{0}*'", LikeText(Me.TextBox1.Text)))
                                 If rows.Length = 0 Then
-                                    rows = POSDBDataset.MST_ITEMS.Select(String.Format("BARCODE4 LIKE '{0}*'", FilterText(Me.TextBox1.Text)))
+                                    rows = POSDBDataset.MST_ITEMS.Select(String.Format("BARCODE4 LIKE '{0}*'", LikeText(Me.TextBox1.Text)))
                                     If rows.Length = 0 Then
-                                        rows = POSDBDataset.MST_ITEMS.Select(String.Format("BARCODE5 LIKE '{0}*'", FilterText(Me.TextBox1.Text)))
+                                        rows = POSDBDataset.MST_ITEMS.Select(String.Format("BARCODE5 LIKE '{0}*'", LikeText(Me.TextBox1.Text)))
                                         If rows.Length > 0 Then
                                             field = "BARCODE5"
                                         End If
