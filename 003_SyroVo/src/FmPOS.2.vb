@@ -18,6 +18,7 @@ Partial Public Class FmPOS
         oFmConnectionDlg.POSDBDataset = Me.POSDBDataset
         oFmConnectionDlg.SkipPOSSync = True
         Dim oReturn As DialogResult = oFmConnectionDlg.ShowDialog
+        oFmConnectionDlg.Dispose()
         If oReturn = System.Windows.Forms.DialogResult.OK Then
             ' The bindings are refreshed only after a confirmed reconnect, so the form shows data
             ' from the new connection.
