@@ -35,7 +35,10 @@ Partial Public Class FmPOS
         POSLogin.UserID.Text = My.Settings.USERID
         If My.Settings.USERID = "ADMIN" Then POSLogin.UserPasswd.Text = "ADMIN"
 
-        Call LoadLocalData()
+        If Not LoadLocalData() AndAlso Not CallConnDlg() Then
+            Me.Close()
+            Exit Sub
+        End If
 
         POSLogin.POSDBDataset = Me.POSDBDataset
         POSLogin.SystemInfo = SystemInfo
