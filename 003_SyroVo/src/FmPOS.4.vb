@@ -43,7 +43,7 @@ Partial Public Class FmPOS
             Else
                 TRN_POSBindingSource.Position = TRN_POSBindingSource.Count - 1
                 If (POSSalesStatus = SalesStatus.None And POSPaymentStatus = PaymentStatus.None) AndAlso _
-                    (TRN_POSDBindingSource.Count > 0 And TRN_POSPAYBindingSource.Position > 0) Then
+                    (TRN_POSDBindingSource.Count > 0 And TRN_POSPAYBindingSource.Count > 0) Then
                     CreateNewRecord()
                     POSSalesStatus = SalesStatus.Item
                 End If
@@ -382,7 +382,7 @@ Partial Public Class FmPOS
                 If MessageBox.Show("Confirm to delete current item ?", "Confirm Delete", _
                                    MessageBoxButtons.YesNo, MessageBoxIcon.Warning, _
                                    MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
-                    TRN_POSDBindingSource.RemoveCurrent()
+                    If TRN_POSDBindingSource.Count > 0 Then TRN_POSDBindingSource.RemoveCurrent()
                     If TRN_POSDBindingSource.Count > 0 Then UpdatePOSTotal()
                     POSSalesStatus = SalesStatus.Item
                     txtPOSEdit.Text = ""
@@ -392,7 +392,7 @@ Partial Public Class FmPOS
                 If MessageBox.Show("Confirm to delete current payment ?", "Confirm Delete", _
                               MessageBoxButtons.YesNo, MessageBoxIcon.Warning, _
                               MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
-                    TRN_POSPAYBindingSource.RemoveCurrent()
+                    If TRN_POSPAYBindingSource.Count > 0 Then TRN_POSPAYBindingSource.RemoveCurrent()
                     ' After a payment is removed, the state returns to Total so the balance can be
                     ' paid again.
                     POSPaymentStatus = PaymentStatus.Total
@@ -419,11 +419,16 @@ Partial Public Class FmPOS
                                       Math.Round(CDec(POSTRowView.Item("GSTAMT")), 2)).ToString("#0.00"), 10, False), "")
                 Else
                     Dim BalanceAmt As Decimal
-                    ' Balance is TOTALAMT + GSTAMT − TOTALPAY, each rounded: 100.00 + 6.00 − 50.00
-                    ' leaves 56.00 to prefill.
-                    BalanceAmt = Math.Round((Math.Round(CDec(POSTRowView.Item("TOTALAMT")), 2) +
-                                              Math.Round(CDec(POSTRowView.Item("GSTAMT")), 2)) -
-                                              CDec(POSTRowView.Item("TOTALPAY")), 2)
+                    ' Without PriceTax, balance is TOTALAMT + GSTAMT − TOTALPAY, each rounded: 100.00 + 6.00 − 50.00
+                    ' leaves 56.00 to prefill. With PriceTax, TOTALAMT already includes tax.
+                    If PriceTax Then
+                        BalanceAmt = Math.Round(Math.Round(CDec(POSTRowView.Item("TOTALAMT")), 2) -
+                                                  CDec(POSTRowView.Item("TOTALPAY")), 2)
+                    Else
+                        BalanceAmt = Math.Round((Math.Round(CDec(POSTRowView.Item("TOTALAMT")), 2) +
+                                                  Math.Round(CDec(POSTRowView.Item("GSTAMT")), 2)) -
+                                                  CDec(POSTRowView.Item("TOTALPAY")), 2)
+                    End If
                     ' A zero balance moves to Payed, so the next Enter saves, prints and starts a
                     ' new receipt.
                     If BalanceAmt <> 0 Then
