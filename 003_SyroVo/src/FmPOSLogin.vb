@@ -143,6 +143,7 @@ Public Class FmPOSLogin
             POSConnection = True
             Return True
         Catch ex As Exception
+            MsgBox(ex.Message)
             Return False
         End Try
     End Function
