@@ -44,6 +44,8 @@ Public Class FmTerminalSettingsDlg
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         ' Writes the defaults added at load along with the user's edits.
+        Me.Validate()
+        MST_TMLSETTINGBindingSource.EndEdit()
         MST_TMLSETTINGTableAdapter.Update(POSTMLSETDataset)
         POSTMLSETDataset.AcceptChanges()
         Me.DialogResult = Windows.Forms.DialogResult.OK
