@@ -313,8 +313,8 @@ Partial Public Class POSDBDataset
                     Case DataRowState.Added
                         found(0)("OPERATION") = 0
                     Case DataRowState.Modified
-                        If CInt(found(0)("OPERATION")) = 1 Then
-                            found(0)("OPERATION") = 0
+                        If CInt(found(0)("OPERATION")) <> 0 Then
+                            found(0)("OPERATION") = 1
                         End If
                 End Select
             Else
@@ -363,10 +363,11 @@ Partial Public Class POSDBDataset
         For Each row As DataRow In Me.TRN_POS.Rows
             row.Delete()
         Next
-        SavePOSToDB(True)
-        Me.TRN_POSPAY.AcceptChanges()
-        Me.TRN_POSD.AcceptChanges()
-        Me.TRN_POS.AcceptChanges()
+        If SavePOSToDB(True) Then
+            Me.TRN_POSPAY.AcceptChanges()
+            Me.TRN_POSD.AcceptChanges()
+            Me.TRN_POS.AcceptChanges()
+        End If
     End Sub
     
     <Global.System.Serializable(),  _
