@@ -221,7 +221,6 @@ Partial Class FmDO
         'Label1
         '
         Label1.AutoSize = True
-        Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TRN_DOBindingSource, "FAX", True))
         Label1.Location = New System.Drawing.Point(208, 108)
         Label1.Name = "Label1"
         Label1.Size = New System.Drawing.Size(15, 13)
