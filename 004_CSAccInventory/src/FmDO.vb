@@ -355,6 +355,7 @@ Public Class FmDO
                 End If
                 e.SuppressKeyPress = True
             End If
+            ItemDlg.Dispose()
         ElseIf e.KeyCode = Keys.Add Or e.KeyCode = Keys.Oemplus Then
             rDOD.EndEdit()
             rDOD.BeginEdit()
@@ -364,8 +365,10 @@ Public Class FmDO
         ElseIf e.KeyCode = Keys.Subtract Or e.KeyCode = Keys.OemMinus Then
             rDOD.EndEdit()
             rDOD.BeginEdit()
-            ' No lower bound is applied here: 1 becomes 0, then -1.
-            rDOD.Item("QTY") -= 1
+            ' The quantity does not go below 1.
+            If rDOD.Item("QTY") > 1 Then
+                rDOD.Item("QTY") -= 1
+            End If
             rDOD.EndEdit()
             e.SuppressKeyPress = True
         ElseIf e.KeyCode = Keys.Escape Then
