@@ -11,6 +11,7 @@ Partial Friend Class FmInvTotal
     ''' they all start with the same visibility.
     ''' </summary>
     Private Sub YearGrid_CellDoubleClick_1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles YearGrid.CellDoubleClick
+        If e.ColumnIndex < 0 Then Exit Sub
 
         If YearGrid.Columns(e.ColumnIndex).DataPropertyName = "RC_QTY" Then
             RCQTY01DataGridViewTextBoxColumn.Visible = Not RCQTY01DataGridViewTextBoxColumn.Visible
@@ -93,6 +94,7 @@ Partial Friend Class FmInvTotal
             TOTAL_11.Visible = Not TOTAL_11.Visible
             TOTAL_12.Visible = Not TOTAL_12.Visible
         Else
+            If TRN_ITEM_BALBindingSource.Current Is Nothing Then Exit Sub
             HisForm = New FmInvHistory
             Dim DRv As DataRowView
             DRv = CType(TRN_ITEM_BALBindingSource.Current, DataRowView)
