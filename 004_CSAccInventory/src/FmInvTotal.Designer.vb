@@ -942,6 +942,7 @@ Partial Class FmInvTotal
         Me.RIQTY05DataGridViewTextBoxColumn.Name = "RIQTY05DataGridViewTextBoxColumn"
         Me.RIQTY05DataGridViewTextBoxColumn.ReadOnly = True
         Me.RIQTY05DataGridViewTextBoxColumn.Visible = False
+        Me.RIQTY05DataGridViewTextBoxColumn.Width = 60
         '
         'RIQTY06DataGridViewTextBoxColumn
         '
@@ -1352,7 +1353,7 @@ Partial Class FmInvTotal
         'TOTAL_10
         '
         Me.TOTAL_10.DataPropertyName = "TOTAL_10"
-        DataGridViewCellStyle78.Alignment = System.Windows.Forms.DataGridViewContentAlignment.BottomRight
+        DataGridViewCellStyle78.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle78.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
         DataGridViewCellStyle78.Format = "N0"
         DataGridViewCellStyle78.NullValue = Nothing
