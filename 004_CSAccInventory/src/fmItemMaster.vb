@@ -246,6 +246,7 @@ Public Class fmItemMaster
                 ITMGRP_CODETextBox.Text = Dlg.ItmGrpCode
                 lbItmGrpName.Text = Dlg.ItmGrpName
             End If
+            Dlg.Dispose()
             ' Space opens the picker and never reaches the text. KeyPress also discards the space
             ' character.
             e.SuppressKeyPress = True
@@ -329,22 +330,20 @@ Public Class fmItemMaster
             End If
         End If
         ' The table is searched only when the item's own boxes have no clash. Other items are
-        ' matched by ITEM_CODE, not ITEM_NO, and each barcode column is checked in turn.
+        ' matched by ITEM_NO, not ITEM_CODE, and each barcode column is checked in turn.
         If Not e.Cancel Then
-            Dim ItemCode As String
-            ItemCode = ITEM_CODETextBox.Text
-            ItemCode = ItemCode.Replace("'", "''")
+            Dim ItemNo As Integer = CType(MST_ITEMSBindingSource.Current, DataRowView)("ITEM_NO")
             Dim BarcodeText As String = CType(sender, TextBox).Text.Replace("'", "''")
-            Dim Rows() As DataRow = CSAccInvDataset.MST_ITEMS.Select(String.Format("(ITEM_CODE <> '{0}') AND (BARCODE1='{1}')", ItemCode, BarcodeText))
+            Dim Rows() As DataRow = CSAccInvDataset.MST_ITEMS.Select(String.Format("(ITEM_NO <> {0}) AND (BARCODE1='{1}')", ItemNo, BarcodeText))
 
             If Rows.Length = 0 Then
-                Rows = CSAccInvDataset.MST_ITEMS.Select(String.Format("(ITEM_CODE <> '{0}') AND (BARCODE2='{1}')", ItemCode, BarcodeText))
+                Rows = CSAccInvDataset.MST_ITEMS.Select(String.Format("(ITEM_NO <> {0}) AND (BARCODE2='{1}')", ItemNo, BarcodeText))
                 If Rows.Length = 0 Then
-                    Rows = CSAccInvDataset.MST_ITEMS.Select(String.Format("(ITEM_CODE <> '{0}') AND (BARCODE3='{1}')", ItemCode, BarcodeText))
+                    Rows = CSAccInvDataset.MST_ITEMS.Select(String.Format("(ITEM_NO <> {0}) AND (BARCODE3='{1}')", ItemNo, BarcodeText))
                     If Rows.Length = 0 Then
-                        Rows = CSAccInvDataset.MST_ITEMS.Select(String.Format("(ITEM_CODE <> '{0}') AND (BARCODE4='{1}')", ItemCode, BarcodeText))
+                        Rows = CSAccInvDataset.MST_ITEMS.Select(String.Format("(ITEM_NO <> {0}) AND (BARCODE4='{1}')", ItemNo, BarcodeText))
                         If Rows.Length = 0 Then
-                            Rows = CSAccInvDataset.MST_ITEMS.Select(String.Format("(ITEM_CODE <> '{0}') AND (BARCODE5='{1}')", ItemCode, BarcodeText))
+                            Rows = CSAccInvDataset.MST_ITEMS.Select(String.Format("(ITEM_NO <> {0}) AND (BARCODE5='{1}')", ItemNo, BarcodeText))
                             If Rows.Length = 0 Then
                                 ' The error is cleared only when no other item uses this barcode
                                 ' in any of the five columns.
