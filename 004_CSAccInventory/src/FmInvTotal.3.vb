@@ -174,7 +174,7 @@ Partial Friend Class FmInvTotal
     ''' cannot end the string literal. For example, a*b's becomes a[*]b''s. Nothing becomes an empty
     ''' string, so the caller's pattern reduces to '*' and matches every row.
     ''' </summary>
-    Private Shared Function EscapeLikeValue(ByVal value As String) As String
+    Friend Shared Function EscapeLikeValue(ByVal value As String) As String
         Dim sb As New System.Text.StringBuilder()
         If value Is Nothing Then Return String.Empty
         For Each c As Char In value

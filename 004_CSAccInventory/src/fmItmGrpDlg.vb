@@ -53,14 +53,14 @@ Public Class fmItmGrpDlg
         If rbItmGrpCode.Checked Then
             ' Quotes are doubled so the typed text stays inside the LIKE literal, and the trailing
             ' * makes it a prefix match: "AB" gives ITMGRP_CODE LIKE 'AB*'.
-            objRows = GarvoZaItemDataset.MST_ITMGRP.Select(String.Format("ITMGRP_CODE LIKE '{0}*'", TextBox1.Text.Replace("'", "''")))
+            objRows = GarvoZaItemDataset.MST_ITMGRP.Select(String.Format("ITMGRP_CODE LIKE '{0}*'", FmInvTotal.EscapeLikeValue(TextBox1.Text)))
             If objRows.Length > 0 Then objCode = objRows(0)("ITMGRP_CODE")
 
             ' Select returns rows, not grid positions, so the first match is looked up again by
             ' value in the binding source. With no match the search is for an empty value.
             MST_ITMGRPBindingSource.Position() = MST_ITMGRPBindingSource.Find("ITMGRP_CODE", objCode)
         Else
-            objRows = GarvoZaItemDataset.MST_ITMGRP.Select(String.Format("ITMGRP_NAME LIKE '{0}*'", TextBox1.Text.Replace("'", "''")))
+            objRows = GarvoZaItemDataset.MST_ITMGRP.Select(String.Format("ITMGRP_NAME LIKE '{0}*'", FmInvTotal.EscapeLikeValue(TextBox1.Text)))
             If objRows.Length > 0 Then objCode = objRows(0)("ITMGRP_NAME")
 
             MST_ITMGRPBindingSource.Position() = MST_ITMGRPBindingSource.Find("ITMGRP_NAME", objCode)
