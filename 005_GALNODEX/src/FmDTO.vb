@@ -197,7 +197,7 @@ Public Class FmDTO
             drNew("WHNO") = WH_NAMEComboBox.SelectedValue
             CSPOSDTODataset.TRN_DTOWH.AddTRN_DTOWHRow(drNew)
         Else
-            MsgBox(String.Format("Warehouse {0} already added !", WH_NAMEComboBox.SelectedText))
+            MsgBox(String.Format("Warehouse {0} already added !", WH_NAMEComboBox.Text))
         End If
 
     End Sub
@@ -384,6 +384,7 @@ Public Class FmDTO
                         End If
                         e.SuppressKeyPress = True
                     End If
+                    f.Dispose()
                 ElseIf e.KeyCode = Keys.Add Or e.KeyCode = Keys.Oemplus Then
                     ' Commits any pending row edit first so the step works from the stored QTY.
                     drv.EndEdit()
@@ -394,7 +395,9 @@ Public Class FmDTO
                 ElseIf e.KeyCode = Keys.Subtract Or e.KeyCode = Keys.OemMinus Then
                     drv.EndEdit()
                     drv.BeginEdit()
-                    drv("QTY") = CInt(drv("QTY")) - 1
+                    If CInt(drv("QTY")) > 1 Then
+                        drv("QTY") = CInt(drv("QTY")) - 1
+                    End If
                     drv.EndEdit()
                     e.SuppressKeyPress = True
                 ElseIf e.KeyCode = Keys.Escape Then
@@ -457,8 +460,8 @@ Public Class FmDTO
     End Sub
 
     Private Sub TRN_DTOWHDataGridView_UserDeletingRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles TRN_DTOWHDataGridView.UserDeletingRow
-        ' Deleting a target warehouse is cancelled in every status except Browse.
-        If Me.DBStatus <> ZalnoTia.FormDBStatus.Browse Then
+        ' Deleting a target warehouse is cancelled unless the order is a new, unsaved record.
+        If Me.DBStatus <> ZalnoTia.FormDBStatus.NewData Then
             MsgBox("Warehouse can only be delete during insert of new records !")
             e.Cancel = True
         End If
