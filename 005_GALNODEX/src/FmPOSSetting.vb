@@ -262,9 +262,11 @@ Public Class FmPOSSetting
 
     Private Sub FmItmColor_tsbtnCancelClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.tsbtnCancelClick
         MST_POSSETBindingSource.CancelEdit()
-        ' Drops every unsaved change to MST_POSSET. RefreshData then reloads the controls from
-        ' what is left.
-        GALNODEXMasterDataset.MST_POSSET.RejectChanges()
+        ' Drops every unsaved change to stored MST_POSSET rows. Default rows still in the Added
+        ' state are kept. RefreshData then reloads the controls from what is left.
+        For Each row As DataRow In GALNODEXMasterDataset.MST_POSSET.Rows
+            If row.RowState <> DataRowState.Added Then row.RejectChanges()
+        Next
         RefreshData()
     End Sub
 
