@@ -238,28 +238,22 @@ Public Class FmPOSTSL
             ElseIf dCashAcc.Length = 0 Then
                 MsgBox("Cash account not yet set !")
                 e.Cancel = True
-            ElseIf dCashAcc.Length > 0 Then
+            ElseIf CStr(dCashAcc(0)("POSSET_VALUE")) = "" Then
                 ' A setting that exists but holds an empty value counts as not set.
-                If CStr(dCashAcc(0)("POSSET_VALUE")) = "" Then
-                    MsgBox("Cash account not yet set !")
-                    e.Cancel = True
-                End If
+                MsgBox("Cash account not yet set !")
+                e.Cancel = True
             ElseIf dSalesAcc.Length = 0 Then
                 MsgBox("Sales account not yet set !")
                 e.Cancel = True
-            ElseIf dSalesAcc.Length > 0 Then
-                If CStr(dCashAcc(0)("POSSET_VALUE")) = "" Then
-                    MsgBox("Sales account not yet set !")
-                    e.Cancel = True
-                End If
+            ElseIf CStr(dSalesAcc(0)("POSSET_VALUE")) = "" Then
+                MsgBox("Sales account not yet set !")
+                e.Cancel = True
             ElseIf dDiscAcc.Length = 0 Then
                 MsgBox("Cash discount account not yet set !")
                 e.Cancel = True
-            ElseIf dDiscAcc.Length > 0 Then
-                If CStr(dDiscAcc(0)("POSSET_VALUE")) = "" Then
-                    MsgBox("Cash discount account not yet set !")
-                    e.Cancel = True
-                End If
+            ElseIf CStr(dDiscAcc(0)("POSSET_VALUE")) = "" Then
+                MsgBox("Cash discount account not yet set !")
+                e.Cancel = True
             ElseIf dTaxAcc.Length = 0 Then
                 MsgBox("Tax account not yet set !")
                 e.Cancel = True
@@ -328,54 +322,57 @@ Public Class FmPOSTSL
         FmMsg.Show()
         ' Paints the message before the summary call blocks the UI thread.
         FmMsg.Update()
-        DRV = CType(TRN_POSTSLBindingSource.Current, DataRowView)
-        If Not DRV Is Nothing Then
-            ' Clear the POS tables first so rows from an earlier range or outlet selection are not
-            ' merged in again.
-            CSPOSPOSTDataset.TRN_POS.Clear()
-            CSPOSPOSTDataset.TRN_POSD.Clear()
-            ' The range is taken from the current posting row, so its dates and outlets must be
-            ' non-null.
-            tCSPOSPOSTDataset = SystemManager.GetCSPOSPOSTWHSummary(CDate(DRV("FRDATE")), CDate(DRV("TODATE")), _
-                CInt(DRV("FRWHNO")), CInt(DRV("TOWHNO")))
-            CSPOSPOSTDataset.TRN_POS.Merge(tCSPOSPOSTDataset.TRN_POS)
-            CSPOSPOSTDataset.TRN_POSD.Merge(tCSPOSPOSTDataset.TRN_POSD)
-            ' Each summary row is merged into the detail line for the same posting and outlet. An
-            ' existing line is overwritten and a missing one is added, so running the summary
-            ' again replaces amounts instead of duplicating lines. Lines for outlets absent from
-            ' the summary keep their current amounts. The grid's new-row line is off meanwhile: on Mono
-            ' the first line moves the grid onto it, which adds it as a line of its own.
-            TRN_POSTSLDDataGridView.AllowUserToAddRows = False
-            For Each DR In CSPOSPOSTDataset.TRN_POSD.Rows
-                PostDR = CSPOSPOSTDataset.TRN_POSTSLD.Select( _
-                    String.Format("(POSTSLNO={0}) AND (WHNO={1})", DRV("POSTSLNO"), DR("WHNO")))
-                If PostDR.Length > 0 Then
-                    PostDR(0)("CASHAMT") = DR("CASHAMT")
-                    ' Sales is taken before discount and tax. The discount and tax go to their own
-                    ' accounts.
-                    PostDR(0)("SALESAMT") = DR("TOTALBFDISCAMT")
-                    ' Discount is the line discount plus the header discount. For example, 5.00
-                    ' and 2.50 store 7.50.
-                    PostDR(0)("DISCAMT") = CDec(DR("DISCAMT")) + CDec(DR("HDISCAMT"))
-                    PostDR(0)("TAXAMT") = DR("GSTAMT")
-                Else
-                    NewTRN_POSTSLD = CSPOSPOSTDataset.TRN_POSTSLD.NewTRN_POSTSLDRow
-                    With NewTRN_POSTSLD
-                        !POSTSLDNO = SystemManager.GetKey("POSTSLDNO")
-                        !POSTSLNO = DRV("POSTSLNO")
-                        !WHNO = DR("WHNO")
-                        !CASHAMT = DR("CASHAMT")
-                        !SALESAMT = DR("TOTALBFDISCAMT")
-                        !DISCAMT = CDec(DR("DISCAMT")) + CDec(DR("HDISCAMT"))
-                        !TAXAMT = DR("GSTAMT")
-                    End With
-                    CSPOSPOSTDataset.TRN_POSTSLD.AddTRN_POSTSLDRow(NewTRN_POSTSLD)
-                End If
-            Next
-            TRN_POSTSLDDataGridView.AllowUserToAddRows = True
-        End If
-        FmMsg.Close()
-        FmMsg = Nothing
+        Try
+            DRV = CType(TRN_POSTSLBindingSource.Current, DataRowView)
+            If Not DRV Is Nothing Then
+                ' Clear the POS tables first so rows from an earlier range or outlet selection are not
+                ' merged in again.
+                CSPOSPOSTDataset.TRN_POS.Clear()
+                CSPOSPOSTDataset.TRN_POSD.Clear()
+                ' The range is taken from the current posting row, so its dates and outlets must be
+                ' non-null.
+                tCSPOSPOSTDataset = SystemManager.GetCSPOSPOSTWHSummary(CDate(DRV("FRDATE")), CDate(DRV("TODATE")), _
+                    CInt(DRV("FRWHNO")), CInt(DRV("TOWHNO")))
+                CSPOSPOSTDataset.TRN_POS.Merge(tCSPOSPOSTDataset.TRN_POS)
+                CSPOSPOSTDataset.TRN_POSD.Merge(tCSPOSPOSTDataset.TRN_POSD)
+                ' Each summary row is merged into the detail line for the same posting and outlet. An
+                ' existing line is overwritten and a missing one is added, so running the summary
+                ' again replaces amounts instead of duplicating lines. Lines for outlets absent from
+                ' the summary keep their current amounts. The grid's new-row line is off meanwhile: on Mono
+                ' the first line moves the grid onto it, which adds it as a line of its own.
+                TRN_POSTSLDDataGridView.AllowUserToAddRows = False
+                For Each DR In CSPOSPOSTDataset.TRN_POSD.Rows
+                    PostDR = CSPOSPOSTDataset.TRN_POSTSLD.Select( _
+                        String.Format("(POSTSLNO={0}) AND (WHNO={1})", DRV("POSTSLNO"), DR("WHNO")))
+                    If PostDR.Length > 0 Then
+                        PostDR(0)("CASHAMT") = DR("CASHAMT")
+                        ' Sales is taken before discount and tax. The discount and tax go to their own
+                        ' accounts.
+                        PostDR(0)("SALESAMT") = DR("TOTALBFDISCAMT")
+                        ' Discount is the line discount plus the header discount. For example, 5.00
+                        ' and 2.50 store 7.50.
+                        PostDR(0)("DISCAMT") = CDec(DR("DISCAMT")) + CDec(DR("HDISCAMT"))
+                        PostDR(0)("TAXAMT") = DR("GSTAMT")
+                    Else
+                        NewTRN_POSTSLD = CSPOSPOSTDataset.TRN_POSTSLD.NewTRN_POSTSLDRow
+                        With NewTRN_POSTSLD
+                            !POSTSLDNO = SystemManager.GetKey("POSTSLDNO")
+                            !POSTSLNO = DRV("POSTSLNO")
+                            !WHNO = DR("WHNO")
+                            !CASHAMT = DR("CASHAMT")
+                            !SALESAMT = DR("TOTALBFDISCAMT")
+                            !DISCAMT = CDec(DR("DISCAMT")) + CDec(DR("HDISCAMT"))
+                            !TAXAMT = DR("GSTAMT")
+                        End With
+                        CSPOSPOSTDataset.TRN_POSTSLD.AddTRN_POSTSLDRow(NewTRN_POSTSLD)
+                    End If
+                Next
+                TRN_POSTSLDDataGridView.AllowUserToAddRows = True
+            End If
+        Finally
+            FmMsg.Close()
+            FmMsg = Nothing
+        End Try
     End Sub
 
     Private Sub TRN_POSTSLDDataGridView_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles TRN_POSTSLDDataGridView.CellValidating
