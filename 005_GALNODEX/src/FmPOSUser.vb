@@ -62,6 +62,7 @@ Public Class FmPOSUser
     Private Sub FmPOSUser_tsbtnCancelClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.tsbtnCancelClick
         MST_POSUSERBindingSource.CancelEdit()
         GALNODEXMasterDataset.MST_POSUSER.RejectChanges()
+        RefreshUserGroup()
     End Sub
 
     Private Sub FmPOSUser_BeforeDelete(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.BeforeDelete
@@ -129,6 +130,7 @@ Public Class FmPOSUser
     End Sub
 
     Private Sub MST_POSUSERBindingSource_CurrentItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MST_POSUSERBindingSource.CurrentItemChanged
+        If GroupBox1.Enabled Then Exit Sub
         RefreshUserGroup()
     End Sub
 
