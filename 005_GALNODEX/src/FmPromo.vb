@@ -354,8 +354,8 @@ Public Class FmPromo
             If Not e.Cancel AndAlso CurView IsNot Nothing Then
                 Dim MyRows As DataRow() = GALNODEXPromoDataset.TRN_PROMOITM.Select( _
                             String.Format( _
-                         "(PRMITMNO <> {0}) AND (PRMNO <> {1}) AND (ITEM_NO = {2})", _
-                         CurView("PRMITMNO"), CurView("PRMITMNO"), CurView("ITEM_NO")))
+                         "(PRMITMNO <> {0}) AND (PRMNO = {1}) AND (ITEM_NO = {2})", _
+                         CurView("PRMITMNO"), CurView("PRMNO"), CurView("ITEM_NO")))
                 If MyRows.Length > 0 Then
                     MsgBox("Item already entered !")
                     e.Cancel = True
@@ -392,8 +392,8 @@ Public Class FmPromo
                 If CurView IsNot Nothing Then
                     Dim MyRows As DataRow() = GALNODEXPromoDataset.TRN_PROMOITM.Select( _
                                 String.Format( _
-                             "(PRMITMNO <> {0}) AND (PRMNO <> {1}) AND (ITEM_NO = {2})", _
-                             CurView("PRMITMNO"), CurView("PRMITMNO"), CurView("ITEM_NO")))
+                             "(PRMITMNO <> {0}) AND (PRMNO = {1}) AND (ITEM_NO = {2})", _
+                             CurView("PRMITMNO"), CurView("PRMNO"), CurView("ITEM_NO")))
                     If MyRows.Length > 0 Then
                         MsgBox("Item already entered !")
                     Else
@@ -421,12 +421,16 @@ Public Class FmPromo
         If ItemsGridView.SelectedCells.Count > 0 Then
             If ItemsGridView.Columns(ItemsGridView.SelectedCells.Item(0).ColumnIndex).DataPropertyName = "ITEM_CODE" Then
                 CurView = TRN_PROMOITMBindingSource.Current
-                If e.KeyCode = Keys.Space Then
-                    Dim TextBox As TextBox = sender
+                ' Mono's grid starts the edit and hands Space to its editing box (which opened the
+                ' dialog) before its own KeyDown: the dialog is not opened a second time.
+                If e.KeyCode = Keys.Space AndAlso Not (sender Is ItemsGridView AndAlso ItemsGridView.IsCurrentCellInEditMode) Then
+                    Dim TextBox As TextBox = TryCast(sender, TextBox)
+                    Dim SearchFor As String = CStr(ItemsGridView.SelectedCells.Item(0).FormattedValue)
+                    If TextBox IsNot Nothing Then SearchFor = TextBox.Text
                     Dim ItemDlgForm As New FmItemDlg
                     ItemDlgForm.Dataset = Me.ItemDB
                     ItemDlgForm.MST_ITEMSBindingSource.Filter = "ISACTIVE=1"
-                    ItemDlgForm.SearchText(TextBox.Text)
+                    ItemDlgForm.SearchText(SearchFor)
                     If ItemDlgForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                         If ItemDlgForm.ItemNo <> -1 Then
                             ' The pending edit is closed so the three fields go in as one edit.
@@ -501,7 +505,7 @@ Public Class FmPromo
 
             If curpos > 0 Then TRN_PRMRULESBindingSource.Position = curpos - 1
 
-            TRN_PRMRULESBindingSource.RemoveAt(curpos)
+            If curpos >= 0 Then TRN_PRMRULESBindingSource.RemoveAt(curpos)
         End If
     End Sub
 
@@ -515,7 +519,7 @@ Public Class FmPromo
 
             If curpos > 0 Then TRN_PROMORPBindingSource.Position = curpos - 1
 
-            TRN_PROMORPBindingSource.RemoveAt(curpos)
+            If curpos >= 0 Then TRN_PROMORPBindingSource.RemoveAt(curpos)
         End If
     End Sub
 End Class
