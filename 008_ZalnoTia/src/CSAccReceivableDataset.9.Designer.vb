@@ -2033,7 +2033,7 @@ Partial Public Class CSAccReceivableDataset
             Me.CUST_SHIPADDR3Column.Expression = "PARENT(FK_TRN_ARINV_MST_CUSTOMER).ADDR3"
             Me.CUST_SHIPADDR4Column.Expression = "PARENT(FK_TRN_ARINV_MST_CUSTOMER).ADDR4"
             Me.CUST_PHONEColumn.Expression = "PARENT(FK_TRN_ARINV_MST_CUSTOMER).PHONE"
-            Me.CUST_FAXColumn.Expression = "PARENT(FK_TRN_ARINV_MST_CUSTOMER).PHONE"
+            Me.CUST_FAXColumn.Expression = "PARENT(FK_TRN_ARINV_MST_CUSTOMER).FAX"
             Me.CALC_TAX_AMT1Column.Expression = "SUM(CHILD(FK_TRN_ARINVD_TRN_ARINV).TAX_AMT1)"
             Me.TAX_NAME1Column.Expression = "PARENT(MST_TAX_TRN_ARINV1).TAX_NAME"
             Me.TAX_NAME2Column.Expression = "PARENT(MST_TAX_TRN_ARINV2).TAX_NAME"
