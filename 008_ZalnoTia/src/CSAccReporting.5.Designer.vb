@@ -182,7 +182,7 @@ Partial Public Class CSAccReporting
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Function AddReportBLPLRow(ByVal RPTTYPE_CODE As String, ByVal PRINTDESC As String, ByVal MTH_TOTALAMT As Decimal, ByVal MTH_BUDGETAMT As Decimal, ByVal MTH_VARAMT As Decimal, ByVal TOTALAMT As Decimal, ByVal BUDGETAMT As Decimal, ByVal VARAMT As Decimal, ByVal LMTH_TOTALAMT As Decimal, ByVal LMTH_BUDGETAMT As Decimal, ByVal LMTH_VARAMT As Decimal, ByVal LTOTALAMT As Decimal, ByVal LBUDGETAMT As Decimal, ByVal LVARAMT As Decimal, ByVal CMPYTOTAL As Decimal, ByVal CMPMTOTAL As Decimal, ByVal SORTORDER As Integer) As ReportBLPLRow
             Dim rowReportBLPLRow As ReportBLPLRow = CType(Me.NewRow,ReportBLPLRow)
-            Dim columnValuesArray() As Object = New Object() {RPTTYPE_CODE, PRINTDESC, MTH_TOTALAMT, MTH_BUDGETAMT, MTH_VARAMT, TOTALAMT, BUDGETAMT, VARAMT, LMTH_TOTALAMT, LMTH_BUDGETAMT, LMTH_VARAMT, LTOTALAMT, LBUDGETAMT, LVARAMT, CMPYTOTAL, CMPMTOTAL, SORTORDER}
+            Dim columnValuesArray() As Object = New Object() {RPTTYPE_CODE, PRINTDESC, MTH_TOTALAMT, MTH_BUDGETAMT, MTH_VARAMT, TOTALAMT, BUDGETAMT, VARAMT, LMTH_TOTALAMT, LMTH_BUDGETAMT, LMTH_VARAMT, LTOTALAMT, LBUDGETAMT, LVARAMT, Nothing, Nothing, SORTORDER}
             rowReportBLPLRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowReportBLPLRow)
             Return rowReportBLPLRow
