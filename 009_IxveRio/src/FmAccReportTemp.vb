@@ -253,10 +253,8 @@ Public Class FmAccReportTemp
 
     Private Sub FmAccReportTemp_AfterNewAndEdit(ByVal Sender As Object, _
                                                 ByVal e As ZalnoTia.BeforeAfterEditNewEventAgrs) Handles MyBase.AfterNewAndEdit
-        ' Only for an existing template, where Total-type lines may already exist.
-        If Not e.IsNew Then
-            CheckAllowEditAccTotalGrid()
-        End If
+        ' Rechecked for a new template too, whose total grid the enabled controls left editable.
+        CheckAllowEditAccTotalGrid()
     End Sub
 
     Private Sub MST_ACCREPORTDDataGridView_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles MST_ACCREPORTDDataGridView.CellValidating
