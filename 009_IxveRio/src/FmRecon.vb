@@ -171,6 +171,9 @@ Public Class FmRecon
                         Dim N2 As Decimal = GetOpenAmt(AccMonth)
                         OPEN_AMTTextBox.Text = N2
                         drv("OPEN_AMT") = N2
+                        If Me.DBStatus = FormDBStatus.csView OrElse Me.DBStatus = FormDBStatus.NoData Then
+                            drv.Row.AcceptChanges()
+                        End If
                         OldACCCode = rec("ACC_CODE")
                         OldAccYear = AccYear
                         OldAccPeriod = AccMonth
