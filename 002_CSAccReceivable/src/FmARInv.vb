@@ -830,6 +830,7 @@ Public Class FmARInv
                         e.SuppressKeyPress = True
                         e.Handled = True
                     End If
+                    dlg.Dispose()
                 End If
             End If
         End If

@@ -300,6 +300,7 @@ Public Class FmAJ
             End If
             e.SuppressKeyPress = True
         End If
+        dlg.Dispose()
     End Sub
 
     Private Sub TRN_AJDDataGridView_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)

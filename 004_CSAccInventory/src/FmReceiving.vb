@@ -325,6 +325,7 @@ Public Class FmReceiving
                     e.SuppressKeyPress = True
                     e.Handled = True
                 End If
+                frDlg.Dispose()
             End If
         End If
     End Sub

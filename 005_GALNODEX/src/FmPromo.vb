@@ -449,6 +449,7 @@ Public Class FmPromo
                         ' cell.
                         e.SuppressKeyPress = True
                     End If
+                    ItemDlgForm.Dispose()
                 ElseIf e.KeyCode = Keys.Escape Then
                     ItemsGridView.CancelEdit()
                 End If
