@@ -150,7 +150,7 @@ Public Class FmItemDlg
                         ary = GarvoZaItemDataset.MST_ITEMS.Select(String.Format("ITEM_CODE LIKE '{0}*'", LikeValue(TextBox1.Text)))
                         str = ""
                         If ary.Length > 0 Then str = ary(0)("ITEM_CODE")
-                        MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITEM_CODE", str)
+                        If ary.Length > 0 Then MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITEM_CODE", str)
                     End If
                 ElseIf rbItemName.Checked Then
                     ary = GarvoZaItemDataset.MST_ITEMS.Select(String.Format("ITEM_NAME='{0}'", FilterValue(TextBox1.Text)))
@@ -160,7 +160,7 @@ Public Class FmItemDlg
                         ary = GarvoZaItemDataset.MST_ITEMS.Select(String.Format("ITEM_NAME LIKE '{0}*'", LikeValue(TextBox1.Text)))
                         str = ""
                         If ary.Length > 0 Then str = ary(0)("ITEM_NAME")
-                        MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITEM_NAME", str)
+                        If ary.Length > 0 Then MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITEM_NAME", str)
                     End If
                 ElseIf rbItemGroup.Checked Then
                     ary = GarvoZaItemDataset.MST_ITEMS.Select(String.Format("ITMGRP_NAME='{0}'", FilterValue(TextBox1.Text)))
@@ -170,7 +170,7 @@ Public Class FmItemDlg
                         ary = GarvoZaItemDataset.MST_ITEMS.Select(String.Format("ITMGRP_NAME LIKE '{0}*'", LikeValue(TextBox1.Text)))
                         str = ""
                         If ary.Length > 0 Then str = ary(0)("ITMGRP_NAME")
-                        MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITMGRP_NAME", str)
+                        If ary.Length > 0 Then MST_ITEMSBindingSource.Position = MST_ITEMSBindingSource.Find("ITMGRP_NAME", str)
                     End If
                 ElseIf rbBarcode.Checked Then
                     Dim ColName As String = ""

@@ -57,13 +57,13 @@ Public Class fmItmGrpDlg
             If objRows.Length > 0 Then objCode = objRows(0)("ITMGRP_CODE")
 
             ' Select returns rows, not grid positions, so the first match is looked up again by
-            ' value in the binding source. With no match the search is for an empty value.
-            MST_ITMGRPBindingSource.Position() = MST_ITMGRPBindingSource.Find("ITMGRP_CODE", objCode)
+            ' value in the binding source. With no match the position stays.
+            If objRows.Length > 0 Then MST_ITMGRPBindingSource.Position() = MST_ITMGRPBindingSource.Find("ITMGRP_CODE", objCode)
         Else
             objRows = GarvoZaItemDataset.MST_ITMGRP.Select(String.Format("ITMGRP_NAME LIKE '{0}*'", FmInvTotal.EscapeLikeValue(TextBox1.Text)))
             If objRows.Length > 0 Then objCode = objRows(0)("ITMGRP_NAME")
 
-            MST_ITMGRPBindingSource.Position() = MST_ITMGRPBindingSource.Find("ITMGRP_NAME", objCode)
+            If objRows.Length > 0 Then MST_ITMGRPBindingSource.Position() = MST_ITMGRPBindingSource.Find("ITMGRP_NAME", objCode)
         End If
     End Sub
 
