@@ -135,10 +135,12 @@ Public Class ReceivablesTests
 
     ' An invoice to the customer with two item lines, the first picked with Space in the item
     ' dialog, with quantities, a line discount, the customer's tax on the lines and a second tax
-    ' on the invoice: the totals, the taxes and the ledger rows are stored.
+    ' on the invoice: the totals, the taxes and the ledger rows are stored; the invoice carries the
+    ' customer's fax, not the phone.
     <Fact>
     Public Sub EnterCustomerInvoice()
         Dim M As Masters = NewMasters()
+        S.Exec("UPDATE MST_CUSTOMER SET PHONE = '555-0100', FAX = '555-0199' WHERE CUSTOMER_CODE = @P", M.Customer)
         Dim F As StdDBForm = S.Open("Customer Invoice")
         Dim No As Integer = NewInvoice(F, M, "AR" & M.Key)
         Assert.Equal(Today.AddDays(30), Ctl(Of DateTimePicker)(F, "DUEDATEDateTimePicker").Value)
@@ -156,6 +158,7 @@ Public Class ReceivablesTests
         Dim Second As DataRowView = AddLine(F, M.Item2, "50")
         Assert.Equal(3D, CDec(Second("TAX_AMT1")))
         S.Save(F)
+        Assert.Equal("555-0199", CType(Member(Of BindingSource)(F, "TRN_ARINVBindingSource").Current, DataRowView)("CUST_FAX"))
 
         Dim Row As DataRow = S.Query("SELECT * FROM TRN_ARINV WHERE ARINVNO = @P", No).Rows(0)
         Assert.Equal(230D, CDec(Row("INVAMT")))
