@@ -502,6 +502,8 @@ Public Class LedgerTests
 
     ' The opening of a month is the year's opening plus the months before it; a closing amount
     ' that the ticked rows do not reach is refused, and a bank has one reconciliation a month.
+    ' A month browsed to after a journal changed its opening keeps its stored opening when
+    ' another month is saved.
     <Fact>
     Public Sub ReconciliationOpeningAndClosing()
         Dim Bank As Bank = NewBank()
@@ -510,7 +512,7 @@ Public Class LedgerTests
         SaveJournal(New Date(Year, 1, 20), Other, 75D, Bank.Account)
         SaveJournal(New Date(Year, 2, 5), Bank.Account, 60D, Other)
         Dim F As StdDBForm = Open("Bank Reconciliation")
-        NewReconciliation(F, Bank, 2)
+        Dim February As Integer = NewReconciliation(F, Bank, 2)
         Assert.Equal(425D, OpenAmount(F))
         Tick(F, 60D)
         Ctl(Of TextBox)(F, "CLOSE_AMTTextBox").Text = "500"
@@ -525,6 +527,19 @@ Public Class LedgerTests
         Assert.Contains("Bank reconciliation for current Year and Month already exists !", Answer(Sub() Click(F, "tsbtnSave")))
         Click(F, "tsbtnCancel")
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM TRN_RECON WHERE BANKNO = @P", Bank.No)))
+
+        SaveJournal(New Date(Year, 1, 25), Bank.Account, 100D, Other)
+        Dim March As Integer = NewReconciliation(F, Bank, 3)
+        Save(F)
+        Dim Saved As BindingSource = Member(Of BindingSource)(F, "TRN_RECONBindingSource")
+        Saved.Position = Saved.Find("RECONNO", February)
+        Settle()
+        Assert.Equal(525D, OpenAmount(F))
+        Saved.Position = Saved.Find("RECONNO", March)
+        Settle()
+        Click(F, "tsbtnEdit")
+        Save(F)
+        Assert.Equal(425D, CDec(Scalar("SELECT OPEN_AMT FROM TRN_RECON WHERE RECONNO = @P", February)))
     End Sub
 
     ' A template with a name needs a line; a detail line needs an account range; a line that a
