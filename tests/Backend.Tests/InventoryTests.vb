@@ -82,7 +82,7 @@ Public Class InventoryTests
     ' An item with its type, accounts (the COGS combo opened by a click on its arrow and closed by
     ' Escape keeps its account), colour, size, group (picked in the group dialog), classes
     ' (class 1 added on the screen its "..." opens) and a barcode; the net price is computed from a
-    ' tax-inclusive price.
+    ' tax-inclusive price; its code then changed through Edit keeps its barcode.
     <Fact>
     Public Sub MaintainItems()
         Dim M As Masters = NewMasters()
@@ -133,6 +133,11 @@ Public Class InventoryTests
             Assert.Equal(M.Code, Row(Column))
         Next
         Assert.Equal("C" & Code, Row("CLASS1_CODE"))
+        ' Its code changed in an edit, its own barcode is no clash.
+        Click(F, "tsbtnEdit")
+        Ctl(Of TextBox)(F, "ITEM_CODETextBox").Text = Code & "R"
+        Save(F)
+        Assert.Equal("B" & Code, Scalar("SELECT BARCODE1 FROM MST_ITEMS WHERE ITEM_CODE = @P", Code & "R"))
     End Sub
 
     ' A receipt of three lines of two items into a warehouse, the first picked with Space over
@@ -180,7 +185,8 @@ Public Class InventoryTests
 
     ' A delivery order to a customer: the ship-to comes from the customer (who has no phone or fax),
     ' the amount from the lines, the cost goes to the ledger and the stock goes down. Its line's
-    ' item is picked with Space over another code typed; a second line emptied of its code is gone.
+    ' item is picked with Space over another code typed (minus there takes its quantity down to 1,
+    ' no lower); a second line emptied of its code is gone.
     <Fact>
     Public Sub IssueDeliveryOrder()
         Dim M As Masters = NewMasters()
@@ -194,6 +200,13 @@ Public Class InventoryTests
         Choose(Ctl(Of ComboBox)(F, "CUSTOMER_CODEComboBox"), M.Customer)
         Dim Grid As DataGridView = Ctl(Of DataGridView)(F, "TRN_DODDataGridView")
         PickItem(Grid, "X" & M.Item, M.Item, "3")
+        ' Minus in the Item# cell stops at 1, plus raises it again.
+        GridTyping.ClickCell(Grid, 0, "ITEM_CODE")
+        GridTyping.Press(Grid, "{F2}----")
+        Key(Grid.EditingControl, Keys.Add)
+        Key(Grid.EditingControl, Keys.Add)
+        GridTyping.Press(Grid, "{TAB}")
+        Assert.Equal(3, CInt(Cell(Grid.Rows(0), "QTY")))
         AddLine(F, "TRN_DOD", Other, 1)
         Assert.Empty(Answer(Sub() GridTyping.EmptyItemCode(Grid, 1)))
         Save(F)
