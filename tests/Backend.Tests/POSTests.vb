@@ -187,10 +187,12 @@ Public Class POSTests
     End Sub
 
     ' The quantity (F5), the price (F4; an override unless a service item) and the line discount
-    ' (F3, with an override) of the current line are changed, and a line is deleted (F8).
+    ' (F3, with an override) of the current line are changed, and a line is deleted (F8). F8 with
+    ' no line yet, or at the total (F10) with no payment yet, removes nothing.
     <Fact>
     Public Sub LinesAreChanged()
         StartPOS(Cashier, "1111")
+        Press(Keys.F8)
         EnterText(Goods1)
         EnterText(Goods2)
         EnterText(Service)
@@ -208,8 +210,10 @@ Public Class POSTests
         Assert.Equal({Goods1 & " 3 6.00", Goods2 & " 1 9.00", Service & " 1 4.50"}, Lines())
         Press(Keys.F8)
         Assert.Equal({Goods1 & " 3 6.00", Goods2 & " 1 9.00"}, Lines())
-        Assert.Equal({"Confirm to delete current item ?"}, Messages.Skip(1))
+        Assert.Equal({"Confirm to delete current item ?", "Confirm to delete current item ?"}, Messages.Skip(1))
         Assert.Equal(15D, CDec(Receipt()("TOTALAMT")))
+        Press(Keys.F10) : Press(Keys.F8)
+        Assert.Equal({"Total", "Confirm to delete current payment ?"}, {Ctl(Of TextBox)(Pos, "txtStatus").Text, Messages.Last()})
         Assert.Empty(Steps)
     End Sub
 
@@ -346,6 +350,14 @@ Public Class POSTests
         Assert.Equal({16.75D, 15.91D, 0.9D}, {CDec(R("SUBTOTAL")), CDec(R("TOTALAMT")), CDec(R("GSTAMT"))})
         EnterText("15.91")
         Assert.Equal("Payed", Ctl(Of TextBox)(Pos, "txtStatus").Text)
+        ' Part paid, then F10 again: the rest of the total is due, and paying it pays the receipt.
+        Press(Keys.Enter)
+        EnterText(Goods2) : Press(Keys.F10) : EnterText("4")
+        Press(Keys.F10)
+        Assert.Equal(6D, CDec(Ctl(Of TextBox)(Pos, "txtPOSEdit").Text))
+        Dim No As Object = Receipt()("POSNO")
+        Press(Keys.Enter) : Press(Keys.Enter)
+        Assert.Equal({10D, 0D}, {"PAYAMT", "CHGAMT"}.Select(Function(c) CDec(Local("SELECT " & c & " FROM TRN_POS WHERE POSNO = @P0", No))))
     End Sub
 
     ' A payment turned into another currency (F11) counts at its rate; what it pays over is the
