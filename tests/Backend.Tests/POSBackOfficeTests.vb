@@ -34,8 +34,9 @@ Public Class POSBackOfficeTests
         Next
     End Sub
 
-    ' Two cashiers entered with their group and password; the password is stored encoded, and a
-    ' cashier with receipts cannot be deleted.
+    ' Two cashiers entered with their group and password; the password is stored encoded (a group
+    ' and password changed, then cancelled, are not stored by the next Edit's Save), and a cashier
+    ' with receipts cannot be deleted.
     <Fact>
     Public Sub POSUsersAreMaintained()
         Dim Screen As StdDBForm = OpenFromMenu("POS User Setting")
@@ -51,6 +52,12 @@ Public Class POSBackOfficeTests
             Click(Screen, "tsbtnSave")
             Assert.Equal(FormDBStatus.Browse, Screen.DBStatus)
         Next
+        Click(Screen, "tsbtnEdit")
+        Ctl(Of RadioButton)(Screen, "RadioButton1").Checked = True
+        Ctl(Of TextBox)(Screen, "txtPassword").Text = "other"
+        Click(Screen, "tsbtnCancel")
+        Click(Screen, "tsbtnEdit")
+        Click(Screen, "tsbtnSave")
         SM.LoadGALNODEXMasterDataset_POSUser()
         Dim Users As GALNODEXMasterDataset = SM.GetGALNODEXMasterDataset()
         Dim Crypto As New JalsaLia.CSSimpleCrypto
@@ -87,11 +94,18 @@ Public Class POSBackOfficeTests
         Assert.Single(SM.GetGALNODEXMasterDataset().MST_POSUSER.Select("POSUSER_CODE = '" & Code & "'"))
     End Sub
 
-    ' The GST rate, the four accounts and the two flags are stored under their setting names; a
-    ' cancel then brings back what was saved.
+    ' The GST rate, the four accounts and the two flags are stored under their setting names, also
+    ' on a first run (no settings stored yet) cancelled once before; a cancel then brings back what
+    ' was saved.
     <Fact>
     Public Sub POSSettingsAreSet()
+        SM.LoadGALNODEXMasterDataset_POSSet()
+        Dim Stored As GALNODEXMasterDataset = SM.GetGALNODEXMasterDataset()
+        Stored.MST_POSSET.Cast(Of DataRow)().ToList().ForEach(Sub(r) r.Delete())
+        SM.SaveGALNODEXMasterDataset(Stored)
         Dim Screen As StdDBForm = OpenFromMenu("POS Settings")
+        Click(Screen, "tsbtnEdit")
+        Click(Screen, "tsbtnCancel")
         Click(Screen, "tsbtnEdit")
         Ctl(Of TextBox)(Screen, "txtGST").Text = "6.5"
         For Each Pair As String() In {({"cbCash", "2100"}), ({"cbSales", "6100"}), ({"cbDiscount", "7200"}), ({"cbTax", "4100"})}
@@ -182,16 +196,23 @@ Public Class POSBackOfficeTests
     ' The summary of each outlet's month becomes its line; the saved posting, its first line then
     ' edited (cash and tax one more, Save clicked with the tax still in edit), debits cash and
     ' discount and credits sales and tax on the POS settings' accounts, balanced, and its totals
-    ' count the line; a new posting follows at once.
+    ' count the line; a new posting follows at once. No posting is begun while the sales account
+    ' is not set, the cash account set.
     <Fact>
     Public Sub POSSalesArePosted()
-        SetPOSAccounts()
+        SetPOSAccounts(InSalesAcc:="")
         Dim Outlets() As Integer = {NewOutlet(), NewOutlet()}
         Dim ds As New GALNODEXDataset
         AddReceipt(ds, Outlets(0), 1, 1D, False, {1D, 2D, 10D, 2D})
         AddReceipt(ds, Outlets(1), 1, 0D, False, {2D, 1D, 5D, 0D})
         SM.SaveGALNODEXDataset(ds)
         Dim Screen As StdDBForm = OpenFromMenu("POS Sales Posting")
+        Click(Screen, "tsbtnNew")
+        Assert.Equal({"Sales account not yet set !"}, Messages)
+        Screen.Close()
+        Messages.Clear()
+        SetPOSAccounts()
+        Screen = OpenFromMenu("POS Sales Posting")
         Click(Screen, "tsbtnNew")
         Ctl(Of ComboBox)(Screen, "FRWHNOComboBox").SelectedValue = Outlets(0)
         Ctl(Of ComboBox)(Screen, "TOWHNOComboBox").SelectedValue = Outlets(1)
@@ -252,9 +273,9 @@ Public Class POSBackOfficeTests
         Click(Screen, "tsbtnCancel")
     End Sub
 
-    ' An order from a warehouse to two outlets with two item lines (each with its item's name) is
-    ' stored with its amount, the sum of quantity times price; a third line emptied of its item code
-    ' is gone, alone.
+    ' An order from a warehouse to two outlets (a third added, then deleted by its row header and
+    ' Delete) with two item lines (each with its item's name) is stored with its amount, the sum of
+    ' quantity times price; a third line emptied of its item code is gone, alone.
     <Fact>
     Public Sub DistributionOrderIsSaved()
         Dim Source As Integer = NewOutlet()
@@ -265,7 +286,7 @@ Public Class POSBackOfficeTests
         Click(Screen, "tsbtnNew")
         Ctl(Of TextBox)(Screen, "TRAN_CODETextBox").Text = Code
         Ctl(Of ComboBox)(Screen, "WHNOComboBox").SelectedValue = Source
-        For Each Target As Integer In Targets
+        For Each Target As Integer In Targets.Concat({NewOutlet()})
             Ctl(Of ComboBox)(Screen, "WH_NAMEComboBox").SelectedValue = Target
             Ctl(Of Button)(Screen, "btnAdd").PerformClick()
         Next
@@ -273,6 +294,9 @@ Public Class POSBackOfficeTests
         Dim Outlets As DataGridView = Ctl(Of DataGridView)(Screen, "TRN_DTOWHDataGridView")
         GridTyping.MouseClick(Outlets, -1, 1)
         Assert.Equal(1, Outlets.CurrentCellAddress.Y)
+        GridTyping.MouseClick(Outlets, -1, 2)
+        Key(Outlets, Keys.Delete)
+        Application.DoEvents()
         Dim Lines As DataGridView = Ctl(Of DataGridView)(Screen, "TRN_DTODDataGridView")
         For i As Integer = 0 To 1
             TypeLine(Lines, "ITEM_CODE", Items(i), "QTY", CStr(3 - i))
@@ -321,7 +345,8 @@ Public Class POSBackOfficeTests
     ' A promotion of two items (their codes typed in lines the Down key adds, stored with their
     ' names; a third line emptied of its code is gone) with a quantity-break rule, valid a year from
     ' the business date; then edited, its second item changed and a repurchase tier under the rule;
-    ' a new promotion follows at once, and moving back from it shows the lines again. An Item# picked
+    ' a new promotion follows at once (an item of the first promotion is taken), and moving back
+    ' from it shows the lines again. An Item# picked
     ' again by Space in its edit and saved at once: the code typed next into it is looked up (none:
     ' refused); Cancel drops it at once, as a rule's Qty To typed into its edit, also on a rule line
     ' added in the Edit; an Edit saved untouched then stores the promotion as it was.
@@ -358,6 +383,10 @@ Public Class POSBackOfficeTests
         Assert.Equal(FormDBStatus.Browse, Screen.DBStatus)
         Click(Screen, "tsbtnNew")
         Assert.Equal({FormDBStatus.NewData, 0, 0}, New Object() {Screen.DBStatus, Items.RowCount, Rules.RowCount})
+        Ctl(Of TextBox)(Screen, "PRM_CODETextBox").Text = Code & "B"
+        GridTyping.Press(Items, "{DOWN}")
+        EditCell(Items, 0, "ITEM_CODE", ItemCodes(0))
+        Assert.Equal({"", ItemCodes(0)}, {String.Join(", ", Messages), CStr(Items.Rows(0).Cells(0).FormattedValue)})
         Click(Screen, "tsbtnCancel")
         Click(Screen, "BindingNavigatorMoveFirstItem")
         Assert.Equal({Code, "2 1 1"}, {Ctl(Of TextBox)(Screen, "PRM_CODETextBox").Text, Items.RowCount & " " & Rules.RowCount & " " & Tiers.RowCount})
@@ -458,10 +487,10 @@ Public Class POSBackOfficeTests
     End Sub
 
     ''' <summary>The POS settings that the posting takes its accounts from, stored as the settings screen stores them.</summary>
-    Private Sub SetPOSAccounts()
+    Private Sub SetPOSAccounts(Optional ByVal InSalesAcc As String = "6100")
         SM.LoadGALNODEXMasterDataset_POSSet()
         Dim ds As GALNODEXMasterDataset = SM.GetGALNODEXMasterDataset()
-        For Each Pair As String() In {({"CASHACC", "2100"}), ({"SALESACC", "6100"}), ({"DISCACC", "7200"}), ({"TAXACC", "4100"}), ({"PRICETAX", "False"})}
+        For Each Pair As String() In {({"CASHACC", "2100"}), ({"SALESACC", InSalesAcc}), ({"DISCACC", "7200"}), ({"TAXACC", "4100"}), ({"PRICETAX", "False"})}
             Dim Found As DataRow() = ds.MST_POSSET.Select("POSSET_NAME = '" & Pair(0) & "'")
             If Found.Length = 0 Then
                 AddRow(ds.MST_POSSET, "POSSETNO", SM.GetKey("POSSETNO"), "POSSET_NAME", Pair(0), "POSSET_VALUE", Pair(1))
