@@ -18,11 +18,11 @@ Public Class FmSelARInvDlg
         End Set
     End Property
 
-    Private Sub FmSelAPinvDlg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FmSelARInvDlg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TRN_ARINVDataGridView.Select()
     End Sub
 
-    Private Sub TRN_APINVDataGridView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TRN_ARINVDataGridView.KeyDown
+    Private Sub TRN_ARINVDataGridView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TRN_ARINVDataGridView.KeyDown
         If e.KeyCode = Keys.Return Then
             OK_Button_Click(Me, Nothing)
         ElseIf e.KeyCode = Keys.Escape Then

@@ -51,7 +51,7 @@ Public Class FmItmColor
         End Get
     End Property
 
-    Private Sub FmItemType_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FmItmColor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.BindDataSource(MST_ITMCOLORBindingSource)
     End Sub
 

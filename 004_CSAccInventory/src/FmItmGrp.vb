@@ -56,7 +56,7 @@ Public Class FmItmGrp
         End Get
     End Property
 
-    Private Sub FmItemType_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FmItmGrp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Me.BindDataSource(Me.MST_ITMGRPBindingSource)
     End Sub

@@ -53,7 +53,7 @@ Public Class FmItmSize
         End Get
     End Property
 
-    Private Sub FmItemType_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FmItmSize_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.BindDataSource(MST_ITMSIZEBindingSource)
     End Sub

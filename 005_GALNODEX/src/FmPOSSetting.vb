@@ -244,11 +244,11 @@ Public Class FmPOSSetting
         End Get
     End Property
 
-    Private Sub FmItemType_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FmPOSSetting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         BindDataSource(MST_POSSETBindingSource)
     End Sub
 
-    Private Sub FmItmColor_tsbtnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.tsbtnSaveClick
+    Private Sub FmPOSSetting_tsbtnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.tsbtnSaveClick
         ' Control values must be written to the rows before EndEdit and the save, or the saved
         ' dataset holds the old values.
         ControlsToDB()
@@ -260,7 +260,7 @@ Public Class FmPOSSetting
         GALNODEXMasterDataset.MST_POSSET.AcceptChanges()
     End Sub
 
-    Private Sub FmItmColor_tsbtnCancelClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.tsbtnCancelClick
+    Private Sub FmPOSSetting_tsbtnCancelClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.tsbtnCancelClick
         MST_POSSETBindingSource.CancelEdit()
         ' Drops every unsaved change to stored MST_POSSET rows. Default rows still in the Added
         ' state are kept. RefreshData then reloads the controls from what is left.

@@ -90,7 +90,7 @@ Public Class FmPOSTSL
         End Get
     End Property
 
-    Private Sub FmAPInv_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FmPOSTSL_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         BindDataSource(TRN_POSTSLBindingSource)
     End Sub
 

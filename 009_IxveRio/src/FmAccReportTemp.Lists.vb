@@ -10,7 +10,7 @@ Partial Class FmAccReportTemp
 
     Private Shared ReadOnly MonoListPosition As Reflection.FieldInfo = If(Type.GetType("Mono.Runtime") Is Nothing, Nothing, GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic))
 
-    Private Sub FmAccReportTemp_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FmAccReportTemp_LoadColumns(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         For Each Grid As DataGridView In {MST_ACCREPORTDDataGridView, MST_ACCREPORTDDDataGridView, MST_ACCTOTALDataGridView}
             For Each Column As DataGridViewColumn In Grid.Columns
                 Column.ReadOnly = False

@@ -72,7 +72,7 @@ Public Class FmAccReportTemp
         Me.btnCopyNew.Enabled = Not Me.NeedSave
     End Sub
 
-    Private Sub FmBudget_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FmAccReportTemp_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.BindDataSource(Me.MST_ACCREPORTBindingSource)
     End Sub
 

@@ -61,12 +61,12 @@ Public Class FmRecon
         End Set
     End Property
 
-    Private Sub FmBudget_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FmRecon_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.BindDataSource(TRN_RECONBindingSource)
     End Sub
 
-    Private Sub FmBudget_tsbtnSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.tsbtnSaveClick
+    Private Sub FmRecon_tsbtnSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.tsbtnSaveClick
         ' Pending edits in both the header and the transaction grid are committed so they are part
         ' of the save.
         TRN_RECONBindingSource.EndEdit()
@@ -78,7 +78,7 @@ Public Class FmRecon
 
     End Sub
 
-    Private Sub FmBudget_tsbtnCancelClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.tsbtnCancelClick
+    Private Sub FmRecon_tsbtnCancelClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.tsbtnCancelClick
         TRN_RECONBindingSource.CancelEdit()
         ' Both tables are rolled back, which also undoes ticks and recalculated balances.
         CSReconDataSet.TRN_RECON.RejectChanges()
