@@ -531,7 +531,7 @@ Public Class FmARCheque
 
     End Sub
 
-    Private Sub TRN_CHEQUEDDataGridView_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles TRN_ARCHEQUEDDataGridView.EditingControlShowing
+    Private Sub TRN_ARCHEQUEDDataGridView_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles TRN_ARCHEQUEDDataGridView.EditingControlShowing
         If TypeOf (e.Control) Is TextBox Then
             If TRN_ARCHEQUEDDataGridView.Columns(TRN_ARCHEQUEDDataGridView.CurrentCell.ColumnIndex).Name = "INVDESCComboBoxColumn" Then
                 CType(e.Control, TextBox).Multiline = True

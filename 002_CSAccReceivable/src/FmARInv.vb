@@ -580,7 +580,7 @@ Public Class FmARInv
         PrintReport("InvoiceWithTax.rdlc", SystemManager.GetCSAccReporting, "")
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImpDO.Click
+    Private Sub btnImpDO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImpDO.Click
         ' CallResult is not used here. The import is done in the AfterCallForm handler.
         Dim CallResult As FormKeyInfo = CallForm("CSAccInventory.FmDO", "", "", "")
     End Sub

@@ -90,7 +90,7 @@ Public Class FmInvClass2
 
     End Sub
 
-    Private Sub Class2_CODETextBoxTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles CLASS2_CODETextBox.Validating
+    Private Sub CLASS2_CODETextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles CLASS2_CODETextBox.Validating
         If Me.CheckSkipValidate() = True Then Exit Sub
         e.Cancel = Not Me.ValidateLength(CLASS2_CODETextBox, True)
     End Sub

@@ -149,7 +149,7 @@ Partial Friend Class FmInvTotal
     ''' the typed text is escaped first. Emptying the box matches every row and moves to the first
     ''' one Select returns. When nothing matches, the current position stays where it was.
     ''' </summary>
-    Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchItem.TextChanged
+    Private Sub SearchItem_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchItem.TextChanged
 
         Dim DRArr() As DataRow
         If rbItemCode.Checked = True Then

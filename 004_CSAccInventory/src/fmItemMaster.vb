@@ -224,7 +224,7 @@ Public Class fmItemMaster
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColor.Click
+    Private Sub btnColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColor.Click
         CallForm("CSAccInventory.FmItmColor", "MST_ITMCOLOR", "", "")
     End Sub
 
