@@ -215,8 +215,8 @@ Public Class FmCheque
         ' were already saved.
         CSAPChequeDataset.TRN_CHEQUE.AcceptChanges()
         CSAPChequeDataset.TRN_CHEQUED.AcceptChanges()
-        ' Line amounts are added back to PAIDAMT only when the status is not NewRec.
-        If DBStatus <> ZalnoTia.FormDBStatus.NewRec Then
+        ' Line amounts are added back to PAIDAMT only when the cheque is not being deleted.
+        If DBStatus <> ZalnoTia.FormDBStatus.DB_DELETE Then
             If (TRN_CHEQUEBindingSource.Count > 0) Then
                 ' Update paid amt for invoice
                 RowArr = CSAPChequeDataset.TRN_CHEQUED.Select("APCHEQUENO='" & CStr(CType(TRN_CHEQUEBindingSource.Current, DataRowView)("APCHEQUENO")) & "'")
@@ -350,7 +350,7 @@ Public Class FmCheque
         TRN_CHEQUEBindingSource.EndEdit()
         TRN_CHEQUEDBindingSource.EndEdit()
         e.Cancel = False
-        If DBStatus <> ZalnoTia.FormDBStatus.NewRec Then
+        If DBStatus <> ZalnoTia.FormDBStatus.DB_DELETE Then
             If (TRN_CHEQUEDBindingSource.Count > 0) Then
                 ' When the cheque has detail lines, the typed header amount is replaced by
                 ' TOTAL_CHEQUE.

@@ -25,11 +25,6 @@ Public Enum FormDBStatus
     ''' <summary>A delete is being saved: the save events run with this state.</summary>
     DB_DELETE = 4
     csDelete = 4
-    ''' <summary>
-    ''' FmCheque tests it where its twin FmARCheque tests DB_DELETE: the PAIDAMT add-back and the
-    ''' over-payment check are skipped only for the delete.
-    ''' </summary>
-    NewRec = 4
     ''' <summary>A query state; the framework's Find does not enter it.</summary>
     eQuery = 5
 End Enum
