@@ -384,6 +384,7 @@ Public Class POSBackOfficeTests
         Click(Screen, "tsbtnNew")
         Assert.Equal({FormDBStatus.NewData, 0, 0}, New Object() {Screen.DBStatus, Items.RowCount, Rules.RowCount})
         Ctl(Of TextBox)(Screen, "PRM_CODETextBox").Text = Code & "B"
+        Screen.ValidateChildren()
         GridTyping.Press(Items, "{DOWN}")
         EditCell(Items, 0, "ITEM_CODE", ItemCodes(0))
         Assert.Equal({"", ItemCodes(0)}, {String.Join(", ", Messages), CStr(Items.Rows(0).Cells(0).FormattedValue)})
