@@ -363,11 +363,8 @@ Partial Public Class POSDBDataset
         For Each row As DataRow In Me.TRN_POS.Rows
             row.Delete()
         Next
-        If SavePOSToDB(True) Then
-            Me.TRN_POSPAY.AcceptChanges()
-            Me.TRN_POSD.AcceptChanges()
-            Me.TRN_POS.AcceptChanges()
-        End If
+        ' SavePOSToDB accepts the deletions itself, and only when they were saved.
+        SavePOSToDB(True)
     End Sub
     
     <Global.System.Serializable(),  _
