@@ -70,9 +70,9 @@ Public Class SQLScriptEngine
     Private Function ParseScriptToCommands(ByVal strScript As String) As String()
         Dim sCmds() As String
 
-        ' GO is not T-SQL, so batches are split at GO followed by CRLF, in any case; a GO
-        ' ending the file without a line break stays inside the last batch.
-        sCmds = Regex.Split(strScript, "GO\r\n", RegexOptions.IgnoreCase)
+        ' GO is not T-SQL, so batches are split at a line that is GO followed by CRLF, in any
+        ' case; a GO ending the file without a line break stays inside the last batch.
+        sCmds = Regex.Split(strScript, "^GO\r\n", RegexOptions.IgnoreCase Or RegexOptions.Multiline)
         Return sCmds
     End Function
 End Class
