@@ -444,7 +444,7 @@ Public Class FmARInv
                     Dim CurRowParent As DataRowView = TRN_ARINVBindingSource.Current
                     Dim CurRow As DataRowView = TRN_ARINVDBindingSource.Current
                     Dim TaxDB As CSAccReceivableDataset.MST_TAXDataTable = CSAccReceivableDataset.MST_TAX
-                    Dim TaxRow As DataRow = TaxDB.FindByTAX_CODE(CurRow("TAX_CODE1"))
+                    Dim TaxRow As DataRow = TaxDB.FindByTAX_CODE(CurRow("TAX_CODE1").ToString)
                     If Not TaxRow Is Nothing Then
                         CurRow("TAX_CODE1") = TaxRow("TAX_CODE")
                         CurRow("TAX_RATE1") = TaxRow("TAX_RATE")
@@ -611,8 +611,6 @@ Public Class FmARInv
                             Next
                         End If
                     End If
-
-                    Me.CSAccReceivableDataset.TRN_ARINVD.AcceptChanges()
 
                     ' The grid's new-row line is off while the lines come in: on Mono the first one
                     ' moves the grid onto that line, which adds it as a line of its own.

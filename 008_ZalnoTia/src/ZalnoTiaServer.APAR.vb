@@ -143,20 +143,7 @@ Partial Public Class ZalnoTiaServer
         Dim Invoices As SortedSet(Of Integer) = APARChangedKeys("ARINVNO", InDataset.TRN_ARINV, InDataset.TRN_ARINVD)
         ServerDB.RunInTransaction(
             Sub(Conn, Tran)
-                ' Import D.O. accepts the line changes made before it, so a line an edited invoice holds unchanged may differ from
-                ' the database (or be missing there): it is written anew, as the dataset holds it.
-                For Each Inv As CSAccReceivableDataset.TRN_ARINVRow In InDataset.TRN_ARINV.Select("", "", DataViewRowState.ModifiedCurrent)
-                    For Each Line As DataRow In Inv.GetTRN_ARINVDRows()
-                        If Line.RowState = DataRowState.Unchanged Then ServerDB.Execute(Conn, Tran, "DELETE FROM [TRN_ARINVD] WHERE [ARINVDNO] = @NO", "@NO", Line("ARINVDNO")) : Line.SetAdded()
-                    Next
-                Next
                 ServerDB.SaveTables(Conn, Tran, InDataset.TRN_ARINV, InDataset.TRN_ARINVD)
-                ' An edited invoice keeps only the lines the dataset holds (Import D.O. accepts its deletes of the cleared ones).
-                For Each Inv As DataRow In InDataset.TRN_ARINV.Select("", "", DataViewRowState.ModifiedCurrent)
-                    For Each Line As DataRow In ServerDB.QueryTable(Conn, Tran, "SELECT [ARINVDNO] FROM [TRN_ARINVD] WHERE [ARINVNO] = @NO", "@NO", Inv("ARINVNO")).Rows
-                        If InDataset.TRN_ARINVD.FindByARINVDNO(CInt(Line("ARINVDNO"))) Is Nothing Then ServerDB.Execute(Conn, Tran, "DELETE FROM [TRN_ARINVD] WHERE [ARINVDNO] = @NO", "@NO", Line("ARINVDNO"))
-                    Next
-                Next
                 For Each InvNo As Integer In Invoices
                     ServerDB.ReverseLedger(Conn, Tran, "ARINV", InvNo)
                     APARPostARInvoice(Conn, Tran, InvNo)

@@ -177,8 +177,10 @@ Public Class ReceivablesTests
     ' and the saved invoice is the one the delivery order points at. The second tax of a customer
     ' chosen first goes when the customer, who has none, is chosen (both in the open list). Imported
     ' again into the saved invoice, with a taxed line typed in since, the cleared lines go from the
-    ' database and the ledger. A line change that an import answered Cancel kept is stored on the
-    ' next save, with the header and the ledger.
+    ' database and the ledger. A line change made before an import answered Cancel goes with the
+    ' screen's Cancel, and the stored lines, header and ledger agree. On a new invoice, a line typed
+    ' before an import answered Cancel is stored with the imported ones, and a discount typed on an
+    ' imported line (without tax code) is taken.
     <Fact>
     Public Sub ImportDeliveryOrder()
         Dim M As Masters = NewMasters()
@@ -241,6 +243,20 @@ Public Class ReceivablesTests
         Dim Total As Decimal = CDec(S.Scalar("SELECT SUM(UNIT_PRICE * QTY) FROM TRN_ARINVD WHERE ARINVNO = @P", No))
         Assert.Equal(CDec(S.Scalar("SELECT INVAMT FROM TRN_ARINV WHERE ARINVNO = @P", No)), Total)
         Assert.Equal(-Total, S.Ledger("ARINV", No)("6100"))
+        Dim Other As Integer = SaveDO(M)
+        No = NewInvoice(F, M, "DP" & M.Key)
+        AddLine(F, M.Item2, "20")
+        S.Answer(Sub() Ctl(Of Button)(F, "btnImpDO").PerformClick(), InReply:=DialogResult.Cancel,
+                 InDialog:=Sub(D)
+                               S.Position(D, "TRN_DOBindingSource", "DONO", Other)
+                               Ctl(Of Button)(D, "btnOK").PerformClick()
+                           End Sub)
+        Assert.Empty(S.Answer(Sub() GridTyping.EditCell(Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView"), 1, "DISCOUNT", "10")))
+        Assert.Equal(270D, CDec(CType(Lines(1), DataRowView)("TOTAL_AMT")))
+        S.Save(F)
+        Assert.Equal(3, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_ARINVD WHERE ARINVNO = @P", No)))
+        Assert.Equal(20D + 270D + 50D, CDec(S.Scalar("SELECT INVAMT FROM TRN_ARINV WHERE ARINVNO = @P", No)))
+        Assert.Equal(10D, CDec(S.Scalar("SELECT DISCOUNT FROM TRN_ARINVD WHERE QTY = 3 AND ARINVNO = @P", No)))
     End Sub
 
     ' A payment of the customer allocated to two open invoices, the first by default less its
