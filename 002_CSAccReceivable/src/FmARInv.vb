@@ -472,7 +472,7 @@ Public Class FmARInv
                     CurRow("TAX_RATE1") = 0
                 End If
                 CurRow("TAX_AMT1") = Math.Round((CDec(CurRow("TAX_RATE1")) / 100) * ((CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) - Math.Round(((CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) * CDec(CurRow("DISCOUNT"))) / 100, 2)) * CDec(CurRowParent("CURR_RATE")), 2)
-                CurRow("PRICEWTAX") = CDec(CurRow("UNIT_PRICE"))
+                CurRow("PRICEWTAX") = Math.Round(CDec(CurRow("UNIT_PRICE")) + (CDec(CurRow("UNIT_PRICE")) * (CDec(CurRow("TAX_RATE1")) / 100)), 2)
                 CurRow.EndEdit()
 
         End Select
@@ -813,9 +813,8 @@ Public Class FmARInv
                             CurRowChild("ITEM_NAME") = dlg.ItemName
                             CurRowChild("UNIT_PRICE") = dlg.Price
                             CurRowChild("TAX_AMT1") = Math.Round((CDec(CurRowChild("TAX_RATE1")) / 100) * ((CDec(CurRowChild("UNIT_PRICE")) * CDec(CurRowChild("QTY"))) - Math.Round(((CDec(CurRowChild("UNIT_PRICE")) * CDec(CurRowChild("QTY"))) * CDec(CurRowChild("DISCOUNT"))) / 100, 2)) * CDec(CurRowParent("CURR_RATE")), 2)
-                            ' Here PRICEWTAX is the unit price plus the computed line tax amount,
-                            ' not the price times the rate.
-                            CurRowChild("PRICEWTAX") = CDec(CurRowChild("UNIT_PRICE")) + CDec(CurRowChild("TAX_AMT1"))
+                            ' PRICEWTAX is the unit price plus its tax rate, as in the Price column.
+                            CurRowChild("PRICEWTAX") = Math.Round(CDec(CurRowChild("UNIT_PRICE")) + (CDec(CurRowChild("UNIT_PRICE")) * (CDec(CurRowChild("TAX_RATE1")) / 100)), 2)
 
                             TRN_ARINVDDataGridView.CurrentCell.Value = dlg.ItemCode
                             ' The edit box shows the picked code too, as the end of the edit writes its text back.

@@ -401,6 +401,11 @@ Public Class ReceivablesTests
         Dim Line As DataRowView = CType(Member(Of BindingSource)(F, "TRN_ARINVDBindingSource")(0), DataRowView)
         Assert.Equal(6D, CDec(Line("TAX_AMT1")))
         Assert.Equal(106D, CDec(Line("PRICEWTAX")))
+        ' A tax code chosen in the line's cell gives the price with that code's rate.
+        GridTyping.EditCell(Grid, 0, "TAX_CODE1", M.Tax2)
+        Assert.Equal(110D, CDec(Line("PRICEWTAX")))
+        GridTyping.EditCell(Grid, 0, "TAX_CODE1", M.Tax)
+        Assert.Equal(106D, CDec(Line("PRICEWTAX")))
         ' The screen answers "Decimal value required !"; Mono's grid refuses the text with its own message first.
         Assert.NotEmpty(S.Answer(Sub() S.EditCell(Grid, 0, "UNIT_PRICE", "ten")))
         Grid.CancelEdit()
@@ -420,8 +425,9 @@ Public Class ReceivablesTests
         Assert.Equal(16.2D, CDec(S.Scalar("SELECT TAX_AMT1 FROM TRN_ARINVD WHERE ARINVNO = @P", No)))
     End Sub
 
-    ' An invoice in another currency (rate 1.5): the lines' tax is in home currency, and the
-    ' invoice's tax, the invoices-with-tax report and the ledger take it once.
+    ' An invoice in another currency (rate 1.5): the lines' tax is in home currency (the picked
+    ' line's price with tax stays in the invoice's), and the invoice's tax, the invoices-with-tax
+    ' report and the ledger take it once.
     <Fact>
     Public Sub ForeignCurrencyInvoiceTax()
         Dim M As Masters = NewMasters()
@@ -432,6 +438,7 @@ Public Class ReceivablesTests
         S.Choose(F, "TAX_CODE2ComboBox", M.Tax2)
         Dim Line As DataRowView = PickItem(F, M.Item)
         Assert.Equal(9D, CDec(Line("TAX_AMT1")))
+        Assert.Equal(106D, CDec(Line("PRICEWTAX")))
         S.Save(F)
         Assert.Equal({9D, 15D}, {"TAX_AMT1", "TAX_AMT2"}.Select(Function(c) CDec(S.Scalar("SELECT " & c & " FROM TRN_ARINV WHERE ARINVNO = @P", No))))
         Dim Text As String = S.Print(Sub() Member(Of ToolStripMenuItem)(F, "CustomerInvoiceWithTaxToolStripMenuItem").PerformClick(), "InvoiceWithTax")
