@@ -627,7 +627,9 @@ Public Class FmARInv
                         NewDetailRow.ITEM_NAME = MstItemRow(0)("ITEM_NAME")
                         NewDetailRow.UNIT_PRICE = DOD("UNIT_PRICE")
                         NewDetailRow.QTY = DOD("QTY")
-                        ' Imported lines get no tax code, tax rate or PRICEWTAX here.
+                        ' Imported lines get no tax code or PRICEWTAX here; their tax rate is 0, as a typed line's
+                        ' without a tax code.
+                        NewDetailRow.TAX_RATE1 = 0
                         NewDetailRow.DISCOUNT = 0
                         Me.CSAccReceivableDataset.TRN_ARINVD.AddTRN_ARINVDRow(NewDetailRow)
 

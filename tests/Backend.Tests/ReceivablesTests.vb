@@ -253,9 +253,18 @@ Public Class ReceivablesTests
                            End Sub)
         Assert.Empty(S.Answer(Sub() GridTyping.EditCell(Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView"), 1, "DISCOUNT", "10")))
         Assert.Equal(270D, CDec(CType(Lines(1), DataRowView)("TOTAL_AMT")))
+        ' An item picked with Space on an imported line (no tax code) takes its place.
+        S.Answer(Sub() GridTyping.EditCell(Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView"), 2, "ITEM_CODE", M.Item.Remove(M.Item.Length - 1) & " "),
+                 InDialog:=Sub(D)
+                               Ctl(Of TextBox)(D, "TextBox1").Text = M.Item
+                               Key(Ctl(Of TextBox)(D, "TextBox1"), Keys.Space Or Keys.Control)
+                               Key(D, Keys.Enter)
+                           End Sub)
+        Assert.Equal(M.Item, CType(Lines(2), DataRowView)("ITEM_CODE"))
+        Assert.Equal(100D, CDec(CType(Lines(2), DataRowView)("TOTAL_AMT")))
         S.Save(F)
         Assert.Equal(3, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_ARINVD WHERE ARINVNO = @P", No)))
-        Assert.Equal(20D + 270D + 50D, CDec(S.Scalar("SELECT INVAMT FROM TRN_ARINV WHERE ARINVNO = @P", No)))
+        Assert.Equal(20D + 270D + 100D, CDec(S.Scalar("SELECT INVAMT FROM TRN_ARINV WHERE ARINVNO = @P", No)))
         Assert.Equal(10D, CDec(S.Scalar("SELECT DISCOUNT FROM TRN_ARINVD WHERE QTY = 3 AND ARINVNO = @P", No)))
     End Sub
 
