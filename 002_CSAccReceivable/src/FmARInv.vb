@@ -444,7 +444,7 @@ Public Class FmARInv
                     Dim CurRowParent As DataRowView = TRN_ARINVBindingSource.Current
                     Dim CurRow As DataRowView = TRN_ARINVDBindingSource.Current
                     Dim TaxDB As CSAccReceivableDataset.MST_TAXDataTable = CSAccReceivableDataset.MST_TAX
-                    Dim TaxRow As DataRow = TaxDB.FindByTAX_CODE(CurRow("TAX_CODE1"))
+                    Dim TaxRow As DataRow = TaxDB.FindByTAX_CODE(CurRow("TAX_CODE1").ToString)
                     If Not TaxRow Is Nothing Then
                         CurRow("TAX_CODE1") = TaxRow("TAX_CODE")
                         CurRow("TAX_RATE1") = TaxRow("TAX_RATE")
@@ -472,7 +472,7 @@ Public Class FmARInv
                     CurRow("TAX_RATE1") = 0
                 End If
                 CurRow("TAX_AMT1") = Math.Round((CDec(CurRow("TAX_RATE1")) / 100) * ((CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) - Math.Round(((CDec(CurRow("UNIT_PRICE")) * CDec(CurRow("QTY"))) * CDec(CurRow("DISCOUNT"))) / 100, 2)) * CDec(CurRowParent("CURR_RATE")), 2)
-                CurRow("PRICEWTAX") = CDec(CurRow("UNIT_PRICE"))
+                CurRow("PRICEWTAX") = Math.Round(CDec(CurRow("UNIT_PRICE")) + (CDec(CurRow("UNIT_PRICE")) * (CDec(CurRow("TAX_RATE1")) / 100)), 2)
                 CurRow.EndEdit()
 
         End Select
@@ -612,8 +612,6 @@ Public Class FmARInv
                         End If
                     End If
 
-                    Me.CSAccReceivableDataset.TRN_ARINVD.AcceptChanges()
-
                     ' The grid's new-row line is off while the lines come in: on Mono the first one
                     ' moves the grid onto that line, which adds it as a line of its own.
                     TRN_ARINVDDataGridView.AllowUserToAddRows = False
@@ -629,7 +627,9 @@ Public Class FmARInv
                         NewDetailRow.ITEM_NAME = MstItemRow(0)("ITEM_NAME")
                         NewDetailRow.UNIT_PRICE = DOD("UNIT_PRICE")
                         NewDetailRow.QTY = DOD("QTY")
-                        ' Imported lines get no tax code, tax rate or PRICEWTAX here.
+                        ' Imported lines get no tax code or PRICEWTAX here; their tax rate is 0, as a typed line's
+                        ' without a tax code.
+                        NewDetailRow.TAX_RATE1 = 0
                         NewDetailRow.DISCOUNT = 0
                         Me.CSAccReceivableDataset.TRN_ARINVD.AddTRN_ARINVDRow(NewDetailRow)
 
@@ -815,9 +815,8 @@ Public Class FmARInv
                             CurRowChild("ITEM_NAME") = dlg.ItemName
                             CurRowChild("UNIT_PRICE") = dlg.Price
                             CurRowChild("TAX_AMT1") = Math.Round((CDec(CurRowChild("TAX_RATE1")) / 100) * ((CDec(CurRowChild("UNIT_PRICE")) * CDec(CurRowChild("QTY"))) - Math.Round(((CDec(CurRowChild("UNIT_PRICE")) * CDec(CurRowChild("QTY"))) * CDec(CurRowChild("DISCOUNT"))) / 100, 2)) * CDec(CurRowParent("CURR_RATE")), 2)
-                            ' Here PRICEWTAX is the unit price plus the computed line tax amount,
-                            ' not the price times the rate.
-                            CurRowChild("PRICEWTAX") = CDec(CurRowChild("UNIT_PRICE")) + CDec(CurRowChild("TAX_AMT1"))
+                            ' PRICEWTAX is the unit price plus its tax rate, as in the Price column.
+                            CurRowChild("PRICEWTAX") = Math.Round(CDec(CurRowChild("UNIT_PRICE")) + (CDec(CurRowChild("UNIT_PRICE")) * (CDec(CurRowChild("TAX_RATE1")) / 100)), 2)
 
                             TRN_ARINVDDataGridView.CurrentCell.Value = dlg.ItemCode
                             ' The edit box shows the picked code too, as the end of the edit writes its text back.

@@ -177,8 +177,10 @@ Public Class ReceivablesTests
     ' and the saved invoice is the one the delivery order points at. The second tax of a customer
     ' chosen first goes when the customer, who has none, is chosen (both in the open list). Imported
     ' again into the saved invoice, with a taxed line typed in since, the cleared lines go from the
-    ' database and the ledger. A line change that an import answered Cancel kept is stored on the
-    ' next save, with the header and the ledger.
+    ' database and the ledger. A line change made before an import answered Cancel goes with the
+    ' screen's Cancel, and the stored lines, header and ledger agree. On a new invoice, a line typed
+    ' before an import answered Cancel is stored with the imported ones, and a discount typed on an
+    ' imported line (without tax code) is taken.
     <Fact>
     Public Sub ImportDeliveryOrder()
         Dim M As Masters = NewMasters()
@@ -241,6 +243,29 @@ Public Class ReceivablesTests
         Dim Total As Decimal = CDec(S.Scalar("SELECT SUM(UNIT_PRICE * QTY) FROM TRN_ARINVD WHERE ARINVNO = @P", No))
         Assert.Equal(CDec(S.Scalar("SELECT INVAMT FROM TRN_ARINV WHERE ARINVNO = @P", No)), Total)
         Assert.Equal(-Total, S.Ledger("ARINV", No)("6100"))
+        Dim Other As Integer = SaveDO(M)
+        No = NewInvoice(F, M, "DP" & M.Key)
+        AddLine(F, M.Item2, "20")
+        S.Answer(Sub() Ctl(Of Button)(F, "btnImpDO").PerformClick(), InReply:=DialogResult.Cancel,
+                 InDialog:=Sub(D)
+                               S.Position(D, "TRN_DOBindingSource", "DONO", Other)
+                               Ctl(Of Button)(D, "btnOK").PerformClick()
+                           End Sub)
+        Assert.Empty(S.Answer(Sub() GridTyping.EditCell(Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView"), 1, "DISCOUNT", "10")))
+        Assert.Equal(270D, CDec(CType(Lines(1), DataRowView)("TOTAL_AMT")))
+        ' An item picked with Space on an imported line (no tax code) takes its place.
+        S.Answer(Sub() GridTyping.EditCell(Ctl(Of DataGridView)(F, "TRN_ARINVDDataGridView"), 2, "ITEM_CODE", M.Item.Remove(M.Item.Length - 1) & " "),
+                 InDialog:=Sub(D)
+                               Ctl(Of TextBox)(D, "TextBox1").Text = M.Item
+                               Key(Ctl(Of TextBox)(D, "TextBox1"), Keys.Space Or Keys.Control)
+                               Key(D, Keys.Enter)
+                           End Sub)
+        Assert.Equal(M.Item, CType(Lines(2), DataRowView)("ITEM_CODE"))
+        Assert.Equal(100D, CDec(CType(Lines(2), DataRowView)("TOTAL_AMT")))
+        S.Save(F)
+        Assert.Equal(3, CInt(S.Scalar("SELECT COUNT(*) FROM TRN_ARINVD WHERE ARINVNO = @P", No)))
+        Assert.Equal(20D + 270D + 100D, CDec(S.Scalar("SELECT INVAMT FROM TRN_ARINV WHERE ARINVNO = @P", No)))
+        Assert.Equal(10D, CDec(S.Scalar("SELECT DISCOUNT FROM TRN_ARINVD WHERE QTY = 3 AND ARINVNO = @P", No)))
     End Sub
 
     ' A payment of the customer allocated to two open invoices, the first by default less its
@@ -385,6 +410,11 @@ Public Class ReceivablesTests
         Dim Line As DataRowView = CType(Member(Of BindingSource)(F, "TRN_ARINVDBindingSource")(0), DataRowView)
         Assert.Equal(6D, CDec(Line("TAX_AMT1")))
         Assert.Equal(106D, CDec(Line("PRICEWTAX")))
+        ' A tax code chosen in the line's cell gives the price with that code's rate.
+        GridTyping.EditCell(Grid, 0, "TAX_CODE1", M.Tax2)
+        Assert.Equal(110D, CDec(Line("PRICEWTAX")))
+        GridTyping.EditCell(Grid, 0, "TAX_CODE1", M.Tax)
+        Assert.Equal(106D, CDec(Line("PRICEWTAX")))
         ' The screen answers "Decimal value required !"; Mono's grid refuses the text with its own message first.
         Assert.NotEmpty(S.Answer(Sub() S.EditCell(Grid, 0, "UNIT_PRICE", "ten")))
         Grid.CancelEdit()
@@ -404,8 +434,9 @@ Public Class ReceivablesTests
         Assert.Equal(16.2D, CDec(S.Scalar("SELECT TAX_AMT1 FROM TRN_ARINVD WHERE ARINVNO = @P", No)))
     End Sub
 
-    ' An invoice in another currency (rate 1.5): the lines' tax is in home currency, and the
-    ' invoice's tax, the invoices-with-tax report and the ledger take it once.
+    ' An invoice in another currency (rate 1.5): the lines' tax is in home currency (the picked
+    ' line's price with tax stays in the invoice's), and the invoice's tax, the invoices-with-tax
+    ' report and the ledger take it once.
     <Fact>
     Public Sub ForeignCurrencyInvoiceTax()
         Dim M As Masters = NewMasters()
@@ -416,6 +447,7 @@ Public Class ReceivablesTests
         S.Choose(F, "TAX_CODE2ComboBox", M.Tax2)
         Dim Line As DataRowView = PickItem(F, M.Item)
         Assert.Equal(9D, CDec(Line("TAX_AMT1")))
+        Assert.Equal(106D, CDec(Line("PRICEWTAX")))
         S.Save(F)
         Assert.Equal({9D, 15D}, {"TAX_AMT1", "TAX_AMT2"}.Select(Function(c) CDec(S.Scalar("SELECT " & c & " FROM TRN_ARINV WHERE ARINVNO = @P", No))))
         Dim Text As String = S.Print(Sub() Member(Of ToolStripMenuItem)(F, "CustomerInvoiceWithTaxToolStripMenuItem").PerformClick(), "InvoiceWithTax")
