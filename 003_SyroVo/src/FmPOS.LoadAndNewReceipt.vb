@@ -33,7 +33,7 @@ Partial Public Class FmPOS
                 ConfigurationFile, False)
 
         POSLogin.UserID.Text = My.Settings.USERID
-        If My.Settings.USERID = "ADMIN" Then POSLogin.UserPasswd.Text = "ADMIN"
+        If My.Settings.USERID = "ADMIN" Then POSLogin.UserPasswd.Text = My.Settings.PASSWD
 
         If Not LoadLocalData() AndAlso Not CallConnDlg() Then
             Me.Close()

@@ -119,6 +119,16 @@ Public Class POSTests
         Assert.Equal({"Incorrect Passoword !", "No such User !", "Business date out of range, Valid Acc Year is " & Today.Year}, Messages.Skip(1))
         Assert.Equal("Item", Ctl(Of TextBox)(Pos, "txtStatus").Text)
         Assert.Equal(Today, CDate(Receipt()("TRAN_DATE")).Date)
+        ' After the administrator's login the next start offers his ID with an empty password.
+        Pos.Close()
+        Steps.Enqueue(Pair("FmPOSLogin", Sub(d) Login(d, "ADMIN", "ADMIN", Today)))
+        Open()
+        Pos.Close()
+        Dim Offered As String = Nothing
+        Steps.Enqueue(Pair("FmPOSLogin", Sub(d) Offered = Ctl(Of TextBox)(d, "UserPasswd").Text))
+        Steps.Enqueue(Pair("FmPOSLogin", Sub(d) Login(d, Cashier, "1111", Today)))
+        Open()
+        Assert.Equal("", Offered)
     End Sub
 
     ' Ctrl+Alt+Shift+S at the login edits the terminal settings; the program then asks to be
