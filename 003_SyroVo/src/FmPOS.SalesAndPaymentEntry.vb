@@ -483,19 +483,19 @@ Partial Public Class FmPOS
 
                 If PriceTax Then
                     Dim PriceBefTax, TaxRate As Decimal
-                    ' On an existing line, tax here comes from the picked item's price times the
-                    ' new quantity. Neither the line discount nor the sale discount is applied.
-                    PriceBefTax = Math.Round(CDec(FmItemDlg.Price), 2)
+                    ' On an existing line, tax comes from the line's new total less the sale
+                    ' discount, as on a repeat scan.
+                    PriceBefTax = Math.Round(CDec(PosDRow("TOTALAMT")) - Math.Round(CDec(PosDRow("TOTALAMT")) * CDec(PosRowView("DISCOUNT")) / 100, 2), 2)
                     TaxRate = CDec(PosRowView("GSTRate"))
                     Dim PriceAftTax As Decimal
-                    PriceAftTax = Math.Round(PriceBefTax * CInt(PosDRow("QTY")) * 100 / (100 + TaxRate), 2)
-                    PosDRow("TAXAMT") = Math.Round(PriceBefTax * CInt(PosDRow("QTY")) - PriceAftTax, 2)
+                    PriceAftTax = Math.Round(PriceBefTax * 100 / (100 + TaxRate), 2)
+                    PosDRow("TAXAMT") = Math.Round(PriceBefTax - PriceAftTax, 2)
                 Else
                     Dim PriceBefTax As Decimal
                     Dim TaxRate As Decimal
-                    PriceBefTax = Math.Round(CDec(FmItemDlg.Price), 2)
+                    PriceBefTax = Math.Round(CDec(PosDRow("TOTALAMT")) - Math.Round(CDec(PosDRow("TOTALAMT")) * CDec(PosRowView("DISCOUNT")) / 100, 2), 2)
                     TaxRate = CDec(PosRowView("GSTRate"))
-                    PosDRow("TAXAMT") = Math.Round(PriceBefTax * CInt(PosDRow("QTY")) * (TaxRate / 100), 2)
+                    PosDRow("TAXAMT") = Math.Round(PriceBefTax * (TaxRate / 100), 2)
                 End If
             End If
 

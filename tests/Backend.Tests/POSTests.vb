@@ -194,6 +194,13 @@ Public Class POSTests
             Assert.Empty(Steps)
         Next
         Assert.Equal({Goods1 & " 3 7.50", Goods2 & " 1 10.00", Service & " 1 3.00"}, Lines())
+        ' A line whose price was changed (F4), picked again: its tax is 6% of its new total.
+        EnterText(Service)
+        Press(Keys.F4) : EnterText("4.5")
+        Steps.Enqueue(Pair("FmItemDlg", Pick(Service)))
+        GridTyping.Press(Ctl(Of TextBox)(Pos, "txtPOSEdit"), " ")
+        Dim Line As DataRow = Receipt().GetChildRows("FK_TRN_POSD_TRN_POS").Single(Function(l) CStr(l("ITEM_CODE")) = Service)
+        Assert.Equal({13.5D, 0.81D}, {CDec(Line("TOTALAMT")), CDec(Line("TAXAMT"))})
     End Sub
 
     ' The quantity (F5), the price (F4; an override unless a service item) and the line discount
