@@ -220,6 +220,8 @@ Namespace POSDBDatasetTableAdapters
             Me.Adapter.UpdateCommand.Transaction = InTransaction
             Me.Adapter.DeleteCommand.Transaction = InTransaction
             Me.Adapter.InsertCommand.Transaction = InTransaction
+            Me.Adapter.AcceptChangesDuringUpdate = False
+            Me.Adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.None
         End Sub
     End Class
     
